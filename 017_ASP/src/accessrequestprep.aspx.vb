@@ -1,0 +1,66 @@
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Security.Cryptography
+Imports System.Configuration
+Imports System.Web
+
+Partial Class passwords_shared_accessrequestprep
+    Inherits System.Web.UI.Page
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+
+        If Not Page.IsPostBack Then
+
+            cs_lib.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+            Dim sql As String
+            Dim redirectString As String = ""
+            Dim ex As Exception
+
+            Try
+
+                Dim objConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+                objConnection.Open()
+
+                sql = "SELECT * FROM [AccessRequests] WHERE AccessRequestID = ?"
+                Dim objCommand = New OleDbCommand(sql, objConnection)
+                objCommand.Parameters.AddWithValue("@AccessRequestID", Request.QueryString("AccessRequestID"))
+                Dim objDataReader = objCommand.ExecuteReader()
+
+                If objDataReader.HasRows Then
+
+                    While objDataReader.Read()
+                        Session("PasswordList") = objDataReader("PasswordList")
+                        Session("Title") = objDataReader("Title")
+                        Session("Permissions") = objDataReader("Permissions")
+                        Session("Requesting_UserID") = objDataReader("UserID")
+                        Session("Requesting_Username") = objDataReader("Username")
+                        Response.Redirect("addpermissions.aspx?AccessRequestID=" & Request.QueryString("AccessRequestID") & "&NavFromEmail=" & Request.QueryString("NavFromEmail") & "&PasswordListID=" & objDataReader("PasswordListID") & "&PasswordList=" & objDataReader("PasswordList") & "&PasswordID=" & objDataReader("PasswordID") & "&Title=" & objDataReader("Title"), False)
+
+                    End While
+
+                Else
+
+                    ' Permission has already been actioned
+                    Response.Redirect("accessrequestcompleted.aspx", False)
+
+                End If
+
+                objDataReader.Dispose()
+                objCommand.Dispose()
+                objConnection.Dispose()
+
+            Catch ex
+
+                If ex.Message = "RedirectException" Then
+                    HttpContext.Current.Response.Redirect(redirectString, True)
+                Else
+                    HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" + HttpContext.Current.Server.UrlEncode(ex.Message) + "&stacktrace=" + HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+                End If
+
+            End Try
+
+        End If
+
+    End Sub
+
+End Class

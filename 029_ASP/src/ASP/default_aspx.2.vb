@@ -1,0 +1,237 @@
+Namespace ASP
+    Partial Public Class default_aspx
+        Inherits Global._default
+
+        ''' <summary>
+        ''' Renders the page's script block as one stream. Static text chunks alternate with session
+        ''' values, query parameters and control client IDs, so the order of these writes is the
+        ''' order of the text the browser receives.
+        ''' </summary>
+        Private Sub __RenderRadCodeBlock1(ByVal __w As System.Web.UI.HtmlTextWriter, ByVal parameterContainer As System.Web.UI.Control)
+            ' Each Begin/End tracing pair brackets one write and records its position and length
+            ' in Default.aspx. Positions advance by those lengths, e.g. 2700 + 1529 = 4229, then
+            ' 4229 + 23 = 4252.
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 2700, 1529, True})
+            ' Static chunks are read back to back from one UTF-8 block, and each offset equals the
+            ' previous offset plus its length, e.g. 0 + 1529 = 1529, then 1529 + 349 = 1878.
+            ' Resizing one chunk means shifting every later offset.
+            Me.WriteUTF8ResourceString(__w, 0, 1529, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4229, 23, False})
+            __w.Write(Session("BuildNo"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4252, 47, True})
+            ' Each of these literals opens with "';" to close the quoted value just written, then
+            ' starts the next variable declaration. Every dynamic value therefore sits inside a
+            ' single-quoted string.
+            __w.Write("';" & vbCrLf & "                    var ProposedBuildNo = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4299, 31, False})
+            __w.Write(Session("ProposedBuildNo"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4330, 349, True})
+            Me.WriteUTF8ResourceString(__w, 1529, 349, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4679, 34, False})
+            __w.Write(Session("PolicyAlertOption"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4713, 43, True})
+            __w.Write("';" & vbCrLf & "                    var UAPAccepted = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4756, 28, False})
+            __w.Write(Session("UAPAccepted"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4784, 55, True})
+            __w.Write("';" & vbCrLf & "                    var UAPReadForActiveSession = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4839, 43, False})
+            __w.Write(Session("PolicyReadForActiveSession"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4882, 53, True})
+            __w.Write("';" & vbCrLf & "                    var intHandshakeRequestID = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4935, 48, False})
+            ' JavaScriptStringEncode escapes quotes, backslashes and line breaks, so a query value
+            ' cannot end the string early. An absent parameter comes back as Nothing and is
+            ' written as an empty string.
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("HandshakeRequestID")))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 4983, 60, True})
+            __w.Write("';" & vbCrLf & "                    var outstandingHandshakeRequests = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5043, 31, False})
+            __w.Write(QueryHandshakeRequests())
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5074, 610, True})
+            Me.WriteUTF8ResourceString(__w, 1878, 611, False)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5684, 41, False})
+            __w.Write(Session("UserID").Replace("\", "¿"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5725, 1628, True})
+            Me.WriteUTF8ResourceString(__w, 2489, 1629, False)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7353, 41, False})
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("viewpassword")))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7394, 52, True})
+            __w.Write("';" & vbCrLf & "                    var viewPasswordListLink = '")
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7446, 45, False})
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("viewpasswordlist")))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7491, 334, True})
+            Me.WriteUTF8ResourceString(__w, 4118, 334, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7825, 37, False})
+            ' The whole query string is passed to the script, encoded the same way. With no query
+            ' string the variable is empty.
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString.ToString()))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 7862, 973, True})
+            Me.WriteUTF8ResourceString(__w, 4452, 973, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 8835, 44, False})
+            ' This comparison is late-bound. A missing PassiveNode value is compared as False, so
+            ' that session gets the active-node block. Only the active node declares the
+            ' access-request variables and writes the label references inside this block, so
+            ' script that reads them has to allow for their absence on the passive node.
+            If Session("PassiveNode") = False Then
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 8879, 504, True})
+                Me.WriteUTF8ResourceString(__w, 5425, 504, True)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 9383, 45, False})
+                __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Request.QueryString("AccessRequestID")))
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 9428, 57, True})
+                __w.Write("';" & vbCrLf & "                        var intAccessRequestCount = '")
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 9485, 34, False})
+                __w.Write(Session("AccessRequestCount"))
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 9519, 823, True})
+                Me.WriteUTF8ResourceString(__w, 5929, 823, True)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 10342, 40, False})
+                ' The label's ClientID is written rather than its server ID, so script looks up
+                ' the element under the id it actually renders with. It is written twice because
+                ' the script refers to it in two places.
+                __w.Write(PendingAccessRequestsLabel.ClientID)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 10382, 877, True})
+                Me.WriteUTF8ResourceString(__w, 6752, 877, True)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 11259, 40, False})
+                __w.Write(PendingAccessRequestsLabel.ClientID)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 11299, 2016, True})
+                Me.WriteUTF8ResourceString(__w, 7629, 2016, True)
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 13315, 12, False})
+            End If
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 13327, 4680, True})
+            Me.WriteUTF8ResourceString(__w, 9645, 4680, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 18007, 34, False})
+            __w.Write(Session("DialogLogoFileName"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 18041, 2454, True})
+            Me.WriteUTF8ResourceString(__w, 14325, 2454, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 20495, 35, False})
+            __w.Write(Session("AutoClearClipboard"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 20530, 1153, True})
+            Me.WriteUTF8ResourceString(__w, 16779, 1153, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 21683, 22, False})
+            __w.Write(NoEmails.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 21705, 908, True})
+            Me.WriteUTF8ResourceString(__w, 17932, 908, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 22613, 22, False})
+            __w.Write(NoEmails.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 22635, 472, True})
+            Me.WriteUTF8ResourceString(__w, 18840, 472, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 23107, 30, False})
+            __w.Write(ActiveUsersLabel.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 23137, 606, True})
+            Me.WriteUTF8ResourceString(__w, 19312, 606, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 23743, 30, False})
+            __w.Write(ActiveUsersLabel.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 23773, 1398, True})
+            Me.WriteUTF8ResourceString(__w, 19918, 1398, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25171, 40, False})
+            ' This reference is written on every node, unlike the two inside the active-node block
+            ' above.
+            __w.Write(PendingAccessRequestsLabel.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25211, 564, True})
+            Me.WriteUTF8ResourceString(__w, 21316, 564, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25775, 43, False})
+            ' This repeats the PassiveNode check above and picks the upgrade page. Passive nodes
+            ' load defaultha.aspx and all others load default.aspx.
+            If Session("PassiveNode") = False Then
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25818, 146, True})
+                ' Both branches pass NavFrom=UpgradeNotification; only the target page differs.
+                __w.Write(vbCrLf & "                    setDefaultShellContent('Passwordstate Upgrade', '/upgrades/default.aspx?NavFrom=UpgradeNotification');" & vbCrLf & "                    ")
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25964, 10, False})
+            Else
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 25974, 148, True})
+                __w.Write(vbCrLf & "                    setDefaultShellContent('Passwordstate Upgrade', '/upgrades/defaultha.aspx?NavFrom=UpgradeNotification');" & vbCrLf & "                    ")
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 26122, 12, False})
+            End If
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 26134, 1612, True})
+            Me.WriteUTF8ResourceString(__w, 21880, 1612, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 27746, 34, False})
+            ' The nav-menu option is written here and again further down, each time near
+            ' RadMenu1's ClientID. Both copies come from the same session value within one render.
+            __w.Write(Session("ClickToOpenNavMenu"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 27780, 825, True})
+            Me.WriteUTF8ResourceString(__w, 23492, 825, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 28605, 24, False})
+            __w.Write(RadMenu1.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 28629, 16118, True})
+            Me.WriteUTF8ResourceString(__w, 24317, 16118, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 44747, 24, False})
+            __w.Write(RadMenu1.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 44771, 1627, True})
+            Me.WriteUTF8ResourceString(__w, 40435, 1627, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 46398, 34, False})
+            __w.Write(Session("ClickToOpenNavMenu"))
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 46432, 505, True})
+            Me.WriteUTF8ResourceString(__w, 42062, 505, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 46937, 24, False})
+            __w.Write(RadMenu1.ClientID)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 46961, 1034, True})
+            Me.WriteUTF8ResourceString(__w, 42567, 1034, True)
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,4 @@
+Public Class error_sdebug
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class admin_securitygroups_testad
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class navigation_auditing
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class navigation_pendingauthentication
+    Inherits System.Web.UI.Page
+
+End Class

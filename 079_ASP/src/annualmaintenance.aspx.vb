@@ -1,0 +1,4 @@
+Partial Class help_annualmaintenance
+    Inherits System.Web.UI.Page
+
+End Class
