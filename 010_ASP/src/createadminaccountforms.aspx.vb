@@ -1,4 +1,4 @@
-Partial Class setup_createadminaccountforms
+Partial Public Class setup_createadminaccountforms
     Inherits System.Web.UI.Page
 
 End Class

@@ -121,7 +121,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField2Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField2Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField2RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField2FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField2PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField2PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField2Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -133,7 +132,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField3Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField3Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField3RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField3FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField3PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField3PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField3Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -145,7 +143,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField4Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField4Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField4RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField4FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField4PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField4PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField4Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -157,7 +154,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField5Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField5Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField5RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField5FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField5PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField5PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField5Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -180,7 +176,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField7Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField7Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField7RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField7FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField7PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField7PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField7Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -192,7 +187,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField8Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField8Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField8RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField8FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField8PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField8PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField8Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -204,7 +198,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField9Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField9Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField9RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField9FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField9PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField9PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField9Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -216,7 +209,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GenericField10Label As Global.System.Web.UI.WebControls.Label
     Protected WithEvents GenericField10Textbox As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField10RequiredCheckBox As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenField10FieldType As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField10PasswordStrengthPolicy As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents GenField10PasswordGenerator As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents PasswordField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -265,11 +257,6 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents HD_GenericField8 As Global.System.Web.UI.WebControls.CheckBox
     Protected WithEvents HD_GenericField9 As Global.System.Web.UI.WebControls.CheckBox
     Protected WithEvents HD_GenericField10 As Global.System.Web.UI.WebControls.CheckBox
-    Protected WithEvents GenericField2FieldType As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents GenericField4FieldType As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents GenericField6FieldType As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents GenericField8FieldType As Global.System.Web.UI.WebControls.TextBox
-    Protected WithEvents GenericField10FieldType As Global.System.Web.UI.WebControls.TextBox
     Protected WithEvents PopUpMessage As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 End Class

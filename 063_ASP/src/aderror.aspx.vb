@@ -1,4 +1,4 @@
-Partial Class error_aderror
+Partial Public Class error_aderror
     Inherits System.Web.UI.Page
 
 End Class

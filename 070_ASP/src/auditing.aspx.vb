@@ -1,4 +1,4 @@
-Partial Class navigation_auditing
+Partial Public Class navigation_auditing
     Inherits System.Web.UI.Page
 
 End Class

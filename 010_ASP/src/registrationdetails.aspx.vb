@@ -1,0 +1,4 @@
+Partial Public Class setup_registrationdetails
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,3 @@
+Public Module cs_gridsettings_lib
+
+End Module
