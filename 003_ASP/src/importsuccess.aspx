@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="importsuccess.aspx.vb"  Inherits="passwords_shared_importsuccess" EnableEventValidation ="false"  validateRequest ="false" EnableSessionState="True" Debug="true" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="importsuccess.aspx.vb"  Inherits="passwords_shared_importsuccess" EnableEventValidation ="false"  validateRequest ="false" EnableSessionState="True" Debug="true" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

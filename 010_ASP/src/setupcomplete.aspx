@@ -1,4 +1,4 @@
-<%@ Page Language="VB" MasterPageFile="~/masterpage/InitialSetup.Master" AutoEventWireup="false" CodeFile="setupcomplete.aspx.vb" Inherits="setup_setupcomplete" %>
+<%@ Page Language="VB" MasterPageFile="~/masterpage/InitialSetup.Master" AutoEventWireup="false" CodeBehind="setupcomplete.aspx.vb" Inherits="setup_setupcomplete" %>
 
 <head id="Head1" runat="server">
     <title></title>

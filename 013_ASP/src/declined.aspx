@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="declined.aspx.vb" Inherits="passwords_handshake_declined" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="declined.aspx.vb" Inherits="passwords_handshake_declined" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.0 Transitional//EN" "http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd">
 

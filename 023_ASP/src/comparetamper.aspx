@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="comparetamper.aspx.vb"
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="comparetamper.aspx.vb"
     Inherits="admin_auditing_comparetamper" ViewStateEncryptionMode="Always" validateRequest="true"%>
 
 <!DOCTYPE html>

@@ -1,4 +1,4 @@
-<%@ Page Title="" Language="vb" AutoEventWireup="false" MasterPageFile="~/masterpages/App.master" CodeFile="default.aspx.vb" Inherits="passwords_shared_default" %>
+<%@ Page Title="" Language="vb" AutoEventWireup="false" MasterPageFile="~/masterpages/App.master" CodeBehind="default.aspx.vb" Inherits="passwords_shared_default" %>
 <%@ Register src="~/usercontrols/NavigationTree.ascx" tagname="NavigationTree" tagprefix="uc1" %>
 <%@ Register src="~/usercontrols/Search.ascx" tagname="Search" tagprefix="uc2" %>
 <%@ Register src="~/usercontrols/GridMenu.ascx" tagname="GridMenu" tagprefix="uc3" %>

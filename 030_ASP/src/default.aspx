@@ -1,4 +1,4 @@
-<%@ Page Title="System Options" Language="C#" MasterPageFile="~/mpMain.master" AutoEventWireup="true" CodeFile="default.aspx.cs" Inherits="admin_systemsettings_default" %>
+<%@ Page Title="System Options" Language="C#" MasterPageFile="~/mpMain.master" AutoEventWireup="true" CodeBehind="default.aspx.cs" Inherits="admin_systemsettings_default" %>
 
 <%-- Licensing --%>
 <%@ Import Namespace="System.Collections.Generic" %>

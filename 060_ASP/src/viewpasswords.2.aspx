@@ -1,4 +1,4 @@
-<%@ Page Language="VB" masterPageFile="~/MainMaster.master" AutoEventWireup="false" CodeFile="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" %>
+<%@ Page Language="VB" masterPageFile="~/MainMaster.master" AutoEventWireup="false" CodeBehind="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" %>
 
 <asp:Content ID="Content1" ContentPlaceHolderID="MainContent" runat="Server">
     <telerik:RadAjaxManager runat="server" ID="RadAjaxManager1">

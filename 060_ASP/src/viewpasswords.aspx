@@ -1,4 +1,4 @@
-<%@ page Title="" Language="vb" AutoEventWireup="false" CodeFile="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" %>
+<%@ page Title="" Language="vb" AutoEventWireup="false" CodeBehind="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" %>
 
 <!DOCTYPE html>
 

@@ -1,5 +1,5 @@
 <%@ Page Language="VB" AutoEventWireup="false" EnableSessionState="True" ViewStateEncryptionMode="Always"
-    CodeFile="default.aspx.vb" Inherits="admin_default" %>
+    CodeBehind="default.aspx.vb" Inherits="admin_default" %>
 
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>
 

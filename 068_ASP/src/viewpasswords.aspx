@@ -1,4 +1,4 @@
-<%@ Page Title="" Language="VB" MasterPageFile="~/MasterPage.master" AutoEventWireup="false" Inherits="passwords_Shared_viewpasswords" CodeFile="viewpasswords.aspx.vb" %>
+<%@ Page Title="" Language="VB" MasterPageFile="~/MasterPage.master" AutoEventWireup="false" Inherits="passwords_Shared_viewpasswords" CodeBehind="viewpasswords.aspx.vb" %>
 
 <%@ MasterType VirtualPath="~/MasterPage.master" %>
 

@@ -1,4 +1,4 @@
-<%@ Page Language="vb" AutoEventWireup="false" Async="true" CodeFile="viewpassword.aspx.vb" Inherits="passwords_shared_viewpassword" %>
+<%@ Page Language="vb" AutoEventWireup="false" Async="true" CodeBehind="viewpassword.aspx.vb" Inherits="passwords_shared_viewpassword" %>
 
 <!DOCTYPE html>
 

@@ -1,4 +1,4 @@
-<%@ Page Language="vb" AutoEventWireup="false" Inherits="error_insufficientpermissions3" CodeFile="insufficientpermissions3.aspx.vb" %>
+<%@ Page Language="vb" AutoEventWireup="false" Inherits="error_insufficientpermissions3" CodeBehind="insufficientpermissions3.aspx.vb" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="editdocument.aspx.vb"
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editdocument.aspx.vb"
     Inherits="passwords_documents_editdocument" EnableViewState="true" ViewStateEncryptionMode="Always" %>
 
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>

@@ -1,4 +1,4 @@
-<%@ Page language="vb" autoeventwireup="false" enablesessionstate="true" Async="true" inherits="passwords_Shared_viewpasswords" CodeFile="viewpasswords.aspx.vb" MasterPageFile="~/masterpages/Secret.master" EnableEventValidation="false" EnableViewState="true" ResponseEncoding="iso-8859-1" %>
+<%@ Page language="vb" autoeventwireup="false" enablesessionstate="true" Async="true" inherits="passwords_Shared_viewpasswords" CodeBehind="viewpasswords.aspx.vb" MasterPageFile="~/masterpages/Secret.master" EnableEventValidation="false" EnableViewState="true" ResponseEncoding="iso-8859-1" %>
 
 <%@ MasterType virtualpath="~/masterpages/Secret.master" %>
 <asp:content id="Content1" contentplaceholderid="SecretPageNavigation" runat="Server">

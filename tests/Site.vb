@@ -1,0 +1,65 @@
+Imports System.Net
+Imports System.Net.Http
+Imports System.Text.RegularExpressions
+
+''' <summary>A browser session against the running site: keeps cookies, follows redirects, posts forms back.</summary>
+Public Class Site
+    Public Shared ReadOnly BaseUrl As String = If(Environment.GetEnvironmentVariable("SITE_URL"), "http://127.0.0.1:8080")
+    Private ReadOnly m_Client As HttpClient
+    Public Property Url As Uri
+    Public Property Html As String = ""
+
+    Public Sub New()
+        m_Client = New HttpClient(New HttpClientHandler() With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = True}) With {.Timeout = TimeSpan.FromMinutes(5)}
+    End Sub
+
+    Public Function [Get](ByVal path As String) As String
+        Return Take(m_Client.GetAsync(New Uri(New Uri(BaseUrl), path)).Result)
+    End Function
+
+    ''' <summary>Posts the current page's form back: its hidden and filled fields, the given values, and the button's name.</summary>
+    Public Function Post(ByVal values As Dictionary(Of String, String), Optional ByVal button As String = Nothing) As String
+        Dim form As New Dictionary(Of String, String)
+        For Each m As Match In Regex.Matches(Html, "<input[^>]*>", RegexOptions.IgnoreCase)
+            Dim name = Attr(m.Value, "name"), type = Attr(m.Value, "type").ToLower()
+            If name = "" OrElse type = "submit" OrElse type = "image" OrElse type = "button" Then Continue For
+            If (type = "checkbox" OrElse type = "radio") AndAlso Not m.Value.ToLower().Contains("checked") Then Continue For
+            form(name) = WebUtility.HtmlDecode(Attr(m.Value, "value"))
+        Next
+        For Each m As Match In Regex.Matches(Html, "<select[^>]*name=""([^""]+)""[^>]*>(.*?)</select>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            Dim sel = Regex.Match(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)
+            If sel.Success Then form(m.Groups(1).Value) = WebUtility.HtmlDecode(sel.Groups(1).Value & sel.Groups(2).Value)
+        Next
+        For Each m As Match In Regex.Matches(Html, "<textarea[^>]*name=""([^""]+)""[^>]*>(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            form(m.Groups(1).Value) = WebUtility.HtmlDecode(m.Groups(2).Value)
+        Next
+        If values IsNot Nothing Then
+            For Each kv In values
+                form(kv.Key) = kv.Value
+            Next
+        End If
+        If button IsNot Nothing Then form(button) = "x"
+        Dim action = WebUtility.HtmlDecode(Attr(Regex.Match(Html, "<form[^>]*>", RegexOptions.IgnoreCase).Value, "action"))
+        Return Take(m_Client.PostAsync(New Uri(Url, action), New FormUrlEncodedContent(form)).Result)
+    End Function
+
+    ''' <summary>Posts the form back as a control's __doPostBack would.</summary>
+    Public Function PostBack(ByVal eventTarget As String, Optional ByVal eventArgument As String = "", Optional ByVal values As Dictionary(Of String, String) = Nothing) As String
+        Dim all As New Dictionary(Of String, String)
+        If values IsNot Nothing Then all = New Dictionary(Of String, String)(values)
+        all("__EVENTTARGET") = eventTarget
+        all("__EVENTARGUMENT") = eventArgument
+        Return Post(all)
+    End Function
+
+    Private Function Take(ByVal response As HttpResponseMessage) As String
+        Url = response.RequestMessage.RequestUri
+        Html = response.Content.ReadAsStringAsync().Result
+        Return Html
+    End Function
+
+    Private Shared Function Attr(ByVal tag As String, ByVal name As String) As String
+        Dim m = Regex.Match(tag, "\s" & name & "\s*=\s*""([^""]*)""", RegexOptions.IgnoreCase)
+        Return If(m.Success, m.Groups(1).Value, "")
+    End Function
+End Class
