@@ -1,0 +1,337 @@
+USE passwordstate5;
+
+CREATE TABLE IF NOT EXISTS [SystemSettings] (
+  [SystemSettingsID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  [Version] VARCHAR(20) NOT NULL DEFAULT '', [BuildNo] INT NOT NULL DEFAULT 0, [InitialisationVector] VARCHAR(255) NOT NULL DEFAULT '',
+  [NewVersionNo] VARCHAR(20) NOT NULL DEFAULT '', [NewBuildNo] VARCHAR(20) NOT NULL DEFAULT '', [LastUpdateCheck] DATETIME NULL,
+  [CultureInfo] VARCHAR(20) NOT NULL DEFAULT 'en-US', [InactivityTimeout] INT NOT NULL DEFAULT 30, [DailyTasksSchedule] VARCHAR(5) NOT NULL DEFAULT '00:00',
+  [NewPasswordListPermissions] VARCHAR(10) NOT NULL DEFAULT '0',
+  [MailServer] VARCHAR(255) NOT NULL DEFAULT '', [MailServerPort] INT NOT NULL DEFAULT 25, [MB_SMTPAddress] VARCHAR(255) NOT NULL DEFAULT '',
+  [MB_SendViaMB] TINYINT(1) NOT NULL DEFAULT 0, [MB_UserName] VARCHAR(255) NOT NULL DEFAULT '', [MB_Password] VARCHAR(255) NOT NULL DEFAULT '',
+  [MB_DomainName] VARCHAR(255) NOT NULL DEFAULT '',
+  [ScramblePadMinPinLength] INT NOT NULL DEFAULT 4, [ADSyncAutoAddUsers] TINYINT(1) NOT NULL DEFAULT 0, [ADSyncSchedule] VARCHAR(5) NOT NULL DEFAULT '00:00',
+  [PolicyAlertOption] VARCHAR(20) NOT NULL DEFAULT 'No Policy', [SGPolicyAlertOption] VARCHAR(20) NOT NULL DEFAULT 'Mandatory',
+  [UserAcceptancePolicy] LONGTEXT NOT NULL DEFAULT '',
+  [BadPasswordStrengthIndicator] INT NOT NULL DEFAULT 0, [UseRegExMatchingBadPasswords] TINYINT(1) NOT NULL DEFAULT 0,
+  [RestrictUserSearchToCommonGroups] TINYINT(1) NOT NULL DEFAULT 0, [CheckForNewUpdates] INT NOT NULL DEFAULT 0, [ShowNewBuildsTo] INT NOT NULL DEFAULT 0,
+  [GlobalSecondaryAuthentication] INT NOT NULL DEFAULT 0, [FailedLoginAttemptsAlert] VARCHAR(10) NOT NULL DEFAULT '0',
+  [AutoClearClipboard] INT NOT NULL DEFAULT 30, [AutoListAdminAccess] VARCHAR(10) NOT NULL DEFAULT '0',
+  [ProxyServer] VARCHAR(255) NOT NULL DEFAULT '', [ProxyUserName] VARCHAR(255) NOT NULL DEFAULT '', [ProxyPassword] VARCHAR(255) NOT NULL DEFAULT '',
+  [ExportPrivatePasswordLists] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoHidePasswords] VARCHAR(20) NOT NULL DEFAULT '', [AutoHidePasswordsComplexity] VARCHAR(50) NOT NULL DEFAULT '', [AutoHidePasswordsLength] VARCHAR(50) NOT NULL DEFAULT '',
+  [AlertExportedPasswords] VARCHAR(10) NOT NULL DEFAULT '1',
+  [ShowRecentActivityGridTo] VARCHAR(50) NOT NULL DEFAULT 'True:True:True:True:True', [ModifyPermissions] VARCHAR(50) NOT NULL DEFAULT 'True:True:True',
+  [GuestCanCreatePasswords] TINYINT(1) NOT NULL DEFAULT 0, [SyncADEnabledStatus] TINYINT(1) NOT NULL DEFAULT 0, [SyncADDeleteStatus] INT NOT NULL DEFAULT 2,
+  [AllowAuditPurging] TINYINT(1) NOT NULL DEFAULT 0, [SyncLinkedPasswordDeleteStatus] INT NOT NULL DEFAULT 0,
+  [HACheckForImages] VARCHAR(50) NOT NULL DEFAULT '', [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [ConflictingAuthentication] TINYINT(1) NOT NULL DEFAULT 0,
+  [SendAccessRequestsTo] VARCHAR(10) NOT NULL DEFAULT '0', [PasswordMaskingLength] VARCHAR(10) NOT NULL DEFAULT 'T',
+  [WindowsSyncUserID] VARCHAR(255) NOT NULL DEFAULT '', [WindowsSyncPassword] VARCHAR(255) NOT NULL DEFAULT '',
+  [SendAuditLogTamperAlertsTo] VARCHAR(10) NOT NULL DEFAULT '1', [GlobalAuthenticationMandatory] TINYINT(1) NOT NULL DEFAULT 0,
+  [HideFieldsRequestAccess] VARCHAR(50) NOT NULL DEFAULT 'False:False:False', [ExcessiveEvents] INT NOT NULL DEFAULT 0, [ExcessiveMinutes] INT NOT NULL DEFAULT 0,
+  [AutoPopManualUserID] TINYINT(1) NOT NULL DEFAULT 0, [SyslogServer] VARCHAR(255) NOT NULL DEFAULT '', [SyslogServerPort] VARCHAR(10) NOT NULL DEFAULT '',
+  [CopyMoveForViewAccess] TINYINT(1) NOT NULL DEFAULT 0, [CopyMoveViewAllLists] TINYINT(1) NOT NULL DEFAULT 0,
+  [AllowMultiplePermissions] TINYINT(1) NOT NULL DEFAULT 0, [AllowViewPasswordListPermissions] TINYINT(1) NOT NULL DEFAULT 1,
+  [EA_Password] VARCHAR(255) NOT NULL DEFAULT '', [SiteURL] VARCHAR(255) NOT NULL DEFAULT '', [ForceSSL] TINYINT(1) NOT NULL DEFAULT 0,
+  [CustomLogoFileName] VARCHAR(255) NOT NULL DEFAULT '', [CustomLogoImage] LONGBLOB NULL, [DialogLogoFileName] VARCHAR(255) NOT NULL DEFAULT '',
+  [BackupsToKeep] INT NOT NULL DEFAULT 5, [BackupInterval] INT NOT NULL DEFAULT 1, [BackupStartTime] VARCHAR(5) NOT NULL DEFAULT '00:00',
+  [BackupFilePath] VARCHAR(255) NOT NULL DEFAULT '', [BackupUsername] VARCHAR(255) NOT NULL DEFAULT '', [BackupPassword] VARCHAR(255) NOT NULL DEFAULT '',
+  [EnableSchedule] TINYINT(1) NOT NULL DEFAULT 0, [AllowADActions] TINYINT(1) NOT NULL DEFAULT 1,
+  [ValidateADPasswordsInSync] TINYINT(1) NOT NULL DEFAULT 0, [AllowedIPRanges] VARCHAR(4000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [UserAccounts] (
+  [UserID] VARCHAR(255) NOT NULL PRIMARY KEY, [FirstName] VARCHAR(100) NOT NULL DEFAULT '', [Surname] VARCHAR(100) NOT NULL DEFAULT '',
+  [EmailAddress] VARCHAR(255) NOT NULL DEFAULT '', [Enabled] TINYINT(1) NOT NULL DEFAULT 1, [Password] VARCHAR(255) NOT NULL DEFAULT '',
+  [DateCreated] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [ExpiryDate] DATETIME NULL, [ExpiryType] VARCHAR(20) NOT NULL DEFAULT '',
+  [CultureInfo] VARCHAR(20) NOT NULL DEFAULT '', [PasswordVisibility] TINYINT(1) NOT NULL DEFAULT 0, [AutoGeneratePasswords] TINYINT(1) NOT NULL DEFAULT 0,
+  [NotifyExpiringPasswords] TINYINT(1) NOT NULL DEFAULT 0, [ExpiringPasswordsFrequency] VARCHAR(1) NOT NULL DEFAULT 'W',
+  [ReceiveDailyAuditReport] TINYINT(1) NOT NULL DEFAULT 0, [ShowActionsToolbar] INT NOT NULL DEFAULT 1, [DefaultPasswordListTemplate] INT NOT NULL DEFAULT 0,
+  [EnableSearchStickiness] TINYINT(1) NOT NULL DEFAULT 0, [HP_PasswordListID] INT NOT NULL DEFAULT 0,
+  [TabsToSecure] VARCHAR(50) NOT NULL DEFAULT 'False:False:False:False:False:False', [TabsAuthenticationType] INT NOT NULL DEFAULT 0,
+  [TabsPassword] VARCHAR(255) NOT NULL DEFAULT '', [SecondaryAuthentication] INT NOT NULL DEFAULT 0, [AuthenticationOptionMandatory] TINYINT(1) NOT NULL DEFAULT 0,
+  [SeparatePassword] VARCHAR(255) NOT NULL DEFAULT '', [ScramblePadPin] VARCHAR(50) NOT NULL DEFAULT '', [GoogleTFSecretKey] VARCHAR(255) NOT NULL DEFAULT '',
+  [ScreenWidth] INT NOT NULL DEFAULT 1920, [ScreenHeight] INT NOT NULL DEFAULT 1080, [PaneWidth] INT NOT NULL DEFAULT 239, [ShowTour] TINYINT(1) NOT NULL DEFAULT 1,
+  [Passwords_Records] INT NOT NULL DEFAULT 10, [Passwords_ShowHeader] TINYINT(1) NOT NULL DEFAULT 1, [Passwords_ShowFooter] TINYINT(1) NOT NULL DEFAULT 1,
+  [Passwords_ShowFilters] TINYINT(1) NOT NULL DEFAULT 1, [RecentActivity_Records] INT NOT NULL DEFAULT 10, [RecentActivity_ShowHeader] TINYINT(1) NOT NULL DEFAULT 1,
+  [RecentActivity_ShowFooter] TINYINT(1) NOT NULL DEFAULT 1, [RecentActivity_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [Charts_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Charts_Width] INT NOT NULL DEFAULT 400, [Charts_Height] INT NOT NULL DEFAULT 250, [PagerStyle] INT NOT NULL DEFAULT 0,
+  [HomePage_Records] INT NOT NULL DEFAULT 10, [Statistics_Visible] TINYINT(1) NOT NULL DEFAULT 1, [TopUsersColor] VARCHAR(20) NOT NULL DEFAULT '',
+  [TopPasswordsColor] VARCHAR(20) NOT NULL DEFAULT '', [HideFavoritePasswords] TINYINT(1) NOT NULL DEFAULT 0,
+  [PG_IncludeAlphaSpecial] TINYINT(1) NOT NULL DEFAULT 1, [PG_IncludeWordPhrases] TINYINT(1) NOT NULL DEFAULT 0, [PG_MinLength] INT NOT NULL DEFAULT 12,
+  [PG_MaxLength] INT NOT NULL DEFAULT 16, [PG_LowerCaseChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_UpperCaseChars] TINYINT(1) NOT NULL DEFAULT 1,
+  [PG_NumericChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_HigherAlphaRatio] TINYINT(1) NOT NULL DEFAULT 1, [PG_AmbiguousChars] TINYINT(1) NOT NULL DEFAULT 0,
+  [PG_SpecialChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_SpecialCharsText] VARCHAR(100) NOT NULL DEFAULT '!@#$%^&*+/=_-', [PG_BracketChars] TINYINT(1) NOT NULL DEFAULT 0,
+  [PG_BracketCharsText] VARCHAR(50) NOT NULL DEFAULT '[](){}<>', [PG_NumberOfWords] INT NOT NULL DEFAULT 1, [PG_MaximumWordLength] INT NOT NULL DEFAULT 5,
+  [PG_PrefixAppendWords] VARCHAR(1) NOT NULL DEFAULT 'P', [PG_SeparateWordsWith] VARCHAR(1) NOT NULL DEFAULT 'D');
+
+CREATE TABLE IF NOT EXISTS [SecurityGroups] (
+  [SecurityGroupID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [SecurityGroupName] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '',
+  [ADSecurityGroup] TINYINT(1) NOT NULL DEFAULT 0, [ADDomainNetBIOS] VARCHAR(100) NOT NULL DEFAULT '', [ObjectSID] VARCHAR(255) NULL,
+  [Created] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [ADSyncTime] DATETIME NULL, [SecondaryAuthentication] INT NOT NULL DEFAULT -1,
+  [UAPEnabled] TINYINT(1) NOT NULL DEFAULT 0, [UAPDescription] VARCHAR(255) NOT NULL DEFAULT '', [UserAcceptancePolicy] LONGTEXT NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [SecurityGroupsMembership] (
+  [SecurityGroupsMembershipID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [SecurityGroupID] INT NOT NULL, [UserID] VARCHAR(255) NOT NULL,
+  KEY ([SecurityGroupID]), KEY ([UserID]));
+
+CREATE TABLE IF NOT EXISTS [SecurityAdministrators] (
+  [SecurityAdminID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [UserID] VARCHAR(255) NOT NULL DEFAULT '', [SecurityGroupID] INT NOT NULL DEFAULT 0,
+  [UserSecurityGroup] VARCHAR(255) NOT NULL DEFAULT '',
+  [Role_UserAccounts] TINYINT(1) NOT NULL DEFAULT 0, [Role_SecurityAdministrators] TINYINT(1) NOT NULL DEFAULT 0, [Role_SecurityGroups] TINYINT(1) NOT NULL DEFAULT 0,
+  [Role_PasswordLists] TINYINT(1) NOT NULL DEFAULT 0, [Role_Reporting] TINYINT(1) NOT NULL DEFAULT 0, [Role_ExportPasswords] TINYINT(1) NOT NULL DEFAULT 0,
+  [Role_Auditing] TINYINT(1) NOT NULL DEFAULT 0, [Role_EmailTemplates] TINYINT(1) NOT NULL DEFAULT 0, [Role_PasswordStrengthPolicy] TINYINT(1) NOT NULL DEFAULT 0,
+  [Role_BadPasswords] TINYINT(1) NOT NULL DEFAULT 0, [Role_PasswordGenerator] TINYINT(1) NOT NULL DEFAULT 0, [Role_ADDomains] TINYINT(1) NOT NULL DEFAULT 0,
+  [Role_SystemSettings] TINYINT(1) NOT NULL DEFAULT 0, [Role_EmergencyAccess] TINYINT(1) NOT NULL DEFAULT 0, [Role_Licensing] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [ADDomains] (
+  [ADDomainID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [ADDomainNetBIOS] VARCHAR(100) NOT NULL DEFAULT '', [ADDomainLDAP] VARCHAR(255) NOT NULL DEFAULT '',
+  [DefaultDomain] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordLists] (
+  [PasswordListID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordList] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '',
+  [ImageFileName] VARCHAR(255) NOT NULL DEFAULT '', [Guide] LONGTEXT NOT NULL DEFAULT '',
+  [Folder] TINYINT(1) NOT NULL DEFAULT 0, [ParentListID] INT NOT NULL DEFAULT 0, [TreePath] VARCHAR(2000) NOT NULL DEFAULT '', [Expanded] TINYINT(1) NOT NULL DEFAULT 1,
+  [ManualFolderPermissions] TINYINT(1) NOT NULL DEFAULT 0, [PasswordListTemplateID] INT NOT NULL DEFAULT 0,
+  [AllowExport] TINYINT(1) NOT NULL DEFAULT 1, [TimeBasedAccessRequired] TINYINT(1) NOT NULL DEFAULT 0, [HandshakeApprovalRequired] TINYINT(1) NOT NULL DEFAULT 0,
+  [PrivatePasswordList] TINYINT(1) NOT NULL DEFAULT 0, [PasswordStrengthPolicyID] INT NOT NULL DEFAULT 1, [PasswordGeneratorID] INT NOT NULL DEFAULT 0,
+  [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [PreventPasswordReuse] INT NOT NULL DEFAULT 0, [AuthenticationType] INT NOT NULL DEFAULT 0,
+  [AuthenticationPerSession] TINYINT(1) NOT NULL DEFAULT 0, [AuthenticationPassword] VARCHAR(255) NOT NULL DEFAULT '',
+  [PreventExpiryDateModification] TINYINT(1) NOT NULL DEFAULT 0, [SetExpiryDate] INT NOT NULL DEFAULT 0, [ResetExpiryDate] INT NOT NULL DEFAULT 0,
+  [PreventDragDrop] TINYINT(1) NOT NULL DEFAULT 0, [PreventBadPasswordUse] TINYINT(1) NOT NULL DEFAULT 0, [ProvideAccessReason] TINYINT(1) NOT NULL DEFAULT 0,
+  [ShowActiveDirectoryActions] TINYINT(1) NOT NULL DEFAULT 0, [AutoGenerateExpiredPassword] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoGenerateExpiredTime] VARCHAR(5) NOT NULL DEFAULT '00:00', [AutoGenerateAddDays] INT NOT NULL DEFAULT 0, [AutoGenerateUnlockAD] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoGenerateEmailAlerts] VARCHAR(20) NOT NULL DEFAULT 'False:False', [APIKey] VARCHAR(64) NOT NULL DEFAULT '',
+  [AuthorisedAPICalls] VARCHAR(100) NOT NULL DEFAULT 'False:False:False:False:False:False');
+
+CREATE TABLE IF NOT EXISTS [PasswordListsACL] (
+  [PasswordListACLID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordListID] INT NOT NULL, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [SecurityGroupID] INT NOT NULL DEFAULT 0, [Permissions] VARCHAR(1) NOT NULL DEFAULT 'V', [AccessExpiresAt] DATETIME NULL, [AccessNotes] VARCHAR(4000) NOT NULL DEFAULT '',
+  KEY ([PasswordListID]), KEY ([UserID]), KEY ([SecurityGroupID]));
+
+CREATE TABLE IF NOT EXISTS [PasswordListCustomisations] (
+  [PasswordListID] INT NOT NULL PRIMARY KEY,
+  [UserName_Visible] TINYINT(1) NOT NULL DEFAULT 1, [UserName_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Description_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Description_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [GenericField1_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField1_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField1_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [GenericField2_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [GenericField3_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [AccountType_Visible] TINYINT(1) NOT NULL DEFAULT 0, [AccountType_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [URL_Visible] TINYINT(1) NOT NULL DEFAULT 0, [URL_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Password_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Password_Required] TINYINT(1) NOT NULL DEFAULT 1, [PasswordStrength_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [ExpiryDate_Visible] TINYINT(1) NOT NULL DEFAULT 1, [ExpiryDate_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Notes_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Notes_Required] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordListColumnSettings] (
+  [PasswordListID] INT NOT NULL PRIMARY KEY,
+  [UserName_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;False;;;;;', [Description_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;False;;;;;',
+  [AccountType_Settings] VARCHAR(500) NOT NULL DEFAULT 'False;False;;;;;', [URL_Settings] VARCHAR(500) NOT NULL DEFAULT 'False;False;;;;;',
+  [Password_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;True;;;;;', [PasswordStrength_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;False;;;;;',
+  [ExpiryDate_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;False;;;;;', [Notes_Settings] VARCHAR(500) NOT NULL DEFAULT 'True;False;;;;;',
+  [GenericField1_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;', [GenericField2_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;',
+  [GenericField3_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;', [GenericField4_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;',
+  [GenericField5_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;', [GenericField6_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;',
+  [GenericField7_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;', [GenericField8_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;',
+  [GenericField9_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;', [GenericField10_Settings] TEXT NOT NULL DEFAULT 'False;False;;1;;;');
+
+CREATE TABLE IF NOT EXISTS [PasswordListColumns] (
+  [PasswordListID] INT NOT NULL PRIMARY KEY,
+  [UserName_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Description_Visible] TINYINT(1) NOT NULL DEFAULT 1, [AccountType_Visible] TINYINT(1) NOT NULL DEFAULT 0,
+  [URL_Visible] TINYINT(1) NOT NULL DEFAULT 0, [Password_Visible] TINYINT(1) NOT NULL DEFAULT 1, [PasswordStrength_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [ExpiryDate_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [GenericField1_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Visible] TINYINT(1) NOT NULL DEFAULT 0,
+  [GenericField4_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField5_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField6_Visible] TINYINT(1) NOT NULL DEFAULT 0,
+  [GenericField7_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField8_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField9_Visible] TINYINT(1) NOT NULL DEFAULT 0,
+  [GenericField10_Visible] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
+  [PasswordListTemplateID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordList] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '',
+  [ImageFileName] VARCHAR(255) NOT NULL DEFAULT '', [Guide] LONGTEXT NOT NULL DEFAULT '', [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [AllowExport] TINYINT(1) NOT NULL DEFAULT 1, [TimeBasedAccessRequired] TINYINT(1) NOT NULL DEFAULT 0, [HandshakeApprovalRequired] TINYINT(1) NOT NULL DEFAULT 0,
+  [PrivatePasswordList] TINYINT(1) NOT NULL DEFAULT 0, [PasswordStrengthPolicyID] INT NOT NULL DEFAULT 1, [PasswordGeneratorID] INT NOT NULL DEFAULT 0,
+  [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [PreventPasswordReuse] INT NOT NULL DEFAULT 0, [AuthenticationType] INT NOT NULL DEFAULT 0,
+  [AuthenticationPerSession] TINYINT(1) NOT NULL DEFAULT 0, [AuthenticationPassword] VARCHAR(255) NOT NULL DEFAULT '',
+  [PreventExpiryDateModification] TINYINT(1) NOT NULL DEFAULT 0, [ResetExpiryDate] INT NOT NULL DEFAULT 0, [PreventDragDrop] TINYINT(1) NOT NULL DEFAULT 0,
+  [PreventBadPasswordUse] TINYINT(1) NOT NULL DEFAULT 0, [ProvideAccessReason] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordListTemplatesACL] (
+  [PasswordListTemplateACLID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordListTemplateID] INT NOT NULL, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [SecurityGroupID] INT NOT NULL DEFAULT 0, [Permissions] VARCHAR(1) NOT NULL DEFAULT 'V', KEY ([PasswordListTemplateID]));
+
+CREATE TABLE IF NOT EXISTS [PasswordListTemplateCustomisations] (
+  [PasswordListTemplateID] INT NOT NULL PRIMARY KEY,
+  [UserName_Visible] TINYINT(1) NOT NULL DEFAULT 1, [UserName_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Description_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Description_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [GenericField1_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField1_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField1_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [GenericField2_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [GenericField3_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Required] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Label] VARCHAR(100) NOT NULL DEFAULT '',
+  [AccountType_Visible] TINYINT(1) NOT NULL DEFAULT 0, [AccountType_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [URL_Visible] TINYINT(1) NOT NULL DEFAULT 0, [URL_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Password_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Password_Required] TINYINT(1) NOT NULL DEFAULT 1, [PasswordStrength_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [ExpiryDate_Visible] TINYINT(1) NOT NULL DEFAULT 1, [ExpiryDate_Required] TINYINT(1) NOT NULL DEFAULT 0,
+  [Notes_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Notes_Required] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordListDocuments] (
+  [DocumentID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordListID] INT NOT NULL, [DocumentName] VARCHAR(255) NOT NULL DEFAULT '',
+  [DocumentDescription] VARCHAR(1000) NOT NULL DEFAULT '', [DocumentContent] LONGBLOB NULL, [Modified] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  KEY ([PasswordListID]));
+
+CREATE TABLE IF NOT EXISTS [Passwords] (
+  [PasswordID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordListID] INT NOT NULL, [Title] VARCHAR(255) NOT NULL DEFAULT '',
+  [UserName] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField1] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField2] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField3] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField4] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField5] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField6] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField7] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField8] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField9] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField10] VARCHAR(1000) NOT NULL DEFAULT '', [AccountTypeID] INT NOT NULL DEFAULT 0, [URL] VARCHAR(1000) NOT NULL DEFAULT '',
+  [Password] VARCHAR(1000) NOT NULL DEFAULT '', [Notes] LONGTEXT NOT NULL DEFAULT '', [ExpiryDate] DATETIME NULL, [AllowExport] TINYINT(1) NOT NULL DEFAULT 1,
+  [LinkID] VARCHAR(50) NOT NULL DEFAULT '', [Deleted] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoGenerateExpiredPassword] TINYINT(1) NOT NULL DEFAULT 0, [AutoGenerateExpiredTime] VARCHAR(5) NOT NULL DEFAULT '00:00',
+  [AutoGenerateAddDays] INT NOT NULL DEFAULT 0, [AutoGenerateUnlockAD] TINYINT(1) NOT NULL DEFAULT 0, [AutoGenerateEmailAlerts] VARCHAR(20) NOT NULL DEFAULT 'False:False',
+  KEY ([PasswordListID]), KEY ([LinkID]));
+
+CREATE TABLE IF NOT EXISTS [PasswordsACL] (
+  [PasswordsACLID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordID] INT NOT NULL, [PasswordListID] INT NOT NULL DEFAULT 0,
+  [UserID] VARCHAR(255) NOT NULL DEFAULT '', [SecurityGroupID] INT NOT NULL DEFAULT 0, [Permissions] VARCHAR(1) NOT NULL DEFAULT 'V',
+  [AccessExpiresAt] DATETIME NULL, [AccessExpiresOnPasswordChange] TINYINT(1) NOT NULL DEFAULT 0, [AccessNotes] VARCHAR(4000) NOT NULL DEFAULT '',
+  [OneTimeAccess] TINYINT(1) NOT NULL DEFAULT 0, [ResetPasswordOneTimeAccess] TINYINT(1) NOT NULL DEFAULT 0,
+  KEY ([PasswordID]), KEY ([UserID]), KEY ([SecurityGroupID]));
+
+CREATE TABLE IF NOT EXISTS [PasswordHistory] (
+  [PasswordHistoryID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordID] INT NOT NULL, [PasswordListID] INT NOT NULL DEFAULT 0,
+  [DateChanged] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [Title] VARCHAR(255) NOT NULL DEFAULT '', [UserName] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField1] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField2] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField3] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField4] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField5] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField6] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField7] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField8] VARCHAR(1000) NOT NULL DEFAULT '', [GenericField9] VARCHAR(1000) NOT NULL DEFAULT '',
+  [GenericField10] VARCHAR(1000) NOT NULL DEFAULT '', [AccountTypeID] INT NOT NULL DEFAULT 0, [URL] VARCHAR(1000) NOT NULL DEFAULT '',
+  [Password] VARCHAR(1000) NOT NULL DEFAULT '', [Notes] LONGTEXT NOT NULL DEFAULT '', [ExpiryDate] DATETIME NULL,
+  KEY ([PasswordID]));
+
+CREATE TABLE IF NOT EXISTS [PasswordDocuments] (
+  [DocumentID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordID] INT NOT NULL, [DocumentName] VARCHAR(255) NOT NULL DEFAULT '',
+  [DocumentDescription] VARCHAR(1000) NOT NULL DEFAULT '', [DocumentContent] LONGBLOB NULL, [Modified] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  KEY ([PasswordID]));
+
+CREATE TABLE IF NOT EXISTS [FavoritePasswords] (
+  [FavoritePasswordID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [UserID] VARCHAR(255) NOT NULL, [PasswordID] INT NOT NULL, KEY ([UserID]));
+
+CREATE TABLE IF NOT EXISTS [AccountTypes] (
+  [AccountTypeID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [AccountType] VARCHAR(100) NOT NULL DEFAULT '', [ImageFileName] VARCHAR(255) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [PasswordStrengthPolicies] (
+  [PasswordStrengthPolicyID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PolicyName] VARCHAR(255) NOT NULL DEFAULT '', [PolicyDescription] VARCHAR(1000) NOT NULL DEFAULT '',
+  [MinimumLowerCaseCharacters] INT NOT NULL DEFAULT 0, [MinimumUpperCaseCharacters] INT NOT NULL DEFAULT 0, [MinimumNumericCharacters] INT NOT NULL DEFAULT 0,
+  [MinimumSymbolCharacters] INT NOT NULL DEFAULT 0, [PreferredPasswordLength] INT NOT NULL DEFAULT 12, [RequiresUpperAndLowerCase] TINYINT(1) NOT NULL DEFAULT 0,
+  [CalculationWeightings] VARCHAR(50) NOT NULL DEFAULT '50;15;15;20', [PasswordStrengthCompliance] INT NOT NULL DEFAULT 0,
+  [ComplianceMandatory] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [PasswordGenerators] (
+  [PasswordGeneratorID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [GeneratorName] VARCHAR(255) NOT NULL DEFAULT '', [GeneratorDescription] VARCHAR(1000) NOT NULL DEFAULT '',
+  [PG_IncludeAlphaSpecial] TINYINT(1) NOT NULL DEFAULT 1, [PG_IncludeWordPhrases] TINYINT(1) NOT NULL DEFAULT 0, [PG_MinLength] INT NOT NULL DEFAULT 12,
+  [PG_MaxLength] INT NOT NULL DEFAULT 16, [PG_LowerCaseChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_UpperCaseChars] TINYINT(1) NOT NULL DEFAULT 1,
+  [PG_NumericChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_HigherAlphaRatio] TINYINT(1) NOT NULL DEFAULT 1, [PG_AmbiguousChars] TINYINT(1) NOT NULL DEFAULT 0,
+  [PG_SpecialChars] TINYINT(1) NOT NULL DEFAULT 1, [PG_SpecialCharsText] VARCHAR(100) NOT NULL DEFAULT '!@#$%^&*+/=_-', [PG_BracketChars] TINYINT(1) NOT NULL DEFAULT 0,
+  [PG_BracketCharsText] VARCHAR(50) NOT NULL DEFAULT '[](){}<>', [PG_NumberOfWords] INT NOT NULL DEFAULT 1, [PG_MaximumWordLength] INT NOT NULL DEFAULT 5,
+  [PG_PrefixAppendWords] VARCHAR(1) NOT NULL DEFAULT 'P', [PG_SeparateWordsWith] VARCHAR(1) NOT NULL DEFAULT 'D');
+
+CREATE TABLE IF NOT EXISTS [BadPasswords] (
+  [BadPasswordID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [BadPassword] VARCHAR(255) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [Words] (
+  [WordID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [Word] VARCHAR(50) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [Auditing] (
+  [AuditID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [AuditDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [FirstName] VARCHAR(100) NOT NULL DEFAULT '', [Surname] VARCHAR(100) NOT NULL DEFAULT '', [Activity] VARCHAR(255) NOT NULL DEFAULT '',
+  [Description] VARCHAR(4000) NOT NULL DEFAULT '', [IPAddress] VARCHAR(50) NOT NULL DEFAULT '', [PasswordListID] INT NOT NULL DEFAULT 0,
+  [PasswordID] INT NOT NULL DEFAULT 0, [GUID] VARCHAR(5000) NOT NULL DEFAULT '', [TamperIgnored] TINYINT(1) NOT NULL DEFAULT 0,
+  KEY ([AuditDate]), KEY ([PasswordListID]), KEY ([PasswordID]));
+
+CREATE TABLE IF NOT EXISTS [AuditingDeleted] (
+  [AuditID] INT NOT NULL PRIMARY KEY, [AuditDate] DATETIME NULL, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [FirstName] VARCHAR(100) NOT NULL DEFAULT '', [Surname] VARCHAR(100) NOT NULL DEFAULT '', [Activity] VARCHAR(255) NOT NULL DEFAULT '',
+  [Description] VARCHAR(4000) NOT NULL DEFAULT '', [IPAddress] VARCHAR(50) NOT NULL DEFAULT '', [PasswordListID] INT NOT NULL DEFAULT 0,
+  [PasswordID] INT NOT NULL DEFAULT 0, [GUID] VARCHAR(5000) NOT NULL DEFAULT '', [DateDeleted] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  [Ignored] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE OR REPLACE TRIGGER [Auditing_Deleted] AFTER DELETE ON [Auditing] FOR EACH ROW
+  INSERT INTO [AuditingDeleted] (AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID, GUID)
+  VALUES (OLD.AuditID, OLD.AuditDate, OLD.UserID, OLD.FirstName, OLD.Surname, OLD.Activity, OLD.Description, OLD.IPAddress, OLD.PasswordListID, OLD.PasswordID, OLD.GUID);
+
+CREATE TABLE IF NOT EXISTS [AccessRequests] (
+  [AccessRequestID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [RequestDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  [PasswordListID] INT NOT NULL DEFAULT 0, [PasswordList] VARCHAR(255) NOT NULL DEFAULT '', [PasswordID] INT NOT NULL DEFAULT 0,
+  [Title] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '', [Permissions] VARCHAR(1) NOT NULL DEFAULT 'V',
+  [UserID] VARCHAR(255) NOT NULL DEFAULT '', [Username] VARCHAR(255) NOT NULL DEFAULT '', [Reason] VARCHAR(4000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [HandshakeRequests] (
+  [HandshakeRequestID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [RequestDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  [MemberType] VARCHAR(50) NOT NULL DEFAULT '', [PasswordListID] INT NOT NULL DEFAULT 0, [PasswordList] VARCHAR(255) NOT NULL DEFAULT '',
+  [PasswordID] INT NOT NULL DEFAULT 0, [Title] VARCHAR(255) NOT NULL DEFAULT '', [Permission] VARCHAR(1) NOT NULL DEFAULT 'V',
+  [Approver1UserID] VARCHAR(255) NOT NULL DEFAULT '', [Approver1Name] VARCHAR(255) NOT NULL DEFAULT '',
+  [Approver2UserID] VARCHAR(255) NOT NULL DEFAULT '', [Approver2Name] VARCHAR(255) NOT NULL DEFAULT '',
+  [ExpiresInMinutes] INT NOT NULL DEFAULT 0, [ExpiresInSeconds] INT NOT NULL DEFAULT 0,
+  [UserID] VARCHAR(255) NOT NULL DEFAULT '', [UserName] VARCHAR(255) NOT NULL DEFAULT '', [SecurityGroupID] INT NOT NULL DEFAULT 0,
+  [SecurityGroupName] VARCHAR(255) NOT NULL DEFAULT '', [AccessExpiresAt] DATETIME NULL, [AccessExpiresOnPasswordChange] TINYINT(1) NOT NULL DEFAULT 0,
+  [AccessNotes] VARCHAR(4000) NOT NULL DEFAULT '', [OneTimeAccess] TINYINT(1) NOT NULL DEFAULT 0, [ResetPasswordOneTimeAccess] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [Licenses] (
+  [LicenseID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [LicenseType] VARCHAR(50) NOT NULL DEFAULT '', [RegistrationName] VARCHAR(255) NOT NULL DEFAULT '',
+  [NoLicenses] INT NOT NULL DEFAULT 0, [SupportExpires] DATETIME NULL, [RegistrationKey] VARCHAR(1000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [AuthorizedWebServers] (
+  [WebServerID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [WebServerName] VARCHAR(255) NOT NULL DEFAULT '', [RegistrationKey] VARCHAR(1000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [EmailTemplates] (
+  [EmailTemplateID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [Category] VARCHAR(100) NOT NULL DEFAULT '', [EmailSubject] VARCHAR(255) NOT NULL DEFAULT '',
+  [EmailBody] LONGTEXT NOT NULL DEFAULT '', [Enabled] TINYINT(1) NOT NULL DEFAULT 1);
+
+CREATE TABLE IF NOT EXISTS [QueuedEmails] (
+  [QueuedEmailID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [DateQueued] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [Category] VARCHAR(100) NOT NULL DEFAULT '',
+  [UserID] VARCHAR(255) NOT NULL DEFAULT '', [EmailAddress] VARCHAR(255) NOT NULL DEFAULT '', [EmailSubject] VARCHAR(255) NOT NULL DEFAULT '',
+  [EmailBody] LONGTEXT NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [EmailNotificationGroups] (
+  [EmailNotificationGroupID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [GroupName] VARCHAR(255) NOT NULL DEFAULT '', [Description] VARCHAR(1000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [EmailNotificationGroupsMembership] (
+  [EmailNotificationGroupID] INT NOT NULL, [UserID] VARCHAR(255) NOT NULL, PRIMARY KEY ([EmailNotificationGroupID], [UserID]));
+
+CREATE TABLE IF NOT EXISTS [EmailNotificationGroupsTemplates] (
+  [EmailNotificationGroupID] INT NOT NULL, [EmailTemplateID] INT NOT NULL, PRIMARY KEY ([EmailNotificationGroupID], [EmailTemplateID]));
+
+CREATE TABLE IF NOT EXISTS [UserAccountPolicies] (
+  [UserAccountPolicyID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PolicyName] VARCHAR(255) NOT NULL DEFAULT '', [PolicyDescription] VARCHAR(1000) NOT NULL DEFAULT '',
+  [PasswordVisibility] VARCHAR(10) NOT NULL DEFAULT '', [AutoGeneratePasswords] VARCHAR(10) NOT NULL DEFAULT '', [EnableSearchStickiness] VARCHAR(10) NOT NULL DEFAULT '',
+  [ShowActionsToolbar] VARCHAR(10) NOT NULL DEFAULT '', [ClickToOpenNavMenu] VARCHAR(10) NOT NULL DEFAULT '', [CultureInfo] VARCHAR(20) NOT NULL DEFAULT '',
+  [AuthenticationOption] VARCHAR(50) NOT NULL DEFAULT '', [P_ShowHeader] VARCHAR(10) NOT NULL DEFAULT '', [P_ShowFilters] VARCHAR(10) NOT NULL DEFAULT '',
+  [RA_ShowHeader] VARCHAR(10) NOT NULL DEFAULT '', [RA_Visible] VARCHAR(10) NOT NULL DEFAULT '', [PagerStyle] VARCHAR(10) NOT NULL DEFAULT '',
+  [Charts_Visible] VARCHAR(10) NOT NULL DEFAULT '', [HideFavoritePasswords] VARCHAR(10) NOT NULL DEFAULT '', [Statistics_Visible] VARCHAR(10) NOT NULL DEFAULT '',
+  [StatisticsGraphType] VARCHAR(20) NOT NULL DEFAULT '', [StatisticsGraphStacked] VARCHAR(10) NOT NULL DEFAULT '', [StatisticsGraphTheme] VARCHAR(20) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [GridSettings] (
+  [GridSettingsID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [UserID] VARCHAR(255) NOT NULL, [GridName] VARCHAR(100) NOT NULL,
+  [ScreenResolution] VARCHAR(20) NOT NULL DEFAULT '', [PageSize] INT NOT NULL DEFAULT 10, [GridSettings] LONGTEXT NOT NULL DEFAULT '', KEY ([UserID]));
+
+CREATE TABLE IF NOT EXISTS [HomePageColumns] (
+  [UserID] VARCHAR(255) NOT NULL, [GridType] VARCHAR(1) NOT NULL,
+  [UserName_Visible] TINYINT(1) NOT NULL DEFAULT 1, [Description_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [GenericField1_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField2_Visible] TINYINT(1) NOT NULL DEFAULT 0, [GenericField3_Visible] TINYINT(1) NOT NULL DEFAULT 0,
+  [AccountType_Visible] TINYINT(1) NOT NULL DEFAULT 0, [URL_Visible] TINYINT(1) NOT NULL DEFAULT 0, [Password_Visible] TINYINT(1) NOT NULL DEFAULT 1,
+  [PasswordStrength_Visible] TINYINT(1) NOT NULL DEFAULT 1, [ExpiryDate_Visible] TINYINT(1) NOT NULL DEFAULT 1, PRIMARY KEY ([UserID], [GridType]));
+
+CREATE TABLE IF NOT EXISTS [FeaturesAccess] (
+  [FeatureID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [Feature] VARCHAR(100) NOT NULL DEFAULT '', [Enabled] TINYINT(1) NOT NULL DEFAULT 1);
+
+CREATE TABLE IF NOT EXISTS [AcceptedUAPs] (
+  [AcceptedUAPID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [UserID] VARCHAR(255) NOT NULL, [SecurityGroupID] INT NOT NULL DEFAULT 0,
+  [DateAccepted] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, KEY ([UserID]));
+
+CREATE TABLE IF NOT EXISTS [BackupStatus] (
+  [BackupStatusID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [BackupDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [DBBackupName] VARCHAR(255) NOT NULL DEFAULT '',
+  [WebBackupName] VARCHAR(255) NOT NULL DEFAULT '', [BackupDetail] VARCHAR(4000) NOT NULL DEFAULT '', [BackupStatus] TINYINT(1) NOT NULL DEFAULT 0);
+
+CREATE TABLE IF NOT EXISTS [ImportFailures] (
+  [ImportFailureID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [ImportDate] DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
+  [ImportTable] VARCHAR(100) NOT NULL DEFAULT '', [Description] VARCHAR(4000) NOT NULL DEFAULT '');
+
+CREATE TABLE IF NOT EXISTS [TmpSetupPermissions] (
+  [ServerName] VARCHAR(255) NOT NULL DEFAULT '', [SQLLoginName] VARCHAR(255) NOT NULL DEFAULT '', [SQLPassword] VARCHAR(255) NOT NULL DEFAULT '');
