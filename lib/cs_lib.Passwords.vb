@@ -134,7 +134,7 @@ Partial Public Module cs_lib
         Throw New NotImplementedException()
     End Sub
 
-    Public Function ExportPermissionsReport(ByVal PasswordListID As String, ByVal IncludePasswordPermissions As Boolean) As DataTable
+    Public Function ExportPermissionsReport(ByVal PasswordListID As String, ByVal ForPasswordList As Boolean) As DataTable
         Throw New NotImplementedException()
     End Function
 

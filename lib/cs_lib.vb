@@ -114,7 +114,7 @@ Partial Public Module cs_lib
         Throw New NotImplementedException()
     End Function
 
-    Public Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal ADAuthenticated As Boolean)
+    Public Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal IsLogin As Boolean)
         Throw New NotImplementedException()
     End Sub
 
