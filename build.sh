@@ -7,6 +7,7 @@ ROOT=$PWD
 OUT=$ROOT/out
 SITE=$OUT/site
 dotnet build App.vbproj -c Release -nologo -v q -o "$OUT/build"
+[ -z "$(sed -n "/<Compile /p" AppCs.csproj)" ] || dotnet build AppCs.csproj -c Release -nologo -v q -o "$OUT/build"
 
 keep=""
 if [ "${FRESH:-0}" != 1 ] && [ -f "$SITE/web.config" ]; then

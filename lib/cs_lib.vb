@@ -1,20 +1,12 @@
-' The program's core library: settings, session set-up, setup wizard, licences, auditing, mail and alerts,
-' sign-in, navigation tree and features access. Other areas are in cs_lib.*.vb.
+' The program's core library: settings, setup wizard, licences, auditing, mail and alerts,
+' and small utilities. Sign-in and session: cs_lib.Session.vb; other areas in cs_lib.*.vb.
 Partial Public Module cs_lib
 
     Public Sub QuerySystemSettings()
         Throw New NotImplementedException()
     End Sub
 
-    Public Sub QuerySessionStatus(ByVal AbsolutePath As String)
-        Throw New NotImplementedException()
-    End Sub
-
     Public Sub ValidateReferringPage(ByVal ParamArray ReferringPages() As String)
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Sub QueryUserSettings()
         Throw New NotImplementedException()
     End Sub
 
@@ -110,26 +102,6 @@ Partial Public Module cs_lib
         Throw New NotImplementedException()
     End Sub
 
-    Public Function AuthenticateUser(ByVal UserID As String, ByVal Password As String) As Boolean
-        Throw New NotImplementedException()
-    End Function
-
-    Public Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal IsLogin As Boolean)
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Sub QueryUsersPasswordsKeys(ByVal UserID As String)
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Function IsIpAddressValid(ByVal IPAddress As String) As Boolean
-        Throw New NotImplementedException()
-    End Function
-
-    Public Function QueryEmergencyAccessPassword() As DataTable
-        Throw New NotImplementedException()
-    End Function
-
     Public Function QueryIfADDomain(ByVal DomainOrHost As String) As Boolean
         Throw New NotImplementedException()
     End Function
@@ -138,38 +110,6 @@ Partial Public Module cs_lib
         Throw New NotImplementedException()
     End Function
 
-    Public Function QueryUserAcceptancePolicy() As DataTable
-        Throw New NotImplementedException()
-    End Function
-
-    Public Function QuerySecurityGroupUAPs(ByVal SecurityGroupID As String) As DataTable
-        Throw New NotImplementedException()
-    End Function
-
-    Public Sub UAPAccepted()
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Function QueryFeaturesAccess(ByVal Feature As String) As Boolean
-        Throw New NotImplementedException()
-    End Function
-
-    Public Sub UpdateTreeViewState(ByVal PasswordListID As Integer, ByVal ParentID As String, ByVal Expanded As Boolean)
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Sub UpdateTreePath(ByVal PasswordListID As Integer, Optional ByVal PasswordList As String = "")
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Sub UpdateScreenResolution(ByVal UserID As String, ByVal Width As Integer, ByVal Height As Integer)
-        Throw New NotImplementedException()
-    End Sub
-
-    Public Sub UpdatePaneWidth(ByVal Width As Integer)
-        Throw New NotImplementedException()
-    End Sub
-
     Public Function XOREncryption(ByVal Key As String, ByVal Text As String) As String
         Throw New NotImplementedException()
     End Function
@@ -177,4 +117,5 @@ Partial Public Module cs_lib
     Public Function ConvertDate(ByVal DateString As String, ByVal CultureInfo As String) As Date
         Throw New NotImplementedException()
     End Function
+
 End Module
