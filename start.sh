@@ -7,6 +7,8 @@ cd "$(dirname "$0")"
 ROOT=$PWD
 OUT=$ROOT/out
 RUN=$OUT/run
+# HOST: the loopback address everything binds to (another 127.x address lets several copies run side by side)
+HOST=${HOST:-127.0.0.1}
 PORT=${PORT:-8080}
 FCGI_PORT=${FCGI_PORT:-9000}
 # the account the setup wizard's database page signs in with (the database server's administrator)
@@ -27,14 +29,14 @@ if [ "${FRESH:-0}" = 1 ]; then rm -rf "$OUT/db" "$OUT/site"; fi
 ./build.sh
 mkdir -p "$RUN"
 
-# MariaDB in SQL Server mode, on its default port, bound to this machine only
+# MariaDB in SQL Server mode, on its default port, bound to this machine only (the setup wizard's server name: $HOST)
 if [ ! -d "$OUT/db/mysql" ]; then
     mkdir -p "$OUT/db"
     mariadb-install-db --datadir="$OUT/db" --user=root >/dev/null
     first=1
 fi
 mariadbd --datadir="$OUT/db" --socket="$RUN/mysqld.sock" --pid-file="$RUN/mysqld.pid" --port=3306 \
-    --bind-address=127.0.0.1 --sql-mode=MSSQL --lower-case-table-names=1 --user=root \
+    --bind-address=$HOST --sql-mode=MSSQL --lower-case-table-names=1 --user=root \
     --log-error="$RUN/mysqld.log" &
 for i in $(seq 60); do [ -S "$RUN/mysqld.sock" ] && break; sleep 0.5; done
 if [ -n "$first" ]; then
@@ -49,7 +51,7 @@ fi
 
 # Mono FastCGI serving the site; stubs/ on PATH gives it vbnc for VB markup
 MONO_IOMAP=all PATH="$ROOT/stubs:$PATH" nohup fastcgi-mono-server4 /applications=/:"$OUT/site/" \
-    /socket=tcp:127.0.0.1:$FCGI_PORT /printlog=False > "$RUN/fastcgi.log" 2>&1 &
+    /socket=tcp:$HOST:$FCGI_PORT /printlog=False > "$RUN/fastcgi.log" 2>&1 &
 echo $! > "$RUN/fastcgi.pid"
 
 cat > "$RUN/nginx.conf" <<NGINX
@@ -62,13 +64,13 @@ http {
     client_body_temp_path $RUN/nginx-body;
     fastcgi_temp_path $RUN/nginx-fastcgi;
     server {
-        listen 127.0.0.1:$PORT;
+        listen $HOST:$PORT;
         root $OUT/site;
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param PATH_INFO "";
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
-            fastcgi_pass 127.0.0.1:$FCGI_PORT;
+            fastcgi_pass $HOST:$FCGI_PORT;
             fastcgi_read_timeout 600;
         }
     }
@@ -77,8 +79,8 @@ NGINX
 nginx -c "$RUN/nginx.conf" -p "$RUN"
 
 for i in $(seq 120); do
-    code=$(curl -s -o /dev/null -w '%{http_code}' "http://127.0.0.1:$PORT/" || true)
+    code=$(curl -s -o /dev/null -w '%{http_code}' "http://$HOST:$PORT/" || true)
     [ "$code" != 000 ] && [ "$code" != 502 ] && break
     sleep 1
 done
-echo "The program is running at http://127.0.0.1:$PORT/  (stop it with ./stop.sh)"
+echo "The program is running at http://$HOST:$PORT/  (stop it with ./stop.sh)"
