@@ -1,6 +1,7 @@
 ' Stand-in for System.Data.OleDb (OLE DB is a Windows COM facility; Mono only throws for it).
 ' Compiled into App, so the files' OleDb classes bind here; the work is handed on to MySqlConnector,
 ' with the "Provider=...;" part of the connection string dropped. Only the members the files call.
+' T-SQL reads "0WHERE" as "0 WHERE"; MariaDB doesn't, so the space is put in.
 Imports System.Data.Common
 Imports MySqlConnector
 
@@ -155,7 +156,7 @@ Namespace System.Data.OleDb
                 Return m_Inner.CommandText
             End Get
             Set(value As String)
-                m_Inner.CommandText = value
+                m_Inner.CommandText = If(value Is Nothing, Nothing, Text.RegularExpressions.Regex.Replace(value, "(?<=\d)(?=WHERE\b)", " "))
             End Set
         End Property
 
