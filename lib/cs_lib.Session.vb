@@ -1,64 +1,230 @@
 ' cs_lib: sign-in, session status, user settings, user acceptance policies, features access and the navigation tree.
+Imports System.Data.OleDb
+
 Partial Public Module cs_lib
 
+    ' Every page calls this first. A session that has not signed in is signed in here when the user is known
+    ' (Windows sign-in through LOGON_USER, or the forms account AuthenticateUser accepted); otherwise it is
+    ' sent to the forms sign-in page (or, for a Windows user with no account, to the logged out page).
     Public Sub QuerySessionStatus(ByVal AbsolutePath As String)
-        Throw New NotImplementedException()
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+
+        ' Sign-out clears the UserID, so a signed-in session has both
+        If CStr(Session("Authenticated")) = "True" AndAlso CStr(Session("UserID")) <> "" Then Exit Sub
+
+        ' The sign-in pages in /logins/ are open to a session that has not signed in
+        If LCase(AbsolutePath).StartsWith("/logins/") Then Exit Sub
+
+        QuerySystemSettings()
+        Read_HighAvailabilityOption()
+
+        Dim LogonUser As String = LCase(HttpContext.Current.Request.ServerVariables("LOGON_USER"))
+        Session("FormsBasedAuthentication") = (LogonUser = "")
+        If LogonUser = "" Then LogonUser = CStr(Session("FormsAccountAuthenticated"))
+
+        If LogonUser <> "" Then
+            Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND Enabled = 1", LogonUser)
+            If dt.Rows.Count > 0 Then
+                Session("UserID") = dt.Rows(0)("UserID").ToString()
+                Session("Authenticated") = True
+                Session("LoginFailureCount") = 0
+                If Session("FormsBasedAuthentication") = True Then
+                    QueryUserSettings()
+                Else
+                    QueryADAuthenticationDetails(Session("UserID"), True)
+                End If
+                Dim ActiveUsers As List(Of String) = HttpContext.Current.Application("ActiveUsers")
+                HttpContext.Current.Application.Lock()
+                If Not ActiveUsers.Contains(Session("UserID")) Then ActiveUsers.Add(Session("UserID"))
+                HttpContext.Current.Application.UnLock()
+                Exit Sub
+            End If
+        End If
+
+        If Session("FormsBasedAuthentication") = True Then
+            If LCase(AbsolutePath) = "/passwords/auth/forms_auth.aspx" Then Exit Sub
+            HttpContext.Current.Response.Redirect("/passwords/auth/forms_auth.aspx?FromTab=Passwords")
+        Else
+            HttpContext.Current.Response.Redirect("/loggedout.aspx")
+        End If
     End Sub
 
+    ' Loads the signed-in user's account, roles and policy state into the session.
     Public Sub QueryUserSettings()
-        Throw New NotImplementedException()
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+        Dim UserID As String = CStr(Session("UserID"))
+
+        Dim dt As DataTable = SessionQuery("SELECT * FROM [UserAccounts] WHERE UserID = ?", UserID)
+        For Each row As DataRow In dt.Rows
+            For Each column As DataColumn In dt.Columns
+                Select Case column.ColumnName
+                    Case "Password", "GoogleTFSecretKey"
+                    Case "CultureInfo"
+                        Session("UserCultureInfo") = row(column).ToString()
+                    Case Else
+                        Session(column.ColumnName) = row(column)
+                End Select
+            Next
+            Session("ScreenResolution") = row("ScreenWidth") & "x" & row("ScreenHeight")
+        Next
+
+        ' Security administrator roles, given to the user or to one of the user's security groups
+        Dim roles As DataTable = SessionQuery("SELECT * FROM [SecurityAdministrators] WHERE UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)", UserID, UserID)
+        Session("UserIsAdministrator") = roles.Rows.Count > 0
+        For Each column As DataColumn In roles.Columns
+            If column.ColumnName.StartsWith("Role_") Then
+                Session(column.ColumnName) = False
+                For Each row As DataRow In roles.Rows
+                    If CBool(row(column)) Then Session(column.ColumnName) = True
+                Next
+            End If
+        Next
+
+        Session("UAPAccepted") = SessionQuery("SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0", UserID).Rows.Count > 0
+        Session("UserHasNotificationGroups") = SessionQuery("SELECT UserID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID).Rows.Count > 0
     End Sub
 
+    ' Forms-based check of a UserID and password; a match also marks the forms account as signed in for the session.
     Public Function AuthenticateUser(ByVal UserID As String, ByVal Password As String) As Boolean
-        Throw New NotImplementedException()
+        If Password = "" Then Return False
+        Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND [Password] = ? AND Enabled = 1", UserID, Password)
+        If dt.Rows.Count = 0 Then Return False
+        HttpContext.Current.Session("FormsAccountAuthenticated") = dt.Rows(0)("UserID").ToString()
+        Return True
     End Function
 
+    ' The account details of an Active Directory user, kept in [UserAccounts] (filled by the AD synchronisation).
     Public Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal IsLogin As Boolean)
-        Throw New NotImplementedException()
+        HttpContext.Current.Session("UserID") = UserID
+        QueryUserSettings()
     End Sub
 
     Public Sub QueryUsersPasswordsKeys(ByVal UserID As String)
-        Throw New NotImplementedException()
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+        For Each row As DataRow In SessionQuery("SELECT SeparatePassword, GoogleTFSecretKey, ScramblePadPin FROM [UserAccounts] WHERE UserID = ?", UserID).Rows
+            Session("SeparatePassword") = row("SeparatePassword")
+            Session("ScramblePadPin") = row("ScramblePadPin")
+            Session("GoogleTFSecretKey") = If(row("GoogleTFSecretKey").ToString() = "", Nothing, row("GoogleTFSecretKey"))
+        Next
     End Sub
 
+    ' AllowedIPRanges: addresses or ranges (a.b.c.d-e.f.g.h) separated by commas or semicolons; empty allows all.
     Public Function IsIpAddressValid(ByVal IPAddress As String) As Boolean
-        Throw New NotImplementedException()
+        Dim Ranges As String = ""
+        For Each row As DataRow In SessionQuery("SELECT AllowedIPRanges FROM [SystemSettings]").Rows
+            Ranges = row("AllowedIPRanges").ToString()
+        Next
+        If Ranges.Trim() = "" Then Return True
+        Dim Address As Long = IpToNumber(IPAddress)
+        For Each Range As String In Ranges.Split(New Char() {","c, ";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim Bounds As String() = Range.Split("-"c)
+            If Address >= IpToNumber(Bounds(0)) AndAlso Address <= IpToNumber(Bounds(Bounds.Length - 1)) Then Return True
+        Next
+        Return False
+    End Function
+
+    Private Function IpToNumber(ByVal IPAddress As String) As Long
+        Dim Number As Long = 0
+        For Each Part As String In IPAddress.Trim().Split("."c)
+            Number = Number * 256 + Val(Part)
+        Next
+        Return Number
     End Function
 
     Public Function QueryEmergencyAccessPassword() As DataTable
-        Throw New NotImplementedException()
+        Return SessionQuery("SELECT EA_Password FROM [SystemSettings]")
     End Function
 
     Public Function QueryUserAcceptancePolicy() As DataTable
-        Throw New NotImplementedException()
+        Return SessionQuery("SELECT UserAcceptancePolicy FROM [SystemSettings]")
     End Function
 
+    ' The policies of the user's security groups that the user has not accepted yet ("" = all of them).
     Public Function QuerySecurityGroupUAPs(ByVal SecurityGroupID As String) As DataTable
-        Throw New NotImplementedException()
+        Dim UserID As String = CStr(HttpContext.Current.Session("UserID"))
+        Dim SQL As String = "SELECT g.SecurityGroupID, g.UAPDescription, g.UserAcceptancePolicy FROM [SecurityGroups] g INNER JOIN [SecurityGroupsMembership] m ON m.SecurityGroupID = g.SecurityGroupID " &
+            "WHERE m.UserID = ? AND g.UAPEnabled = 1 AND g.SecurityGroupID NOT IN (SELECT SecurityGroupID FROM [AcceptedUAPs] WHERE UserID = ?)"
+        If SecurityGroupID = "" Then Return SessionQuery(SQL, UserID, UserID)
+        Return SessionQuery(SQL & " AND g.SecurityGroupID = ?", UserID, UserID, SecurityGroupID)
     End Function
 
+    ' The user accepts the system-wide policy and the security group policies shown.
     Public Sub UAPAccepted()
-        Throw New NotImplementedException()
+        Dim UserID As String = CStr(HttpContext.Current.Session("UserID"))
+        Dim Groups As DataTable = QuerySecurityGroupUAPs("")
+        SessionExecute("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) SELECT ?, 0 FROM DUAL WHERE NOT EXISTS (SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0)", UserID, UserID)
+        For Each row As DataRow In Groups.Rows
+            SessionExecute("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) VALUES (?, ?)", UserID, row("SecurityGroupID"))
+        Next
+        HttpContext.Current.Session("UAPAccepted") = True
     End Sub
 
     Public Function QueryFeaturesAccess(ByVal Feature As String) As Boolean
-        Throw New NotImplementedException()
+        For Each row As DataRow In SessionQuery("SELECT Enabled FROM [FeaturesAccess] WHERE Feature = ?", Feature).Rows
+            Return CBool(row("Enabled"))
+        Next
+        Return False
     End Function
 
+    ' ParentID "" is the root of the tree.
     Public Sub UpdateTreeViewState(ByVal PasswordListID As Integer, ByVal ParentID As String, ByVal Expanded As Boolean)
-        Throw New NotImplementedException()
+        SessionExecute("UPDATE [PasswordLists] SET ParentListID = ?, Expanded = ? WHERE PasswordListID = ?", CInt(Val(ParentID)), Expanded, PasswordListID)
     End Sub
 
+    ' Rewrites the TreePath (\folder\...\list) of the list or folder and of everything below it.
     Public Sub UpdateTreePath(ByVal PasswordListID As Integer, Optional ByVal PasswordList As String = "")
-        Throw New NotImplementedException()
+        Dim Tree As DataTable = SessionQuery("SELECT PasswordListID, ParentListID, PasswordList FROM [PasswordLists]")
+        SetTreePath(Tree, PasswordListID)
+    End Sub
+
+    Private Sub SetTreePath(ByVal Tree As DataTable, ByVal PasswordListID As Integer)
+        Dim Path As String = ""
+        Dim ID As Integer = PasswordListID
+        Do While ID <> 0
+            Dim Rows As DataRow() = Tree.Select("PasswordListID = " & ID)
+            If Rows.Length = 0 OrElse Path.Length > 4000 Then Exit Do
+            Path = "\" & Rows(0)("PasswordList").ToString() & Path
+            ID = CInt(Rows(0)("ParentListID"))
+        Loop
+        SessionExecute("UPDATE [PasswordLists] SET TreePath = ? WHERE PasswordListID = ?", Path, PasswordListID)
+        For Each Child As DataRow In Tree.Select("ParentListID = " & PasswordListID & " AND PasswordListID <> " & PasswordListID)
+            SetTreePath(Tree, CInt(Child("PasswordListID")))
+        Next
     End Sub
 
     Public Sub UpdateScreenResolution(ByVal UserID As String, ByVal Width As Integer, ByVal Height As Integer)
-        Throw New NotImplementedException()
+        SessionExecute("UPDATE [UserAccounts] SET ScreenWidth = ?, ScreenHeight = ? WHERE UserID = ?", Width, Height, UserID)
     End Sub
 
     Public Sub UpdatePaneWidth(ByVal Width As Integer)
-        Throw New NotImplementedException()
+        SessionExecute("UPDATE [UserAccounts] SET PaneWidth = ? WHERE UserID = ?", Width, CStr(HttpContext.Current.Session("UserID")))
+        HttpContext.Current.Session("PaneWidth") = Width
+    End Sub
+
+    Private Function SessionQuery(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
+        Dim dt As New DataTable
+        Using connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            connection.Open()
+            Using command As New OleDbCommand(SQL, connection)
+                For Each Value As Object In Values
+                    command.Parameters.AddWithValue("?", Value)
+                Next
+                dt.Load(command.ExecuteReader())
+            End Using
+        End Using
+        Return dt
+    End Function
+
+    Private Sub SessionExecute(ByVal SQL As String, ByVal ParamArray Values() As Object)
+        Using connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            connection.Open()
+            Using command As New OleDbCommand(SQL, connection)
+                For Each Value As Object In Values
+                    command.Parameters.AddWithValue("?", Value)
+                Next
+                command.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 
 End Module
