@@ -27,7 +27,7 @@
 
         $('#<%= SaveRadSplitterBarButton.ClientID %>').click();
 
-        var pane = $find("<%= Session("contentPaneID") %>");
+        var pane = $find("<%= contentPane.ClientID %>");
 
         var loadingPanel;
         var contentElement;
@@ -47,11 +47,11 @@
         }
 
         splitter = $find("<%= RadSplitter1.ClientID %>");
-        pane = splitter.getPaneById("<%= Session("contentPaneID") %>");
+        pane = splitter.getPaneById("<%= contentPane.ClientID %>");
              
         //Load the URL
         pane.set_contentUrl(url);
-        contentElement = "RAD_SPLITTER_PANE_CONTENT_<%= Session("contentPaneID") %>";
+        contentElement = "RAD_SPLITTER_PANE_CONTENT_<%= contentPane.ClientID %>";
 
         //Show the loading animation
         loadingPanel = $find("<%= AjaxLoadingPanel1.ClientID %>");
@@ -82,43 +82,43 @@
 
     function refreshGridForMyFavouritePasswords(popupMessage) {
         var NavigationPane = $find("<%= navigationPane.ClientID %>");
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
 
         NavigationPane.set_contentUrl('/SmallNavigationPane.aspx?Area=Passwords&Current=1');
     }
 
     function refreshGridForShared(popupMessage) {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('welcome.aspx?Area=Shared');
     }
     function refreshGridForAPIKeys(popupMessage) {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
 
         contentPane.set_contentUrl('/welcome.aspx?Area=APIKeys');
     }
     function refreshGridForDomains(popupMessage) {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('/admin/domains/welcome.aspx');
     }
     function RenderSharedPanel() {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('/welcome.aspx?Area=Shared');
     }
     function ShowAPIKeysPanel() {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('/welcome.aspx?Area=Shared');
     }
 
     //Need to leave this function here as the MasterPageAccessDenied.master calls it.
     function HideSplitterExpandCollapseButtons() {
 
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('/passwords/shared/viewpendingaccessrequests.aspx');
     }
 
     //This routine is called from /default.aspx 
     function refreshGrid(popupMessage) {
-        var contentPane = $find("<%= Session("contentPaneID") %>");
+        var contentPane = $find("<%= contentPane.ClientID %>");
         contentPane.set_contentUrl('/welcome.aspx');
 
         var NavigationPane = $find("<%= navigationPane.ClientID %>");
@@ -142,7 +142,7 @@
         <telerik:RadSplitter ID="RadSplitter1" runat="server" skin="Metro" 
             BorderSize="0" Width="100%" Height="100%" ResizeMode="EndPane" 
             BorderStyle="None" PanesBorderSize="0" VisibleDuringInit="false" >
-            <telerik:RadPane ID="navigationPane" runat="server" Width="250" MinWidth="250" 
+            <telerik:RadPane ID="navigationPane" runat="server" Width="250" MinWidth="250" ContentUrl="/navshell.aspx" 
                 Height="100%" BorderSize="0" BorderStyle="None" 
                 OnClientResized="SplitterResized" OnClientCollapsed="PaneCollapsed" 
                 OnClientExpanded="PaneExpanded" >

@@ -45,8 +45,8 @@ Namespace ASP
         Private Function __BuildControl__control2() As System.Web.UI.HtmlControls.HtmlLink
             Dim link As New System.Web.UI.HtmlControls.HtmlLink()
             link.Href = "~/App_Themes/stylesheet.css"
-            link.SetAttribute("rel", "stylesheet")
-            link.SetAttribute("type", "text/css")
+            CType(link, IAttributeAccessor).SetAttribute("rel", "stylesheet")
+            CType(link, IAttributeAccessor).SetAttribute("type", "text/css")
             Return link
         End Function
 

@@ -1,0 +1,35 @@
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="forms_auth.aspx.vb" Inherits="passwords_auth_forms_auth" ViewStateEncryptionMode="Always" %>
+
+<!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.0 Transitional//EN" "http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd">
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head runat="server" id="Head1">
+    <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
+    <title></title>
+    <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
+    <script type="text/javascript">
+        function clickLogonButton() { document.getElementById('<%= LogonButton.ClientID %>').click(); }
+        // after a tab sign-in: opened on its own (outside the frames), the page opens the tab's page or the home page
+        function updateFrameURLs(tab, url) { if (window == top) location.href = (url == '') ? '/' : url; }
+    </script>
+    </telerik:RadCodeBlock>
+</head>
+<body style="background-color: #ffffff;">
+    <form id="form1" runat="server">
+    <telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+    <asp:Timer ID="Timer1" runat="server" Interval="1000" Enabled="False" />
+    <telerik:RadAjaxManager ID="RadAjaxManager1" runat="server" />
+    <div id="ScreenOptions" runat="server" style="margin-left: 20px; display: block; width: 500px;">
+        <telerik:RadCodeBlock runat="server" ID="RadCodeBlock3">
+            <div class="title"><asp:Image ID="TitleImage" runat="server" ImageAlign="TextTop" />&nbsp;&nbsp;<asp:Label ID="TitleLabel" runat="server" /></div>
+        </telerik:RadCodeBlock>
+        <p><asp:Label ID="DescriptionLabel" runat="server" /></p>
+        <table>
+            <tr><td>UserID:</td><td><asp:TextBox ID="UserID" runat="server" Width="260px" /></td></tr>
+            <tr><td>Password:</td><td><asp:TextBox ID="Password" runat="server" Width="260px" TextMode="Password" AutoCompleteType="Disabled" onkeydown="if (event.keyCode == 13) { clickLogonButton(); return false; }" /></td></tr>
+        </table>
+        <telerik:RadButton ID="LogonButton" runat="server" Skin="Windows7" Text="Logon" />
+        <br /><asp:Label ID="StatusLabel" runat="server" Height="15px">Status: Awaiting Login</asp:Label>
+    </div>
+    </form>
+</body>
+</html>

@@ -1,0 +1,26 @@
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="aderrorbuildupdate.aspx.vb" Inherits="error_aderrorbuildupdate" ViewStateEncryptionMode="Always" %>
+
+<!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
+
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head runat="server" id="Head1">
+    <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
+    <title>Passwordstate</title>
+</head>
+<body>
+    <form id="form1" runat="server">
+    <telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+    <div id="outerPageContainer" class="outerPageContainer">
+        <telerik:RadAjaxPanel runat="server" ID="MainPanel" Width="100%" Height="100%" CssClass="mainPanel">
+        <div id="innerPageContainer" class="innerPageContainer" style="overflow: auto;">
+         <div class="title"><asp:Image ID="Image2" runat="server" ImageUrl="~/images/error.gif" ImageAlign="AbsBottom" />&nbsp;Active Directory Error</div> 
+    <div class="line" style="width: 200px; margin-top: 2px;"></div>  
+        <br />
+        <asp:Image ID="Image1" runat="server" ImageUrl="~/images/AppPoolHelp1.png" />
+        <asp:Image ID="Image3" runat="server" ImageUrl="~/images/AppPoolHelp2.png" />
+        </div>
+        </telerik:RadAjaxPanel>
+    </div>
+    </form>
+</body>
+</html>

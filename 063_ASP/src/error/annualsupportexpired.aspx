@@ -1,0 +1,9 @@
+<%@ Page Language="VB" %>
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head><title>Passwordstate</title></head>
+<body>
+    <h2>Annual Support Expired</h2>
+    <p>Your Annual Support has expired, so this build cannot be installed.</p>
+</body>
+</html>

@@ -1,0 +1,9 @@
+<%@ Page Language="VB" %>
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head><title>Passwordstate</title></head>
+<body>
+    <h2>Insufficient Privileges</h2>
+    <p>You do not have the permissions required for this page.</p>
+</body>
+</html>
