@@ -1,7 +1,7 @@
 #!/bin/bash
 # Starts the program: MariaDB (SQL Server's stand-in), Mono FastCGI with the site, and nginx on 127.0.0.1.
 # Usage: ./start.sh            build, assemble out/site and start everything (keeps the database and setup state)
-#        FRESH=1 ./start.sh    start from a clean database and a site that has not been set up
+#        FRESH=1 ./start.sh    start from a clean database, a site that has not been set up, a new AD domain, no mail
 set -e
 cd "$(dirname "$0")"
 ROOT=$PWD
@@ -23,7 +23,7 @@ if [ -n "$need" ]; then
 fi
 
 ./stop.sh >/dev/null 2>&1 || true
-if [ "${FRESH:-0}" = 1 ]; then rm -rf "$OUT/db" "$OUT/site"; fi
+if [ "${FRESH:-0}" = 1 ]; then rm -rf "$OUT/db" "$OUT/site" "$OUT/ad" "$OUT/mail"; fi
 ./build.sh
 mkdir -p "$RUN"
 
@@ -46,6 +46,9 @@ CREATE USER IF NOT EXISTS '$DB_ADMIN'@'%' IDENTIFIED BY '$DB_ADMIN_PASSWORD';
 GRANT ALL ON *.* TO '$DB_ADMIN'@'%' WITH GRANT OPTION;
 SQL
 fi
+
+# the outside hosts: Active Directory (AD=0 leaves it out), mail, the update check's proxy
+services/start.sh
 
 # Mono FastCGI serving the site; stubs/ on PATH gives it vbnc for VB markup
 MONO_IOMAP=all PATH="$ROOT/stubs:$PATH" nohup fastcgi-mono-server4 /applications=/:"$OUT/site/" \
@@ -82,3 +85,4 @@ for i in $(seq 120); do
     sleep 1
 done
 echo "The program is running at http://127.0.0.1:$PORT/  (stop it with ./stop.sh)"
+echo "Outside hosts: LDAP 127.0.0.1:389 (domain EXAMPLE), SMTP 127.0.0.1:${SMTP_PORT:-2525} (mail in out/mail), proxy 127.0.0.1:${PROXY_PORT:-3128}"

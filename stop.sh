@@ -1,9 +1,9 @@
 #!/bin/bash
-# Stops what start.sh started.
+# Stops what start.sh started (the site, the database and the outside hosts).
 cd "$(dirname "$0")"
 RUN=$PWD/out/run
 [ -f "$RUN/nginx.pid" ] && nginx -c "$RUN/nginx.conf" -p "$RUN" -s stop 2>/dev/null
-for p in fastcgi mysqld; do
+for p in fastcgi mysqld samba smtp updates; do
     if [ -f "$RUN/$p.pid" ]; then
         kill "$(cat "$RUN/$p.pid")" 2>/dev/null
         for i in $(seq 30); do kill -0 "$(cat "$RUN/$p.pid")" 2>/dev/null || break; sleep 0.5; done
