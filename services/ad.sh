@@ -43,6 +43,8 @@ mkdir -p "$RUN"
 samba -s "$CONF" -i -M single > "$RUN/samba.log" 2>&1 &
 echo $! > "$RUN/samba.pid"
 for i in $(seq 60); do
-    (exec 3<>/dev/tcp/127.0.0.1/389) 2>/dev/null && break
+    (exec 3<>/dev/tcp/127.0.0.1/389) 2>/dev/null && exit 0
     sleep 0.5
 done
+echo "Samba did not start: see $RUN/samba.log" >&2
+exit 1
