@@ -71,7 +71,6 @@ Namespace System.DirectoryServices
                 Else
                     _server = first
                     _dn = If(slash < 0, Nothing, p.Substring(slash + 1))
-                    If _dn IsNot Nothing AndAlso _dn.Equals("RootDSE", StringComparison.OrdinalIgnoreCase) Then _dn = ""
                 End If
             End If
             Dim host As String = _server, port As Integer = 389
@@ -98,10 +97,7 @@ Namespace System.DirectoryServices
 
         Private Shared Function DefaultServer() As String
             Dim settings = TryCast(Configuration.ConfigurationManager.GetSection("mainsoft.directoryservices/settings"), Collections.Specialized.NameValueCollection)
-            If settings IsNot Nothing AndAlso settings("servername") <> "" Then
-                Return settings("servername") & If(settings("port") <> "", ":" & settings("port"), "")
-            End If
-            Return "localhost"
+            Return If(settings IsNot Nothing AndAlso settings("servername") <> "", settings("servername"), "localhost")
         End Function
 
         Friend ReadOnly Property DistinguishedName As String
@@ -151,7 +147,7 @@ Namespace System.DirectoryServices
             If _properties Is Nothing Then Return
             Dim mods As New List(Of LdapModification)
             For Each kv In _properties.Changed
-                mods.Add(New LdapModification(LdapModification.REPLACE, New LdapAttribute(kv.Key, kv.Value.Cast(Of Object)().Select(Function(v) Convert.ToString(v)).ToArray())))
+                mods.Add(New LdapModification(LdapModification.REPLACE, New LdapAttribute(kv.Key, kv.Value.Select(Function(v) Convert.ToString(v)).ToArray())))
             Next
             If mods.Count = 0 Then Return
             Dim conn As LdapConnection = Connect()
