@@ -102,6 +102,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>A div (a span when RenderMode is Inline) around its child controls.</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadAjaxPanel
         Inherits RadWebControl
         Implements IPostBackEventHandler
@@ -123,6 +124,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>Shown by the real library while an AJAX request runs; here it stays hidden.</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadAjaxLoadingPanel
         Inherits RadWebControl
 

@@ -242,7 +242,6 @@ Namespace Telerik.Web.UI
             writer.AddAttribute(HtmlTextWriterAttribute.Class, Trim("RadComboBox " & CssClass))
             If Not IsEnabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
             If ToolTip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, ToolTip)
-            If Not Width.IsEmpty Then writer.AddStyleAttribute(HtmlTextWriterStyle.Width, Width.ToString())
             If ControlStyleCreated Then ControlStyle.AddAttributesToRender(writer)
             For Each k As String In Attributes.Keys
                 writer.AddAttribute(k, Attributes(k))

@@ -722,7 +722,11 @@ Namespace Telerik.Web.UI
             Return rows
         End Function
 
-        Private Function AddItem(item As GridItem) As GridItem
+        ''' <summary>Adds a row under a fixed ID (so a rebind gives the same IDs); rows are rebuilt from data
+        ''' on every request, so they keep no view state.</summary>
+        Private Function AddItem(item As GridItem, id As String) As GridItem
+            item.ID = id
+            item.EnableViewState = False
             Controls.Add(item)
             If item.ItemType <> GridItemType.NestedView Then OwnerGrid.OnItemCreated(New GridItemEventArgs(item))
             Return item
@@ -747,7 +751,7 @@ Namespace Telerik.Web.UI
             Dim count As Integer = If(AllowPaging, Math.Min(pageSize, rows.Count - first), rows.Count)
 
             If CommandItemTemplate IsNot Nothing AndAlso CommandItemDisplay <> GridCommandItemDisplay.None Then
-                Dim commandItem As GridItem = AddItem(New GridItem(Me, -1, GridItemType.CommandItem))
+                Dim commandItem As GridItem = AddItem(New GridItem(Me, -1, GridItemType.CommandItem), "c")
                 CommandItemTemplate.InstantiateIn(SpanCell(commandItem))
                 commandItem.DataBind()
             End If
@@ -757,7 +761,7 @@ Namespace Telerik.Web.UI
             Dim expanded As String = ExpandedIndexes
             For i As Integer = 0 To count - 1
                 Dim row As Object = rows(first + i)
-                Dim item As GridDataItem = CType(AddItem(New GridDataItem(Me, i, If(i Mod 2 = 0, GridItemType.Item, GridItemType.AlternatingItem))), GridDataItem)
+                Dim item As GridDataItem = CType(AddItem(New GridDataItem(Me, i, If(i Mod 2 = 0, GridItemType.Item, GridItemType.AlternatingItem)), "i" & i), GridDataItem)
                 Items.Add(item)
                 item.DataItem = row
                 Dim keys As New Hashtable(StringComparer.OrdinalIgnoreCase)
@@ -782,7 +786,7 @@ Namespace Telerik.Web.UI
                 item.DataBind()
                 OwnerGrid.OnItemDataBound(New GridItemEventArgs(item))
                 If HasExpandColumn Then
-                    Dim nested As GridNestedViewItem = CType(AddItem(New GridNestedViewItem(Me, item)), GridNestedViewItem)
+                    Dim nested As GridNestedViewItem = CType(AddItem(New GridNestedViewItem(Me, item), "n" & i), GridNestedViewItem)
                     nested.DataItem = row
                     NestedViewTemplate.InstantiateIn(SpanCell(nested))
                     BindNestedView(nested)
@@ -790,7 +794,7 @@ Namespace Telerik.Web.UI
             Next
 
             If count = 0 Then
-                Dim empty As GridItem = AddItem(New GridItem(Me, -1, GridItemType.NoRecordsItem))
+                Dim empty As GridItem = AddItem(New GridItem(Me, -1, GridItemType.NoRecordsItem), "e")
                 If NoRecordsTemplate IsNot Nothing Then
                     NoRecordsTemplate.InstantiateIn(SpanCell(empty))
                 Else
@@ -815,7 +819,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Private Sub BuildHeader()
-            Dim header As GridItem = AddItem(New GridItem(Me, -1, GridItemType.Header))
+            Dim header As GridItem = AddItem(New GridItem(Me, -1, GridItemType.Header), "h")
             If HasExpandColumn Then header.Cells.Add(New TableHeaderCell())
             For Each column As GridColumn In _columns
                 Dim cell As New TableHeaderCell()
@@ -835,7 +839,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Private Sub BuildFilterRow()
-            Dim filterItem As GridItem = AddItem(New GridFilteringItem(Me))
+            Dim filterItem As GridItem = AddItem(New GridFilteringItem(Me), "f")
             If HasExpandColumn Then filterItem.Cells.Add(New TableCell())
             For Each column As GridColumn In _columns
                 Dim cell As New TableCell()
@@ -855,7 +859,7 @@ Namespace Telerik.Web.UI
         End Sub
 
         Private Sub BuildPager(total As Integer)
-            Dim pager As GridItem = AddItem(New GridItem(Me, -1, GridItemType.Pager))
+            Dim pager As GridItem = AddItem(New GridItem(Me, -1, GridItemType.Pager), "p")
             Dim cell As TableCell = SpanCell(pager)
             cell.ApplyStyle(PagerStyle)
             Dim html As New Text.StringBuilder()

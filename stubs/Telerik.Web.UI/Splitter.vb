@@ -25,6 +25,7 @@ Namespace Telerik.Web.UI
     End Enum
 
     ''' <summary>Panes side by side (Vertical, the default) or stacked (Horizontal).</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadSplitter
         Inherits RadWebControl
 
@@ -46,6 +47,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>A div around its controls, or around a frame showing ContentUrl.</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadPane
         Inherits RadWebControl
 

@@ -117,6 +117,7 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadPageView
         Inherits RadWebControl
 
@@ -152,6 +153,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>Holds RadPageViews as child controls; all are rendered, the unselected ones hidden.</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadMultiPage
         Inherits RadWebControl
 

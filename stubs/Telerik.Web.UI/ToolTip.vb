@@ -38,6 +38,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>Its content, as text, becomes the title of the target control.</summary>
+    <ParseChildren(False), PersistChildren(True)>
     Public Class RadToolTip
         Inherits RadWebControl
 
