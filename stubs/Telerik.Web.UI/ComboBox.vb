@@ -235,8 +235,12 @@ Namespace Telerik.Web.UI
             End If
         End Sub
 
-        Protected Overrides Sub Render(writer As HtmlTextWriter)
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
             If Sort = RadComboBoxSort.Ascending Then _items.Sort()
+        End Sub
+
+        Protected Overrides Sub Render(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID)
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, Trim("RadComboBox " & CssClass))

@@ -81,6 +81,10 @@ Namespace Telerik.Web.UI
         Public Property NavigateUrl As String = ""
         Public Property Selected As Boolean
 
+        ''' <summary>The item's own flag: its owner decides what to render, so a hidden parent must not
+        ''' hide the item for good once its state is saved.</summary>
+        Public Overrides Property Visible As Boolean = True
+
         Friend Overridable Function SaveState() As Object
             Dim atts As New ArrayList()
             For Each k As String In Attributes.Keys

@@ -700,15 +700,8 @@ Namespace Telerik.Web.UI
             If view IsNot Nothing Then
                 view = New DataView(view.Table, view.RowFilter, view.Sort, view.RowStateFilter)
                 view.Table.CaseSensitive = OwnerGrid.GroupingSettings.CaseSensitive
-                Try
-                    If FilterExpression <> "" Then view.RowFilter = If(view.RowFilter = "", FilterExpression, "(" & view.RowFilter & ") AND (" & FilterExpression & ")")
-                Catch ex As Exception
-                    ' An expression the DataView cannot read leaves the rows unfiltered.
-                End Try
-                Try
-                    If SortExpressions.Count > 0 Then view.Sort = SortExpressions.ToString()
-                Catch ex As Exception
-                End Try
+                If FilterExpression <> "" Then view.RowFilter = If(view.RowFilter = "", FilterExpression, "(" & view.RowFilter & ") AND (" & FilterExpression & ")")
+                If SortExpressions.Count > 0 Then view.Sort = SortExpressions.ToString()
                 Return view.Cast(Of DataRowView)().ToList()
             End If
             Dim rows As New List(Of Object)

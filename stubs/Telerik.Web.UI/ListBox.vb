@@ -178,8 +178,12 @@ Namespace Telerik.Web.UI
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
         End Sub
 
-        Protected Overrides Sub Render(writer As HtmlTextWriter)
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
             If Sort = RadListBoxSort.Ascending Then _items.Sort()
+        End Sub
+
+        Protected Overrides Sub Render(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID & "$r")
             writer.AddAttribute(HtmlTextWriterAttribute.Value, "1")
