@@ -76,7 +76,16 @@ Namespace Telerik.Web.UI
         Inherits WebControl
 
         Public Property Text As String = ""
-        Public Property Value As String = ""
+        ''' <summary>The Text when no value was given, as callers reset a list by the text of its prompt item.</summary>
+        Public Property Value As String
+            Get
+                Return If(_value, Text)
+            End Get
+            Set(value As String)
+                _value = value
+            End Set
+        End Property
+        Private _value As String
         Public Property ImageUrl As String = ""
         Public Property NavigateUrl As String = ""
         Public Property Selected As Boolean
@@ -90,7 +99,7 @@ Namespace Telerik.Web.UI
             For Each k As String In Attributes.Keys
                 atts.Add(k) : atts.Add(Attributes(k))
             Next
-            Return New Object() {Text, Value, ImageUrl, NavigateUrl, Selected, Enabled, Visible, ToolTip, atts, CssClass}
+            Return New Object() {Text, _value, ImageUrl, NavigateUrl, Selected, Enabled, Visible, ToolTip, atts, CssClass}
         End Function
 
         Friend Overridable Sub LoadState(state As Object)

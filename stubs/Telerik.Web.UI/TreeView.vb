@@ -45,6 +45,16 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
+        ''' <summary>Never Nothing: callers read Parent.ID of a node whose parent may be another node.</summary>
+        Public Overrides Property ID As String
+            Get
+                Return If(MyBase.ID, "")
+            End Get
+            Set(value As String)
+                MyBase.ID = value
+            End Set
+        End Property
+
         Public Property Expanded As Boolean
         Public Property ExpandMode As TreeNodeExpandMode
         Public Property PostBack As Boolean = True
