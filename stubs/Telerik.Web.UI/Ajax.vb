@@ -2,7 +2,6 @@
 ' containers; a full postback takes the place of every AJAX request.
 Imports System.Web
 Imports System.Collections.ObjectModel
-Imports System.ComponentModel
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -36,7 +35,6 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class AjaxClientEvents
         Public Property OnRequestStart As String = ""
         Public Property OnResponseEnd As String = ""

@@ -1,12 +1,10 @@
 ' Stand-in for the Telerik control library: RadButton as a plain submit button raising Click and Command.
 Imports System.Web
-Imports System.ComponentModel
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class RadButtonIcon
         Public Property PrimaryIconUrl As String = ""
         Public Property PrimaryIconLeft As Unit

@@ -1,6 +1,5 @@
 ' Stand-in for the Telerik control library: shared bases, items, item collections and settings objects.
 Imports System.Collections.ObjectModel
-Imports System.ComponentModel
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -17,13 +16,12 @@ Namespace Telerik.Web.UI
         InOutQuint
     End Enum
 
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class AnimationSettings
         Public Property Type As AnimationType
         Public Property Duration As Integer
     End Class
 
-    ''' <summary>A control with a skin name; the skin only names a CSS class here.</summary>
+    ''' <summary>A control with a skin name (kept, but no skins are drawn here).</summary>
     Public Class RadWebControl
         Inherits WebControl
 
@@ -42,10 +40,11 @@ Namespace Telerik.Web.UI
             Return Page.ClientScript.GetPostBackEventReference(Me, argument)
         End Function
 
-        ''' <summary>Calls a page script function named in an OnClient... property, if the page has it.</summary>
+        ''' <summary>Calls a page script function named in an OnClient... property, if the page has it; as
+        ''' such functions may expect the original's client objects, an error in one is ignored.</summary>
         Friend Shared Function ClientCall(functionName As String) As String
             If String.IsNullOrEmpty(functionName) Then Return ""
-            Return "if(typeof " & functionName & "=='function')" & functionName & "(this,{});"
+            Return "if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{});}catch(e){}}"
         End Function
     End Class
 
@@ -152,12 +151,6 @@ Namespace Telerik.Web.UI
         Public Sub New(owner As Control)
             _owner = owner
         End Sub
-
-        Friend ReadOnly Property OwnerControl As Control
-            Get
-                Return _owner
-            End Get
-        End Property
 
         Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)

@@ -1,11 +1,9 @@
 ' Stand-in for the Telerik control library: RadMenu as nested lists; a clicked item posts back and raises ItemClick.
-Imports System.ComponentModel
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class RadMenuItemGroupSettings
         Public Property OffsetX As Integer
         Public Property OffsetY As Integer

@@ -1,6 +1,5 @@
 ' Stand-in for the Telerik control library: RadUpload and RadAsyncUpload as plain file inputs; the posted files are
 ' checked, saved to TargetFolder and listed in UploadedFiles / InvalidFiles before the page's click handlers run.
-Imports System.ComponentModel
 Imports System.IO
 Imports System.Web
 Imports System.Web.UI
@@ -73,7 +72,6 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
-    <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class AsyncUploadStrings
         Public Property [Select] As String = "Select"
         Public Property Remove As String = "Remove"
