@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="buildupdate.aspx.vb" Inherits="setup_buildupdate" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="buildupdate.aspx.vb" Inherits="setup_buildupdate" %>
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>
 
 <html xmlns="http://www.w3.org/1999/xhtml">

@@ -1,5 +1,5 @@
 <%@ Register assembly="Telerik.Web.UI" namespace="Telerik.Web.UI" tagprefix="telerik" %>
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="createadminaccountforms.aspx.vb" Inherits="setup_createadminaccountforms" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="createadminaccountforms.aspx.vb" Inherits="setup_createadminaccountforms" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" ViewStateEncryptionMode="Always" Inherits="admin_securitygroups_viewmembers" CodeBehind="viewmembers.aspx.vb" %>
+<%@ Page Language="VB" AutoEventWireup="false" Inherits="admin_securitygroups_viewmembers" CodeBehind="viewmembers.aspx.vb" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

@@ -1,5 +1,5 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="comparetamper.aspx.vb"
-    Inherits="admin_auditing_comparetamper" ViewStateEncryptionMode="Always" validateRequest="true"%>
+    Inherits="admin_auditing_comparetamper" validateRequest="true"%>
 
 <!DOCTYPE html>
 

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="defaultshell.aspx.vb" Inherits="defaultshell" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="defaultshell.aspx.vb" Inherits="defaultshell" %>
 
 <!DOCTYPE html>
 

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="testad.aspx.vb" Inherits="admin_securitygroups_testad" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="testad.aspx.vb" Inherits="admin_securitygroups_testad" %>
 
 <!DOCTYPE html>
 

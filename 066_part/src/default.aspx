@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" EnableSessionState="True" ViewStateEncryptionMode="Always"
+<%@ Page Language="VB" AutoEventWireup="false" EnableSessionState="True"
     CodeBehind="default.aspx.vb" Inherits="admin_default" %>
 
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>

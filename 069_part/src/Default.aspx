@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" EnableSessionState="True" ViewStateEncryptionMode="Always" CodeBehind="Default.aspx.vb" Inherits="setup_navigation_default" Theme="" StylesheetTheme="" %>
+<%@ Page Language="VB" AutoEventWireup="false" EnableSessionState="True" CodeBehind="Default.aspx.vb" Inherits="setup_navigation_default" Theme="" StylesheetTheme="" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

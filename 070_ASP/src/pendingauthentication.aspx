@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="pendingauthentication.aspx.vb" Debug="true" Inherits="navigation_pendingauthentication" ViewStateEncryptionMode="Always" ValidateRequest="true" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="pendingauthentication.aspx.vb" Debug="true" Inherits="navigation_pendingauthentication" ValidateRequest="true" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 

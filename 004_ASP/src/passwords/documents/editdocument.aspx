@@ -1,5 +1,5 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editdocument.aspx.vb"
-    Inherits="passwords_documents_editdocument" EnableViewState="true" ViewStateEncryptionMode="Always" %>
+    Inherits="passwords_documents_editdocument" EnableViewState="true" %>
 
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">

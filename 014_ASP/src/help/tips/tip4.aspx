@@ -1,4 +1,4 @@
-<%@ Page Language="vb" AutoEventWireup="false" CodeBehind="tip4.aspx.vb" Inherits="help_tips_tip4" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="vb" AutoEventWireup="false" CodeBehind="tip4.aspx.vb" Inherits="help_tips_tip4" %>
 
 <!DOCTYPE html>
 
