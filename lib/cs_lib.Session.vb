@@ -3,9 +3,9 @@ Imports System.Data.OleDb
 
 Partial Public Module cs_lib
 
-    ' Every page calls this first. A session that has not signed in is signed in here when the user is known
-    ' (Windows sign-in through LOGON_USER, or the forms account AuthenticateUser accepted); otherwise it is
-    ' sent to the forms sign-in page (or, for a Windows user with no account, to the logged out page).
+    ' Every page calls this first. A session that has not signed in is signed in here when Windows has
+    ' signed the user in (LOGON_USER) and the account is known; otherwise it is sent to the forms sign-in
+    ' page (or, for a Windows user with no account, to the logged out page).
     Public Sub QuerySessionStatus(ByVal AbsolutePath As String)
         Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
 
@@ -17,36 +17,35 @@ Partial Public Module cs_lib
 
         QuerySystemSettings()
         Read_HighAvailabilityOption()
-
         Dim LogonUser As String = LCase(HttpContext.Current.Request.ServerVariables("LOGON_USER"))
         Session("FormsBasedAuthentication") = (LogonUser = "")
-        If LogonUser = "" Then LogonUser = CStr(Session("FormsAccountAuthenticated"))
-
-        If LogonUser <> "" Then
-            Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND Enabled = 1", LogonUser)
-            If dt.Rows.Count > 0 Then
-                Session("UserID") = dt.Rows(0)("UserID").ToString()
-                Session("Authenticated") = True
-                Session("LoginFailureCount") = 0
-                If Session("FormsBasedAuthentication") = True Then
-                    QueryUserSettings()
-                Else
-                    QueryADAuthenticationDetails(Session("UserID"), True)
-                End If
-                Dim ActiveUsers As List(Of String) = HttpContext.Current.Application("ActiveUsers")
-                HttpContext.Current.Application.Lock()
-                If Not ActiveUsers.Contains(Session("UserID")) Then ActiveUsers.Add(Session("UserID"))
-                HttpContext.Current.Application.UnLock()
-                Exit Sub
-            End If
-        End If
-
-        If Session("FormsBasedAuthentication") = True Then
-            If LCase(AbsolutePath) = "/passwords/auth/forms_auth.aspx" Then Exit Sub
-            HttpContext.Current.Response.Redirect("/passwords/auth/forms_auth.aspx?FromTab=Passwords")
-        Else
+        If LogonUser <> "" AndAlso SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND Enabled = 1", LogonUser).Rows.Count > 0 Then
+            SignInUser(LogonUser)
+        ElseIf LogonUser <> "" Then
             HttpContext.Current.Response.Redirect("/loggedout.aspx")
+        ElseIf LCase(AbsolutePath) <> "/passwords/auth/forms_auth.aspx" Then
+            HttpContext.Current.Response.Redirect("/passwords/auth/forms_auth.aspx?FromTab=Passwords")
         End If
+    End Sub
+
+    Private Sub SignInUser(ByVal UserID As String)
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+        Session("UserID") = UserID
+        Session("Authenticated") = True
+        Session("LoginFailureCount") = 0
+        If Session("FormsBasedAuthentication") = False Then
+            QueryADAuthenticationDetails(UserID, True)
+        Else
+            QueryUserSettings()
+            AddActiveUser(UserID)
+        End If
+    End Sub
+
+    Private Sub AddActiveUser(ByVal UserID As String)
+        Dim ActiveUsers As List(Of String) = HttpContext.Current.Application("ActiveUsers")
+        HttpContext.Current.Application.Lock()
+        If Not ActiveUsers.Contains(UserID) Then ActiveUsers.Add(UserID)
+        HttpContext.Current.Application.UnLock()
     End Sub
 
     ' Loads the signed-in user's account, roles and policy state into the session.
@@ -84,12 +83,17 @@ Partial Public Module cs_lib
         Session("UserHasNotificationGroups") = SessionQuery("SELECT UserID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID).Rows.Count > 0
     End Sub
 
-    ' Forms-based check of a UserID and password; a match also marks the forms account as signed in for the session.
+    ' Forms-based check of a UserID and password. A wrong one is counted in the session; a right one signs
+    ' the forms account in (if the session has not signed in yet).
     Public Function AuthenticateUser(ByVal UserID As String, ByVal Password As String) As Boolean
-        If Password = "" Then Return False
-        Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND [Password] = ? AND Enabled = 1", UserID, Password)
-        If dt.Rows.Count = 0 Then Return False
-        HttpContext.Current.Session("FormsAccountAuthenticated") = dt.Rows(0)("UserID").ToString()
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+        Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND [Password] = ? AND Enabled = 1 AND [Password] <> ''", UserID, Password)
+        If dt.Rows.Count = 0 Then
+            Session("LoginFailureCount") = CInt(Val(CStr(Session("LoginFailureCount")))) + 1
+            Return False
+        End If
+        Session("FormsAccountAuthenticated") = dt.Rows(0)("UserID").ToString()
+        If Not (CStr(Session("Authenticated")) = "True" AndAlso CStr(Session("UserID")) <> "") Then SignInUser(dt.Rows(0)("UserID").ToString())
         Return True
     End Function
 
@@ -97,6 +101,7 @@ Partial Public Module cs_lib
     Public Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal IsLogin As Boolean)
         HttpContext.Current.Session("UserID") = UserID
         QueryUserSettings()
+        If IsLogin Then AddActiveUser(UserID)
     End Sub
 
     Public Sub QueryUsersPasswordsKeys(ByVal UserID As String)

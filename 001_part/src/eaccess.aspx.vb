@@ -71,6 +71,7 @@ Public Class logins_eaccess
                 End If
 
                 ' Populate critical Session values with default values
+                Session("Authenticated") = True
                 Session("UserID") = "Passwordstate\EmergencyAccess"
                 Session("FirstName") = "Emergency"
                 Session("Surname") = "Access"

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="uapnotconfirmed.aspx.vb" Inherits="uapnotconfirmed" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="uapnotconfirmed.aspx.vb" Inherits="uapnotconfirmed" %>
 
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head runat="server" id="Head1">

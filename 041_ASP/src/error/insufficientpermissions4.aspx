@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="insufficientpermissions4.aspx.vb" Inherits="error_insufficientpermissions4" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="insufficientpermissions4.aspx.vb" Inherits="error_insufficientpermissions4" %>
 
 <!DOCTYPE html>
 
