@@ -61,7 +61,8 @@ Partial Public Module cs_lib
                     Case "CultureInfo"
                         Session("UserCultureInfo") = row(column).ToString()
                     Case Else
-                        Session(column.ColumnName) = row(column)
+                        ' numbers as text, as the pages compare them with "" (e.g. PaneWidth)
+                        Session(column.ColumnName) = If(TypeOf row(column) Is Boolean, row(column), row(column).ToString())
                 End Select
             Next
             Session("ScreenResolution") = row("ScreenWidth") & "x" & row("ScreenHeight")
