@@ -5,7 +5,7 @@ Imports System.Net.Mail
 Imports Telerik.Web.UI
 Imports System.Web.UI.HtmlControls
 
-Partial Class passwords_auth_scramble_auth
+Partial Public Class passwords_auth_scramble_auth
     Inherits System.Web.UI.Page
 
     Protected WithEvents RadCodeBlock1 As Global.Telerik.Web.UI.RadCodeBlock
