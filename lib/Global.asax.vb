@@ -1,12 +1,18 @@
-' The application class (ASP.global_asax) that the generated page classes reference; Global.asax in the web root inherits it.
+' The application class: Global.asax in the web root inherits GlobalApplication. ASP.NET names the class it
+' builds from Global.asax "ASP.global_asax", the type the generated page classes reference; that name is
+' declared here too, so App compiles (Mono won't let Global.asax inherit a class of its own name).
+Public Class GlobalApplication
+    Inherits System.Web.HttpApplication
+
+    Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
+        Application("ActiveUsers") = New List(Of String)
+        Application("LastActiveSessionTime") = New List(Of String)
+        Application("UpgradeInProgress") = False
+    End Sub
+End Class
+
 Namespace ASP
     Public Class global_asax
-        Inherits System.Web.HttpApplication
-
-        Sub Application_Start(ByVal sender As Object, ByVal e As EventArgs)
-            Application("ActiveUsers") = New List(Of String)
-            Application("LastActiveSessionTime") = New List(Of String)
-            Application("UpgradeInProgress") = False
-        End Sub
+        Inherits GlobalApplication
     End Class
 End Namespace

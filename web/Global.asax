@@ -1,1 +1,1 @@
-<%@ Application Inherits="ASP.global_asax" Language="VB" %>
+<%@ Application Inherits="GlobalApplication" Language="VB" %>
