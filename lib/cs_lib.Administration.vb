@@ -163,7 +163,7 @@ Partial Public Module cs_lib
 
     Public Sub AddSecurityGroup(ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal ADDomainNetBIOS As String, ByVal LastSynchronized As Object, ByVal SecondaryAuthentication As String, ByVal UAPEnabled As String, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
         Admin_Execute("INSERT INTO [SecurityGroups] (SecurityGroupName, ObjectSID, Description, ADSecurityGroup, ADDomainNetBIOS, ADSyncTime, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-                      SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, Nothing), Val(SecondaryAuthentication), CBool(UAPEnabled), UAPDescription, UserAcceptancePolicy)
+                      SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, #1/1/1900#), Val(SecondaryAuthentication), CBool(UAPEnabled), UAPDescription, UserAcceptancePolicy)
         AddAuditing("Security Group Added", Admin_Who() & " added the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
