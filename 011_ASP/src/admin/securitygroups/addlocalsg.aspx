@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="addlocalsg.aspx.vb" Inherits="admin_securitygroups_addlocalsg" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="addlocalsg.aspx.vb" Inherits="admin_securitygroups_addlocalsg" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">

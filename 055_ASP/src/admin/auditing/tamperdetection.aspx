@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="tamperdetection.aspx.vb" Inherits="admin_auditing_tamperdetection" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="tamperdetection.aspx.vb" Inherits="admin_auditing_tamperdetection" %>
 <script runat="server">
     ' The anchor's ServerClick carries (sender, e); the page's handler takes none.
     Protected Sub IgnoreAuditButton_ServerClick(ByVal sender As Object, ByVal e As EventArgs)

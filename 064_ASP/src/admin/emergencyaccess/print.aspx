@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="print.aspx.vb" Inherits="admin_emergencyaccess_print" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="print.aspx.vb" Inherits="admin_emergencyaccess_print" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head ID="Head1" runat="server">

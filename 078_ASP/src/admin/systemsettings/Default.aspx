@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="CodePage.aspx.vb" Inherits="admin_systemsettings_default" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="CodePage.aspx.vb" Inherits="admin_systemsettings_default" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head ID="Head1" runat="server">
