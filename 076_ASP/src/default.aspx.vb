@@ -183,10 +183,10 @@ Partial Class admin_auditing_default
             If Session("UserCultureInfo").ToString <> "" Then
                 ' Passing False ignores the machine's user overrides, so the pattern comes from
                 ' the culture name alone, e.g. en-US gives "M/d/yyyy h:mm:ss tt".
-                Dim dfi As DateTimeFormatInfo = New Globalization.CultureInfo(Session("UserCultureInfo").ToString, False).DateTimeFormat
+                Dim dfi As DateTimeFormatInfo = New CultureInfo(Session("UserCultureInfo").ToString, False).DateTimeFormat
                 tmcDate.DataFormatString = "{0:" + dfi.ShortDatePattern + " " + dfi.LongTimePattern + "}"
             Else
-                Dim dfi As DateTimeFormatInfo = New Globalization.CultureInfo(Session("CultureInfo").ToString, False).DateTimeFormat
+                Dim dfi As DateTimeFormatInfo = New CultureInfo(Session("CultureInfo").ToString, False).DateTimeFormat
                 tmcDate.DataFormatString = "{0:" + dfi.ShortDatePattern + " " + dfi.LongTimePattern + "}"
             End If
         Catch ex As Exception
