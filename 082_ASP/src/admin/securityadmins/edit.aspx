@@ -1,0 +1,47 @@
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="edit.aspx.vb" Inherits="admin_securityadmins_edit" %>
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head ID="Head1" runat="server">
+    <link Href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" runat="server" />
+    <title></title>
+</head>
+<body>
+<form ID="form1" runat="server">
+    <telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+    <telerik:RadToolTipManager ID="RadToolTipManager1" Skin="Windows7" runat="server" />
+    <telerik:RadAjaxPanel ID="MainPanel" Width="100%" Height="100%" CssClass="mainPanel" runat="server">
+        <div class="title">Edit Security Administrator</div>
+        <asp:Image ID="Image2" ImageUrl="~/images/securityadministrators.png" ImageAlign="TextTop" runat="server" />
+        <asp:Label ID="OwnRecordLabel" CssClass="requiredField" Visible="False" Text="Please Note: You are not allowed to make changes to your own account." runat="server" />
+        <asp:Label ID="Label5" Text="User or Security Group :" runat="server" />
+        <asp:Label ID="UserSGLabel" Text="" runat="server" />
+        <asp:Label ID="Label2" Text="Roles :" runat="server" />
+        <telerik:RadListBox ID="RolesListBox" CheckBoxes="True" Width="200px" Skin="Windows7" BorderStyle="None" BorderWidth="0px" runat="server">
+            <Items>
+                <telerik:RadListBoxItem Text="User Accounts" Value="Role_UserAccounts" ImageUrl="~/images/group.png" />
+                <telerik:RadListBoxItem Text="Security Administrators" Value="Role_SecurityAdministrators" ImageUrl="~/images/securityadministrators.png" />
+                <telerik:RadListBoxItem Text="Security Groups" Value="Role_SecurityGroups" ImageUrl="~/images/securitygroups.png" />
+                <telerik:RadListBoxItem Text="Password Lists" Value="Role_PasswordLists" ImageUrl="~/images/sharedlistreporting.gif" />
+                <telerik:RadListBoxItem Text="Reporting" Value="Role_Reporting" ImageUrl="~/images/report.png" />
+                <telerik:RadListBoxItem Text="Export All Passwords" Value="Role_ExportPasswords" ImageUrl="~/images/export.png" />
+                <telerik:RadListBoxItem Text="Auditing" Value="Role_Auditing" ImageUrl="~/images/tree_auditing.png" />
+                <telerik:RadListBoxItem Text="Email Templates" Value="Role_EmailTemplates" ImageUrl="~/images/email.png" />
+                <telerik:RadListBoxItem Text="Password Strength Policy" Value="Role_PasswordStrengthPolicy" ImageUrl="~/images/passwordstrength.png" />
+                <telerik:RadListBoxItem Text="Bad Passwords" Value="Role_BadPasswords" ImageUrl="~/images/badpasswords.png" />
+                <telerik:RadListBoxItem Text="Password Generator" Value="Role_PasswordGenerator" ImageUrl="~/images/passwordgenerator.png" />
+                <telerik:RadListBoxItem Text="Active Directory Domains" Value="Role_ADDomains" ImageUrl="~/images/useracceptance.gif" />
+                <telerik:RadListBoxItem Text="System Settings" Value="Role_SystemSettings" ImageUrl="~/images/systemsettings.png" />
+                <telerik:RadListBoxItem Text="Emergency Access" Value="Role_EmergencyAccess" ImageUrl="~/images/tab_accesspermissions.png" Checked="True" />
+                <telerik:RadListBoxItem Text="Licensing" Value="Role_Licensing" ImageUrl="~/images/license.gif" />
+            </Items>
+        </telerik:RadListBox>
+        <asp:LinkButton ID="CancelButton" CssClass="stLink" CausesValidation="False" runat="server">Cancel</asp:LinkButton>
+        <asp:LinkButton ID="SaveButton" CssClass="stLink" runat="server">Save</asp:LinkButton>
+    </telerik:RadAjaxPanel>
+    <asp:TextBox ID="UserID" Visible="False" runat="server" />
+    <asp:TextBox ID="FirstName" Visible="False" runat="server" />
+    <asp:TextBox ID="Surname" Visible="False" runat="server" />
+</form>
+
+</body>
+</html>
