@@ -39,6 +39,11 @@ Partial Public Module cs_lib
         conn.Dispose()
     End Sub
 
+    ' A yes/no value as the pages post it ("True"/"False", "1"/"0") for a bit column.
+    Private Function Admin_Bit(ByVal Value As String) As Boolean
+        Return Value = "1" OrElse String.Equals(Value, "True", StringComparison.OrdinalIgnoreCase)
+    End Function
+
     ' "First Surname (UserID)" of the signed-in user, as the audit descriptions begin.
     Private Function Admin_Who() As String
         Dim s As HttpSessionState = HttpContext.Current.Session
@@ -76,7 +81,7 @@ Partial Public Module cs_lib
 
     Public Sub UpdateUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Locale As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As Boolean, ByVal AutoGeneratePasswords As Boolean, ByVal ShowActionsToolbar As String, ByVal ForceTabsPassword As Boolean, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String, ByVal SeparatePassword As String)
         Admin_Execute("UPDATE [UserAccounts] SET FirstName = ?, Surname = ?, EmailAddress = ?, CultureInfo = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, ShowActionsToolbar = ?, AuthenticationOptionMandatory = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = IFNULL(?, SeparatePassword) WHERE (UserID = ?)",
-                      FirstName, Surname, EmailAddress, Locale, CBool(NotifyExpiringPasswords), ExpiringPasswordsFrequency, PasswordVisibility, AutoGeneratePasswords, Val(ShowActionsToolbar), ForceTabsPassword, CBool(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabSecurity, Val(TabsAuthenticationType), TabsPassword, CBool(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, UserID)
+                      FirstName, Surname, EmailAddress, Locale, Admin_Bit(NotifyExpiringPasswords), ExpiringPasswordsFrequency, PasswordVisibility, AutoGeneratePasswords, Val(ShowActionsToolbar), ForceTabsPassword, Admin_Bit(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabSecurity, Val(TabsAuthenticationType), TabsPassword, Admin_Bit(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, UserID)
         AddAuditing("User Account Updated", Admin_Who() & " updated the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
@@ -86,18 +91,18 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub UpdateSeparatePassword(ByVal SeparatePassword As String, ByVal UserID As String, ByVal SecondaryAuthentication As String, ByVal AuthenticationOptionMandatory As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String)
-        Admin_Execute("UPDATE [UserAccounts] SET SeparatePassword = ?, SecondaryAuthentication = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, TabsAuthenticationType = ? WHERE (UserID = ?)", SeparatePassword, Val(SecondaryAuthentication), CBool(AuthenticationOptionMandatory), TabSecurity, Val(TabsAuthenticationType), UserID)
+        Admin_Execute("UPDATE [UserAccounts] SET SeparatePassword = ?, SecondaryAuthentication = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, TabsAuthenticationType = ? WHERE (UserID = ?)", SeparatePassword, Val(SecondaryAuthentication), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(TabsAuthenticationType), UserID)
     End Sub
 
     Public Sub UpdateTabsPassword(ByVal TabsPassword As String, ByVal UserID As String, ByVal TabsAuthenticationType As String, ByVal AuthenticationOptionMandatory As String, ByVal TabSecurity As String, ByVal SecondaryAuthentication As String)
-        Admin_Execute("UPDATE [UserAccounts] SET TabsPassword = ?, TabsAuthenticationType = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, SecondaryAuthentication = ? WHERE (UserID = ?)", TabsPassword, Val(TabsAuthenticationType), CBool(AuthenticationOptionMandatory), TabSecurity, Val(SecondaryAuthentication), UserID)
+        Admin_Execute("UPDATE [UserAccounts] SET TabsPassword = ?, TabsAuthenticationType = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, SecondaryAuthentication = ? WHERE (UserID = ?)", TabsPassword, Val(TabsAuthenticationType), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(SecondaryAuthentication), UserID)
     End Sub
 
     Public Sub ToggleAccountStatus(ByVal UserID As String)
         Dim dt As DataTable = QueryUser(UserID)
         If dt.Rows.Count = 0 Then Exit Sub
         Dim r As DataRow = dt.Rows(0)
-        If CBool(r("Enabled")) Then
+        If r("Enabled") Then
             DisableUserAccount(UserID, r("FirstName"), r("Surname"), r("EmailAddress"))
         Else
             EnableUserAccount(UserID, r("FirstName"), r("Surname"), r("EmailAddress"))
@@ -163,7 +168,7 @@ Partial Public Module cs_lib
 
     Public Sub AddSecurityGroup(ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal ADDomainNetBIOS As String, ByVal LastSynchronized As Object, ByVal SecondaryAuthentication As String, ByVal UAPEnabled As String, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
         Admin_Execute("INSERT INTO [SecurityGroups] (SecurityGroupName, ObjectSID, Description, ADSecurityGroup, ADDomainNetBIOS, ADSyncTime, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
-                      SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, #1/1/1900#), Val(SecondaryAuthentication), CBool(UAPEnabled), UAPDescription, UserAcceptancePolicy)
+                      SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, #1/1/1900#), Val(SecondaryAuthentication), Admin_Bit(UAPEnabled), UAPDescription, UserAcceptancePolicy)
         AddAuditing("Security Group Added", Admin_Who() & " added the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
@@ -222,7 +227,7 @@ Partial Public Module cs_lib
 
     ' One administrator ("" = all), or those whose name contains SearchText. SecurityGroupID is empty for a user.
     Public Function QuerySecurityAdmins(ByVal SecurityAdminID As String, ByVal SearchText As String) As DataTable
-        Return Admin_Query("SELECT SecurityAdministrators.*, NULLIF(SecurityAdministrators.SecurityGroupID, 0) AS SecurityGroupID, IFNULL(SecurityGroups.ADSecurityGroup, 0) AS ADSecurityGroup FROM [SecurityAdministrators] LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = SecurityAdministrators.SecurityGroupID WHERE (? = '' OR SecurityAdminID = ?) AND (UserSecurityGroup LIKE ?) ORDER BY UserSecurityGroup",
+        Return Admin_Query("SELECT SecurityAdminID, SecurityAdministrators.UserID, UserSecurityGroup, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, NULLIF(SecurityAdministrators.SecurityGroupID, 0) AS SecurityGroupID, IFNULL(SecurityGroups.ADSecurityGroup, 0) AS ADSecurityGroup FROM [SecurityAdministrators] LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = SecurityAdministrators.SecurityGroupID WHERE (? = '' OR SecurityAdminID = ?) AND (UserSecurityGroup LIKE ?) ORDER BY UserSecurityGroup",
                            SecurityAdminID, SecurityAdminID, "%" & SearchText & "%")
     End Function
 
@@ -292,11 +297,11 @@ Partial Public Module cs_lib
                       "AutoListAdminAccess = ?, ProxyServer = ?, ExportPrivatePasswordLists = ?, AutoHidePasswords = ?, AutoHidePasswordsComplexity = ?, AutoHidePasswordsLength = ?, AlertExportedPasswords = ?, ShowRecentActivityGridTo = ?, ModifyPermissions = ?, GuestCanCreatePasswords = ?, SyncADEnabledStatus = ?, SyncADDeleteStatus = ?, " &
                       "AllowAuditPurging = ?, SyncLinkedPasswordDeleteStatus = ?, ProxyUserName = ?, ProxyPassword = ?, HACheckForImages = ?, CodePage = ?, ConflictingAuthentication = ?, SGPolicyAlertOption = ?, SendAccessRequestsTo = ?, PasswordMaskingLength = ?, WindowsSyncUserID = ?, WindowsSyncPassword = ?, " &
                       "SendAuditLogTamperAlertsTo = ?, GlobalAuthenticationMandatory = ?, HideFieldsRequestAccess = ?, ExcessiveEvents = ?, ExcessiveMinutes = ?, AutoPopManualUserID = ?, SyslogServer = ?, SyslogServerPort = ?, CopyMoveForViewAccess = ?, CopyMoveViewAllLists = ?, AllowMultiplePermissions = ?, AllowViewPasswordListPermissions = ?",
-                      Locale, Val(InactivityTimeout), DailyTasksSchedule, NewPasswordListPermissions, MailServer, Val(MailServerPort), MB_SMTPAddress, CBool(MB_SendViaMB), MB_UserName, MB_Password, MB_DomainName, ScramblePadMinPinLength,
-                      CBool(ADSyncAutoAddUsers), ADSyncSchedule, UAPOption, UserAcceptancePolicy, Val(BadPasswordStrengthIndicator), CBool(UseRegExMatchingBadPasswords), CBool(RestrictUserSearchToCommonGroups), Val(CheckForNewUpdates), Val(ShowNewBuildsTo), Val(SecondaryAuthentication), FailedLoginAttemptsAlert, Val(AutoClearClipboard),
-                      AutoListAdminAccess, ProxyServer, CBool(ExportPrivatePasswordLists), AutoHidePasswords, AutoHidePasswordsComplexity, AutoHidePasswordsLength, AlertExportedPasswords, RecentActivitySettings, Permissions, CBool(GuestCanCreatePasswords), CBool(SyncADEnabledStatus), Val(SyncADDeleteStatus),
-                      CBool(AllowAuditPurging), Val(SyncLinkedPasswordDeleteStatus), ProxyUserName, ProxyPassword, HACheckForImages, CodePage, CBool(ConflictingAuthentication), SGPolicyAlertOption, SendAccessRequestsTo, PasswordMaskingLength, WindowsSyncUserID, WindowsSyncPassword,
-                      SendAuditLogTamperAlertsTo, CBool(GlobalAuthenticationMandatory), HideFieldsRequestAccess, Val(ExcessiveEvents), Val(ExcessiveMinutes), CBool(AutoPopManualUserID), SyslogServer, SyslogServerPort, CBool(CopyMoveForViewAccess), CBool(CopyMoveViewAllLists), CBool(AllowMultiplePermissions), CBool(AllowViewPasswordListPermissions))
+                      Locale, Val(InactivityTimeout), DailyTasksSchedule, NewPasswordListPermissions, MailServer, Val(MailServerPort), MB_SMTPAddress, Admin_Bit(MB_SendViaMB), MB_UserName, MB_Password, MB_DomainName, ScramblePadMinPinLength,
+                      Admin_Bit(ADSyncAutoAddUsers), ADSyncSchedule, UAPOption, UserAcceptancePolicy, Val(BadPasswordStrengthIndicator), Admin_Bit(UseRegExMatchingBadPasswords), Admin_Bit(RestrictUserSearchToCommonGroups), Val(CheckForNewUpdates), Val(ShowNewBuildsTo), Val(SecondaryAuthentication), FailedLoginAttemptsAlert, Val(AutoClearClipboard),
+                      AutoListAdminAccess, ProxyServer, Admin_Bit(ExportPrivatePasswordLists), AutoHidePasswords, AutoHidePasswordsComplexity, AutoHidePasswordsLength, AlertExportedPasswords, RecentActivitySettings, Permissions, Admin_Bit(GuestCanCreatePasswords), Admin_Bit(SyncADEnabledStatus), Val(SyncADDeleteStatus),
+                      Admin_Bit(AllowAuditPurging), Val(SyncLinkedPasswordDeleteStatus), ProxyUserName, ProxyPassword, HACheckForImages, CodePage, Admin_Bit(ConflictingAuthentication), SGPolicyAlertOption, SendAccessRequestsTo, PasswordMaskingLength, WindowsSyncUserID, WindowsSyncPassword,
+                      SendAuditLogTamperAlertsTo, Admin_Bit(GlobalAuthenticationMandatory), HideFieldsRequestAccess, Val(ExcessiveEvents), Val(ExcessiveMinutes), Admin_Bit(AutoPopManualUserID), SyslogServer, SyslogServerPort, Admin_Bit(CopyMoveForViewAccess), Admin_Bit(CopyMoveViewAllLists), Admin_Bit(AllowMultiplePermissions), Admin_Bit(AllowViewPasswordListPermissions))
         QuerySystemSettings()
     End Sub
 
