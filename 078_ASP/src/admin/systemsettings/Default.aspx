@@ -306,12 +306,12 @@
                     <asp:ListItem Value="True" Text="Edit Passwords" />
                     <asp:ListItem Value="True" Text="Delete Passwords" />
                 </asp:CheckBoxList>
-                <asp:Image ID="Image5" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="Guest permissions are applied to a Password List when <br>access to individual pas&quot; & &quot;sword records is granted" runat="server" />
+                <asp:Image ID="Image5" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="Guest permissions are applied to a Password List when <br>access to individual password records is granted" runat="server" />
                 <asp:RadioButtonList ID="GuestCanCreatePasswords" RepeatDirection="Horizontal" runat="server">
                     <asp:ListItem Value="True" Selected="True" Text="Yes" />
                     <asp:ListItem Value="False" Text="No" />
                 </asp:RadioButtonList>
-                <asp:Image ID="Image8" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="If you select No for this option, the users can only copy/move/link to <br>Passwor&quot; & &quot;d Lists they have Modify or Admin rights to" runat="server" />
+                <asp:Image ID="Image8" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="If you select No for this option, the users can only copy/move/link to <br>Password Lists they have Modify or Admin rights to" runat="server" />
                 <asp:RadioButtonList ID="CopyMoveForViewAccess" RepeatDirection="Horizontal" runat="server">
                     <asp:ListItem Value="True" Text="Yes" />
                     <asp:ListItem Value="False" Selected="True" Text="No" />
@@ -320,7 +320,7 @@
                     <asp:ListItem Value="True" Text="Yes" />
                     <asp:ListItem Value="False" Selected="True" Text="No" />
                 </asp:RadioButtonList>
-                <asp:Image ID="Image4" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="This only applies to the main interface that regular users have access to, and doe&quot; & &quot;s <br>not affect Security Administrators whilst working in the 'Administration' a&quot; & &quot;rea" runat="server" />
+                <asp:Image ID="Image4" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="This only applies to the main interface that regular users have access to, and does <br>not affect Security Administrators whilst working in the 'Administration' area" runat="server" />
                 <asp:RadioButtonList ID="RestrictUserSearchToCommonGroups" RepeatDirection="Horizontal" runat="server">
                     <asp:ListItem Value="True" Text="Yes" />
                     <asp:ListItem Value="False" Selected="True" Text="No" />
