@@ -1,7 +1,7 @@
 Imports System.Web
 Imports Telerik.Web.UI
 
-Partial Class admin_users_add
+Partial Public Class admin_users_add
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

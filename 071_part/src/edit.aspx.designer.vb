@@ -250,7 +250,7 @@ Partial Public Class admin_templates_edit
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents CodePage As Global.Telerik.Web.UI.RadComboBox
+    Protected CodePage As Global.Telerik.Web.UI.RadComboBox
 
     '''<summary>
     '''Image8 control.

@@ -35,7 +35,7 @@ Public Class admin_systemsettings_default
     Protected WithEvents AllowViewPasswordListPermissions As System.Web.UI.WebControls.RadioButtonList
     Protected WithEvents MiscellaneousPage As Telerik.Web.UI.RadPageView
     Protected WithEvents ExportPrivatePasswordLists As System.Web.UI.WebControls.RadioButtonList
-    Protected WithEvents CodePage As Telerik.Web.UI.RadComboBox
+    Protected CodePage As Telerik.Web.UI.RadComboBox
     Protected WithEvents ModifyPermission As System.Web.UI.WebControls.CheckBoxList
     Protected WithEvents Image5 As System.Web.UI.WebControls.Image
     Protected WithEvents GuestCanCreatePasswords As System.Web.UI.WebControls.RadioButtonList

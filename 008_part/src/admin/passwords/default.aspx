@@ -1,4 +1,15 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="Default.aspx.vb" Inherits="admin_sharedpasswords_default" %>
+<script runat="server">
+    ' Each menu item carries "ID¿Name" of its row for RadMenu1_ItemClick.
+    Protected Sub RadGrid1_SetMenuValues(ByVal sender As Object, ByVal e As Telerik.Web.UI.GridItemEventArgs)
+        If TypeOf e.Item Is Telerik.Web.UI.GridDataItem Then
+            Dim keys = e.Item.OwnerTableView.DataKeyValues(e.Item.ItemIndex)
+            For Each item As Telerik.Web.UI.RadMenuItem In CType(e.Item.FindControl("RadMenu1"), Telerik.Web.UI.RadMenu).Items(0).Items
+                item.Value = keys("PasswordListID") & "¿" & keys("PasswordList")
+            Next
+        End If
+    End Sub
+</script>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
@@ -12,7 +23,7 @@
     <telerik:RadAjaxManager ID="RadAjaxManager1" runat="server" />
     <telerik:RadAjaxPanel ID="MainPanel" runat="server" Width="100%" Height="100%" CssClass="mainPanel">
         <div class="title"><asp:Image ID="Image2" runat="server" ImageUrl="~/images/sharedlistreporting.gif" ImageAlign="TextTop" /> Password Lists</div>
-        <telerik:RadGrid ID="RadGrid1" runat="server" Skin="Windows7" AutoGenerateColumns="False" AllowPaging="True" AllowSorting="True" AllowFilteringByColumn="True" EnableLinqExpressions="False" PageSize="10">
+        <telerik:RadGrid ID="RadGrid1" runat="server" OnItemDataBound="RadGrid1_SetMenuValues" Skin="Windows7" AutoGenerateColumns="False" AllowPaging="True" AllowSorting="True" AllowFilteringByColumn="True" EnableLinqExpressions="False" PageSize="10">
             <GroupingSettings CaseSensitive="False" />
             <MasterTableView DataKeyNames="PasswordListID,PasswordList">
                 <Columns>
@@ -22,8 +33,8 @@
                                 <Items>
                                     <telerik:RadMenuItem ImageUrl="~/images/action2.png" PostBack="False">
                                         <Items>
-                                            <telerik:RadMenuItem Text="Edit Password List Details" Value='<%# Eval("PasswordListID") & "¿" & Eval("PasswordList") %>' />
-                                            <telerik:RadMenuItem Text="Bulk Permissions for Individual Passwords" Value='<%# Eval("PasswordListID") & "¿" & Eval("PasswordList") %>' />
+                                            <telerik:RadMenuItem Text="Edit Password List Details" />
+                                            <telerik:RadMenuItem Text="Bulk Permissions for Individual Passwords" />
                                         </Items>
                                     </telerik:RadMenuItem>
                                 </Items>
@@ -31,7 +42,7 @@
                         </ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridTemplateColumn UniqueName="PasswordList" DataField="PasswordList" SortExpression="PasswordList" HeaderText="Password List" AutoPostBackOnFilter="True">
-                        <ItemTemplate><asp:LinkButton ID="ViewButton" runat="server" CommandName="ViewPasswords" CommandArgument='<%# Eval("PasswordListID") & "¿" & Eval("PasswordList") %>'><%#: Eval("PasswordList") %></asp:LinkButton></ItemTemplate>
+                        <ItemTemplate><asp:LinkButton ID="ViewButton" runat="server" CommandName="ViewPasswords" CommandArgument='<%# Eval("PasswordListID") & "¿" & Eval("PasswordList") %>'><%# HttpUtility.HtmlEncode(Eval("PasswordList")) %></asp:LinkButton></ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridBoundColumn UniqueName="Description" DataField="Description" SortExpression="Description" HeaderText="Description" AutoPostBackOnFilter="True" />
                     <telerik:GridBoundColumn UniqueName="TreePath" DataField="TreePath" SortExpression="TreePath" HeaderText="Tree Path" AutoPostBackOnFilter="True" />

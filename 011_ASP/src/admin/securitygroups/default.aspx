@@ -24,7 +24,7 @@
                     <asp:Repeater ID="Repeater1" runat="server" DataSourceID="SqlDataSource2">
                         <ItemTemplate>
                             <div style="padding-left: 83px;"><asp:Image ID="SecurityGroupImage2" runat="server" ImageUrl="~/images/useraccount.png" />
-                            <%#: Eval("FirstName") %> <%#: Eval("Surname") %> (<%#: Eval("UserID") %>)</div>
+                            <%# HttpUtility.HtmlEncode(Eval("FirstName")) %> <%# HttpUtility.HtmlEncode(Eval("Surname")) %> (<%# HttpUtility.HtmlEncode(Eval("UserID")) %>)</div>
                         </ItemTemplate>
                     </asp:Repeater>
                 </NestedViewTemplate>
@@ -53,12 +53,12 @@
                     <telerik:GridTemplateColumn UniqueName="SecurityGroupName" DataField="SecurityGroupName" SortExpression="SecurityGroupName" HeaderText="Security Group" AutoPostBackOnFilter="True">
                         <ItemTemplate>
                             <asp:Image ID="SecurityGroupImage" runat="server" ImageUrl='<%# IIf(Eval("ADSecurityGroup") = "1", "~/images/securitygroups.png", "~/images/securitygroupslocal.png") %>' />
-                            <asp:LinkButton ID="LinkButton1" runat="server" CommandName="EditSecurityGroup" CommandArgument='<%# String.Format("{0}¿{1}", Eval("ADSecurityGroup"), Eval("SecurityGroupID")) %>'><%#: Eval("SecurityGroupName") %></asp:LinkButton>
-                            (<%#: Eval("Members") %>)
+                            <asp:LinkButton ID="LinkButton1" runat="server" CommandName="EditSecurityGroup" CommandArgument='<%# String.Format("{0}¿{1}", Eval("ADSecurityGroup"), Eval("SecurityGroupID")) %>'><%# HttpUtility.HtmlEncode(Eval("SecurityGroupName")) %></asp:LinkButton>
+                            (<%# HttpUtility.HtmlEncode(Eval("Members")) %>)
                         </ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridTemplateColumn UniqueName="Description" DataField="Description" SortExpression="Description" HeaderText="Description" AutoPostBackOnFilter="True">
-                        <ItemTemplate><%#: Eval("Description") %></ItemTemplate>
+                        <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Description")) %></ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridTemplateColumn UniqueName="SecondaryAuthentication" DataField="SecondaryAuthentication" HeaderText="Authentication Options" AllowFiltering="False">
                         <ItemTemplate><asp:Image ID="SecondaryAuthenticationImage" runat="server" ImageUrl='<%# IIf(Eval("SecondaryAuthentication").ToString() <> "-1", "~/images/enabled.gif", "~/images/spacer.gif") %>' /></ItemTemplate>

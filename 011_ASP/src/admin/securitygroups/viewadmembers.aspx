@@ -30,13 +30,13 @@
             <MasterTableView DataKeyNames="UserID,FirstName,Surname">
                 <Columns>
                 <telerik:GridTemplateColumn UniqueName="UsersName" DataField="UserID" SortExpression="UsersName" HeaderText="User's Name">
-                    <ItemTemplate><%#: Eval("FirstName") %> <%#: Eval("Surname") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("FirstName")) %> <%# HttpUtility.HtmlEncode(Eval("Surname")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="UserID" UniqueName="UserID" SortExpression="UserID" HeaderText="UserID">
-                    <ItemTemplate><%#: Eval("UserID") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("UserID")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="EmailAddress" UniqueName="EmailAddress" SortExpression="EmailAddress" HeaderText="Email Address">
-                    <ItemTemplate><%#: Eval("EmailAddress") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("EmailAddress")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 </Columns>
             </MasterTableView>

@@ -105,23 +105,23 @@ function WindowDragStart(oWin, args) {
             <MasterTableView DataKeyNames="AuditDate">
                 <Columns>
                 <telerik:GridTemplateColumn DataField="AuditID" UniqueName="AuditID" SortExpression="AuditID" HeaderText="AuditID" AutoPostBackOnFilter="True" ItemStyle-Width="110px" HeaderStyle-Width="110px">
-                    <ItemTemplate><%#: Eval("AuditID") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("AuditID")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridDateTimeColumn DataField="AuditDate" HeaderText="Date" SortExpression="AuditDate" UniqueName="AuditDate" ItemStyle-Width="190px" HeaderStyle-Width="190px" FilterControlWidth="140px" AutoPostBackOnFilter="True" />
                 <telerik:GridTemplateColumn DataField="FirstName" UniqueName="FirstName" SortExpression="FirstName" HeaderText="First Name" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("FirstName") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("FirstName")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Surname" UniqueName="Surname" SortExpression="Surname" HeaderText="Surname" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Surname") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Surname")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="IPAddress" UniqueName="IPAddress" SortExpression="IPAddress" HeaderText="IP Address" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("IPAddress") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("IPAddress")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Activity" UniqueName="Activity" SortExpression="Activity" HeaderText="Activity" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Activity") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Activity")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Description" UniqueName="Description" SortExpression="Description" HeaderText="Description" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Description") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Description")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="IssueType" UniqueName="IssueType" SortExpression="IssueType" AllowFiltering="False" HeaderText="Issue Type" HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center" AutoPostBackOnFilter="True">
                     <ItemTemplate><asp:Image ID="IssueTypeImage" runat="server" BorderWidth="0px" Style="vertical-align: middle;" ImageUrl='<%# IIf(Eval("IssueType").ToString() = "0", "~/images/issue_modified.png", "~/images/issue_deleted.png") %>' /></ItemTemplate>

@@ -36,7 +36,7 @@
                         </ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridTemplateColumn UniqueName="UserID" DataField="UserID" SortExpression="UserID" HeaderText="UserID" AutoPostBackOnFilter="True">
-                        <ItemTemplate><asp:LinkButton ID="EditButton" runat="server" CommandName="EditUser" CommandArgument='<%# Eval("UserID") %>'><%#: Eval("UserID") %></asp:LinkButton></ItemTemplate>
+                        <ItemTemplate><asp:LinkButton ID="EditButton" runat="server" CommandName="EditUser" CommandArgument='<%# Eval("UserID") %>'><%# HttpUtility.HtmlEncode(Eval("UserID")) %></asp:LinkButton></ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridBoundColumn UniqueName="FirstName" DataField="FirstName" SortExpression="FirstName" HeaderText="First Name" AutoPostBackOnFilter="True" />
                     <telerik:GridBoundColumn UniqueName="Surname" DataField="Surname" SortExpression="Surname" HeaderText="Surname" AutoPostBackOnFilter="True" />

@@ -1,4 +1,15 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="default.aspx.vb" Inherits="admin_templates_default" %>
+<script runat="server">
+    ' Each menu item carries "ID¿Name" of its row for RadMenu1_ItemClick.
+    Protected Sub RadGrid1_SetMenuValues(ByVal sender As Object, ByVal e As Telerik.Web.UI.GridItemEventArgs)
+        If TypeOf e.Item Is Telerik.Web.UI.GridDataItem Then
+            Dim keys = e.Item.OwnerTableView.DataKeyValues(e.Item.ItemIndex)
+            For Each item As Telerik.Web.UI.RadMenuItem In CType(e.Item.FindControl("RadMenu1"), Telerik.Web.UI.RadMenu).Items(0).Items
+                item.Value = keys("PasswordListTemplateID") & "¿" & keys("PasswordList")
+            Next
+        End If
+    End Sub
+</script>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
@@ -13,7 +24,7 @@
     <telerik:RadAjaxManager ID="RadAjaxManager1" runat="server" />
     <telerik:RadAjaxPanel ID="MainPanel" runat="server" Width="100%" Height="100%" CssClass="mainPanel">
         <div class="title"><asp:Image ID="Image2" runat="server" ImageUrl="~/images/templates.png" ImageAlign="TextTop" /> Password List Templates</div>
-        <telerik:RadGrid ID="RadGrid1" runat="server" Skin="Windows7" AutoGenerateColumns="False" AllowPaging="True" AllowSorting="True" AllowFilteringByColumn="True" EnableLinqExpressions="False" PageSize="10">
+        <telerik:RadGrid ID="RadGrid1" runat="server" OnItemDataBound="RadGrid1_SetMenuValues" Skin="Windows7" AutoGenerateColumns="False" AllowPaging="True" AllowSorting="True" AllowFilteringByColumn="True" EnableLinqExpressions="False" PageSize="10">
             <GroupingSettings CaseSensitive="False" />
             <MasterTableView DataKeyNames="PasswordListTemplateID,PasswordList">
                 <Columns>
@@ -23,7 +34,7 @@
                                 <Items>
                                     <telerik:RadMenuItem ImageUrl="~/images/action2.png" PostBack="False">
                                         <Items>
-                                            <telerik:RadMenuItem Text="Delete Template" ImageUrl="~/images/delete.gif" Value='<%# Eval("PasswordListTemplateID") & "¿" & Eval("PasswordList") %>' />
+                                            <telerik:RadMenuItem Text="Delete Template" ImageUrl="~/images/delete.gif" />
                                         </Items>
                                     </telerik:RadMenuItem>
                                 </Items>
@@ -31,7 +42,7 @@
                         </ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridTemplateColumn UniqueName="PasswordList" DataField="PasswordList" SortExpression="PasswordList" HeaderText="Template Name" AutoPostBackOnFilter="True">
-                        <ItemTemplate><asp:LinkButton ID="EditButton" runat="server" CommandName="EditTemplate" CommandArgument='<%# Eval("PasswordListTemplateID") & "¿" & Eval("PasswordList") %>'><%#: Eval("PasswordList") %></asp:LinkButton></ItemTemplate>
+                        <ItemTemplate><asp:LinkButton ID="EditButton" runat="server" CommandName="EditTemplate" CommandArgument='<%# Eval("PasswordListTemplateID") & "¿" & Eval("PasswordList") %>'><%# HttpUtility.HtmlEncode(Eval("PasswordList")) %></asp:LinkButton></ItemTemplate>
                     </telerik:GridTemplateColumn>
                     <telerik:GridBoundColumn UniqueName="Description" DataField="Description" SortExpression="Description" HeaderText="Description" AutoPostBackOnFilter="True" />
                 </Columns>

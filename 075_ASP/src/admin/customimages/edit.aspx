@@ -19,9 +19,9 @@
     <telerik:RadUpload ID="RadUpload1" ControlObjectsVisibility="None" OverwriteExistingFiles="True" Skin="Windows7" TargetFolder="~/images/lookupimages/" MaxFileInputsCount="1" Width="150px" runat="server" />
     <asp:LinkButton ID="CancelButton" CssClass="stLink" CausesValidation="False" runat="server">Cancel</asp:LinkButton>
     <asp:LinkButton ID="SaveButton" CssClass="stLink" CausesValidation="True" ToolTip="Save the new Account Type Image" runat="server">Save</asp:LinkButton>
-    <asp:Repeater ID="repeaterResults" runat="server"><ItemTemplate><%#: Eval("FileName") %> (<%# Eval("ContentLength") %> bytes)<br /></ItemTemplate></asp:Repeater>
+    <asp:Repeater ID="repeaterResults" runat="server"><ItemTemplate><%# HttpUtility.HtmlEncode(Eval("FileName")) %> (<%# Eval("ContentLength") %> bytes)<br /></ItemTemplate></asp:Repeater>
     <asp:Label ID="labelNoInvalidResults1" Visible="False" Style="color: green;" runat="server" />
-    <asp:Repeater ID="repeaterInvalidResults1" runat="server"><ItemTemplate><%#: Eval("FileName") %> (<%# Eval("ContentLength") %> bytes, <%#: Eval("ContentType") %>)<br /></ItemTemplate></asp:Repeater>
+    <asp:Repeater ID="repeaterInvalidResults1" runat="server"><ItemTemplate><%# HttpUtility.HtmlEncode(Eval("FileName")) %> (<%# Eval("ContentLength") %> bytes, <%# HttpUtility.HtmlEncode(Eval("ContentType")) %>)<br /></ItemTemplate></asp:Repeater>
     <asp:RequiredFieldValidator ID="AccountTypeFieldValidator" ControlToValidate="AccountType" Display="None" ErrorMessage="Account Type is a required field" runat="server" />
     <asp:ValidationSummary ID="ValidationSummary1" ShowMessageBox="True" ShowSummary="False" runat="server" />
     <asp:TextBox ID="OriginalImageFileName" Visible="False" runat="server" />

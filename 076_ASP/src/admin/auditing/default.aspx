@@ -81,19 +81,19 @@
                 <Columns>
                 <telerik:GridDateTimeColumn DataField="AuditDate" HeaderText="Date" SortExpression="AuditDate" UniqueName="AuditDate" ItemStyle-Width="175px" HeaderStyle-Width="175px" FilterControlWidth="140px" AutoPostBackOnFilter="True" />
                 <telerik:GridTemplateColumn DataField="FirstName" UniqueName="FirstName" SortExpression="FirstName" HeaderText="First Name" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("FirstName") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("FirstName")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Surname" UniqueName="Surname" SortExpression="Surname" HeaderText="Surname" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Surname") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Surname")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="IPAddress" UniqueName="IPAddress" SortExpression="IPAddress" HeaderText="IP Address" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("IPAddress") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("IPAddress")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Activity" UniqueName="Activity" SortExpression="Activity" HeaderText="Activity" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Activity") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Activity")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridTemplateColumn DataField="Description" UniqueName="Description" SortExpression="Description" HeaderText="Description" AutoPostBackOnFilter="True">
-                    <ItemTemplate><%#: Eval("Description") %></ItemTemplate>
+                    <ItemTemplate><%# HttpUtility.HtmlEncode(Eval("Description")) %></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 </Columns>
             </MasterTableView>

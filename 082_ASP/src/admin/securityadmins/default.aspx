@@ -58,9 +58,9 @@
              
                  <div style="padding-left: 83px; padding-bottom: 3px;">
                      <asp:Image ID="SecurityGroupImage2" BorderWidth="0px" ImageUrl="~/images/useraccount.png" Style="vertical-align: middle; width: 12px; height: 12px;" runat="server" />
-                     <%#: DataBinder.Eval(Container.DataItem, "FirstName") %> 
-                     <%#: DataBinder.Eval(Container.DataItem, "Surname")%> 
-                     (<%#: DataBinder.Eval(Container.DataItem, "UserID")%>) 
+                     <%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "FirstName")) %> 
+                     <%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "Surname")) %> 
+                     (<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "UserID")) %>) 
                      <br />
                 </div>
 
@@ -90,7 +90,7 @@
                         <ItemTemplate>
             <asp:Image ID="SecurityGroupImage" BorderWidth="0px" Style="vertical-align: middle; width: 12px; height: 12px;" runat="server" 
                 ImageUrl='<%# Iif(DataBinder.Eval(Container.DataItem, "SecurityGroupID").ToString() <> "", Iif(DataBinder.Eval(Container.DataItem, "ADSecurityGroup") = "1", "~/images/securitygroups.png", "~/images/securitygroupslocal.png"), "~/images/useraccount.png") %>' />
-                <asp:LinkButton ID="LinkButton1" runat="server" CommandName="EditRecord" CommandArgument='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}", Eval("SecurityAdminID"), Eval("SecurityGroupID"), Eval("ADSecurityGroup"), Eval("UserID"), Eval("UserSecurityGroup")) %>'><%#: Eval("UserSecurityGroup") %></asp:LinkButton>
+                <asp:LinkButton ID="LinkButton1" runat="server" CommandName="EditRecord" CommandArgument='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}", Eval("SecurityAdminID"), Eval("SecurityGroupID"), Eval("ADSecurityGroup"), Eval("UserID"), Eval("UserSecurityGroup")) %>'><%# HttpUtility.HtmlEncode(Eval("UserSecurityGroup")) %></asp:LinkButton>
             </ItemTemplate>
                         <HeaderStyle HorizontalAlign="Left" />
                         <ItemStyle HorizontalAlign="Left" />
