@@ -1,3 +1,5 @@
+Imports System.Diagnostics
+Imports System.Security.Cryptography
 Imports System.Text.RegularExpressions
 
 Public Class SessionTests
@@ -11,7 +13,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub FormsSignIn_RightPasswordSignsTheAdministratorIn()
-        Dim site As Site = SignIn.AsAdministrator()
+        Dim site As Site = SignIn.Administrator()
         Assert.Equal(Installed.AdminUserID, SessionValue(site, "UserID"))
         Assert.Equal("True", SessionValue(site, "Authenticated"))
         Assert.Equal("True", SessionValue(site, "Role_SystemSettings"))
@@ -43,9 +45,43 @@ Public Class SessionTests
         Assert.EndsWith("\EmergencyAccess", SessionValue(site, "UserID"))
     End Sub
 
+    Private Shared Sub Sql(ByVal statement As String)
+        Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 passwordstate5 -e """ & statement & """") With {.UseShellExecute = False}).WaitForExit()
+    End Sub
+
+    ' The Google Authenticator code of now for the secret JBSWY3DPEHPK3PXP (RFC 6238).
+    Private Shared Function TotpCode() As String
+        Dim counter As Byte() = BitConverter.GetBytes(CLng(Math.Floor((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalSeconds / 30)))
+        Array.Reverse(counter)
+        Dim hash As Byte() = New HMACSHA1(New Byte() {72, 101, 108, 108, 111, 33, 222, 173, 190, 239}).ComputeHash(counter)
+        Dim o As Integer = hash(19) And 15
+        Return ((((hash(o) And &H7F) << 24) Or (CInt(hash(o + 1)) << 16) Or (CInt(hash(o + 2)) << 8) Or hash(o + 3)) Mod 1000000).ToString("D6")
+    End Function
+
+    <Fact>
+    Public Sub GoogleAuthenticatorSignIn_TakesTheDomainPasswordAndACodeOnlyOnce()
+        Installed.Ensure()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) VALUES ('example', 'DC=example,DC=test', 1); INSERT INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\bob', 'Bob', 'Jones', 'JBSWY3DPEHPK3PXP')")
+        Dim code As String = TotpCode()
+        Dim values As New Dictionary(Of String, String) From {{"UserID", "example\bob"}, {"Password", "Bob-Pass1"}, {"GoogleVerificationCode", If(code = "123456", "654321", "123456")}}
+        Dim site As New Site()
+        site.Get("/")
+        site.Get("/logins/googlead.aspx")
+        site.Post(values, "LogonButton2")
+        Assert.Contains("Google Verification Code is incorrect", site.Html)
+        values("GoogleVerificationCode") = code
+        site.Post(values, "LogonButton2")
+        Assert.Equal("example\bob", SessionValue(site, "UserID"))
+        Dim again As New Site()
+        again.Get("/")
+        again.Get("/logins/googlead.aspx")
+        again.Post(values, "LogonButton2")
+        Assert.Contains("cannot use the same validation code more than once", again.Html)
+    End Sub
+
     <Fact>
     Public Sub SignOut_TheLoggedOutPageEndsTheSession()
-        Dim site As Site = SignIn.AsAdministrator()
+        Dim site As Site = SignIn.Administrator()
         site.Get("/loggedout.aspx")
         Assert.Contains("/loggedoutpopup.aspx", site.Html)
         site.Get("/loggedoutpopup.aspx")
@@ -56,7 +92,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub Shell_ShowsTheNavigationOfTheSignedInUser_BehindTheLicenceChecks()
-        Dim site As Site = SignIn.AsAdministrator()
+        Dim site As Site = SignIn.Administrator()
         site.Get("/navshell.aspx")
         For Each tabText As String In {"Passwords", "Password Generator", "Expiring Passwords", "Auditing", "Preferences", "Administration"}
             Assert.Matches(">\s*" & tabText & "</a>", site.Html)
@@ -73,12 +109,12 @@ Public Class SessionTests
 
     <Fact>
     Public Sub UserAcceptancePolicy_AcceptanceIsKeptForTheNextSignIn()
-        Dim site As Site = SignIn.AsAdministrator()
+        Dim site As Site = SignIn.Administrator()
         Assert.Equal("False", SessionValue(site, "UAPAccepted"))
         site.Get("/viewuap.aspx")
         site.Post(Nothing, "AcceptButton")
         Assert.Contains("Accept_Clicked();", site.Html)
-        Assert.Equal("True", SessionValue(SignIn.AsAdministrator(), "UAPAccepted"))
+        Assert.Equal("True", SessionValue(SignIn.Administrator(), "UAPAccepted"))
     End Sub
 
 End Class
