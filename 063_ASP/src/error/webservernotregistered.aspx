@@ -1,7 +1,7 @@
 <%@ Page Language="VB" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
-<head><title>Passwordstate</title></head>
+<head><title>Web Server Not Registered</title></head>
 <body>
     <h2>Web Server Not Registered</h2>
     <p>This web server (<%= Server.HtmlEncode(Request.QueryString("HostName")) %>) is not registered.</p>
