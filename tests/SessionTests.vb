@@ -38,7 +38,7 @@ Public Class SessionTests
         site.Get("/logins/eaccess.aspx")
         site.Post(New Dictionary(Of String, String) From {{"Password", "wrong"}}, "LogonButton")
         Assert.Contains("Status: Incorrect Password", site.Html)
-        site.Post(New Dictionary(Of String, String) From {{"Password", Installed.EmergencyAccessPassword}}, "LogonButton")
+        site.Post(New Dictionary(Of String, String) From {{"Password", "Emergency-Pass1"}}, "LogonButton")
         site.Get("/navshell.aspx")
         Assert.Matches(">\s*Administration</a>", site.Html)
         Assert.DoesNotMatch(">\s*Passwords</a>", site.Html)
