@@ -40,10 +40,10 @@
                             parent.switchNodes('Active');
                             break;
                         case 'Database Settings' :
-                            parent.setContentPaneUrl('Database Settings', '/setup/database.aspx');
+                            parent.setContentPaneUrl('Database Settings', '/setup/databasesettings.aspx');
                             break;
                         case 'Registration Details' :
-                            parent.setContentPaneUrl('Registration Details', '/setup/registration.aspx');
+                            parent.setContentPaneUrl('Registration Details', '/setup/registrationdetails.aspx');
                             break;
                         case 'System Settings' :
                             parent.setContentPaneUrl('System Settings', '/setup/systemsettings.aspx');
