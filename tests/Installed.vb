@@ -27,7 +27,7 @@ Public Class Installed
                     Case "/setup/registrationdetails.aspx"
                         site.PostBack("NextButton", "", New Dictionary(Of String, String) From {{"RegistrationName", "Tests"}, {"NoLicenses", "10"}, {"RegistrationKey", "none"}})
                     Case "/setup/systemsettings.aspx"
-                        Dim locale As String = Regex.Match(site.Html, "<option value=""(\d+)""[^>]*>English \(United States\)").Groups(1).Value
+                        Dim locale As String = Regex.Match(site.Html, "<option value=""(\d+)""[^>]*>\s*English \(United States\)").Groups(1).Value
                         site.PostBack("NextButton", "", New Dictionary(Of String, String) From {
                             {"LocaleComboBox", locale}, {"EmailServer", DbServer}, {"PortNumber", If(Environment.GetEnvironmentVariable("SMTP_PORT"), "2525")},
                             {"MB_SMTPAddress", "passwords@example.com"}, {"UseMailboxtoSend", "False"}, {"EmergencyAccessPassword", "Emergency-Pass1"}})
