@@ -30,7 +30,8 @@ INSERT INTO [EmailTemplates] (Category, EmailSubject, EmailBody) VALUES
   ('Access Request', 'Access requested', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] asks for access to [SharedPasswordList] [SharedPassword]: [Details]</p><p>[SiteURL]</p>'),
   ('Handshake Approval Request', 'Handshake approval requested', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] asks you to approve access to [SharedPasswordList] [SharedPassword].</p><p>[SiteURL]</p>'),
   ('Password Reset Recommended', 'Password reset recommended', '<p>Hi [ToFirstName],</p><p>Access to [SharedPasswordList] [SharedPassword] changed; please reset its passwords.</p>'),
-  ('Passwords Exported', 'Passwords exported', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] exported the passwords of [SharedPasswordList].</p>');
+  ('Passwords Exported', 'Passwords exported', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] exported the passwords of [SharedPasswordList].</p>'),
+  ('Password Navigation Tree Updated', 'Navigation tree updated', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] moved [SharedPasswordList] in the navigation tree.</p>');
 
 INSERT INTO [Licenses] (LicenseType) VALUES ('Client Access Licenses'), ('Annual Support');
 
