@@ -13,8 +13,9 @@ Public Class Site
         m_Client = New HttpClient(New HttpClientHandler() With {.CookieContainer = New CookieContainer(), .AllowAutoRedirect = True}) With {.Timeout = TimeSpan.FromMinutes(5)}
     End Sub
 
+    ''' <summary>Opens a page as a link on the current page would (the current page is sent as the Referer).</summary>
     Public Function [Get](ByVal path As String) As String
-        Return Take(m_Client.GetAsync(New Uri(New Uri(BaseUrl), path)).Result)
+        Return Take(m_Client.SendAsync(Request(HttpMethod.Get, New Uri(New Uri(BaseUrl), path))).Result)
     End Function
 
     ''' <summary>Posts the current page's form back: its hidden and filled fields, the given values, and the button's name.</summary>
@@ -40,7 +41,9 @@ Public Class Site
         End If
         If button IsNot Nothing Then form(button) = "x"
         Dim action = WebUtility.HtmlDecode(Attr(Regex.Match(Html, "<form[^>]*>", RegexOptions.IgnoreCase).Value, "action"))
-        Return Take(m_Client.PostAsync(New Uri(Url, action), New FormUrlEncodedContent(form)).Result)
+        Dim message = Request(HttpMethod.Post, New Uri(Url, action))
+        message.Content = New FormUrlEncodedContent(form)
+        Return Take(m_Client.SendAsync(message).Result)
     End Function
 
     ''' <summary>Posts the form back as a control's __doPostBack would.</summary>
@@ -50,6 +53,12 @@ Public Class Site
         all("__EVENTTARGET") = eventTarget
         all("__EVENTARGUMENT") = eventArgument
         Return Post(all)
+    End Function
+
+    Private Function Request(ByVal method As HttpMethod, ByVal target As Uri) As HttpRequestMessage
+        Dim message As New HttpRequestMessage(method, target)
+        If Url IsNot Nothing Then message.Headers.Referrer = Url
+        Return message
     End Function
 
     Private Function Take(ByVal response As HttpResponseMessage) As String
