@@ -2,7 +2,7 @@ USE passwordstate5;
 
 CREATE TABLE IF NOT EXISTS [SystemSettings] (
   [SystemSettingsID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  [Version] VARCHAR(20) NOT NULL DEFAULT '', [BuildNo] INT NOT NULL DEFAULT 0, [InitialisationVector] VARCHAR(255) NOT NULL DEFAULT '',
+  [Version] VARCHAR(20) NOT NULL DEFAULT '', [BuildNo] VARCHAR(20) NOT NULL DEFAULT '', [InitialisationVector] VARCHAR(255) NOT NULL DEFAULT '',
   [NewVersionNo] VARCHAR(20) NOT NULL DEFAULT '', [NewBuildNo] VARCHAR(20) NOT NULL DEFAULT '', [LastUpdateCheck] DATETIME NULL,
   [CultureInfo] VARCHAR(20) NOT NULL DEFAULT 'en-US', [InactivityTimeout] INT NOT NULL DEFAULT 30, [DailyTasksSchedule] VARCHAR(5) NOT NULL DEFAULT '00:00',
   [NewPasswordListPermissions] VARCHAR(10) NOT NULL DEFAULT '0',

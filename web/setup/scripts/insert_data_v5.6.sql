@@ -1,6 +1,6 @@
 USE passwordstate5;
 
-INSERT INTO [SystemSettings] (Version, BuildNo, InitialisationVector) VALUES ('5.6', 5606, HEX(RANDOM_BYTES(16)));
+INSERT INTO [SystemSettings] (Version, BuildNo, InitialisationVector) VALUES ('5.6', '5606', HEX(RANDOM_BYTES(16)));
 
 INSERT INTO [AccountTypes] (AccountType, ImageFileName) VALUES
   ('Active Directory', 'activedirectory.png'), ('Windows', 'windows.png'), ('Linux', 'linux.png'), ('Database', 'database.png'),
