@@ -1,4 +1,5 @@
 Imports System.Diagnostics
+Imports System.IO
 Imports System.Net
 Imports System.Text.RegularExpressions
 
@@ -9,6 +10,13 @@ Public Class AdminTests
         Installed.Ensure()
         Return SignIn.Administrator()
     End Function
+
+    ' Opens a page as the shell's content pane does: the pages that check where they were opened from accept
+    ' /defaultshell.aspx (which itself sends this unlicensed site to /error/maxusers.aspx, see SessionTests).
+    Private Shared Sub Open(ByVal s As Site, ByVal path As String)
+        s.Url = New Uri(New Uri(Site.BaseUrl), "/defaultshell.aspx")
+        s.Get(path)
+    End Sub
 
     ' One value from the database, through the mariadb client as the setup login.
     Private Shared Function Sql(ByVal statement As String) As String
@@ -34,44 +42,79 @@ Public Class AdminTests
         Return d
     End Function
 
-    <Fact>
-    Public Sub FormsUser_IsAddedEditedAndDisabled()
-        Dim s = Admin()
-        s.Get("/admin/users/add.aspx")
-        s.PostBack("SaveButton", "", Form("UserID", "JDoe", "FirstName", "John", "Surname", "Doe", "EmailAddress", "jdoe@example.com", "Password", "Secret-123"))
-        Assert.Equal("/admin/users/default.aspx", s.Url.AbsolutePath.ToLower())
-        Assert.Equal("John" & vbTab & "Secret-123" & vbTab & "1", Sql("SELECT FirstName, Password, Enabled FROM UserAccounts WHERE UserID = 'jdoe'"))
+    ' A name no earlier run has used (the tests share one database).
+    Private Shared Function Unique(ByVal name As String) As String
+        Return name & Now.Ticks.ToString().Substring(8)
+    End Function
 
-        s.Get("/admin/users/edit.aspx?UserID=jdoe")
+    <Fact>
+    Public Sub FormsUser_AddIsRefusedWithoutLicences_AUserIsEditedAndDisabled()
+        Dim s = Admin()
+        Open(s, "/admin/users/default.aspx")
+        ' No licence key validates: the Add button keeps the administrator on the users page.
+        s.PostBack("AddButton")
+        Assert.Equal("/admin/users/default.aspx", s.Url.AbsolutePath.ToLower())
+
+        Dim id = Unique("jdoe")
+        Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password) VALUES ('" & id & "', 'John', 'Doe', 'jdoe@example.com', 'Secret-123')")
+        s.Get("/admin/users/edit.aspx?UserID=" & id)
         s.PostBack("SaveButton", "", Form("FirstName", "Jane"))
         ' The masked password posted back keeps the stored one.
-        Assert.Equal("Jane" & vbTab & "Secret-123", Sql("SELECT FirstName, Password FROM UserAccounts WHERE UserID = 'jdoe'"))
+        Assert.Equal("Jane" & vbTab & "Secret-123", Sql("SELECT FirstName, Password FROM UserAccounts WHERE UserID = '" & id & "'"))
 
-        Click(s, "jdoe", "Toggle status - Enabled or Disabled")
-        Assert.Equal("0", Sql("SELECT Enabled FROM UserAccounts WHERE UserID = 'jdoe'"))
+        s.PostBack("GridActionsComboBox", "", Form("GridActionsComboBox", "6")) ' Reset to All Records
+        Click(s, id, "Toggle status - Enabled or Disabled")
+        Assert.Equal("0", Sql("SELECT Enabled FROM UserAccounts WHERE UserID = '" & id & "'"))
     End Sub
 
     <Fact>
     Public Sub LocalSecurityGroup_IsCreatedAndGetsAMember()
+        Dim name = Unique("Auditors")
         Dim s = Admin()
         s.Get("/admin/securitygroups/addlocalsg.aspx")
-        s.PostBack("SaveButton", "", Form("SecurityGroupName", "Auditors", "Description", "Read the logs"))
-        Dim id = Sql("SELECT SecurityGroupID FROM SecurityGroups WHERE SecurityGroupName = 'Auditors'")
-        Assert.Contains("Auditors", s.Html)
+        s.PostBack("SaveButton", "", Form("SecurityGroupName", name, "Description", "Read the logs"))
+        Dim id = Sql("SELECT SecurityGroupID FROM SecurityGroups WHERE SecurityGroupName = '" & name & "'")
+        Assert.Contains(name, s.Html)
 
-        s.Get("/admin/securitygroups/addmember.aspx?SecurityGroupID=" & id & "&SecurityGroupName=Auditors&ADSecurityGroup=False")
-        s.Post(Form("SearchTextBox", "*", "SearchButton.x", "1", "SearchButton.y", "1"))
-        Dim index = Regex.Match(s.Html, "name=""SearchResultsListBox""[^>]*>\s*<option[^>]*value=""(\d+)""").Groups(1).Value
-        s.Post(Form("SearchResultsListBox", index), "AddUserButton")
+        s.Get("/admin/securitygroups/addmember.aspx?SecurityGroupID=" & id & "&SecurityGroupName=" & name & "&ADSecurityGroup=False")
+        s.Post(Form("SearchTextBox", "Administrator", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.Post(Form("SearchResultsListBox", "0"), "AddUserButton")
         s.PostBack("SaveButton")
         Assert.Equal("/admin/securitygroups/viewmembers.aspx", s.Url.AbsolutePath.ToLower())
-        Assert.Equal("1", Sql("SELECT COUNT(*) FROM SecurityGroupsMembership WHERE SecurityGroupID = " & id))
+        Assert.Contains(Installed.AdminUserID, s.Html)
+        Assert.Equal(Installed.AdminUserID, Sql("SELECT UserID FROM SecurityGroupsMembership WHERE SecurityGroupID = " & id))
+    End Sub
+
+    ' The domain of README's "Outside hosts", once.
+    Private Shared Sub Domain()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example')")
+    End Sub
+
+    <Fact>
+    Public Sub ADSecurityGroup_IsFoundButRefusedWithoutLicences_ItsMembersAreListedFromTheDomain()
+        Domain()
+        Dim s = Admin()
+        s.Get("/admin/securitygroups/addadsg.aspx")
+        s.Post(Form("SecurityGroupName", "Accounts", "SearchButton.x", "1", "SearchButton.y", "1"))
+        Assert.Matches("<option value=""0"">\s*Accounts\s*</option>", s.Html)
+        s.PostBack("SaveButton", "", Form("SecurityGroupListBox", "0"))
+        Assert.Contains("do not have sufficient Client Access Licenses", s.Html)
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM SecurityGroups WHERE SecurityGroupName = 'Accounts'"))
+
+        ' Sales holds carol and, nested, the group Accounts (alice, bob).
+        s.Get("/admin/securitygroups/testad.aspx")
+        s.Post(Form("SecurityGroupName", "Sales", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.PostBack("EnumerateButton", "", Form("SecurityGroupListBox", "0"))
+        For Each member In {"carol, Firstname=Carol, Surname=White, EmailAddress=carol@example.test", "alice, Firstname=Alice", "bob, Firstname=Bob"}
+            Assert.Contains("Username=example\" & member, s.Html)
+        Next
     End Sub
 
     <Fact>
     Public Sub Template_IsEdited()
-        Sql("INSERT INTO PasswordListTemplates (PasswordList, Description) VALUES ('Servers', 'Server accounts')")
-        Dim id = Sql("SELECT MAX(PasswordListTemplateID) FROM PasswordListTemplates")
+        Dim name = Unique("Servers")
+        Sql("INSERT INTO PasswordListTemplates (PasswordList, Description) VALUES ('" & name & "', 'Server accounts')")
+        Dim id = Sql("SELECT PasswordListTemplateID FROM PasswordListTemplates WHERE PasswordList = '" & name & "'")
         Dim s = Admin()
         s.Get("/admin/templates/edit.aspx?PasswordListTemplateID=" & id)
         s.PostBack("SaveButton", "", Form("Description", "Windows servers"))
@@ -82,28 +125,46 @@ Public Class AdminTests
 
     <Fact>
     Public Sub SystemSetting_TakesEffectInTheSameSession()
+        Sql("UPDATE SystemSettings SET AllowAuditPurging = 0")
         Dim s = Admin()
-        s.Get("/admin/auditing/default.aspx")
+        Open(s, "/admin/auditing/default.aspx")
         Assert.DoesNotContain("PurgeAuditing", s.Html)
-        s.Get("/admin/systemsettings/Default.aspx")
+        Open(s, "/admin/systemsettings/Default.aspx")
         s.PostBack("SaveButton", "", Form("AllowAuditPurging", "True"))
         Assert.Equal("1", Sql("SELECT AllowAuditPurging FROM SystemSettings"))
-        s.Get("/admin/auditing/default.aspx")
+        Open(s, "/admin/auditing/default.aspx")
         Assert.Contains("PurgeAuditing", s.Html)
-        s.Get("/admin/systemsettings/Default.aspx")
-        s.PostBack("SaveButton", "", Form("AllowAuditPurging", "False"))
+        Sql("UPDATE SystemSettings SET AllowAuditPurging = 0")
+    End Sub
+
+    <Fact>
+    Public Sub SystemSettings_TestEmailArrivesAtTheMailServer()
+        Dim mail = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(mail, "start.sh"))
+            mail = Path.GetDirectoryName(mail.TrimEnd("/"c))
+        End While
+        mail = Path.Combine(mail, "out", "mail")
+        Dim before = Directory.GetFiles(mail)
+        Dim s = Admin()
+        Open(s, "/admin/systemsettings/Default.aspx")
+        s.PostBack("TestButton")
+        Assert.Contains("Test email successfully sent.", s.Html)
+        Dim sent = Directory.GetFiles(mail).Except(before).Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains("Subject: Test Email from"))
+        Assert.Contains("X-Rcpt-To: admin@example.com", sent)
     End Sub
 
     <Fact>
     Public Sub AuditLog_FindsTheAdministratorsEvents()
+        Dim name = Unique("Searched Group")
         Dim s = Admin()
         s.Get("/admin/securitygroups/addlocalsg.aspx")
-        s.PostBack("SaveButton", "", Form("SecurityGroupName", "Searched Group"))
-        s.Get("/admin/auditing/default.aspx")
+        s.PostBack("SaveButton", "", Form("SecurityGroupName", name))
+        s.Get("/admin/emergencyaccess/print.aspx")
+        Open(s, "/admin/auditing/default.aspx")
         s.Post(Form("QueryType", "Security Administrator Activities"))
         s.PostBack("SearchButton", "", Form("ActivityTypeComboBox", "Security Group Added"))
-        Assert.Contains("added the security group 'Searched Group'", WebUtility.HtmlDecode(s.Html))
-        Assert.DoesNotContain("Emergency Access Event", s.Html)
+        Assert.Contains("added the security group '" & name & "'", WebUtility.HtmlDecode(s.Html))
+        Assert.DoesNotContain("viewed the Emergency Access Password", s.Html)
     End Sub
 
     <Fact>
@@ -144,12 +205,14 @@ Public Class AdminTests
 
     <Fact>
     Public Sub EmergencyAccess_DetailsArePrinted()
+        Dim printed = "SELECT COUNT(*) FROM Auditing WHERE Description LIKE '%printed the Emergency Access Password details.'"
+        Dim before = CInt(Sql(printed))
         Dim s = Admin()
         s.Get("/admin/emergencyaccess/print.aspx")
         Assert.Contains("/logins/eaccess.aspx", s.Html)
         Assert.Contains(Sql("SELECT EA_Password FROM SystemSettings"), s.Html)
         s.PostBack("PrintButton")
-        Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Description LIKE '%printed the Emergency Access Password details.'"))
+        Assert.Equal(before + 1, CInt(Sql(printed)))
     End Sub
 
 End Class

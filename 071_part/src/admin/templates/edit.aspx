@@ -27,7 +27,7 @@
                     <tr><td><asp:Label ID="Label3" runat="server" Text="Description" /></td><td><asp:TextBox ID="Description" runat="server" Width="300px" MaxLength="1000" /></td></tr>
                     <tr><td><asp:Label ID="Label4" runat="server" Text="Image" /></td><td>
                         <telerik:RadAjaxPanel ID="NodeImagePanel" runat="server"><asp:Image ID="NodeImage" runat="server" Visible="False" />
-                        <telerik:RadComboBox ID="ImageComboBox" runat="server" Skin="Windows7" Width="307px" MaxHeight="300px" AutoPostBack="True" CausesValidation="False" />
+                        <telerik:RadComboBox ID="ImageComboBox" runat="server" Skin="Windows7" Width="307px" MaxHeight="300px" AutoPostBack="True" CausesValidation="False"><Items><telerik:RadComboBoxItem Text="- Select Image -" Value="" Font-Italic="true" /></Items></telerik:RadComboBox>
                         <asp:Image ID="HintButton" runat="server" ImageUrl="~/images/help.png" /></telerik:RadAjaxPanel></td></tr>
                     <tr><td><asp:Label ID="Label5" runat="server" Text="Password Strength Policy" /></td><td>
                         <telerik:RadAjaxPanel ID="StrengthPolicyPanel" runat="server"><telerik:RadComboBox ID="PasswordStrengthComboBox" runat="server" Skin="Windows7" Width="307px" />
