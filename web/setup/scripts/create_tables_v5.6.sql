@@ -150,7 +150,10 @@ CREATE TABLE IF NOT EXISTS [PasswordListTemplates] (
   [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [PreventPasswordReuse] INT NOT NULL DEFAULT 0, [AuthenticationType] INT NOT NULL DEFAULT 0,
   [AuthenticationPerSession] TINYINT(1) NOT NULL DEFAULT 0, [AuthenticationPassword] VARCHAR(255) NOT NULL DEFAULT '',
   [PreventExpiryDateModification] TINYINT(1) NOT NULL DEFAULT 0, [ResetExpiryDate] INT NOT NULL DEFAULT 0, [PreventDragDrop] TINYINT(1) NOT NULL DEFAULT 0,
-  [PreventBadPasswordUse] TINYINT(1) NOT NULL DEFAULT 0, [ProvideAccessReason] TINYINT(1) NOT NULL DEFAULT 0);
+  [PreventBadPasswordUse] TINYINT(1) NOT NULL DEFAULT 0, [ProvideAccessReason] TINYINT(1) NOT NULL DEFAULT 0,
+  [SetExpiryDate] INT NOT NULL DEFAULT 0, [ShowActiveDirectoryActions] TINYINT(1) NOT NULL DEFAULT 0, [AutoGenerateExpiredPassword] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoGenerateExpiredTime] VARCHAR(5) NOT NULL DEFAULT '00:00', [AutoGenerateAddDays] INT NOT NULL DEFAULT 0, [AutoGenerateUnlockAD] TINYINT(1) NOT NULL DEFAULT 0,
+  [AutoGenerateEmailAlerts] VARCHAR(20) NOT NULL DEFAULT 'False:False');
 
 CREATE TABLE IF NOT EXISTS [PasswordListTemplatesACL] (
   [PasswordListTemplateACLID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PasswordListTemplateID] INT NOT NULL, [UserID] VARCHAR(255) NOT NULL DEFAULT '',
