@@ -25,7 +25,6 @@ Partial Class passwords_documents_passwordlistdocuments
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
     Public Sub New()
-        AddHandler RadGrid1.ItemDataBound, AddressOf RadGrid1_ItemDataBound
     End Sub
 
     Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
@@ -183,7 +182,7 @@ Partial Class passwords_documents_passwordlistdocuments
         Response.Redirect("/passwords/shared/viewpasswords.aspx?passwordlistid=" & Request.QueryString("PasswordListID"))
     End Sub
 
-    Sub OpenDocument()
+    Sub OpenDocument() Handles OpenDocumentButton.ServerClick
 
         Dim OriginalValue As String
         Dim SplitValue As String()

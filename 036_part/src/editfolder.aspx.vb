@@ -13,7 +13,7 @@ Partial Class passwords_shared_editfolder
         Dim l_datatable_passwords As New DataTable
         Dim SQLValues() As String
 
-        If Session("NavigatedFrom") = "Administration" Then
+        If Session("NavigatedFromAdministration") = "True" Then
             ReDim SQLValues(0)
             SQLValues(0) = Request.QueryString("PasswordListID")
             l_datatable_passwords = cs_lib.QueryPasswordFolders_Admin(SQLValues)
@@ -59,7 +59,7 @@ Partial Class passwords_shared_editfolder
 
             Call PopulateFields()
 
-            If Session("NavigatedFrom") = "Administration" Then
+            If Session("NavigatedFromAdministration") = "True" Then
                 CancelButton.Text = "Return to Password Folders"
                 CloneFolderSpan.Visible = False
             Else

@@ -529,7 +529,7 @@ Sub UpdatePasswordListColumnSettings()
     If SQL_update_string <> "UPDATE [PasswordListColumns] SET" Then
 
         ' need to add the "WHERE" component to the string here
-        SQL_update_string += "WHERE (PasswordListID = " & PasswordListID & ")"
+        SQL_update_string += " WHERE (PasswordListID = " & PasswordListID & ")"
 
         Dim rows_affected As Integer = 0
         Dim objConn As New OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)

@@ -479,4 +479,83 @@ Partial Public Class passwords_shared_editpasswordlist
         End If
     End Sub
 
+    ''' <summary>
+    ''' Fills the Customize Fields tab from the list's column settings, or from a template's field
+    ''' customisations (templates carry visible, required and label for the first three generic fields).
+    ''' SetOriginalValues keeps what was loaded in the HD_* boxes and GenericFieldNFieldType text boxes,
+    ''' which the save compares with to update PasswordListColumns and reset changed field types.
+    ''' </summary>
+    Sub ApplyPasswordListColumnSettings(ByVal PasswordListID As String, ByVal PasswordListTemplateID As String, ByVal SetOriginalValues As Boolean)
+        Dim fields As String() = {"UserName", "Description", "AccountType", "URL", "Password", "PasswordStrength", "ExpiryDate", "Notes"}
+        Dim settings As New Dictionary(Of String, String())
+        Dim dt As DataTable
+        If PasswordListTemplateID = "" Then
+            dt = QueryPasswordListColumnSettings(CInt(PasswordListID))
+        Else
+            dt = QueryPasswordListTemplateCustomisations(CInt(PasswordListTemplateID))
+        End If
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim row As DataRow = dt.Rows(0)
+        For Each field In fields.Concat(Enumerable.Range(1, 10).Select(Function(n) "GenericField" & n))
+            If PasswordListTemplateID = "" Then
+                settings(field) = (row(field & "_Settings").ToString & ";;;;;;").Split(";"c)
+            ElseIf dt.Columns.Contains(field & "_Visible") Then
+                settings(field) = {row(field & "_Visible").ToString, If(dt.Columns.Contains(field & "_Required"), row(field & "_Required").ToString, "False"), If(dt.Columns.Contains(field & "_Label"), row(field & "_Label").ToString, ""), "1", "", "", ""}
+            Else
+                settings(field) = {"False", "False", "", "1", "", "", ""}
+            End If
+        Next
+        dt.Dispose()
+
+        Dim visible As CheckBox() = {UsernameCheckBox, DescriptionCheckBox, AccountTypeCheckBox, URLCheckBox, PasswordCheckBox, PasswordStrengthCheckBox, ExpiryDateCheckBox, NotesCheckBox}
+        Dim required As CheckBox() = {UsernameRequiredCheckBox, DescriptionRequiredCheckBox, AccountTypeRequiredCheckBox, URLRequiredCheckBox, PasswordRequiredCheckBox, PasswordStrengthRequiredCheckBox, ExpiryDateRequiredCheckBox, NotesRequiredCheckBox}
+        Dim original As CheckBox() = {HD_UserName, HD_Description, HD_AccountType, HD_URL, HD_Password, HD_PasswordStrength, HD_ExpiryDate, Nothing}
+        For i As Integer = 0 To fields.Length - 1
+            visible(i).Checked = CBool(settings(fields(i))(0))
+            required(i).Checked = CBool(settings(fields(i))(1))
+            If SetOriginalValues And original(i) IsNot Nothing Then original(i).Checked = visible(i).Checked
+        Next
+
+        Dim GFCheckBox As CheckBox() = {GenericField1CheckBox, GenericField2CheckBox, GenericField3CheckBox, GenericField4CheckBox, GenericField5CheckBox, GenericField6CheckBox, GenericField7CheckBox, GenericField8CheckBox, GenericField9CheckBox, GenericField10CheckBox}
+        Dim GFRequired As CheckBox() = {GenericField1RequiredCheckBox, GenericField2RequiredCheckBox, GenericField3RequiredCheckBox, GenericField4RequiredCheckBox, GenericField5RequiredCheckBox, GenericField6RequiredCheckBox, GenericField7RequiredCheckBox, GenericField8RequiredCheckBox, GenericField9RequiredCheckBox, GenericField10RequiredCheckBox}
+        Dim GFLabel As Label() = {GenericField1Label, GenericField2Label, GenericField3Label, GenericField4Label, GenericField5Label, GenericField6Label, GenericField7Label, GenericField8Label, GenericField9Label, GenericField10Label}
+        Dim GFTextbox As TextBox() = {GenericField1Textbox, GenericField2Textbox, GenericField3Textbox, GenericField4Textbox, GenericField5Textbox, GenericField6Textbox, GenericField7Textbox, GenericField8Textbox, GenericField9Textbox, GenericField10Textbox}
+        Dim GFType As RadComboBox() = {GenField1FieldType, GenField2FieldType, GenField3FieldType, GenField4FieldType, GenField5FieldType, GenField6FieldType, GenField7FieldType, GenField8FieldType, GenField9FieldType, GenField10FieldType}
+        Dim GFOriginalType As TextBox() = {GenericField1FieldType, GenericField2FieldType, GenericField3FieldType, GenericField4FieldType, GenericField5FieldType, GenericField6FieldType, GenericField7FieldType, GenericField8FieldType, GenericField9FieldType, GenericField10FieldType}
+        Dim GFOriginal As CheckBox() = {HD_GenericField1, HD_GenericField2, HD_GenericField3, HD_GenericField4, HD_GenericField5, HD_GenericField6, HD_GenericField7, HD_GenericField8, HD_GenericField9, HD_GenericField10}
+        Dim GFPolicy As RadComboBox() = {GenField1PasswordStrengthPolicy, GenField2PasswordStrengthPolicy, GenField3PasswordStrengthPolicy, GenField4PasswordStrengthPolicy, GenField5PasswordStrengthPolicy, GenField6PasswordStrengthPolicy, GenField7PasswordStrengthPolicy, GenField8PasswordStrengthPolicy, GenField9PasswordStrengthPolicy, GenField10PasswordStrengthPolicy}
+        Dim GFGenerator As RadComboBox() = {GenField1PasswordGenerator, GenField2PasswordGenerator, GenField3PasswordGenerator, GenField4PasswordGenerator, GenField5PasswordGenerator, GenField6PasswordGenerator, GenField7PasswordGenerator, GenField8PasswordGenerator, GenField9PasswordGenerator, GenField10PasswordGenerator}
+        Dim GFPasswordSettings As HtmlGenericControl() = {PasswordField1Settings, PasswordField2Settings, PasswordField3Settings, PasswordField4Settings, PasswordField5Settings, PasswordField6Settings, PasswordField7Settings, PasswordField8Settings, PasswordField9Settings, PasswordField10Settings}
+        Dim GFSelectSettings As HtmlGenericControl() = {SelectField1Settings, SelectField2Settings, SelectField3Settings, SelectField4Settings, SelectField5Settings, SelectField6Settings, SelectField7Settings, SelectField8Settings, SelectField9Settings, SelectField10Settings}
+        Dim GFRadioSettings As HtmlGenericControl() = {RadioField1Settings, RadioField2Settings, RadioField3Settings, RadioField4Settings, RadioField5Settings, RadioField6Settings, RadioField7Settings, RadioField8Settings, RadioField9Settings, RadioField10Settings}
+        Dim GFSelectValues As TextBox() = {SelectField1Values, SelectField2Values, SelectField3Values, SelectField4Values, SelectField5Values, SelectField6Values, SelectField7Values, SelectField8Values, SelectField9Values, SelectField10Values}
+        Dim GFRadioValues As TextBox() = {RadioField1Values, RadioField2Values, RadioField3Values, RadioField4Values, RadioField5Values, RadioField6Values, RadioField7Values, RadioField8Values, RadioField9Values, RadioField10Values}
+        Dim DomainOrHost As Boolean = False
+        For i As Integer = 0 To 9
+            Dim s As String() = settings("GenericField" & (i + 1))
+            GFCheckBox(i).Checked = CBool(s(0))
+            GFRequired(i).Checked = CBool(s(1))
+            GFLabel(i).Text = If(s(2) <> "", s(2), "Generic Field " & (i + 1))
+            GFTextbox(i).Text = s(2)
+            GFType(i).SelectedValue = s(3)
+            If SetOriginalValues Then
+                GFOriginal(i).Checked = GFCheckBox(i).Checked
+                GFOriginalType(i).Text = s(3)
+            End If
+            GFPasswordSettings(i).Style("display") = If(s(3) = "3", "block", "none")
+            GFSelectSettings(i).Style("display") = If(s(3) = "4", "block", "none")
+            GFRadioSettings(i).Style("display") = If(s(3) = "5", "block", "none")
+            If s(3) = "3" Then
+                GFPolicy(i).SelectedValue = s(4)
+                GFGenerator(i).SelectedValue = s(5)
+            End If
+            If s(3) = "4" Then GFSelectValues(i).Text = s(6)
+            If s(3) = "5" Then GFRadioValues(i).Text = s(6)
+            If GFTextbox(i).Text = "Domain or Host" And GFCheckBox(i).Checked Then DomainOrHost = True
+        Next
+
+        ' A visible "Domain or Host" field with the Account Type shown means the list syncs with AD.
+        If AccountTypeCheckBox.Checked And DomainOrHost Then SyncPasswordsWith.SelectedValue = "AD"
+    End Sub
+
 End Class
