@@ -19,7 +19,6 @@
         <div id="innerPageContainer" class="innerPageContainer" style="overflow: auto;">
      
     <div class="title"><asp:Image ID="Image2" runat="server" ImageUrl="~/images/requestaccess.png" />&nbsp;&nbsp;Pending Access Requests</div>
-    <div style="padding: 10px;">There are Access Requests waiting for your approval. Would you like to view them now?</div>
     <div style="text-align: center; padding-top: 15px;">
     <telerik:RadButton ID="PostponeButton" runat="server" Text="Postpone" Skin="Windows7" OnClientClicked="Cancel_Clicked" />
     <telerik:RadButton ID="YesButton" runat="server" Text="Yes Please" Skin="Windows7" OnClientClicked="ViewRequests_Clicked" />	
