@@ -17,7 +17,7 @@
         <div class="title"><asp:Image ID="Image2" runat="server" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" />&nbsp;Access Notes</div>
         <asp:TextBox ID="AccessNotes" runat="server" TextMode="MultiLine" Rows="7" Width="400px" MaxLength="4000" />
         <div style="text-align: center; padding-top: 15px;">
-            <telerik:RadButton ID="CancelButton" runat="server" Text="Cancel" OnClientClicked="Close_Window" AutoPostBack="false" />
+            <telerik:RadButton ID="CancelButton" runat="server" Text="Cancel" OnClientClicked="Close_Window" />
             <telerik:RadButton ID="SaveButton" runat="server" Text="Save" />
         </div>
         </telerik:RadAjaxPanel>
