@@ -1,0 +1,13 @@
+<%@ Page Language="VB" %>
+
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head runat="server">
+    <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
+    <title></title>
+</head>
+<body>
+    <div class="title">Access Request Approved</div>
+    <p>The Access Request has been approved and the permissions have been saved.</p>
+</body>
+</html>

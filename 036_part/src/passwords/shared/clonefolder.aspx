@@ -1,0 +1,13 @@
+<%@ Page Language="VB" %>
+
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head runat="server">
+    <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
+    <title></title>
+</head>
+<body>
+    <div class="title">Clone Folder</div>
+    <p>Cloning Folders is not available.</p>
+</body>
+</html>
