@@ -35,7 +35,7 @@ Partial Public Class passwords_shared_editpasswordlist
     Protected WithEvents GeneratePasswordButton As Global.System.Web.UI.WebControls.ImageButton
     Protected WithEvents PasswordGeneratorPanel As Global.Telerik.Web.UI.RadAjaxPanel
     Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
-    Protected WithEvents CodePage As Global.Telerik.Web.UI.RadComboBox
+    Protected CodePage As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents Image8 As Global.System.Web.UI.WebControls.Image
     Protected WithEvents CodePagePanel As Global.Telerik.Web.UI.RadAjaxPanel
     Protected WithEvents Label9 As Global.System.Web.UI.WebControls.Label

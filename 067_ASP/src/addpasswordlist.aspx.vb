@@ -38,7 +38,7 @@ Public Class passwords_Shared_addpasswordlist
     Protected WithEvents GeneratePasswordButton As Global.System.Web.UI.WebControls.ImageButton
     Protected WithEvents PasswordGeneratorPanel As Global.Telerik.Web.UI.RadAjaxPanel
     Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
-    Protected WithEvents CodePage As Global.Telerik.Web.UI.RadComboBox
+    Protected CodePage As Global.Telerik.Web.UI.RadComboBox
     Protected WithEvents Image8 As Global.System.Web.UI.WebControls.Image
     Protected WithEvents CodePagePanel As Global.Telerik.Web.UI.RadAjaxPanel
     Protected WithEvents Label8 As Global.System.Web.UI.WebControls.Label
