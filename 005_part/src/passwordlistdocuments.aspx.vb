@@ -83,6 +83,14 @@ Partial Class passwords_documents_passwordlistdocuments
         End If
     End Sub
 
+    ' The row menu's items carry the document as "DocumentID¿DocumentName".
+    Protected Sub RadGrid1_ItemDataBound(ByVal sender As Object, ByVal e As Telerik.Web.UI.GridItemEventArgs) Handles RadGrid1.ItemDataBound
+        If TypeOf e.Item Is GridDataItem Then
+            Dim row As DataRowView = CType(e.Item.DataItem, DataRowView)
+            CType(e.Item.FindControl("RadMenu1"), RadMenu).FindItemByText("Delete").Value = row("DocumentID") & "¿" & row("DocumentName")
+        End If
+    End Sub
+
     Protected Sub RadMenu1_ItemClick(ByVal sender As Object, ByVal e As Telerik.Web.UI.RadMenuEventArgs)
         Dim OriginalValue As String
         Dim SplitValue As String()

@@ -50,7 +50,7 @@
                         <ItemTemplate>
                             <telerik:RadMenu ID="RadMenu1" runat="server" OnItemClick="RadMenu1_ItemClick">
                                 <Items>
-                                    <telerik:RadMenuItem Text="Delete" Value='<%# Eval("DocumentID") & "¿" & Eval("DocumentName") %>' />
+                                    <telerik:RadMenuItem Text="Delete" />
                                 </Items>
                             </telerik:RadMenu>
                         </ItemTemplate>

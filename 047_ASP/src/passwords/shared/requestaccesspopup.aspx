@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="requestaccesspopup.aspx.vb" Inherits="passwords_shared_requestaccesspopup" ValidateRequestMode="Disabled" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="requestaccesspopup.aspx.vb" Inherits="passwords_shared_requestaccesspopup" %>
 
 <!DOCTYPE html>
 
