@@ -1,7 +1,7 @@
 Imports System.Globalization
 Imports Telerik.Web.UI
 
-Partial Class passwords_documents_passwordlistdocuments
+Partial Public Class passwords_documents_passwordlistdocuments
     Inherits System.Web.UI.Page
     Implements System.Web.SessionState.IRequiresSessionState
 
