@@ -1,0 +1,229 @@
+Imports System.Diagnostics
+Imports System.Net
+Imports System.Net.Http
+Imports System.Reflection
+Imports System.Text
+Imports System.Text.RegularExpressions
+
+' Password lists and folders: create, edit, folders, permissions, CSV import, documents, recycle bin, access requests.
+Public Class ListsTests
+
+    ' One value from the database, through the mariadb client as the setup login.
+    Private Shared Function Sql(ByVal statement As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim result = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return result
+    End Function
+
+    Private Shared Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
+        Dim d As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 1 Step 2
+            d(pairs(i)) = pairs(i + 1)
+        Next
+        Return d
+    End Function
+
+    ' A list made through the Add Password List page (under a folder when parent is given); its ID.
+    Private Shared Function NewList(ByVal s As Site, ByVal name As String, Optional ByVal parent As String = "0") As String
+        s.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
+        s.PostBack("SaveButton", "", Form("PasswordList", name, "Description", name & " accounts", "HiddenSelectedTreeNode", parent))
+        Return Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
+    End Function
+
+    ' Posts the page's form with a file, as a browser does for an upload control.
+    Private Shared Sub PostFile(ByVal s As Site, ByVal field As String, ByVal fileName As String, ByVal content As String, ByVal button As String, ByVal ParamArray values() As String)
+        Dim body As New MultipartFormDataContent()
+        For Each m As Match In Regex.Matches(s.Html, "<input type=""hidden"" name=""([^""]+)""[^>]*value=""([^""]*)""")
+            body.Add(New StringContent(WebUtility.HtmlDecode(m.Groups(2).Value)), m.Groups(1).Value)
+        Next
+        For i = 0 To values.Length - 1 Step 2
+            body.Add(New StringContent(values(i + 1)), values(i))
+        Next
+        body.Add(New StringContent(button), button)
+        body.Add(New ByteArrayContent(Encoding.UTF8.GetBytes(content)), field, fileName)
+        Dim client = CType(GetType(Site).GetField("m_Client", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(s), HttpClient)
+        Dim response = client.PostAsync(s.Url, body).Result
+        s.Url = response.RequestMessage.RequestUri
+        s.Html = response.Content.ReadAsStringAsync().Result
+    End Sub
+
+    ' Posts back the row menu item with this text (the grids' row menus post "menu, item path").
+    Private Shared Sub MenuClick(ByVal s As Site, ByVal itemText As String)
+        Dim m = Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*RadMenu1)&#39;,&#39;([^&]*)&#39;\)"">(?:<img[^>]*>)?\s*" & Regex.Escape(itemText))
+        s.PostBack(m.Groups(1).Value, m.Groups(2).Value)
+    End Sub
+
+    ' Grants a user a permission through the Add Permissions page (search, select, grant, save).
+    Private Shared Sub Grant(ByVal s As Site, ByVal listID As String, ByVal userID As String, ByVal grantButton As String)
+        s.Get("/passwords/shared/addpermissions.aspx?PasswordListID=" & listID)
+        s.Post(Form("SearchTextBox", userID, "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.Post(Form("SearchResultsListBox", "0"), grantButton)
+        s.PostBack("SaveButton")
+    End Sub
+
+    <Fact>
+    Public Sub PasswordList_IsCreatedWithItsCreatorAsAdministrator()
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Web Servers")
+        Assert.Equal("Web Servers accounts", Sql("SELECT Description FROM PasswordLists WHERE PasswordListID = " & id))
+        Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & id & " AND UserID = '" & Installed.AdminUserID & "'"))
+        Assert.Equal("1", Sql("SELECT COUNT(*) FROM PasswordListColumnSettings WHERE PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordList_IsCreatedFromATemplate()
+        Dim s = SignIn.AsAdministrator()
+        s.Get("/passwords/templates/add.aspx")
+        s.PostBack("SaveButton", "", Form("PasswordList", "Routers", "ExpiryDateResetOption", "on", "ResetExpiryDate", "30"))
+        Dim template = Regex.Match(s.Url.Query, "PasswordListTemplateID=(\d+)").Groups(1).Value
+        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordListTemplates WHERE PasswordListTemplateID = " & template))
+
+        s.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
+        s.PostBack("CopyTemplate", "", Form("CopyTemplate", template))
+        s.PostBack("SaveButton", "", Form("PasswordList", "Core Routers", "Description", "Routers", "HiddenSelectedTreeNode", "0"))
+        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordLists WHERE PasswordList = 'Core Routers'"))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordList_IsEdited()
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Databases")
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
+        s.PostBack("SaveButton", "", Form("Description", "SQL and MariaDB", "GenericField2CheckBox", "on", "GenericField2Textbox", "Port"))
+        Assert.Equal("SQL and MariaDB", Sql("SELECT Description FROM PasswordLists WHERE PasswordListID = " & id))
+        Assert.Equal("True;False;Port;1;1;0;", Sql("SELECT GenericField2_Settings FROM PasswordListColumnSettings WHERE PasswordListID = " & id))
+        ' The 3-field customisations of the older pages follow, and the grid column appears.
+        Assert.Equal("1" & vbTab & "Port" & vbTab & "1", Sql("SELECT c.GenericField2_Visible, c.GenericField2_Label, g.GenericField2_Visible FROM PasswordListCustomisations c JOIN PasswordListColumns g ON g.PasswordListID = c.PasswordListID WHERE c.PasswordListID = " & id))
+    End Sub
+
+    ' No page adds folders (the navigation tree's "Add New Folder" opens a lost page), so the folder row is made here.
+    <Fact>
+    Public Sub Folder_IsEditedAndTakesAListBeneathIt()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Infra', 'Infrastructure', 1)")
+        Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE Folder = 1")
+        Dim s = SignIn.AsAdministrator()
+        s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
+        s.PostBack("SaveButton", "", Form("Folder", "Infrastructure"))
+        Assert.Equal("Infrastructure", Sql("SELECT PasswordList FROM PasswordLists WHERE PasswordListID = " & folder))
+
+        Dim id = NewList(s, "Switches", folder)
+        Assert.Equal(folder, Sql("SELECT ParentListID FROM PasswordLists WHERE PasswordListID = " & id))
+        ' The folder takes the permissions of the lists beneath it.
+        Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & folder & " AND UserID = '" & Installed.AdminUserID & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub User_IsGrantedListAccess_AndShowsInThePermissions()
+        SignIn.CreateFormsUser("grantee", "Secret-123", "Gina", "Grant")
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Printers")
+        Grant(s, id, "grantee", "GrantViewButton")
+        Assert.Equal("/passwords/shared/viewpasswordlistpermissions.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains("grantee", s.Html)
+        Assert.Equal("V", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & id & " AND UserID = 'grantee'"))
+
+        ' Granting again adds no second entry.
+        Grant(s, id, "grantee", "GrantModifyButton")
+        Assert.Equal("V", Sql("SELECT GROUP_CONCAT(Permissions) FROM PasswordListsACL WHERE PasswordListID = " & id & " AND UserID = 'grantee'"))
+    End Sub
+
+    <Fact>
+    Public Sub UserWithViewAccess_CannotEditTheList()
+        SignIn.CreateFormsUser("viewer", "Secret-123")
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Phones")
+        Grant(s, id, "viewer", "GrantViewButton")
+        Dim v = SignIn.AsUser("viewer", "Secret-123")
+        v.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
+        Assert.Equal("/error/insufficientpermissions.aspx", v.Url.AbsolutePath.ToLower())
+    End Sub
+
+    <Fact>
+    Public Sub CsvImport_AddsTwoPasswordsAndRefusesTheMalformedRow()
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Imported")
+        s.Get("/passwords/shared/importcsv.aspx?PasswordListID=" & id)
+        PostFile(s, "RadUpload1", "import-" & id & ".csv", "Title,UserName,Description,Password" & vbCrLf & "web01,root,Web,Secret-1" & vbCrLf & "db01,sa,Database,Secret-2" & vbCrLf & "broken,only two" & vbCrLf, "ImportPasswordsButton")
+        Assert.Equal("/passwords/shared/importfailures.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains("'1' errors", s.Html)
+        Assert.Contains("'2' successful", s.Html)
+        Assert.Contains("Line 4", s.Html)
+        Assert.Equal("db01,web01", Sql("SELECT GROUP_CONCAT(Title ORDER BY Title) FROM Passwords WHERE PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub Document_IsUploadedRenamedAndDownloaded()
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Documented")
+        s.Get("/passwords/documents/adddocument.aspx?PasswordListDocument=True&PasswordListID=" & id)
+        PostFile(s, "AsyncUpload1", "runbook.txt", "restart order: db, web", "SaveButton", "Description", "Runbook")
+        Dim doc = Sql("SELECT DocumentID FROM PasswordListDocuments WHERE PasswordListID = " & id)
+
+        s.Get("/passwords/documents/editdocument.aspx?DocumentID=" & doc & "&PasswordListDocument=True&PasswordListID=" & id & "&LinkID=")
+        s.Post(Form("DocumentName", "runbook-v2.txt"), "SaveButton")
+        Assert.Equal("runbook-v2.txt" & vbTab & "Runbook", Sql("SELECT DocumentName, DocumentDescription FROM PasswordListDocuments WHERE DocumentID = " & doc))
+
+        s.Get("/passwords/documents/passwordlistdocuments.aspx?PasswordListID=" & id)
+        Assert.Contains("runbook-v2.txt", s.Html)
+        s.PostBack("OpenDocumentButton", "", Form("hiddenDocumentProperties", doc & "¿runbook-v2.txt"))
+        Assert.Equal("restart order: db, web", s.Html)
+    End Sub
+
+    <Fact>
+    Public Sub Password_IsDeletedAndRestoredFromTheRecycleBin()
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Recycled")
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'mail01', 'postmaster', 'Secret-9')")
+        s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
+        MenuClick(s, "Delete")
+        Assert.Equal("1", Sql("SELECT Deleted FROM Passwords WHERE Title = 'mail01'"))
+
+        s.Get("/passwords/shared/recyclebin.aspx?PasswordListID=" & id)
+        Assert.Contains("mail01", s.Html)
+        MenuClick(s, "Restore")
+        Assert.Equal("0", Sql("SELECT Deleted FROM Passwords WHERE Title = 'mail01'"))
+    End Sub
+
+    <Fact>
+    Public Sub AccessRequest_IsSentAndApproved()
+        SignIn.CreateFormsUser("requester", "Secret-123", "Rita", "Request")
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Requested")
+        Dim r = SignIn.AsUser("requester", "Secret-123")
+        r.Get("/passwords/shared/requestaccesspopup.aspx?PasswordListID=" & id & "&PasswordID=0&Title=&Description=&Permissions=M")
+        r.Post(Form("Reason", "On call this week"), "SubmitButton")
+        Assert.Equal("/passwords/shared/accessrequestsent.aspx", r.Url.AbsolutePath.ToLower())
+        Dim request = Sql("SELECT AccessRequestID FROM AccessRequests WHERE UserID = 'requester'")
+        ' The list's administrators are mailed the link to the request.
+        Assert.Contains("accessrequestprep.aspx?AccessRequestID=" & request, Sql("SELECT EmailBody FROM QueuedEmails WHERE Category = 'Access Request'"))
+
+        s.Get("/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & request & "&NavFromEmail=True")
+        Assert.Equal("/passwords/shared/addpermissions.aspx", s.Url.AbsolutePath.ToLower())
+        s.PostBack("SaveButton2")
+        Assert.Equal("/passwords/shared/accessrequestcompleted2.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Equal("M", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & id & " AND UserID = 'requester'"))
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM AccessRequests WHERE AccessRequestID = " & request))
+    End Sub
+
+    <Fact>
+    Public Sub AccessRequest_IsDenied()
+        SignIn.CreateFormsUser("denied", "Secret-123")
+        Dim s = SignIn.AsAdministrator()
+        Dim id = NewList(s, "Guarded")
+        Dim r = SignIn.AsUser("denied", "Secret-123")
+        r.Get("/passwords/shared/requestaccesspopup.aspx?PasswordListID=" & id & "&PasswordID=0&Title=&Description=&Permissions=V")
+        r.Post(Form("Reason", "Curious"), "SubmitButton")
+        Dim request = Sql("SELECT AccessRequestID FROM AccessRequests WHERE UserID = 'denied'")
+
+        s.Get("/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & request)
+        s.PostBack("DenyRequestButton")
+        Assert.Equal("/passwords/shared/accessrequestdenied.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM AccessRequests WHERE AccessRequestID = " & request))
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE UserID = 'denied'"))
+        ' A request already actioned ends on the completed page.
+        s.Get("/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & request)
+        Assert.Equal("/passwords/shared/accessrequestcompleted.aspx", s.Url.AbsolutePath.ToLower())
+    End Sub
+
+End Class
