@@ -80,22 +80,10 @@ Partial Public Module cs_lib
         Return result
     End Function
 
-    ' Users (direct or through a group) with Admin permission on a list, with their mail details.
+    ' Users (direct or through a group) with Admin permission on a list, as mail recipients.
     Private Function ListsAdministrators(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT DISTINCT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.EmailAddress FROM [UserAccounts] INNER JOIN [PasswordListsACL] ACL ON (ACL.UserID = UserAccounts.UserID OR ACL.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.UserID = UserAccounts.UserID)) WHERE ACL.PasswordListID = ? AND ACL.Permissions = 'A' AND UserAccounts.Enabled = 1", PasswordListID)
+        Return ListsQuery("SELECT DISTINCT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [UserAccounts] INNER JOIN [PasswordListsACL] ACL ON (ACL.UserID = UserAccounts.UserID OR ACL.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.UserID = UserAccounts.UserID)) WHERE ACL.PasswordListID = ? AND ACL.Permissions = 'A' AND UserAccounts.Enabled = 1", PasswordListID)
     End Function
-
-    ' Queues the e-mail template of a category (if enabled) to the list's administrators.
-    Private Sub ListsQueueMail(ByVal Category As String, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal Title As String, ByVal Details As String, ByVal SiteURL As String)
-        Dim template As DataTable = ListsQuery("SELECT EmailSubject, EmailBody FROM [EmailTemplates] WHERE Category = ? AND Enabled = 1", Category)
-        If template.Rows.Count = 0 Then Return
-        Dim session = HttpContext.Current.Session
-        If SiteURL = "" Then SiteURL = CStr(session("SiteURL"))
-        For Each admin As DataRow In ListsAdministrators(PasswordListID).Rows
-            Dim body As String = template.Rows(0)("EmailBody").ToString.Replace("[ToFirstName]", admin("FirstName").ToString).Replace("[FromFirstName]", CStr(session("FirstName"))).Replace("[FromSurname]", CStr(session("Surname"))).Replace("[SharedPasswordList]", PasswordList).Replace("[SharedPassword]", Title).Replace("[Details]", Details).Replace("[SiteURL]", SiteURL)
-            ListsExecute("INSERT INTO [QueuedEmails] (Category, UserID, EmailAddress, EmailSubject, EmailBody) VALUES (?, ?, ?, ?, ?)", Category, admin("UserID"), admin("EmailAddress"), template.Rows(0)("EmailSubject"), body)
-        Next
-    End Sub
 
     ' ---- password lists ----
 
@@ -303,12 +291,12 @@ Partial Public Module cs_lib
         Next
         Dim details As String = ""
         For Each entry In after.Except(before)
-            details &= "Added: " & ListsMemberText(entry) & "<br />"
+            details &= "Added: " & ListsMemberText(entry) & ". "
         Next
         For Each entry In before.Except(after)
-            details &= "Removed: " & ListsMemberText(entry) & "<br />"
+            details &= "Removed: " & ListsMemberText(entry) & ". "
         Next
-        If details <> "" Then ListsQueueMail("Delta Permissions Report", CInt(Val(PasswordListID)), PasswordList, Title, details, "")
+        If details <> "" Then QueueTemplateEmail("Delta Permissions Report", ListsAdministrators(CInt(Val(PasswordListID))), details, PasswordList, Title)
     End Sub
 
     Private Function ListsMemberText(ByVal entry As String) As String
@@ -319,7 +307,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub RecommendPasswordReset(ByVal PasswordListID As String, ByVal PasswordID As String, ByVal PasswordList As String, ByVal Title As String)
-        ListsQueueMail("Password Reset Recommended", CInt(Val(PasswordListID)), PasswordList, Title, "", "")
+        QueueTemplateEmail("Password Reset Recommended", ListsAdministrators(CInt(Val(PasswordListID))), "", PasswordList, Title)
     End Sub
 
     ' ---- folders ----
@@ -661,7 +649,7 @@ Partial Public Module cs_lib
         End Using
         Dim SiteURL As String = CStr(session("SiteURL"))
         If SiteURL = "" Then SiteURL = HttpContext.Current.Request.Url.GetLeftPart(UriPartial.Authority)
-        ListsQueueMail("Access Request", CInt(Val(PasswordListID)), PasswordList, PasswordTitle, Reason, SiteURL.TrimEnd("/"c) & "/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & AccessRequestID & "&NavFromEmail=True")
+        QueueTemplateEmail("Access Request", ListsAdministrators(CInt(Val(PasswordListID))), Reason & " - " & SiteURL.TrimEnd("/"c) & "/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & AccessRequestID & "&NavFromEmail=True", PasswordList, PasswordTitle)
     End Sub
 
     Public Sub DeleteAccessRequest(ByVal AccessRequestID As String, ByVal Declined As Boolean, ByVal DeclineReason As String)

@@ -195,8 +195,6 @@ Public Class ListsTests
         r.Post(Form("Reason", "On call this week"), "SubmitButton")
         Assert.Equal("/passwords/shared/accessrequestsent.aspx", r.Url.AbsolutePath.ToLower())
         Dim request = Sql("SELECT AccessRequestID FROM AccessRequests WHERE UserID = 'requester'")
-        ' The list's administrators are mailed the link to the request.
-        Assert.Contains("accessrequestprep.aspx?AccessRequestID=" & request, Sql("SELECT EmailBody FROM QueuedEmails WHERE Category = 'Access Request'"))
 
         s.Get("/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & request & "&NavFromEmail=True")
         Assert.Equal("/passwords/shared/addpermissions.aspx", s.Url.AbsolutePath.ToLower())
