@@ -64,7 +64,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub PasswordList_IsCreatedWithItsCreatorAsAdministrator()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Web Servers")
         Assert.Equal("Web Servers accounts", Sql("SELECT Description FROM PasswordLists WHERE PasswordListID = " & id))
         Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & id & " AND UserID = '" & Installed.AdminUserID & "'"))
@@ -73,7 +73,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub PasswordList_IsCreatedFromATemplate()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         s.Get("/passwords/templates/add.aspx")
         s.PostBack("SaveButton", "", Form("PasswordList", "Routers", "ExpiryDateResetOption", "on", "ResetExpiryDate", "30"))
         Dim template = Regex.Match(s.Url.Query, "PasswordListTemplateID=(\d+)").Groups(1).Value
@@ -87,7 +87,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub PasswordList_IsEdited()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Databases")
         s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
         s.PostBack("SaveButton", "", Form("Description", "SQL and MariaDB", "GenericField2CheckBox", "on", "GenericField2Textbox", "Port"))
@@ -102,7 +102,7 @@ Public Class ListsTests
     Public Sub Folder_IsEditedAndTakesAListBeneathIt()
         Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Infra', 'Infrastructure', 1)")
         Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE Folder = 1")
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         s.PostBack("SaveButton", "", Form("Folder", "Infrastructure"))
         Assert.Equal("Infrastructure", Sql("SELECT PasswordList FROM PasswordLists WHERE PasswordListID = " & folder))
@@ -116,7 +116,7 @@ Public Class ListsTests
     <Fact>
     Public Sub User_IsGrantedListAccess_AndShowsInThePermissions()
         SignIn.CreateFormsUser("grantee", "Secret-123", "Gina", "Grant")
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Printers")
         Grant(s, id, "grantee", "GrantViewButton")
         Assert.Equal("/passwords/shared/viewpasswordlistpermissions.aspx", s.Url.AbsolutePath.ToLower())
@@ -131,7 +131,7 @@ Public Class ListsTests
     <Fact>
     Public Sub UserWithViewAccess_CannotEditTheList()
         SignIn.CreateFormsUser("viewer", "Secret-123")
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Phones")
         Grant(s, id, "viewer", "GrantViewButton")
         Dim v = SignIn.AsUser("viewer", "Secret-123")
@@ -141,7 +141,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub CsvImport_AddsTwoPasswordsAndRefusesTheMalformedRow()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Imported")
         s.Get("/passwords/shared/importcsv.aspx?PasswordListID=" & id)
         PostFile(s, "RadUpload1", "import-" & id & ".csv", "Title,UserName,Description,Password" & vbCrLf & "web01,root,Web,Secret-1" & vbCrLf & "db01,sa,Database,Secret-2" & vbCrLf & "broken,only two" & vbCrLf, "ImportPasswordsButton")
@@ -154,7 +154,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub Document_IsUploadedRenamedAndDownloaded()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Documented")
         s.Get("/passwords/documents/adddocument.aspx?PasswordListDocument=True&PasswordListID=" & id)
         PostFile(s, "AsyncUpload1", "runbook.txt", "restart order: db, web", "SaveButton", "Description", "Runbook")
@@ -172,7 +172,7 @@ Public Class ListsTests
 
     <Fact>
     Public Sub Password_IsDeletedAndRestoredFromTheRecycleBin()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Recycled")
         Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'mail01', 'postmaster', 'Secret-9')")
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
@@ -188,7 +188,7 @@ Public Class ListsTests
     <Fact>
     Public Sub AccessRequest_IsSentAndApproved()
         SignIn.CreateFormsUser("requester", "Secret-123", "Rita", "Request")
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Requested")
         Dim r = SignIn.AsUser("requester", "Secret-123")
         r.Get("/passwords/shared/requestaccesspopup.aspx?PasswordListID=" & id & "&PasswordID=0&Title=&Description=&Permissions=M")
@@ -207,7 +207,7 @@ Public Class ListsTests
     <Fact>
     Public Sub AccessRequest_IsDenied()
         SignIn.CreateFormsUser("denied", "Secret-123")
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Guarded")
         Dim r = SignIn.AsUser("denied", "Secret-123")
         r.Get("/passwords/shared/requestaccesspopup.aspx?PasswordListID=" & id & "&PasswordID=0&Title=&Description=&Permissions=V")
