@@ -97,17 +97,24 @@ Public Class ListsTests
         Assert.Equal("1" & vbTab & "Port" & vbTab & "1", Sql("SELECT c.GenericField2_Visible, c.GenericField2_Label, g.GenericField2_Visible FROM PasswordListCustomisations c JOIN PasswordListColumns g ON g.PasswordListID = c.PasswordListID WHERE c.PasswordListID = " & id))
     End Sub
 
-    ' No page adds folders (the navigation tree's "Add New Folder" opens a lost page), so the folder row is made here.
+    ' No page adds folders (the navigation tree's "Add New Folder" opens a lost page), so the folder is made here.
     <Fact>
-    Public Sub Folder_IsEditedAndTakesAListBeneathIt()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Infra', 'Infrastructure', 1)")
+    Public Sub Folder_IsEditedAndAListMovedUnderIt()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Infra', 'Infrastructure', 1); INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (LAST_INSERT_ID(), '" & Installed.AdminUserID & "', 'V')")
         Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE Folder = 1")
         Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         s.PostBack("SaveButton", "", Form("Folder", "Infrastructure"))
         Assert.Equal("Infrastructure", Sql("SELECT PasswordList FROM PasswordLists WHERE PasswordListID = " & folder))
 
-        Dim id = NewList(s, "Switches", folder)
+        ' Dragged onto the folder in the navigation tree.
+        Dim id = NewList(s, "Switches")
+        s.Get("/navigation/passwords.aspx")
+        Dim paths As New Dictionary(Of String, String)
+        For Each m As Match In Regex.Matches(s.Html, "setData\(&#39;text&#39;,&#39;([0-9_]+)&#39;\);""[^>]*>(?:<img[^>]*>)?\s*([^<]*)<")
+            paths(m.Groups(2).Value.Trim()) = m.Groups(1).Value
+        Next
+        s.PostBack("RadTreeView1", "d:" & paths("Switches") & ":" & paths("Infrastructure"))
         Assert.Equal(folder, Sql("SELECT ParentListID FROM PasswordLists WHERE PasswordListID = " & id))
         ' The folder takes the permissions of the lists beneath it.
         Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & folder & " AND UserID = '" & Installed.AdminUserID & "'"))
