@@ -330,8 +330,9 @@ Partial Public Module cs_lib
                         If child("Folder") = True Then pending.Add(child("PasswordListID")) Else lists.Add(child("PasswordListID"))
                     Next
                 End While
-                ListsExecute("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", id)
+                ' A folder with no lists beneath it keeps its own permissions.
                 If lists.Count > 0 Then
+                    ListsExecute("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", id)
                     Dim members As DataTable = ListsBestMembers(ListsQuery("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListsACL] WHERE PasswordListID IN (" & String.Join(",", lists) & ")"))
                     For Each member As DataRow In members.Rows
                         ListsExecute("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions) VALUES (?, ?, ?, ?)", id, member("UserID"), member("SecurityGroupID"), member("Permissions"))

@@ -100,9 +100,9 @@ Public Class ListsTests
     ' No page adds folders (the navigation tree's "Add New Folder" opens a lost page), so the folder is made here.
     <Fact>
     Public Sub Folder_IsEditedAndAListMovedUnderIt()
+        Dim s = SignIn.Administrator()
         Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Infra', 'Infrastructure', 1); INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (LAST_INSERT_ID(), '" & Installed.AdminUserID & "', 'V')")
         Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE Folder = 1")
-        Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         s.PostBack("SaveButton", "", Form("Folder", "Infrastructure"))
         Assert.Equal("Infrastructure", Sql("SELECT PasswordList FROM PasswordLists WHERE PasswordListID = " & folder))
