@@ -82,7 +82,7 @@ Public Class ListsTests
         s.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
         s.PostBack("CopyTemplate", "", Form("CopyTemplate", template))
         s.PostBack("SaveButton", "", Form("PasswordList", "Core Routers", "Description", "Routers", "HiddenSelectedTreeNode", "0"))
-        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordLists WHERE PasswordList = 'Core Routers'"))
+        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordLists WHERE PasswordList = 'Core Routers' ORDER BY PasswordListID DESC LIMIT 1"))
     End Sub
 
     <Fact>
