@@ -1,7 +1,7 @@
 Imports System.Globalization
 Imports Telerik.Web.UI
 
-Partial Class passwords_documents_passwordlistdocuments
+Partial Public Class passwords_documents_passwordlistdocuments
     Inherits System.Web.UI.Page
     Implements System.Web.SessionState.IRequiresSessionState
 
@@ -25,7 +25,6 @@ Partial Class passwords_documents_passwordlistdocuments
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
     Public Sub New()
-        AddHandler RadGrid1.ItemDataBound, AddressOf RadGrid1_ItemDataBound
     End Sub
 
     Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
@@ -81,6 +80,14 @@ Partial Class passwords_documents_passwordlistdocuments
                 AddButton.CssClass = "LinkButton_Disabled"
                 GridActionsComboBox.Enabled = False
             End If
+        End If
+    End Sub
+
+    ' The row menu's items carry the document as "DocumentID¿DocumentName".
+    Protected Sub RadGrid1_ItemDataBound(ByVal sender As Object, ByVal e As Telerik.Web.UI.GridItemEventArgs) Handles RadGrid1.ItemDataBound
+        If TypeOf e.Item Is GridDataItem Then
+            Dim row As DataRowView = CType(e.Item.DataItem, DataRowView)
+            CType(e.Item.FindControl("RadMenu1"), RadMenu).FindItemByText("Delete").Value = row("DocumentID") & "¿" & row("DocumentName")
         End If
     End Sub
 
@@ -183,7 +190,7 @@ Partial Class passwords_documents_passwordlistdocuments
         Response.Redirect("/passwords/shared/viewpasswords.aspx?passwordlistid=" & Request.QueryString("PasswordListID"))
     End Sub
 
-    Sub OpenDocument()
+    Sub OpenDocument() Handles OpenDocumentButton.ServerClick
 
         Dim OriginalValue As String
         Dim SplitValue As String()
