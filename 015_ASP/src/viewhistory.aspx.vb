@@ -265,9 +265,9 @@ Public Class passwords_Shared_viewhistory
                 Password1.Text = HtmlEncode(myDataRow("Password").ToString)
                 Notes1.InnerHtml = myDataRow("Notes").ToString
                 If myDataRow("ExpiryDate") IsNot DBNull.Value Then
-                    Dim ci As New Globalization.CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
+                    Dim ci As New CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
                     If HttpContext.Current.Session("UserCultureInfo").ToString <> "" Then
-                        ci = New Globalization.CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
+                        ci = New CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
                     End If
                     ExpiryDate1.Text = CDate(myDataRow("ExpiryDate")).ToString("d", ci)
                 End If
@@ -328,9 +328,9 @@ Public Class passwords_Shared_viewhistory
                     Password1.Text = HtmlEncode(myDataRow("Password").ToString)
                     Notes1.InnerHtml = myDataRow("Notes").ToString
                     If myDataRow("ExpiryDate") IsNot DBNull.Value Then
-                        Dim ci As New Globalization.CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
+                        Dim ci As New CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
                         If HttpContext.Current.Session("UserCultureInfo").ToString <> "" Then
-                            ci = New Globalization.CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
+                            ci = New CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
                         End If
                         ExpiryDate1.Text = CDate(myDataRow("ExpiryDate")).ToString("d", ci)
                     Else
@@ -377,9 +377,9 @@ Public Class passwords_Shared_viewhistory
                     Password2.Text = HtmlEncode(myDataRow("Password").ToString)
                     Notes2.InnerHtml = myDataRow("Notes").ToString
                     If myDataRow("ExpiryDate") IsNot DBNull.Value Then
-                        Dim ci As New Globalization.CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
+                        Dim ci As New CultureInfo(HttpContext.Current.Session("CultureInfo").ToString)
                         If HttpContext.Current.Session("UserCultureInfo").ToString <> "" Then
-                            ci = New Globalization.CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
+                            ci = New CultureInfo(HttpContext.Current.Session("UserCultureInfo").ToString)
                         End If
                         ExpiryDate2.Text = CDate(myDataRow("ExpiryDate")).ToString("d", ci)
                     Else

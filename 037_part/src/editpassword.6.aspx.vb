@@ -324,13 +324,13 @@ Partial Class passwords_Shared_editpassword
                     End If
 
 
-                    Dim myDateTimeFormat As Globalization.CultureInfo
+                    Dim myDateTimeFormat As System.Globalization.CultureInfo
                     ' The session culture is the default for every date picker. A non-empty user
                     ' culture replaces it. An unknown culture name throws into the Catch.
-                    myDateTimeFormat = New Globalization.CultureInfo(Session("CultureInfo").ToString)
+                    myDateTimeFormat = New System.Globalization.CultureInfo(Session("CultureInfo").ToString)
                     'External User Logins cultureinfo session has not been set to the user - it will populate accross all the datepickers even though nused for controls
                     If Session("UserCultureInfo").ToString <> "" Then 'user culture has been detected and saved...
-                        myDateTimeFormat = New Globalization.CultureInfo(Session("UserCultureInfo").ToString)
+                        myDateTimeFormat = New System.Globalization.CultureInfo(Session("UserCultureInfo").ToString)
                         Raddatepicker1.Culture = myDateTimeFormat
                     End If
                     ' Every picker gets the same culture, so all displayed dates match the format

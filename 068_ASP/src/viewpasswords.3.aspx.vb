@@ -101,6 +101,13 @@ Partial Public Class passwords_Shared_viewpasswords
                 Session("PreventBadPasswordUse") = PasswordListRow("PreventBadPasswordUse")
                 Session("ProvideAccessReason") = PasswordListRow("ProvideAccessReason")
                 Session("TreePath") = PasswordListRow("TreePath")
+                ' addpassword.aspx (opened from here) reads the list's expiry and rotation defaults.
+                Session("SetExpiryDate") = PasswordListRow("SetExpiryDate")
+                Session("AutoGenerateExpiredPassword") = PasswordListRow("AutoGenerateExpiredPassword")
+                Session("AutoGenerateExpiredTime") = PasswordListRow("AutoGenerateExpiredTime")
+                Session("AutoGenerateAddDays") = PasswordListRow("AutoGenerateAddDays")
+                Session("AutoGenerateUnlockAD") = PasswordListRow("AutoGenerateUnlockAD")
+                Session("AutoGenerateEmailAlerts") = PasswordListRow("AutoGenerateEmailAlerts")
 
                 ' Any letter other than G, V, M or A leaves the label and tooltips as they are in
                 ' the markup.
