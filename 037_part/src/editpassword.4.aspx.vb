@@ -295,6 +295,9 @@ Partial Class passwords_Shared_editpassword
 
         Else
 
+            ' The save handlers check against the bad passwords, so the table is read on every postback.
+            BadPasswordsDataTable = cs_lib.QueryBadPasswords("")
+
             ' postEventSourceID is the "__EVENTTARGET" form field, which names the control that
             ' raised this postback.
             Dim EventTarget As String = Page.Request.Params.Get(postEventSourceID)

@@ -1,0 +1,168 @@
+<%@ Page Language="C#" AutoEventWireup="true" CodeBehind="addpassword.aspx.cs" Inherits="passwords_shared_addpassword" ViewStateEncryptionMode="Always" %>
+<!DOCTYPE html>
+<html xmlns="http://www.w3.org/1999/xhtml">
+<head id="Head1" runat="server">
+<title>Passwordstate</title>
+<telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+<script type="text/javascript">
+function Close_Window(refresh) {
+    if (refresh && window.opener) { window.opener.location.reload(); }
+    window.close();
+}
+function BeginPasswordCheckCompliance() { }
+</script>
+</telerik:RadCodeBlock>
+</head>
+<body>
+<form id="form1" runat="server">
+<telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+<telerik:RadAjaxManager ID="RadAjaxManager1" runat="server" />
+<telerik:RadAjaxPanel ID="MainPanel" runat="server">
+ <asp:Label ID="TreePath" runat="server" /><br />
+<telerik:RadTabStrip ID="RadTabStrip1" runat="server" MultiPageID="RadMultiPage1" SelectedIndex="0" CausesValidation="False"><Tabs><telerik:RadTab Text="Password Details" /><telerik:RadTab Text="Notes" /><telerik:RadTab Text="Automatic Password Rotation" Visible="False" /></Tabs></telerik:RadTabStrip>
+<telerik:RadMultiPage ID="RadMultiPage1" runat="server" SelectedIndex="0">
+<telerik:RadPageView ID="PasswordDetailsPage" runat="server">
+<div id="TitleDiv" runat="server">Title: <asp:TextBox ID="Title_Field" runat="server" Width="300px" /> *</div>
+<div id="UserNameDiv" runat="server">User Name: <asp:TextBox ID="Username" runat="server" Width="300px" /><div id="UserName_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:RequiredFieldValidator ID="UserName_RequiredFieldValidator" runat="server" ControlToValidate="Username" Display="None" ErrorMessage="User Name is a required field" /></div>
+<div id="DescriptionDiv" runat="server">Description: <asp:TextBox ID="Description" runat="server" Width="300px" /><div id="Description_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:RequiredFieldValidator ID="Description_RequiredFieldValidator" runat="server" ControlToValidate="Description" Display="None" ErrorMessage="Description is a required field" /></div>
+<div id="GenericField1Div" runat="server"><asp:Label ID="GenericField1Label" runat="server" Text="Generic Field 1" />: <div id="GenericField1_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField1TextDiv" runat="server"><asp:TextBox ID="GenericField1" runat="server" Width="300px" /></div>
+<div id="GenericField1FreeTextDiv" runat="server"><asp:TextBox ID="GenericField1FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField1PasswordDiv" runat="server"><asp:TextBox ID="GenericField1Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField1VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField1SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField1Select" runat="server" Width="300px" /></div>
+<div id="GenericField1RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField1Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField1DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField1Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField1_RequiredFieldValidator" runat="server" ControlToValidate="GenericField1" Display="None" ErrorMessage="Generic Field 1 is a required field" /></div>
+<div id="GenericField2Div" runat="server"><asp:Label ID="GenericField2Label" runat="server" Text="Generic Field 2" />: <div id="GenericField2_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField2TextDiv" runat="server"><asp:TextBox ID="GenericField2" runat="server" Width="300px" /></div>
+<div id="GenericField2FreeTextDiv" runat="server"><asp:TextBox ID="GenericField2FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField2PasswordDiv" runat="server"><asp:TextBox ID="GenericField2Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField2VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField2SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField2Select" runat="server" Width="300px" /></div>
+<div id="GenericField2RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField2Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField2DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField2Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField2_RequiredFieldValidator" runat="server" ControlToValidate="GenericField2" Display="None" ErrorMessage="Generic Field 2 is a required field" /></div>
+<div id="GenericField3Div" runat="server"><asp:Label ID="GenericField3Label" runat="server" Text="Generic Field 3" />: <div id="GenericField3_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField3TextDiv" runat="server"><asp:TextBox ID="GenericField3" runat="server" Width="300px" /></div>
+<div id="GenericField3FreeTextDiv" runat="server"><asp:TextBox ID="GenericField3FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField3PasswordDiv" runat="server"><asp:TextBox ID="GenericField3Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField3VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField3SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField3Select" runat="server" Width="300px" /></div>
+<div id="GenericField3RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField3Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField3DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField3Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField3_RequiredFieldValidator" runat="server" ControlToValidate="GenericField3" Display="None" ErrorMessage="Generic Field 3 is a required field" /></div>
+<div id="GenericField4Div" runat="server"><asp:Label ID="GenericField4Label" runat="server" Text="Generic Field 4" />: <div id="GenericField4_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField4TextDiv" runat="server"><asp:TextBox ID="GenericField4" runat="server" Width="300px" /></div>
+<div id="GenericField4FreeTextDiv" runat="server"><asp:TextBox ID="GenericField4FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField4PasswordDiv" runat="server"><asp:TextBox ID="GenericField4Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField4VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField4SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField4Select" runat="server" Width="300px" /></div>
+<div id="GenericField4RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField4Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField4DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField4Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField4_RequiredFieldValidator" runat="server" ControlToValidate="GenericField4" Display="None" ErrorMessage="Generic Field 4 is a required field" /></div>
+<div id="GenericField5Div" runat="server"><asp:Label ID="GenericField5Label" runat="server" Text="Generic Field 5" />: <div id="GenericField5_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField5TextDiv" runat="server"><asp:TextBox ID="GenericField5" runat="server" Width="300px" /></div>
+<div id="GenericField5FreeTextDiv" runat="server"><asp:TextBox ID="GenericField5FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField5PasswordDiv" runat="server"><asp:TextBox ID="GenericField5Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField5VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField5SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField5Select" runat="server" Width="300px" /></div>
+<div id="GenericField5RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField5Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField5DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField5Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField5_RequiredFieldValidator" runat="server" ControlToValidate="GenericField5" Display="None" ErrorMessage="Generic Field 5 is a required field" /></div>
+<div id="GenericField6Div" runat="server"><asp:Label ID="GenericField6Label" runat="server" Text="Generic Field 6" />: <div id="GenericField6_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField6TextDiv" runat="server"><asp:TextBox ID="GenericField6" runat="server" Width="300px" /></div>
+<div id="GenericField6FreeTextDiv" runat="server"><asp:TextBox ID="GenericField6FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField6PasswordDiv" runat="server"><asp:TextBox ID="GenericField6Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField6VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField6SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField6Select" runat="server" Width="300px" /></div>
+<div id="GenericField6RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField6Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField6DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField6Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField6_RequiredFieldValidator" runat="server" ControlToValidate="GenericField6" Display="None" ErrorMessage="Generic Field 6 is a required field" /></div>
+<div id="GenericField7Div" runat="server"><asp:Label ID="GenericField7Label" runat="server" Text="Generic Field 7" />: <div id="GenericField7_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField7TextDiv" runat="server"><asp:TextBox ID="GenericField7" runat="server" Width="300px" /></div>
+<div id="GenericField7FreeTextDiv" runat="server"><asp:TextBox ID="GenericField7FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField7PasswordDiv" runat="server"><asp:TextBox ID="GenericField7Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField7VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField7SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField7Select" runat="server" Width="300px" /></div>
+<div id="GenericField7RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField7Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField7DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField7Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField7_RequiredFieldValidator" runat="server" ControlToValidate="GenericField7" Display="None" ErrorMessage="Generic Field 7 is a required field" /></div>
+<div id="GenericField8Div" runat="server"><asp:Label ID="GenericField8Label" runat="server" Text="Generic Field 8" />: <div id="GenericField8_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField8TextDiv" runat="server"><asp:TextBox ID="GenericField8" runat="server" Width="300px" /></div>
+<div id="GenericField8FreeTextDiv" runat="server"><asp:TextBox ID="GenericField8FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField8PasswordDiv" runat="server"><asp:TextBox ID="GenericField8Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField8VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField8SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField8Select" runat="server" Width="300px" /></div>
+<div id="GenericField8RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField8Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField8DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField8Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField8_RequiredFieldValidator" runat="server" ControlToValidate="GenericField8" Display="None" ErrorMessage="Generic Field 8 is a required field" /></div>
+<div id="GenericField9Div" runat="server"><asp:Label ID="GenericField9Label" runat="server" Text="Generic Field 9" />: <div id="GenericField9_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField9TextDiv" runat="server"><asp:TextBox ID="GenericField9" runat="server" Width="300px" /></div>
+<div id="GenericField9FreeTextDiv" runat="server"><asp:TextBox ID="GenericField9FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField9PasswordDiv" runat="server"><asp:TextBox ID="GenericField9Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField9VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField9SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField9Select" runat="server" Width="300px" /></div>
+<div id="GenericField9RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField9Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField9DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField9Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField9_RequiredFieldValidator" runat="server" ControlToValidate="GenericField9" Display="None" ErrorMessage="Generic Field 9 is a required field" /></div>
+<div id="GenericField10Div" runat="server"><asp:Label ID="GenericField10Label" runat="server" Text="Generic Field 10" />: <div id="GenericField10_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="GenericField10TextDiv" runat="server"><asp:TextBox ID="GenericField10" runat="server" Width="300px" /></div>
+<div id="GenericField10FreeTextDiv" runat="server"><asp:TextBox ID="GenericField10FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
+<div id="GenericField10PasswordDiv" runat="server"><asp:TextBox ID="GenericField10Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField10VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /></div>
+<div id="GenericField10SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField10Select" runat="server" Width="300px" /></div>
+<div id="GenericField10RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField10Radio" runat="server" RepeatDirection="Horizontal" /></div>
+<div id="GenericField10DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField10Date" runat="server" /></div>
+<asp:RequiredFieldValidator ID="GenericField10_RequiredFieldValidator" runat="server" ControlToValidate="GenericField10" Display="None" ErrorMessage="Generic Field 10 is a required field" /></div>
+<div id="AccountTypeDiv" runat="server">Account Type: <asp:Image ID="NodeImage" runat="server" Visible="False" /><telerik:RadComboBox ID="ImageComboBox" runat="server" Width="307px" AutoPostBack="True" OnSelectedIndexChanged="ImageComboBox_SelectedIndexChanged" /><div id="AccountType_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:CustomValidator ID="AccountType_RequiredFieldValidator" runat="server" Display="None" ErrorMessage="Account Type is a required field" /><asp:ImageButton ID="CheckPasswordButton" runat="server" ImageUrl="~/images/checkpassword.png" CausesValidation="False" /><div id="SyncEnabledDiv" runat="server"><asp:Image ID="SyncEnabledImage" runat="server" /></div>
+</div>
+<div id="URLDiv" runat="server">URL: <asp:TextBox ID="URL" runat="server" Width="300px" /><div id="URL_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:RequiredFieldValidator ID="URL_RequiredFieldValidator" runat="server" ControlToValidate="URL" Display="None" ErrorMessage="URL is a required field" /></div>
+<div id="PasswordDiv" runat="server">Password: <asp:TextBox ID="Password" runat="server" TextMode="Password" Width="250px" /><div id="Password_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:ImageButton ID="VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" OnClick="VisibilityButton_Click" /><asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" OnClick="GeneratePasswordButton_Click" /><div id="CopyClipboard" runat="server"></div>
+<asp:RequiredFieldValidator ID="Password_RequiredFieldValidator" runat="server" ControlToValidate="Password" Display="None" ErrorMessage="Password is a required field" /><ajaxToolkit:PasswordStrength ID="PasswordStrength" runat="server" TargetControlID="Password" /></div>
+<div id="ConfirmPasswordDiv" runat="server">Confirm Password: <asp:TextBox ID="ConfirmPassword" runat="server" TextMode="Password" Width="250px" /><div id="ConfirmPassword_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:RequiredFieldValidator ID="ConfirmPassword_RequiredFieldValidator" runat="server" ControlToValidate="ConfirmPassword" Display="None" ErrorMessage="Confirm Password is a required field" /><asp:CompareValidator ID="CompareValidator1" runat="server" ControlToValidate="ConfirmPassword" ControlToCompare="Password" Display="None" ErrorMessage="The Password and Confirm Password values do not match" /></div>
+<div id="PasswordStrengthDiv" runat="server">Password Strength: <asp:Image ID="MainPasswordStrengthImage" runat="server" ImageUrl="~/images/pstrength0_l.png" /></div>
+<div id="PasswordComplianceStrengthDiv" runat="server">Compliance: <asp:Image ID="PasswordComplianceStrengthImage" runat="server" /> Mandatory: <asp:Image ID="ComplianceMandatoryImage" runat="server" /> Prevent Bad Passwords: <asp:Image ID="PreventBadPasswordUseImage" runat="server" /></div>
+<div id="ExpiryDateDiv" runat="server">Expiry Date: <telerik:RadDatePicker ID="Raddatepicker1" runat="server" /><div id="ExpiryDate_Required" runat="server" style="display: inline; color: red;">*</div>
+<asp:RequiredFieldValidator ID="ExpiryDate_RequiredFieldValidator" runat="server" ControlToValidate="Raddatepicker1" Display="None" ErrorMessage="Expiry Date is a required field" /></div>
+<div id="AllowExportDiv" runat="server"><asp:CheckBox ID="AllowExport" runat="server" Text="Allow Export" Checked="True" /></div>
+</telerik:RadPageView>
+<telerik:RadPageView ID="NotesPage" runat="server">
+<div id="NotesDiv" runat="server">Notes: <div id="Notes_Required" runat="server" style="display: inline; color: red;">*</div>
+<telerik:RadEditor ID="RadEditor1" runat="server" Width="600px" Height="300px" /><asp:RequiredFieldValidator ID="Notes_RequiredFieldValidator" runat="server" ControlToValidate="RadEditor1" Display="None" ErrorMessage="Notes is a required field" /></div>
+</telerik:RadPageView>
+<telerik:RadPageView ID="ExpiryOptionsTab" runat="server">
+<asp:CheckBox ID="AutoGenerateExpiredPassword" runat="server" Text="Reset the password when it expires" /> at <telerik:RadComboBox ID="AG_HourRadComboBox" runat="server" Width="60px"><Items><telerik:RadComboBoxItem Text="00" Value="00" /><telerik:RadComboBoxItem Text="01" Value="01" /><telerik:RadComboBoxItem Text="02" Value="02" /><telerik:RadComboBoxItem Text="03" Value="03" /><telerik:RadComboBoxItem Text="04" Value="04" /><telerik:RadComboBoxItem Text="05" Value="05" /><telerik:RadComboBoxItem Text="06" Value="06" /><telerik:RadComboBoxItem Text="07" Value="07" /><telerik:RadComboBoxItem Text="08" Value="08" /><telerik:RadComboBoxItem Text="09" Value="09" /><telerik:RadComboBoxItem Text="10" Value="10" /><telerik:RadComboBoxItem Text="11" Value="11" /><telerik:RadComboBoxItem Text="12" Value="12" /><telerik:RadComboBoxItem Text="13" Value="13" /><telerik:RadComboBoxItem Text="14" Value="14" /><telerik:RadComboBoxItem Text="15" Value="15" /><telerik:RadComboBoxItem Text="16" Value="16" /><telerik:RadComboBoxItem Text="17" Value="17" /><telerik:RadComboBoxItem Text="18" Value="18" /><telerik:RadComboBoxItem Text="19" Value="19" /><telerik:RadComboBoxItem Text="20" Value="20" /><telerik:RadComboBoxItem Text="21" Value="21" /><telerik:RadComboBoxItem Text="22" Value="22" /><telerik:RadComboBoxItem Text="23" Value="23" /></Items></telerik:RadComboBox>:<telerik:RadComboBox ID="AG_MinuteRadComboBox" runat="server" Width="60px"><Items><telerik:RadComboBoxItem Text="00" Value="00" /><telerik:RadComboBoxItem Text="05" Value="05" /><telerik:RadComboBoxItem Text="10" Value="10" /><telerik:RadComboBoxItem Text="15" Value="15" /><telerik:RadComboBoxItem Text="20" Value="20" /><telerik:RadComboBoxItem Text="25" Value="25" /><telerik:RadComboBoxItem Text="30" Value="30" /><telerik:RadComboBoxItem Text="35" Value="35" /><telerik:RadComboBoxItem Text="40" Value="40" /><telerik:RadComboBoxItem Text="45" Value="45" /><telerik:RadComboBoxItem Text="50" Value="50" /><telerik:RadComboBoxItem Text="55" Value="55" /></Items></telerik:RadComboBox> and set the expiry date <asp:TextBox ID="AutoGenerateAddDays" runat="server" Width="40px" Text="0" /> days ahead <asp:CheckBox ID="AutoGenerateUnlockAD" runat="server" Text="Unlock the account in Active Directory" /><asp:CheckBoxList ID="AutoGenerateEmailAlerts" runat="server"><asp:ListItem Text="Notify Password Owner" /><asp:ListItem Text="Notify Secondary Address" /></asp:CheckBoxList></telerik:RadPageView>
+</telerik:RadMultiPage>
+<asp:LinkButton ID="CancelButton" runat="server" CausesValidation="False" OnClientClick="Close_Window(); return false;" Text="Cancel" /> | <asp:LinkButton ID="SaveAddButton" runat="server" Text="Save &amp; Add Another" OnClick="SaveAddButton_Click" /> | <asp:LinkButton ID="SaveButton" runat="server" Text="Save" OnClick="SaveButton_Click" /><asp:TextBox ID="BadPasswordFound" runat="server" style="display: none;" />
+<asp:TextBox ID="BracketChars" runat="server" style="display: none;" />
+<input type="hidden" id="DomainorHostField" runat="server" />
+<asp:TextBox ID="GenericField10FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField1FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField2FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField3FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField4FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField5FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField6FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField7FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField8FieldType" runat="server" style="display: none;" />
+<asp:TextBox ID="GenericField9FieldType" runat="server" style="display: none;" />
+<asp:CheckBox ID="IncludeAmbiguousChars" runat="server" style="display: none;" />
+<asp:CheckBox ID="IncludeBrackets" runat="server" style="display: none;" />
+<asp:CheckBox ID="IncludeHigherAlphaRatio" runat="server" style="display: none;" />
+<asp:CheckBox ID="IncludeSpecialChars" runat="server" style="display: none;" />
+<asp:CheckBox ID="LowerCaseChars" runat="server" style="display: none;" />
+<asp:TextBox ID="MaxLength" runat="server" style="display: none;" />
+<asp:TextBox ID="MinLength" runat="server" style="display: none;" />
+<asp:CheckBox ID="NumberChars" runat="server" style="display: none;" />
+<asp:CheckBox ID="PG_IncludeAlphaSpecial" runat="server" style="display: none;" />
+<asp:CheckBox ID="PG_IncludeWordPhrases" runat="server" style="display: none;" />
+<asp:TextBox ID="PG_MaximumWordLength" runat="server" style="display: none;" />
+<asp:TextBox ID="PG_NumberOfWords" runat="server" style="display: none;" />
+<asp:TextBox ID="PG_PrefixAppendWords" runat="server" style="display: none;" />
+<asp:TextBox ID="PG_SeparateWordsWith" runat="server" style="display: none;" />
+<asp:TextBox ID="PasswordVisible" runat="server" style="display: none;" />
+<asp:TextBox ID="SpecialChars" runat="server" style="display: none;" />
+<asp:CheckBox ID="UpperCaseChars" runat="server" style="display: none;" />
+
+</telerik:RadAjaxPanel>
+<div id="PopUpMessage" runat="server" class="popupmessage"></div>
+</form>
+</body>
+</html>
