@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="handshake_inlinestatus.aspx.vb" Inherits="passwords_handshake_inlinestatus" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="handshake_inlinestatus.aspx.vb" Inherits="passwords_handshake_inlinestatus" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">

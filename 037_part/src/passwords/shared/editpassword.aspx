@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editpassword.aspx.vb" Inherits="passwords_Shared_editpassword" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editpassword.aspx.vb" Inherits="passwords_Shared_editpassword" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
@@ -136,7 +136,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="PasswordDiv" runat="server">Password: <asp:TextBox ID="Password" runat="server" TextMode="Password" Width="250px" /><div id="Password_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:ImageButton ID="VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container" runat="server"><div id="CopyClipboard" runat="server"></div>
 </div>
-<asp:RequiredFieldValidator ID="Password_RequiredFieldValidator" runat="server" ControlToValidate="Password" Display="None" ErrorMessage="Password is a required field" /><ajaxToolkit:PasswordStrength ID="PasswordStrength" runat="server" TargetControlID="Password" /></div>
+<asp:RequiredFieldValidator ID="Password_RequiredFieldValidator" runat="server" ControlToValidate="Password" Display="None" ErrorMessage="Password is a required field" /><asp:PasswordStrength ID="PasswordStrength" runat="server" TargetControlID="Password" /></div>
 <div id="ConfirmPasswordDiv" runat="server">Confirm Password: <asp:TextBox ID="ConfirmPassword" runat="server" TextMode="Password" Width="250px" /><div id="ConfirmPassword_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:RequiredFieldValidator ID="ConfirmPassword_RequiredFieldValidator" runat="server" ControlToValidate="ConfirmPassword" Display="None" ErrorMessage="Confirm Password is a required field" /><asp:CompareValidator ID="CompareValidator1" runat="server" ControlToValidate="ConfirmPassword" ControlToCompare="Password" Display="None" ErrorMessage="The Password and Confirm Password values do not match" /></div>
 <div id="PasswordStrengthDiv" runat="server">Password Strength: <asp:Image ID="MainPasswordStrengthImage" runat="server" ImageUrl="~/images/pstrength0_l.png" /><asp:Label ID="StrengthHelpLabel" runat="server" /></div>

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="handshakealert.aspx.vb" Inherits="passwords_handshake_handshakealert" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="handshakealert.aspx.vb" Inherits="passwords_handshake_handshakealert" %>
 
 
 <!DOCTYPE html>

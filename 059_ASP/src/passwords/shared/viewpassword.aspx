@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="viewpassword.aspx.vb" Inherits="passwords_shared_viewpassword" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="viewpassword.aspx.vb" Inherits="passwords_shared_viewpassword" %>
 
 
 <!DOCTYPE html>

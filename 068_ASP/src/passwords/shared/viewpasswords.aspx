@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="viewpasswords.aspx.vb" Inherits="passwords_Shared_viewpasswords" %>
 <head runat="server" id="Head1">
     <!-- Setting Compatibility Mode for IE 9 to ensure the Search Button position doesn't move if Compatibility View is selected -->
     <!-- <meta runat="server" http-equiv="X-UA-Compatible" Content="IE=EmulateIE8" /> -->
