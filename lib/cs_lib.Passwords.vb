@@ -50,12 +50,12 @@ Partial Public Module cs_lib
         Return s("FirstName") & " " & s("Surname") & " (" & s("UserID") & ")"
     End Function
 
-    ' The user's highest permission (A < M < V sort first) on a list or a password, from his own and
-    ' his security groups' rows that have not expired; "me.U" is the user (see PW_Grid).
+    ' The user's highest permission (A, M, V, G) on a list or a password, from his own and his
+    ' security groups' rows that have not expired; "me.U" is the user (see PW_Grid).
     Private Function PW_Perm(ByVal ACLTable As String, ByVal KeyColumn As String, ByVal KeyExpression As String) As String
-        Return "(SELECT MIN(a.Permissions) FROM [" & ACLTable & "] a WHERE a." & KeyColumn & " = " & KeyExpression &
+        Return "(SELECT a.Permissions FROM [" & ACLTable & "] a WHERE a." & KeyColumn & " = " & KeyExpression &
             " AND (a.AccessExpiresAt IS NULL OR a.AccessExpiresAt > NOW()) AND (a.UserID = me.U OR a.SecurityGroupID IN" &
-            " (SELECT m.SecurityGroupID FROM [SecurityGroupsMembership] m WHERE m.UserID = me.U)))"
+            " (SELECT m.SecurityGroupID FROM [SecurityGroupsMembership] m WHERE m.UserID = me.U)) ORDER BY LOCATE(a.Permissions, 'AMVG') LIMIT 1)"
     End Function
 
     ' The rows of the password grids; its one "?" is the user. Extended adds the home page's columns.
