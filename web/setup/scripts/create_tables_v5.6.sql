@@ -24,7 +24,7 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
   [GuestCanCreatePasswords] TINYINT(1) NOT NULL DEFAULT 0, [SyncADEnabledStatus] TINYINT(1) NOT NULL DEFAULT 0, [SyncADDeleteStatus] INT NOT NULL DEFAULT 2,
   [AllowAuditPurging] TINYINT(1) NOT NULL DEFAULT 0, [SyncLinkedPasswordDeleteStatus] INT NOT NULL DEFAULT 0,
   [HACheckForImages] VARCHAR(50) NOT NULL DEFAULT '', [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [ConflictingAuthentication] TINYINT(1) NOT NULL DEFAULT 0,
-  [SendAccessRequestsTo] VARCHAR(10) NOT NULL DEFAULT '0', [PasswordMaskingLength] VARCHAR(10) NOT NULL DEFAULT 'T',
+  [SendAccessRequestsTo] VARCHAR(10) NOT NULL DEFAULT '0', [PasswordMaskingLength] VARCHAR(10) NOT NULL DEFAULT '0',
   [WindowsSyncUserID] VARCHAR(255) NOT NULL DEFAULT '', [WindowsSyncPassword] VARCHAR(255) NOT NULL DEFAULT '',
   [SendAuditLogTamperAlertsTo] VARCHAR(10) NOT NULL DEFAULT '1', [GlobalAuthenticationMandatory] TINYINT(1) NOT NULL DEFAULT 0,
   [HideFieldsRequestAccess] VARCHAR(50) NOT NULL DEFAULT 'False:False:False', [ExcessiveEvents] INT NOT NULL DEFAULT 0, [ExcessiveMinutes] INT NOT NULL DEFAULT 0,

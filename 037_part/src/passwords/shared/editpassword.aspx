@@ -127,7 +127,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField10RadioDiv" runat="server"><asp:RadioButtonList ID="GenericField10Radio" runat="server" RepeatDirection="Horizontal" /></div>
 <div id="GenericField10DateDiv" runat="server"><telerik:RadDatePicker ID="GenericField10Date" runat="server" /></div>
 <asp:RequiredFieldValidator ID="GenericField10_RequiredFieldValidator" runat="server" ControlToValidate="GenericField10" Display="None" ErrorMessage="Generic Field 10 is a required field" /></div>
-<div id="AccountTypeDiv" runat="server">Account Type: <asp:Image ID="NodeImage" runat="server" Visible="False" /><telerik:RadComboBox ID="ImageComboBox" runat="server" Width="307px" AutoPostBack="True" /><div id="AccountType_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="AccountTypeDiv" runat="server">Account Type: <asp:Image ID="NodeImage" runat="server" Visible="False" /><telerik:RadComboBox ID="ImageComboBox" runat="server" Width="307px" AutoPostBack="True"><Items><telerik:RadComboBoxItem Text="-" Value="-" /></Items></telerik:RadComboBox><div id="AccountType_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:CustomValidator ID="AccountType_RequiredFieldValidator" runat="server" Display="None" ErrorMessage="Account Type is a required field" /><asp:ImageButton ID="CheckPasswordButton" runat="server" ImageUrl="~/images/checkpassword.png" CausesValidation="False" /><div id="SyncEnabledDiv1" runat="server"><asp:Image ID="SyncEnabledImage1" runat="server" /></div>
 <div id="SyncEnabledDiv2" runat="server"><asp:Image ID="SyncEnabledImage2" runat="server" /></div>
 </div>

@@ -579,9 +579,9 @@ function Close_Window(refresh) {
     <!-- End Hidden Fields -->
     
      <!-- AddAuditLink, in this instance, is only used to help display the popup message as we don't need to add an audit record to the database for copying a password to the clipboard. -->
-    <input type="hidden" runat="server" id="hiddenPasswordField" type="hidden" />
-    <input type="hidden" runat="server" id="hidingClass" type="hidden" />
-    <input type="hidden" runat="server" id="DomainorHostField" type="hidden" />
+    <input type="hidden" runat="server" id="hiddenPasswordField" />
+    <input type="hidden" runat="server" id="hidingClass" />
+    <input type="hidden" runat="server" id="DomainorHostField" />
     <asp:LinkButton runat="server" ID="AddAuditLink" CausesValidation="False" />
 
     <div runat="server" id="PopUpMessage" class="popupmessage"></div> 

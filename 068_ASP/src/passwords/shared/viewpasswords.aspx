@@ -62,7 +62,7 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                                             <!-- End of Recent Activity Grid Tab -->
                         
                                             <!-- Beginning of Pager Style Tab -->
-                                            <telerik:RadPageView runat="server" ID="PagerStylePage"><telerik:RadioButtonList runat="server" ID="PagerStyleRadioButton"><Items><asp:ListItem Value="NextPrev" Text="" /><asp:ListItem Value="Slider" Text="" /></Items></telerik:RadioButtonList>
+                                            <telerik:RadPageView runat="server" ID="PagerStylePage"><asp:RadioButtonList runat="server" ID="PagerStyleRadioButton"><asp:ListItem Value="NextPrev" Text="" /><asp:ListItem Value="Slider" Text="" /></asp:RadioButtonList>
                                                         
                                                         <div style="position: relative; margin-left: 30px; margin-top: -45px;">
                                                         <asp:Image runat="server" ID="Image1" ImageUrl="~/images/nav_nextprev.png" ImageAlign="Middle" />
@@ -258,9 +258,9 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                         </div>
                         </telerik:RadAjaxPanel><telerik:RadAjaxPanel runat="server" ID="ChartPanel" Width="310px" Height="100%" Scrolling="None" EnableViewState="False">
                         <h3 class="home" style="padding-top: 45px;">Password Strength Summary</h3>
-                        <telerik:RadChart runat="server" ID="RadChart1" Skin="DeepBlue" Height="220px" Width="310px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="False" EnableViewState="False" ChartTitle-Appearance-Visible="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" PlotArea-Appearance-FillStyle-MainColor="Empty" Legend-Appearance-FillStyle-MainColor="Empty" PlotArea-Appearance-Border-Visible="False" Legend-Appearance-Border-Visible="False" Appearance-Border-Width="0.1" Appearance-Corners="Round, Round, Round, Round, 5" Appearance-FillStyle-MainColor="#9FD5FD" Appearance-FillStyle-SecondColor="#186792" Appearance-FillStyle-FillType="Gradient" Appearance-FillStyle-FillSettings-GradientMode="5" />
+                        <telerik:RadChart runat="server" ID="RadChart1" Skin="DeepBlue" Height="220px" Width="310px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="False" EnableViewState="False" ChartTitle-Appearance-Visible="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" PlotArea-Appearance-Border-Visible="False" Legend-Appearance-Border-Visible="False" Appearance-Border-Width="0.1" Appearance-FillStyle-MainColor="#9FD5FD" Appearance-FillStyle-SecondColor="#186792" Appearance-FillStyle-FillType="Gradient" Appearance-FillStyle-FillSettings-GradientMode="5" />
                         <h3 class="home" style="padding-top: 20px;">Most Active Users (past 30 days)</h3>
-                        <telerik:RadChart runat="server" ID="RadChart2" Skin="DeepBlue" Height="220px" Width="310px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" EnableViewState="False" ChartTitle-Appearance-Visible="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" PlotArea-Appearance-FillStyle-MainColor="Empty" Legend-Appearance-FillStyle-MainColor="Empty" PlotArea-Appearance-Border-Visible="False" Legend-Appearance-Border-Visible="False" Appearance-Border-Width="0.8" Appearance-Corners="Round, Round, Round, Round, 5" Appearance-FillStyle-MainColor="#9FD5FD" Appearance-FillStyle-SecondColor="#186792" Appearance-FillStyle-FillType="Gradient" Appearance-FillStyle-FillSettings-GradientMode="5" />
+                        <telerik:RadChart runat="server" ID="RadChart2" Skin="DeepBlue" Height="220px" Width="310px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" EnableViewState="False" ChartTitle-Appearance-Visible="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" PlotArea-Appearance-Border-Visible="False" Legend-Appearance-Border-Visible="False" Appearance-Border-Width="0.8" Appearance-FillStyle-MainColor="#9FD5FD" Appearance-FillStyle-SecondColor="#186792" Appearance-FillStyle-FillType="Gradient" Appearance-FillStyle-FillSettings-GradientMode="5" />
                         </telerik:RadAjaxPanel>
                     </td>
                     <!-- End of Chart Column -->
@@ -318,7 +318,7 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
         <asp:LinkButton runat="server" ID="EnumeratedPermissionsButton" CssClass="stLink" CausesValidation="False" OnClientClick="return ShowReportLoading();" style="display: none;">Export</asp:LinkButton>        
         <asp:LinkButton runat="server" ID="OneTimeAccessButton" CssClass="stLink" CausesValidation="False" style="display: none;" />        
         <asp:LinkButton runat="server" ID="GetValueButton" CssClass="stLink" CausesValidation="False" style="display: none;" />        
-        <input type="hidden" runat="server" id="hiddenPasswordField" type="hidden" />
+        <input type="hidden" runat="server" id="hiddenPasswordField" />
         <a runat="server" id="PasswordViewedLink" HRef="#" OnServerClick="AddPasswordViewedEvent"></a>
         <a runat="server" id="AddAuditLink" HRef="#" OnServerClick="AddAuditEvent"></a>
         <div runat="server" id="PopUpMessage" class="popupmessage"></div>

@@ -256,7 +256,7 @@
              <telerik:RadAjaxPanel runat="server" ID="ChartPanel" Width="100%" Scrolling="None">
                 <div class="homePageTitle"><asp:Image runat="server" ID="Image3" ImageUrl="~/images/statistics.png" ImageAlign="TextTop" />&nbsp;&nbsp;Statistics</div>
 
-                <telerik:RadChart runat="server" ID="RadChart1" Skin="Vista" Height="320px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" ChartTitle-Appearance-Visible="True" EnableViewState="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" Legend-Visible="True" PlotArea-Appearance-Border-Visible="False" PlotArea-YAxis-Appearance-MinorGridLines-Visible="False" Appearance-Border-Width="0.8" Appearance-Corners="Round, Round, Round, Round, 5" Appearance-Border-Color="#A5B3C5" Appearance-BarWidthPercent="65" Appearance-FillStyle-FillSettings-GradientMode="5" ChartTitle-TextBlock-Text="Most Active Users and Passwords" PlotArea-XAxis-LayoutMode="1" PlotArea-XAxis-AutoScale="False" PlotArea-XAxis-LabelStep="7" PlotArea-XAxis-Appearance-ValueFormat="6" PlotArea-XAxis-Appearance-CustomFormat="MMM dd" PlotArea-XAxis-Appearance-LabelAppearance-Position-AlignedPosition="2"><Series><telerik:ChartSeries Name="Top Users" Type="2" Appearance-ShowLabels="False" /><telerik:ChartSeries Name="Top Passwords" Type="2" Appearance-ShowLabels="False" /></Series></telerik:RadChart>
+                <telerik:RadChart runat="server" ID="RadChart1" Skin="Vista" Height="320px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" ChartTitle-Appearance-Visible="True" EnableViewState="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" Legend-Visible="True" PlotArea-Appearance-Border-Visible="False" PlotArea-YAxis-Appearance-MinorGridLines-Visible="False" Appearance-Border-Width="0.8" Appearance-Border-Color="#A5B3C5" Appearance-BarWidthPercent="65" Appearance-FillStyle-FillSettings-GradientMode="5" ChartTitle-TextBlock-Text="Most Active Users and Passwords" PlotArea-XAxis-LayoutMode="1" PlotArea-XAxis-AutoScale="False" PlotArea-XAxis-LabelStep="7" PlotArea-XAxis-Appearance-ValueFormat="6" PlotArea-XAxis-Appearance-CustomFormat="MMM dd" PlotArea-XAxis-Appearance-LabelAppearance-Position-AlignedPosition="2"><Series><telerik:ChartSeries Name="Top Users" Type="2" Appearance-ShowLabels="False" /><telerik:ChartSeries Name="Top Passwords" Type="2" Appearance-ShowLabels="False" /></Series></telerik:RadChart>
             
             </telerik:RadAjaxPanel>
             </div>
@@ -287,7 +287,7 @@
         <asp:TextBox runat="server" ID="PasswordID" style="display: none;" />
         <asp:LinkButton runat="server" ID="GetValueButton" CssClass="stLink" CausesValidation="False" style="display: none;" /> 
         <asp:LinkButton runat="server" ID="OneTimeAccessButton" CssClass="stLink" CausesValidation="False" style="display: none;" />        
-        <input type="hidden" runat="server" id="hiddenPasswordField" type="hidden" />
+        <input type="hidden" runat="server" id="hiddenPasswordField" />
         <a runat="server" id="PasswordViewedLink" HRef="#" OnServerClick="AddPasswordViewedEvent"></a>
         <a runat="server" id="AddAuditLink" HRef="#" OnServerClick="AddAuditEvent"></a>
         <div runat="server" id="PopUpMessage" class="popupmessage"></div>
