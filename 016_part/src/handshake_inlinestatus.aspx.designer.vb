@@ -91,7 +91,8 @@ Partial Public Class passwords_handshake_inlinestatus
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Title As Global.System.Web.UI.WebControls.Label
+    ' A plain field: as a WithEvents property its name would clash with Page.Title in the compiled markup.
+    Protected Title As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''PasswordListLabel control.

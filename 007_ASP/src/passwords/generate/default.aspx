@@ -9,11 +9,6 @@
 <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title runat="server"></title>
 <script type="text/javascript">
-
-    //Include the correct css file needed for the Quick Navigation search box
-    if ($.browser.msie) {
-        var myStylesLocation = "../../App_Themes/stylesheet_ie.css";
-        $('head').append('<link runat="server" rel="stylesheet" type="text/css" Href="' + myStylesLocation + '" /><script type="text/javascript">
 function selectAll() { var t = document.getElementById('RandomPasswords'); t.focus(); t.select(); }
 function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
 </script></head>

@@ -1,4 +1,5 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="default.aspx.vb" Inherits="passwords_shared_default" %>
+<%@ Register TagPrefix="telerikc" Namespace="Telerik.Charting" Assembly="Telerik.Web.UI" %>
 
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
@@ -256,7 +257,7 @@
              <telerik:RadAjaxPanel runat="server" ID="ChartPanel" Width="100%" Scrolling="None">
                 <div class="homePageTitle"><asp:Image runat="server" ID="Image3" ImageUrl="~/images/statistics.png" ImageAlign="TextTop" />&nbsp;&nbsp;Statistics</div>
 
-                <telerik:RadChart runat="server" ID="RadChart1" Skin="Vista" Height="320px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" ChartTitle-Appearance-Visible="True" EnableViewState="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" Legend-Visible="True" PlotArea-Appearance-Border-Visible="False" PlotArea-YAxis-Appearance-MinorGridLines-Visible="False" Appearance-Border-Width="0.8" Appearance-Border-Color="#A5B3C5" Appearance-BarWidthPercent="65" Appearance-FillStyle-FillSettings-GradientMode="5" ChartTitle-TextBlock-Text="Most Active Users and Passwords" PlotArea-XAxis-LayoutMode="1" PlotArea-XAxis-AutoScale="False" PlotArea-XAxis-LabelStep="7" PlotArea-XAxis-Appearance-ValueFormat="6" PlotArea-XAxis-Appearance-CustomFormat="MMM dd" PlotArea-XAxis-Appearance-LabelAppearance-Position-AlignedPosition="2"><Series><telerik:ChartSeries Name="Top Users" Type="2" Appearance-ShowLabels="False" /><telerik:ChartSeries Name="Top Passwords" Type="2" Appearance-ShowLabels="False" /></Series></telerik:RadChart>
+                <telerik:RadChart runat="server" ID="RadChart1" Skin="Vista" Height="320px" PlotArea-EmptySeriesMessage-TextBlock-Text="No data to display" AutoLayout="True" IntelligentLabelsEnabled="True" ChartTitle-Appearance-Visible="True" EnableViewState="False" PlotArea-EmptySeriesMessage-TextBlock-Appearance-TextProperties-Color="#F08500" Legend-Visible="True" PlotArea-Appearance-Border-Visible="False" PlotArea-YAxis-Appearance-MinorGridLines-Visible="False" Appearance-Border-Width="0.8" Appearance-Border-Color="#A5B3C5" Appearance-BarWidthPercent="65" Appearance-FillStyle-FillSettings-GradientMode="5" ChartTitle-TextBlock-Text="Most Active Users and Passwords" PlotArea-XAxis-LayoutMode="1" PlotArea-XAxis-AutoScale="False" PlotArea-XAxis-LabelStep="7" PlotArea-XAxis-Appearance-ValueFormat="6" PlotArea-XAxis-Appearance-CustomFormat="MMM dd" PlotArea-XAxis-Appearance-LabelAppearance-Position-AlignedPosition="2"><Series><telerikc:ChartSeries Name="Top Users" Type="2" Appearance-ShowLabels="False" /><telerikc:ChartSeries Name="Top Passwords" Type="2" Appearance-ShowLabels="False" /></Series></telerik:RadChart>
             
             </telerik:RadAjaxPanel>
             </div>
