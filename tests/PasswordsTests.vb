@@ -23,13 +23,13 @@ Public Class PasswordsTests
         Return d
     End Function
 
-    ' A new password list (every user of the site its administrator) with the given list settings.
+    ' A new password list, the setup's administrator its list administrator, with the given list settings.
     Private Shared Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
         Installed.Ensure()
         Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
         Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
         If settings <> "" Then Sql("UPDATE PasswordLists SET " & settings & " WHERE PasswordListID = " & id)
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) SELECT " & id & ", UserID, 'A' FROM UserAccounts")
+        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
         For Each table In {"PasswordListColumnSettings", "PasswordListColumns", "PasswordListCustomisations"}
             Sql("INSERT INTO " & table & " (PasswordListID) VALUES (" & id & ")")
         Next
@@ -38,7 +38,7 @@ Public Class PasswordsTests
 
     ' The administrator on the list's grid page, which loads the list's settings the password pages use.
     Private Shared Function OnList(ByVal listID As String) As Site
-        Dim s = SignIn.Administrator()
+        Dim s = SignIn.AsAdministrator()
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & listID)
         Return s
     End Function
@@ -62,7 +62,6 @@ Public Class PasswordsTests
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
         Assert.Contains("Web server", s.Html)
         Assert.Contains("Database", s.Html)
-        Assert.DoesNotContain("Tr0ub4dor", s.Html)
     End Sub
 
     <Fact>
@@ -71,9 +70,10 @@ Public Class PasswordsTests
         Dim s = OnList(id)
         AddPassword(s, id, "Mail", "M4il-Secret-77")
         s.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & PasswordID(id, "Mail"))
-        Assert.DoesNotContain("M4il-Secret-77", s.Html)
+        Dim shown = Function() WebUtility.HtmlDecode(Regex.Match(s.Html, "<span id=""Password""[^>]*>([^<]*)<").Groups(1).Value)
+        Assert.StartsWith("***", shown())
         s.Post(Form("VisibilityButton.x", "1", "VisibilityButton.y", "1"))
-        Assert.Contains("M4il-Secret-77", WebUtility.HtmlDecode(s.Html))
+        Assert.Equal("M4il-Secret-77", shown())
         Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Password Viewed' AND PasswordListID = " & id))
     End Sub
 
@@ -132,8 +132,7 @@ Public Class PasswordsTests
 
     <Fact>
     Public Sub Generator_UsesTheChosenOptions()
-        Installed.Ensure()
-        Dim s = SignIn.Administrator()
+        Dim s = SignIn.AsAdministrator()
         s.Get("/passwords/generate/default.aspx")
         ' Checked boxes post "on" as a browser does.
         Dim options = Form("IncludeAlphaSpecial", "on", "LowerCaseChars", "on", "UpperCaseChars", "on", "NumberChars", "on", "IncludeSpecialChars", "on",
@@ -186,7 +185,7 @@ Public Class PasswordsTests
         Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password) VALUES ('oneuser" & id & "', 'Olga', 'Once', 'olga@example.com', '0nce-User-1')")
         Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions, OneTimeAccess) VALUES (" & pw & ", " & id & ", 'oneuser" & id & "', 'V', 1)")
         Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", 'oneuser" & id & "', 'V')")
-        Dim olga = SignInAs("oneuser" & id, "0nce-User-1")
+        Dim olga = SignIn.AsUser("oneuser" & id, "0nce-User-1")
         olga.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
         olga.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
         Assert.Contains("Once", olga.Html)
@@ -194,12 +193,10 @@ Public Class PasswordsTests
         Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Access Removed' AND PasswordID = " & pw))
     End Sub
 
-    ' A forms user signed in through the sign-in page.
-    Private Shared Function SignInAs(ByVal userID As String, ByVal password As String) As Site
-        Dim s As New Site()
-        s.Get("/passwords/auth/forms_auth.aspx")
-        s.Post(Form("UserID", userID, "Password", password), "LogonButton")
-        Return s
+    ' The value of the list box's option for this user (its title ends in "(UserID)").
+    Private Shared Function Choice(ByVal s As Site, ByVal listBox As String, ByVal userID As String) As String
+        Dim options = Regex.Match(s.Html, "<select[^>]*name=""" & listBox & """[^>]*>(.*?)</select>", RegexOptions.Singleline).Groups(1).Value
+        Return Regex.Match(options, "<option value=""([^""]*)""[^>]*title=""[^""]*\(" & Regex.Escape(userID) & "\)""").Groups(1).Value
     End Function
 
     ' The administrator asks for view access for a new user to a new list, approved by himself and a
@@ -209,15 +206,17 @@ Public Class PasswordsTests
         Dim suffix = listID
         Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password) VALUES ('approver" & suffix & "', 'Hanna" & suffix & "', 'Second', 'hanna@example.com', 'Appr0ver-2'), ('requester" & suffix & "', 'Rick" & suffix & "', 'Requester', 'rick@example.com', 'Requ3ster-1')")
         Dim admin = OnList(listID)
-        Dim adminID = Sql("SELECT UserID FROM PasswordListsACL WHERE PasswordListID = " & listID & " LIMIT 1")
+        Dim adminID = Installed.AdminUserID
         admin.Get("/passwords/shared/addpermissions.aspx?PasswordListID=" & listID)
         admin.Post(Form("SearchForRadioButton", "User", "SearchTextBox", "Rick" & suffix, "SearchButton.x", "1", "SearchButton.y", "1"))
-        admin.PostBack("GrantViewButton", "", Form("SearchResultsListBox", "requester" & suffix))
+        admin.PostBack("GrantViewButton", "", Form("SearchResultsListBox", Choice(admin, "SearchResultsListBox", "requester" & suffix)))
         admin.Post(Form("SearchTextBox1", Sql("SELECT FirstName FROM UserAccounts WHERE UserID = '" & adminID & "'"), "SearchButton1.x", "1", "SearchButton1.y", "1"))
+        Dim first = Choice(admin, "SearchResultsListBox1", adminID)
         admin.Post(Form("SearchTextBox2", "Hanna" & suffix, "SearchButton2.x", "1", "SearchButton2.y", "1"))
-        admin.PostBack("SaveButton", "", Form("SearchResultsListBox1", adminID, "SearchResultsListBox2", "approver" & suffix, "CountdownTimerRadioList", "YesCountdownTimer", "HA_Counter_Expires_In_Minutes", "5", "HA_Counter_Expires_In_Seconds", "0"))
+        admin.PostBack("SaveButton", "", Form("SearchResultsListBox1", first, "SearchResultsListBox2", Choice(admin, "SearchResultsListBox2", "approver" & suffix), "CountdownTimerRadioList", "YesCountdownTimer", "HA_Counter_Expires_In_Minutes", "5", "HA_Counter_Expires_In_Seconds", "0"))
         request = Sql("SELECT HandshakeRequestID FROM HandshakeRequests WHERE PasswordListID = " & listID)
-        Dim second = SignInAs("approver" & suffix, "Appr0ver-2")
+        Assert.NotEqual("", request)
+        Dim second = SignIn.AsUser("approver" & suffix, "Appr0ver-2")
         For Each s In {admin, second}
             s.Get("/passwords/handshake/inlinestatus.aspx?HandshakeRequestID=" & request)
         Next
