@@ -6,7 +6,7 @@ Imports System.Web
 Partial Public Module cs_lib
 
     ' Runs one statement of this area on a new connection; the values go to the "?" markers in order.
-    Friend Function PW_Table(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
+    Private Function PW_Table(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
         Dim dt As New DataTable
         Using myConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             myConnection.Open()
@@ -29,7 +29,7 @@ Partial Public Module cs_lib
     End Function
 
     ' Runs one statement and returns LAST_INSERT_ID() of its connection.
-    Friend Function PW_Execute(ByVal SQL As String, ByVal ParamArray Values() As Object) As Integer
+    Private Function PW_Execute(ByVal SQL As String, ByVal ParamArray Values() As Object) As Integer
         Using myConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             myConnection.Open()
             Dim myCommand As New OleDbCommand(SQL, myConnection)
