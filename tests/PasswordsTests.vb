@@ -38,7 +38,7 @@ Public Class PasswordsTests
 
     ' The administrator on the list's grid page, which loads the list's settings the password pages use.
     Private Shared Function OnList(ByVal listID As String) As Site
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & listID)
         Return s
     End Function
@@ -132,7 +132,7 @@ Public Class PasswordsTests
 
     <Fact>
     Public Sub Generator_UsesTheChosenOptions()
-        Dim s = SignIn.AsAdministrator()
+        Dim s = SignIn.Administrator()
         s.Get("/passwords/generate/default.aspx")
         ' Checked boxes post "on" as a browser does.
         Dim options = Form("IncludeAlphaSpecial", "on", "LowerCaseChars", "on", "UpperCaseChars", "on", "NumberChars", "on", "IncludeSpecialChars", "on",
