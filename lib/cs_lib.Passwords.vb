@@ -322,7 +322,7 @@ Partial Public Module cs_lib
         Return PW_Table(SQL & " WHERE HandshakeRequestID = ?", Val(Params(0)))
     End Function
 
-    ' Stores the request and opens its shared state for the two approvers' status pages.
+    ' Stores the request, opens its shared state for the two approvers' status pages and mails them.
     Public Sub AddHandshakeApprovalRequest(ByVal MemberType As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal PasswordID As String, ByVal Title As String, ByVal Permissions As String, ByVal Approver1ID As String, ByVal Approver1Name As String, ByVal Approver2ID As String, ByVal Approver2Name As String, ByVal ExpiresInMinutes As String, ByVal ExpiresInSeconds As String, ByVal UserID As String, ByVal UserName As String, ByVal SecurityGroupID As String, ByVal SecurityGroupName As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As Boolean, ByVal AccessNotes As String, ByVal OneTimeAccess As Boolean, ByVal ResetPasswordOneTimeAccess As Boolean)
         Dim ID As Integer = PW_Execute("INSERT INTO [HandshakeRequests] (MemberType, PasswordListID, PasswordList, PasswordID, Title, Permission, Approver1UserID, Approver1Name, " &
             "Approver2UserID, Approver2Name, ExpiresInMinutes, ExpiresInSeconds, UserID, UserName, SecurityGroupID, SecurityGroupName, AccessExpiresAt, " &
@@ -340,6 +340,7 @@ Partial Public Module cs_lib
         App(ID & "HR_TimerStarted") = "False"
         App(ID & "HR_Approver1Approved") = "Pending"
         App(ID & "HR_Approver2Approved") = "Pending"
+        QueueTemplateEmail("Handshake Approval Request", PW_Table("SELECT UserID, FirstName, Surname, EmailAddress FROM [UserAccounts] WHERE UserID IN (?, ?)", Approver1ID, Approver2ID), "", PasswordList, Title)
         AddAuditing("Handshake Approval Requested", PW_Who() & " requested approval from " & Approver1Name & " and " & Approver2Name & " to grant " & If(UserName <> "", UserName, SecurityGroupName) &
             " access to '" & If(Title <> "", Title & "' in '", "") & PasswordList & "'.", Val(PasswordListID), Val(PasswordID))
     End Sub
