@@ -3,7 +3,7 @@
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head><title>Passwordstate</title></head>
 <body>
-<h3>Individual Password Permissions</h3>
-<p>The permissions given on this password alone are not shown here.</p>
+<h3>Password Documents</h3>
+<p>The documents of a single password are not shown here.</p>
 </body>
 </html>
