@@ -16,8 +16,8 @@ Public Class RandomPassword
 
     ' Characters: a length from MinLength to MaxLength, at least one of each chosen set (letters
     ' weigh double with the higher alpha ratio). Word phrases: NumberOfWords words of at most
-    ' MaxWordLength letters from the Words table, put before (PrefixAppend "P") or after the
-    ' characters and separated by SeparateWords (D dash, U underscore, S space, else nothing).
+    ' MaxWordLength letters from the Words table, put before (PrefixAppend "P"), after ("A") or into
+    ' ("I") the characters and separated by SeparateWords (D dash, U underscore, S space, else nothing).
     Public Shared Function Generate(ByVal IncludeAlphaSpecial As Boolean, ByVal IncludeWordPhrases As Boolean, ByVal MinLength As Integer, ByVal MaxLength As Integer, ByVal LowerCaseChars As Boolean, ByVal UpperCaseChars As Boolean, ByVal NumberChars As Boolean, ByVal IncludeHigherAlphaRatio As Boolean, ByVal IncludeAmbiguousChars As Boolean, ByVal IncludeSpecialChars As Boolean, ByVal SpecialChars As String, ByVal IncludeBrackets As Boolean, ByVal BracketChars As String, ByVal NumberOfWords As Integer, ByVal MaxWordLength As Integer, ByVal PrefixAppend As String, ByVal SeparateWords As String) As String
         Dim Characters As String = ""
         If IncludeAlphaSpecial Then
@@ -76,6 +76,8 @@ Public Class RandomPassword
             End Using
         End Using
         If Characters <> "" Then
+            ' "I": the words go in at a random place among the characters.
+            If PrefixAppend = "I" Then Return Characters.Insert(RandomNumber(Characters.Length + 1), String.Join(Separator, Words))
             If PrefixAppend = "P" Then Words.Add(Characters) Else Words.Insert(0, Characters)
         End If
         Return String.Join(Separator, Words)
