@@ -40,7 +40,14 @@
         </AjaxSettings>
     </telerik:RadAjaxManager>
 <telerik:RadCodeBlock ID="RadCodeBlock2" runat="server">
-    <asp:Label ID="CurrentBuildLabel" runat="server" Visible="true" text=""></asp:Label>
+    <div>
+        <table>
+            <tr>
+                <td>
+                    <table>
+                        <tr>
+                            <td>
+                                    <strong>Current Version:</strong> <asp:Label ID="CurrentBuildLabel" runat="server" Visible="true" text=""></asp:Label>
                                     <br />
                                     <strong>New Version:</strong> <asp:Label ID="ProposedBuildLabel" runat="server" Visible="true" text=""></asp:Label> 
     <br />

@@ -1,4 +1,5 @@
 <%@ Page Language="VB" AutoEventWireup="false" CodeBehind="resetpassword.aspx.vb" Inherits="preferences_resetpassword" ViewStateEncryptionMode="Always" %>
+<%@ Register Assembly="AjaxControlToolkit" Namespace="AjaxControlToolkit" TagPrefix="asp" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.1//EN" "http://www.w3.org/TR/xhtml11/DTD/xhtml11.dtd">
 <html xmlns="http://www.w3.org/1999/xhtml">
