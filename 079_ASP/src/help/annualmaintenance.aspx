@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="annualmaintenance.aspx.vb" Inherits="help_annualmaintenance" ViewStateEncryptionMode="Always" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="annualmaintenance.aspx.vb" Inherits="help_annualmaintenance" %>
 
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
