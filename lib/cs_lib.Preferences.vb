@@ -39,20 +39,21 @@ Partial Public Module cs_lib
         ExecutePreferencesSql("UPDATE [UserAccounts] SET HP_PasswordListID = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, CultureInfo = ?, ShowActionsToolbar = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = ? WHERE UserID = ?",
             CInt(HomePasswordListID), CBool(NotifyExpiringPasswords), ExpiringPasswordsFrequency, CBool(PasswordVisibility), CBool(AutoGeneratePasswords), Locale, CInt(ShowActionsToolbar), CBool(ReceiveDailyAuditReport), CInt(DefaultPasswordListTemplate), TabsToSecure, CInt(TabsAuthenticationType), TabsPassword, CBool(EnableSearchStickiness), CInt(SecondaryAuthentication), SeparatePassword, session("UserID").ToString)
 
-        session("HP_PasswordListID") = CInt(HomePasswordListID)
+        ' numbers as text, as the sign-in's QueryUserSettings leaves them
+        session("HP_PasswordListID") = HomePasswordListID
         session("NotifyExpiringPasswords") = CBool(NotifyExpiringPasswords)
         session("ExpiringPasswordsFrequency") = ExpiringPasswordsFrequency
         session("PasswordVisibility") = CBool(PasswordVisibility)
         session("AutoGeneratePasswords") = CBool(AutoGeneratePasswords)
         session("UserCultureInfo") = Locale
-        session("ShowActionsToolbar") = CInt(ShowActionsToolbar)
+        session("ShowActionsToolbar") = ShowActionsToolbar
         session("ReceiveDailyAuditReport") = CBool(ReceiveDailyAuditReport)
-        session("DefaultPasswordListTemplate") = CInt(DefaultPasswordListTemplate)
+        session("DefaultPasswordListTemplate") = DefaultPasswordListTemplate
         session("TabsToSecure") = TabsToSecure
-        session("TabsAuthenticationType") = CInt(TabsAuthenticationType)
+        session("TabsAuthenticationType") = TabsAuthenticationType
         session("TabsPassword") = TabsPassword
         session("EnableSearchStickiness") = CBool(EnableSearchStickiness)
-        session("SecondaryAuthentication") = CInt(SecondaryAuthentication)
+        session("SecondaryAuthentication") = SecondaryAuthentication
         session("SeparatePassword") = SeparatePassword
     End Sub
 

@@ -15,7 +15,7 @@ Partial Public Module cs_lib
             End Using
         End Using
         HttpContext.Current.Session("Version") = Version
-        HttpContext.Current.Session("BuildNo") = CInt(BuildNo)
+        HttpContext.Current.Session("BuildNo") = BuildNo
     End Sub
 
     ' Appends a line to /setup/logs/UpgradeLog.txt, in the form setup/buildupdate's PrepareLogFile starts it.
