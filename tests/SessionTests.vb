@@ -1,0 +1,120 @@
+Imports System.Diagnostics
+Imports System.Security.Cryptography
+Imports System.Text.RegularExpressions
+
+Public Class SessionTests
+
+    ' A session value as the session debug page lists it ("" when absent).
+    Private Shared Function SessionValue(ByVal site As Site, ByVal key As String) As String
+        site.Get("/error/sdebug.aspx")
+        Dim m As Match = Regex.Match(site.Html, "(?<![A-Za-z_])" & key & "=([^<]*)<br")
+        Return If(m.Success, Net.WebUtility.HtmlDecode(m.Groups(1).Value), "")
+    End Function
+
+    <Fact>
+    Public Sub FormsSignIn_RightPasswordSignsTheAdministratorIn()
+        Dim site As Site = SignIn.Administrator()
+        Assert.Equal(Installed.AdminUserID, SessionValue(site, "UserID"))
+        Assert.Equal("True", SessionValue(site, "Authenticated"))
+        Assert.Equal("True", SessionValue(site, "Role_SystemSettings"))
+    End Sub
+
+    <Fact>
+    Public Sub FormsSignIn_WrongPasswordIsRefusedAndCounted()
+        Installed.Ensure()
+        Dim site As Site = SignIn.AsUser(Installed.AdminUserID, "not the password")
+        Assert.Contains("Incorrect UserID or Password", site.Html)
+        site.Post(New Dictionary(Of String, String) From {{"UserID", Installed.AdminUserID}, {"Password", "nor this"}}, "LogonButton")
+        Assert.Equal("2", SessionValue(site, "LoginFailureCount"))
+        Assert.Equal("", SessionValue(site, "UserID"))
+        site.Get("/navshell.aspx")
+        Assert.Equal("/passwords/auth/forms_auth.aspx", site.Url.AbsolutePath)
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyAccess_SignsInAsTheEmergencyAccountWithTheAdministrationTabOnly()
+        Installed.Ensure()
+        Dim site As New Site()
+        site.Get("/logins/eaccess.aspx")
+        site.Post(New Dictionary(Of String, String) From {{"Password", "wrong"}}, "LogonButton")
+        Assert.Contains("Status: Incorrect Password", site.Html)
+        site.Post(New Dictionary(Of String, String) From {{"Password", "Emergency-Pass1"}}, "LogonButton")
+        site.Get("/navshell.aspx")
+        Assert.Matches(">\s*Administration</a>", site.Html)
+        Assert.DoesNotMatch(">\s*Passwords</a>", site.Html)
+        Assert.EndsWith("\EmergencyAccess", SessionValue(site, "UserID"))
+    End Sub
+
+    Private Shared Sub Sql(ByVal statement As String)
+        Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 passwordstate5 -e """ & statement & """") With {.UseShellExecute = False}).WaitForExit()
+    End Sub
+
+    ' The Google Authenticator code of now for the secret JBSWY3DPEHPK3PXP (RFC 6238).
+    Private Shared Function TotpCode() As String
+        Dim counter As Byte() = BitConverter.GetBytes(CLng(Math.Floor((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalSeconds / 30)))
+        Array.Reverse(counter)
+        Dim hash As Byte() = New HMACSHA1(New Byte() {72, 101, 108, 108, 111, 33, 222, 173, 190, 239}).ComputeHash(counter)
+        Dim o As Integer = hash(19) And 15
+        Return ((((hash(o) And &H7F) << 24) Or (CInt(hash(o + 1)) << 16) Or (CInt(hash(o + 2)) << 8) Or hash(o + 3)) Mod 1000000).ToString("D6")
+    End Function
+
+    <Fact>
+    Public Sub GoogleAuthenticatorSignIn_TakesTheDomainPasswordAndACodeOnlyOnce()
+        Installed.Ensure()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) VALUES ('example', 'DC=example,DC=test', 1); INSERT INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\bob', 'Bob', 'Jones', 'JBSWY3DPEHPK3PXP')")
+        Dim code As String = TotpCode()
+        Dim values As New Dictionary(Of String, String) From {{"UserID", "example\bob"}, {"Password", "Bob-Pass1"}, {"GoogleVerificationCode", If(code = "123456", "654321", "123456")}}
+        Dim site As New Site()
+        site.Get("/")
+        site.Get("/logins/googlead.aspx")
+        site.Post(values, "LogonButton2")
+        Assert.Contains("Google Verification Code is incorrect", site.Html)
+        values("GoogleVerificationCode") = code
+        site.Post(values, "LogonButton2")
+        Assert.Equal("example\bob", SessionValue(site, "UserID"))
+        Dim again As New Site()
+        again.Get("/")
+        again.Get("/logins/googlead.aspx")
+        again.Post(values, "LogonButton2")
+        Assert.Contains("cannot use the same validation code more than once", again.Html)
+    End Sub
+
+    <Fact>
+    Public Sub SignOut_TheLoggedOutPageEndsTheSession()
+        Dim site As Site = SignIn.Administrator()
+        site.Get("/loggedout.aspx")
+        Assert.Contains("/loggedoutpopup.aspx", site.Html)
+        site.Get("/loggedoutpopup.aspx")
+        Assert.Contains("Log Back In", site.Html)
+        site.Get("/navigation/passwords.aspx")
+        Assert.Equal("/passwords/auth/forms_auth.aspx", site.Url.AbsolutePath)
+    End Sub
+
+    <Fact>
+    Public Sub Shell_ShowsTheNavigationOfTheSignedInUser_BehindTheLicenceChecks()
+        Dim site As Site = SignIn.Administrator()
+        site.Get("/navshell.aspx")
+        For Each tabText As String In {"Passwords", "Password Generator", "Expiring Passwords", "Auditing", "Preferences", "Administration"}
+            Assert.Matches(">\s*" & tabText & "</a>", site.Html)
+        Next
+        Assert.Contains("src=""/navigation/passwords.aspx""", site.Html)
+        site.Get("/navigation/passwords.aspx")
+        Assert.Contains("Passwords Home", site.Html)
+        ' no licence key validates: the home page and the splitter shell send the user to the licence error pages
+        site.Get("/")
+        Assert.Equal("/error/webservernotregistered.aspx", site.Url.AbsolutePath)
+        site.Get("/defaultshell.aspx")
+        Assert.Equal("/error/maxusers.aspx", site.Url.AbsolutePath)
+    End Sub
+
+    <Fact>
+    Public Sub UserAcceptancePolicy_AcceptanceIsKeptForTheNextSignIn()
+        Dim site As Site = SignIn.Administrator()
+        Assert.Equal("False", SessionValue(site, "UAPAccepted"))
+        site.Get("/viewuap.aspx")
+        site.Post(Nothing, "AcceptButton")
+        Assert.Contains("Accept_Clicked();", site.Html)
+        Assert.Equal("True", SessionValue(SignIn.Administrator(), "UAPAccepted"))
+    End Sub
+
+End Class
