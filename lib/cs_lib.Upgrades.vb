@@ -10,7 +10,7 @@ Partial Public Module cs_lib
             oleDbConnection.Open()
             Using oleDbCommand As New System.Data.OleDb.OleDbCommand("UPDATE [SystemSettings] SET Version = ?, BuildNo = ?", oleDbConnection)
                 oleDbCommand.Parameters.AddWithValue("Version", Version)
-                oleDbCommand.Parameters.AddWithValue("BuildNo", CInt(BuildNo))
+                oleDbCommand.Parameters.AddWithValue("BuildNo", BuildNo)
                 oleDbCommand.ExecuteNonQuery()
             End Using
         End Using
