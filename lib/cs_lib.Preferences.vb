@@ -32,12 +32,13 @@ Partial Public Module cs_lib
         Return dt
     End Function
 
-    ' Saves the signed-in user's preferences and sets the session variables of the same names.
+    ' Saves the signed-in user's preferences and sets the session variables of the same names (an empty
+    ' number, e.g. no template or tree node selected, is 0).
     Public Sub UpdateUserPreferences(ByVal HomePasswordListID As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As String, ByVal AutoGeneratePasswords As String, ByVal Locale As String, ByVal ShowActionsToolbar As String, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabsToSecure As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String, ByVal SeparatePassword As String)
         Dim session As HttpSessionState = HttpContext.Current.Session
 
         ExecutePreferencesSql("UPDATE [UserAccounts] SET HP_PasswordListID = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, CultureInfo = ?, ShowActionsToolbar = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = ? WHERE UserID = ?",
-            CInt(HomePasswordListID), CBool(NotifyExpiringPasswords), ExpiringPasswordsFrequency, CBool(PasswordVisibility), CBool(AutoGeneratePasswords), Locale, CInt(ShowActionsToolbar), CBool(ReceiveDailyAuditReport), CInt(DefaultPasswordListTemplate), TabsToSecure, CInt(TabsAuthenticationType), TabsPassword, CBool(EnableSearchStickiness), CInt(SecondaryAuthentication), SeparatePassword, session("UserID").ToString)
+            Val(HomePasswordListID), CBool(NotifyExpiringPasswords), ExpiringPasswordsFrequency, CBool(PasswordVisibility), CBool(AutoGeneratePasswords), Locale, Val(ShowActionsToolbar), CBool(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabsToSecure, Val(TabsAuthenticationType), TabsPassword, CBool(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, session("UserID").ToString)
 
         ' numbers as text, as the sign-in's QueryUserSettings leaves them
         session("HP_PasswordListID") = HomePasswordListID
@@ -81,7 +82,7 @@ Partial Public Module cs_lib
     ' The signed-in user's personal password generator options (PG_* columns).
     Public Sub UpdatePasswordGeneratorOptions(ByVal IncludeAlphaSpecial As Boolean, ByVal IncludeWordPhrases As Boolean, ByVal MinLength As String, ByVal MaxLength As String, ByVal LowerCaseChars As Boolean, ByVal UpperCaseChars As Boolean, ByVal NumberChars As Boolean, ByVal IncludeHigherAlphaRatio As Boolean, ByVal IncludeAmbiguousChars As Boolean, ByVal IncludeSpecialChars As Boolean, ByVal IncludeBrackets As Boolean, ByVal SpecialChars As String, ByVal BracketChars As String, ByVal NumberOfWords As String, ByVal MaxWordLength As String, ByVal PrefixAppend As String, ByVal SeparateWords As String)
         ExecutePreferencesSql("UPDATE [UserAccounts] SET PG_IncludeAlphaSpecial = ?, PG_IncludeWordPhrases = ?, PG_MinLength = ?, PG_MaxLength = ?, PG_LowerCaseChars = ?, PG_UpperCaseChars = ?, PG_NumericChars = ?, PG_HigherAlphaRatio = ?, PG_AmbiguousChars = ?, PG_SpecialChars = ?, PG_BracketChars = ?, PG_SpecialCharsText = ?, PG_BracketCharsText = ?, PG_NumberOfWords = ?, PG_MaximumWordLength = ?, PG_PrefixAppendWords = ?, PG_SeparateWordsWith = ? WHERE UserID = ?",
-            IncludeAlphaSpecial, IncludeWordPhrases, CInt(MinLength), CInt(MaxLength), LowerCaseChars, UpperCaseChars, NumberChars, IncludeHigherAlphaRatio, IncludeAmbiguousChars, IncludeSpecialChars, IncludeBrackets, SpecialChars, BracketChars, CInt(NumberOfWords), CInt(MaxWordLength), PrefixAppend, SeparateWords, HttpContext.Current.Session("UserID").ToString)
+            IncludeAlphaSpecial, IncludeWordPhrases, Val(MinLength), Val(MaxLength), LowerCaseChars, UpperCaseChars, NumberChars, IncludeHigherAlphaRatio, IncludeAmbiguousChars, IncludeSpecialChars, IncludeBrackets, SpecialChars, BracketChars, Val(NumberOfWords), Val(MaxWordLength), PrefixAppend, SeparateWords, HttpContext.Current.Session("UserID").ToString)
     End Sub
 
     ' The signed-in user's visible columns of a home page grid (GridType S = search results, F = favourites).

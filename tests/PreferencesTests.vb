@@ -1,5 +1,6 @@
 Imports System.Diagnostics
 Imports System.Security.Cryptography
+Imports System.Text.RegularExpressions
 
 ' Preferences, the ScramblePad PIN, the help pages and the build upgrade.
 Public Class PreferencesTests
@@ -12,9 +13,15 @@ Public Class PreferencesTests
         Return result
     End Function
 
-    ' The value of the checked radio button of a list.
+    ' The value of the checked radio button of a list (the last one marked, as a browser shows it).
     Private Shared Function Checked(ByVal s As Site, ByVal name As String) As String
-        Return Text.RegularExpressions.Regex.Match(s.Html, "<input[^>]*name=""" & name & """[^>]*value=""([^""]*)""[^>]*checked").Groups(1).Value
+        Return Regex.Matches(s.Html, "<input[^>]*name=""" & name & """[^>]*value=""([^""]*)""[^>]*checked").Cast(Of Match)().Last().Groups(1).Value
+    End Function
+
+    ' The value a combo box posts for the item with this text.
+    Private Shared Function Item(ByVal s As Site, ByVal name As String, ByVal text As String) As String
+        Dim list = Regex.Match(s.Html, "<select[^>]*name=""" & name & """.*?</select>", RegexOptions.Singleline).Value
+        Return Regex.Match(list, "<option[^>]*value=""([^""]*)""[^>]*>\s*" & Regex.Escape(text) & "\s*<").Groups(1).Value
     End Function
 
     <Fact>
@@ -22,12 +29,12 @@ Public Class PreferencesTests
         SignIn.CreateFormsUser("prefsuser", "Prefs-Pass1")
         Dim s = SignIn.AsUser("prefsuser", "Prefs-Pass1")
         s.Get("/preferences/")
-        Assert.Equal("True", Checked(s, "RadioButtonList1"))
-        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"RadioButtonList1", "False"}, {"ShowActionsToolbar", "2"}})
+        Assert.Equal("False", Checked(s, "RadioButtonList1"))
+        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"RadioButtonList1", "True"}, {"ShowActionsToolbar", "2"}})
 
         Dim again = SignIn.AsUser("prefsuser", "Prefs-Pass1")
         again.Get("/preferences/")
-        Assert.Equal("False", Checked(again, "RadioButtonList1"))
+        Assert.Equal("True", Checked(again, "RadioButtonList1"))
         Assert.Equal("2", Checked(again, "ShowActionsToolbar"))
     End Sub
 
@@ -44,20 +51,21 @@ Public Class PreferencesTests
     <Fact>
     Public Sub ScramblePadPin_TooShortIsRefused_ThenAValidOneIsSaved()
         Installed.Ensure()
-        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example'); INSERT INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\alice', 'Alice', 'Smith', 'GEZDGNBVGY3TQOJQ')")
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example'); INSERT IGNORE INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\alice', 'Alice', 'Smith', 'GEZDGNBVGY3TQOJQ')")
         Dim s As New Site()
         s.Get("/")
         s.Get("/logins/googlead.aspx")
         s.Post(New Dictionary(Of String, String) From {{"UserID", "example\alice"}, {"Password", "Alice-Pass1"}, {"GoogleVerificationCode", TotpCode()}}, "LogonButton2")
         s.Get("/preferences/")
         Dim minimum = CInt(Sql("SELECT ScramblePadMinPinLength FROM SystemSettings"))
+        Dim scramblePad = Item(s, "SecondaryAuthentication", "Use ScramblePad Authentication")
 
-        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", "3"}, {"ScramblePadPin", New String("7"c, minimum - 1)}})
+        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", scramblePad}, {"ScramblePadPin", New String("7"c, minimum - 1)}})
         Assert.Contains("Please ensure the ScramblePad Pin Number is of the required length.", s.Html)
-        Assert.Equal("" & vbTab & "0", Sql("SELECT ScramblePadPin, SecondaryAuthentication FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
+        Assert.Equal("0:", Sql("SELECT CONCAT(SecondaryAuthentication, ':', ScramblePadPin) FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
 
-        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", "3"}, {"ScramblePadPin", New String("7"c, minimum)}})
-        Assert.Equal(New String("7"c, minimum) & vbTab & "3", Sql("SELECT ScramblePadPin, SecondaryAuthentication FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
+        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", scramblePad}, {"ScramblePadPin", New String("7"c, minimum)}})
+        Assert.Equal("3:" & New String("7"c, minimum), Sql("SELECT CONCAT(SecondaryAuthentication, ':', ScramblePadPin) FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
     End Sub
 
     <Fact>
@@ -71,13 +79,16 @@ Public Class PreferencesTests
     End Sub
 
     ' A database of an older build is brought to the build of the code, one recorded build at a time.
+    ' The page's first load rewrites web.config (its write test), and Mono restarts the application
+    ' before that response is sent, so the run starts from the button's postback.
     <Fact>
     Public Sub BuildUpdate_BringsAnOlderDatabaseToBuild5606()
         Installed.Ensure()
-        Sql("UPDATE SystemSettings SET Version = '5.5', BuildNo = 5590")
+        Sql("UPDATE SystemSettings SET Version = '5.5', BuildNo = '5590'")
         Dim s As New Site()
         s.Get("/setup/buildupdate.aspx")
-        s.Post(Nothing, "BeginUpgradeButton")
+        s.PostBack("BeginUpgradeButton")
+        Assert.Contains("Upgrade in progress", s.Html)
         s.PostBack("Timer1")
         Assert.Contains("Upgrade Completed Successfully", s.Html)
         Assert.Equal("5.6" & vbTab & "5606", Sql("SELECT Version, BuildNo FROM SystemSettings"))
