@@ -1,5 +1,6 @@
 Imports System.Net
 Imports System.Net.Http
+Imports System.Text
 Imports System.Text.RegularExpressions
 
 ''' <summary>A browser session against the running site: keeps cookies, follows redirects, posts forms back.</summary>
@@ -20,29 +21,31 @@ Public Class Site
 
     ''' <summary>Posts the current page's form back: its hidden and filled fields, the given values, and the button's name.</summary>
     Public Function Post(ByVal values As Dictionary(Of String, String), Optional ByVal button As String = Nothing) As String
-        Dim form As New Dictionary(Of String, String)
+        Dim form As New List(Of KeyValuePair(Of String, String))
+        Dim add = Sub(name As String, value As String) form.Add(New KeyValuePair(Of String, String)(name, WebUtility.HtmlDecode(value)))
         For Each m As Match In Regex.Matches(Html, "<input[^>]*>", RegexOptions.IgnoreCase)
             Dim name = Attr(m.Value, "name"), type = Attr(m.Value, "type").ToLower()
             If name = "" OrElse type = "submit" OrElse type = "image" OrElse type = "button" Then Continue For
             If (type = "checkbox" OrElse type = "radio") AndAlso Not m.Value.ToLower().Contains("checked") Then Continue For
-            form(name) = WebUtility.HtmlDecode(Attr(m.Value, "value"))
+            add(name, Attr(m.Value, "value"))
         Next
         For Each m As Match In Regex.Matches(Html, "<select[^>]*name=""([^""]+)""[^>]*>(.*?)</select>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            Dim sel = Regex.Match(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)
-            If sel.Success Then form(m.Groups(1).Value) = WebUtility.HtmlDecode(sel.Groups(1).Value & sel.Groups(2).Value)
+            For Each sel As Match In Regex.Matches(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)
+                add(m.Groups(1).Value, sel.Groups(1).Value & sel.Groups(2).Value)
+            Next
         Next
         For Each m As Match In Regex.Matches(Html, "<textarea[^>]*name=""([^""]+)""[^>]*>(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            form(m.Groups(1).Value) = WebUtility.HtmlDecode(m.Groups(2).Value)
+            add(m.Groups(1).Value, m.Groups(2).Value)
         Next
         If values IsNot Nothing Then
-            For Each kv In values
-                form(kv.Key) = kv.Value
-            Next
+            form.RemoveAll(Function(kv) values.ContainsKey(kv.Key))
+            form.AddRange(values)
         End If
-        If button IsNot Nothing Then form(button) = "x"
+        If button IsNot Nothing Then form.Add(New KeyValuePair(Of String, String)(button, "x"))
         Dim action = WebUtility.HtmlDecode(Attr(Regex.Match(Html, "<form[^>]*>", RegexOptions.IgnoreCase).Value, "action"))
         Dim message = Request(HttpMethod.Post, New Uri(Url, action))
-        message.Content = New FormUrlEncodedContent(form)
+        ' written out by hand: FormUrlEncodedContent refuses forms over 64 KB (large view states)
+        message.Content = New StringContent(String.Join("&", form.Select(Function(kv) WebUtility.UrlEncode(kv.Key) & "=" & WebUtility.UrlEncode(kv.Value))), Encoding.UTF8, "application/x-www-form-urlencoded")
         Return Take(m_Client.SendAsync(message).Result)
     End Function
 
