@@ -24,6 +24,12 @@ Public Class ListsTests
         Return d
     End Function
 
+    ' The value the page gives the option with this text in a select list (the list controls post option positions).
+    Private Shared Function OptionValue(ByVal s As Site, ByVal selectName As String, ByVal text As String) As String
+        Dim list = Regex.Match(s.Html, "<select[^>]*name=""" & Regex.Escape(selectName) & """[^>]*>(.*?)</select>", RegexOptions.Singleline).Groups(1).Value
+        Return Regex.Match(list, "<option[^>]*value=""([^""]*)""[^>]*>\s*" & Regex.Escape(text) & "\s*<").Groups(1).Value
+    End Function
+
     ' A list made through the Add Password List page (under a folder when parent is given); its ID.
     Private Shared Function NewList(ByVal s As Site, ByVal name As String, Optional ByVal parent As String = "0") As String
         s.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
@@ -48,9 +54,11 @@ Public Class ListsTests
         s.Html = response.Content.ReadAsStringAsync().Result
     End Sub
 
-    ' Posts back the row menu item with this text (the grids' row menus post "menu, item path").
-    Private Shared Sub MenuClick(ByVal s As Site, ByVal itemText As String)
-        Dim m = Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*RadMenu1)&#39;,&#39;([^&]*)&#39;\)"">(?:<img[^>]*>)?\s*" & Regex.Escape(itemText))
+    ' Posts back the row menu item with this text (the grids' row menus post "menu, item path"),
+    ' in the grid row showing rowText.
+    Private Shared Sub MenuClick(ByVal s As Site, ByVal itemText As String, ByVal rowText As String)
+        Dim row = s.Html.LastIndexOf("<tr", s.Html.IndexOf(rowText, StringComparison.Ordinal), StringComparison.Ordinal)
+        Dim m = Regex.Match(s.Html.Substring(row), "__doPostBack\(&#39;([^&]*RadMenu1)&#39;,&#39;([^&]*)&#39;\)"">(?:<img[^>]*>)?\s*" & Regex.Escape(itemText))
         s.PostBack(m.Groups(1).Value, m.Groups(2).Value)
     End Sub
 
@@ -75,14 +83,15 @@ Public Class ListsTests
     Public Sub PasswordList_IsCreatedFromATemplate()
         Dim s = SignIn.Administrator()
         s.Get("/passwords/templates/add.aspx")
-        s.PostBack("SaveButton", "", Form("PasswordList", "Routers", "ExpiryDateResetOption", "on", "ResetExpiryDate", "30"))
+        Dim name = "Routers " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        s.PostBack("SaveButton", "", Form("PasswordList", name, "ExpiryDateResetOption", "on", "ResetExpiryDate", "30"))
         Dim template = Regex.Match(s.Url.Query, "PasswordListTemplateID=(\d+)").Groups(1).Value
         Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordListTemplates WHERE PasswordListTemplateID = " & template))
 
         s.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
-        s.PostBack("CopyTemplate", "", Form("CopyTemplate", template))
-        s.PostBack("SaveButton", "", Form("PasswordList", "Core Routers", "Description", "Routers", "HiddenSelectedTreeNode", "0"))
-        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordLists WHERE PasswordList = 'Core Routers' ORDER BY PasswordListID DESC LIMIT 1"))
+        s.PostBack("CopyTemplate", "", Form("CopyTemplate", OptionValue(s, "CopyTemplate", name)))
+        s.PostBack("SaveButton", "", Form("PasswordList", "Core " & name, "Description", "Routers", "HiddenSelectedTreeNode", "0"))
+        Assert.Equal("30", Sql("SELECT ResetExpiryDate FROM PasswordLists WHERE PasswordList = 'Core " & name & "'"))
     End Sub
 
     <Fact>
@@ -181,15 +190,16 @@ Public Class ListsTests
     Public Sub Password_IsDeletedAndRestoredFromTheRecycleBin()
         Dim s = SignIn.Administrator()
         Dim id = NewList(s, "Recycled")
-        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'mail01', 'postmaster', 'Secret-9')")
+        Dim title = "mail" & id
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", '" & title & "', 'postmaster', 'Secret-9')")
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
-        MenuClick(s, "Delete")
-        Assert.Equal("1", Sql("SELECT Deleted FROM Passwords WHERE Title = 'mail01'"))
+        MenuClick(s, "Delete", title)
+        Assert.Equal("1", Sql("SELECT Deleted FROM Passwords WHERE PasswordListID = " & id))
 
         s.Get("/passwords/shared/recyclebin.aspx?PasswordListID=" & id)
-        Assert.Contains("mail01", s.Html)
-        MenuClick(s, "Restore")
-        Assert.Equal("0", Sql("SELECT Deleted FROM Passwords WHERE Title = 'mail01'"))
+        Assert.Contains(title, s.Html)
+        MenuClick(s, "Restore", title)
+        Assert.Equal("0", Sql("SELECT Deleted FROM Passwords WHERE PasswordListID = " & id))
     End Sub
 
     <Fact>
