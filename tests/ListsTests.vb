@@ -27,7 +27,7 @@ Public Class ListsTests
     ' The value the page gives the option with this text in a select list (the list controls post option positions).
     Private Shared Function OptionValue(ByVal s As Site, ByVal selectName As String, ByVal text As String) As String
         Dim list = Regex.Match(s.Html, "<select[^>]*name=""" & Regex.Escape(selectName) & """[^>]*>(.*?)</select>", RegexOptions.Singleline).Groups(1).Value
-        Return Regex.Match(list, "<option[^>]*value=""([^""]*)""[^>]*>\s*" & Regex.Escape(text) & "\s*<").Groups(1).Value
+        Return Regex.Match(list, "<option[^>]*value=""([^""]*)""[^>]*>[^<]*?" & Regex.Escape(text) & "\s*<").Groups(1).Value
     End Function
 
     ' A list made through the Add Password List page (under a folder when parent is given); its ID.
@@ -239,6 +239,51 @@ Public Class ListsTests
         ' A request already actioned ends on the completed page.
         s.Get("/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & request)
         Assert.Equal("/passwords/shared/accessrequestcompleted.aspx", s.Url.AbsolutePath.ToLower())
+    End Sub
+
+    <Fact>
+    Public Sub BulkPermissions_GrantOneUserDifferentRightsOnTwoLists()
+        SignIn.CreateFormsUser("bulkuser", "Secret-123", "Bo", "Bulk")
+        Dim s = SignIn.Administrator()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim first = NewList(s, "BulkA" & tag), second = NewList(s, "BulkB" & tag)
+        s.Get("/passwords/shared/bulkpermissions.aspx")
+        s.Post(Form("SearchTextBox", "bulkuser", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.PostBack("SearchResultsListBox", "", Form("SearchResultsListBox", "0"))
+        s.Post(Form("AvailablePasswordLists", OptionValue(s, "AvailablePasswordLists", "BulkA" & tag)), "GrantViewButton")
+        s.Post(Form("AvailablePasswordLists", OptionValue(s, "AvailablePasswordLists", "BulkB" & tag)), "GrantListAdminButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("V", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & first & " AND UserID = 'bulkuser'"))
+        Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & second & " AND UserID = 'bulkuser'"))
+
+        ' Opened again and moved back out of the view box, the list loses the access on save. (The page moves an
+        ' item by adding it to the other box, which takes it out of the first one as the Telerik boxes do.)
+        s.Get("/passwords/shared/bulkpermissions.aspx")
+        s.Post(Form("SearchTextBox", "bulkuser", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.PostBack("SearchResultsListBox", "", Form("SearchResultsListBox", "0"))
+        s.Post(Form("ViewPasswordsAccessListBox", OptionValue(s, "ViewPasswordsAccessListBox", "BulkA" & tag)), "RevokeViewButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE PasswordListID = " & first & " AND UserID = 'bulkuser'"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedFolder_HandsItsListsToItsParent()
+        Dim s = SignIn.Administrator()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Doomed', 'Doomed folder', 1); INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (LAST_INSERT_ID(), '" & Installed.AdminUserID & "', 'A')")
+        Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = 'Doomed'")
+        Dim id = NewList(s, "Orphan", folder)
+        Assert.Equal(folder, Sql("SELECT ParentListID FROM PasswordLists WHERE PasswordListID = " & id))
+        s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
+        s.Post(Nothing, "DeleteButton")
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordLists WHERE PasswordListID = " & folder))
+        Assert.Equal("0", Sql("SELECT ParentListID FROM PasswordLists WHERE PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub UnknownList_EndsOnRecordNotFound()
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/editfolder.aspx?PasswordListID=999999")
+        Assert.Equal("/error/recordnotfound.aspx", s.Url.AbsolutePath.ToLower())
     End Sub
 
 End Class
