@@ -27,7 +27,8 @@ Public Class Site
             Dim name = Attr(m.Value, "name"), type = Attr(m.Value, "type").ToLower()
             If name = "" OrElse type = "submit" OrElse type = "image" OrElse type = "button" Then Continue For
             If (type = "checkbox" OrElse type = "radio") AndAlso Not m.Value.ToLower().Contains("checked") Then Continue For
-            add(name, Attr(m.Value, "value"))
+            ' a checkbox without a value attribute posts "on", as a browser sends it
+            add(name, If((type = "checkbox" OrElse type = "radio") AndAlso Not Regex.IsMatch(m.Value, "\svalue\s*=", RegexOptions.IgnoreCase), "on", Attr(m.Value, "value")))
         Next
         For Each m As Match In Regex.Matches(Html, "<select[^>]*name=""([^""]+)""[^>]*>(.*?)</select>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             For Each sel As Match In Regex.Matches(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)

@@ -72,7 +72,7 @@ Namespace Telerik.Web.UI
     ''' A select list posting its value back; with AllowCustomText or a Filter it is a text box whose
     ''' typed text is kept in Text and matched against the items (a datalist offers them).
     ''' </summary>
-    <ParseChildren(True), PersistChildren(False)>
+    <ParseChildren(True), PersistChildren(False), ValidationProperty("Text")>
     Public Class RadComboBox
         Inherits RadDataBoundControl
         Implements IPostBackDataHandler

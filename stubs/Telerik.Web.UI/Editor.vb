@@ -41,6 +41,7 @@ Namespace Telerik.Web.UI
         Div = 4
     End Enum
 
+    <ValidationProperty("Content")>
     Public Class RadEditor
         Inherits RadWebControl
         Implements IPostBackDataHandler

@@ -27,7 +27,7 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>An input type="date" keeping SelectedDate across postbacks.</summary>
-    <ParseChildren(True), PersistChildren(False)>
+    <ParseChildren(True), PersistChildren(False), ValidationProperty("SelectedDate")>
     Public Class RadDatePicker
         Inherits RadWebControl
         Implements IPostBackDataHandler
@@ -62,10 +62,10 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
-        ''' <summary>SelectedDate as a database value: DBNull (or Nothing) when empty.</summary>
+        ''' <summary>SelectedDate as a database value: Nothing when empty.</summary>
         Public Property DbSelectedDate As Object
             Get
-                Return If(SelectedDate.HasValue, CObj(SelectedDate.Value), DBNull.Value)
+                Return If(SelectedDate.HasValue, CObj(SelectedDate.Value), Nothing)
             End Get
             Set(value As Object)
                 If value Is Nothing OrElse IsDBNull(value) OrElse Convert.ToString(value) = "" Then

@@ -58,7 +58,7 @@ Namespace Telerik.Web.UI
         End Sub
     End Class
 
-    <ParseChildren(True), PersistChildren(False)>
+    <ParseChildren(True), PersistChildren(False), ValidationProperty("SelectedValue")>
     Public Class RadListBox
         Inherits RadWebControl
         Implements IPostBackDataHandler
