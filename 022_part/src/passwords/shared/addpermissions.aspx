@@ -121,6 +121,10 @@
             <asp:LinkButton ID="DenyRequestButton" runat="server" CssClass="stLink" CausesValidation="false">Deny Request</asp:LinkButton>&nbsp;|&nbsp;
             <asp:LinkButton ID="SaveButton2" runat="server" CssClass="stLink">Approve Request</asp:LinkButton>
         </div>
+        <asp:RequiredFieldValidator ID="Validator_HA_SearchResultsListBox1" runat="server" ControlToValidate="SearchResultsListBox1" Display="None" Enabled="false" ErrorMessage="Please select the first approver" />
+        <asp:RequiredFieldValidator ID="Validator_HA_SearchResultsListBox2" runat="server" ControlToValidate="SearchResultsListBox2" Display="None" Enabled="false" ErrorMessage="Please select the second approver" />
+        <asp:RequiredFieldValidator ID="Validator_TBA_Expires_At_Date" runat="server" ControlToValidate="TBA_Expires_At_Date" Display="None" Enabled="false" ErrorMessage="Please select the date access expires" />
+        <asp:RequiredFieldValidator ID="Validator_TBA_Expires_At_Time" runat="server" ControlToValidate="TBA_Expires_At_Time" Display="None" Enabled="false" ErrorMessage="Please select the time access expires" />
         <asp:RegularExpressionValidator ID="Validator_TBA_Expires_In_Days" runat="server" ControlToValidate="TBA_Expires_In_Days" Display="None" Enabled="false" ValidationExpression="^\d+$" ErrorMessage="Please enter a whole number of days" />
         <asp:RegularExpressionValidator ID="Validator_TBA_Expires_In_Hours" runat="server" ControlToValidate="TBA_Expires_In_Hours" Display="None" Enabled="false" ValidationExpression="^\d+$" ErrorMessage="Please enter a whole number of hours" />
         <asp:RegularExpressionValidator ID="Validator_TBA_Expires_In_Minutes" runat="server" ControlToValidate="TBA_Expires_In_Minutes" Display="None" Enabled="false" ValidationExpression="^\d+$" ErrorMessage="Please enter a whole number of minutes" />
