@@ -75,6 +75,8 @@ http {
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
             fastcgi_pass $HOST:$FCGI_PORT;
             fastcgi_read_timeout 600;
+            fastcgi_buffer_size 64k;
+            fastcgi_buffers 16 64k;
         }
     }
 }

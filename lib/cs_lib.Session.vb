@@ -183,15 +183,19 @@ Partial Public Module cs_lib
         SetTreePath(Tree, PasswordListID)
     End Sub
 
+    ' A list's tree path is the path of the folder it sits in: "\" at the root, then "\Infra",
+    ' "\Infra \ Servers"…, as the pages join it with the list's own name.
     Private Sub SetTreePath(ByVal Tree As DataTable, ByVal PasswordListID As Integer)
         Dim Path As String = ""
-        Dim ID As Integer = PasswordListID
+        Dim Own As DataRow() = Tree.Select("PasswordListID = " & PasswordListID)
+        Dim ID As Integer = If(Own.Length = 0, 0, CInt(Own(0)("ParentListID")))
         Do While ID <> 0
             Dim Rows As DataRow() = Tree.Select("PasswordListID = " & ID)
             If Rows.Length = 0 OrElse Path.Length > 4000 Then Exit Do
-            Path = "\" & Rows(0)("PasswordList").ToString() & Path
+            Path = Rows(0)("PasswordList").ToString() & If(Path = "", "", " \ " & Path)
             ID = CInt(Rows(0)("ParentListID"))
         Loop
+        Path = "\" & Path
         SessionExecute("UPDATE [PasswordLists] SET TreePath = ? WHERE PasswordListID = ?", Path, PasswordListID)
         For Each Child As DataRow In Tree.Select("ParentListID = " & PasswordListID & " AND PasswordListID <> " & PasswordListID)
             SetTreePath(Tree, CInt(Child("PasswordListID")))

@@ -20,7 +20,7 @@ INSERT INTO [EmailTemplates] (Category, EmailSubject, EmailBody) VALUES
   ('Emergency Access - Login Page Accessed', 'Emergency Access login page opened', '<p>The Emergency Access login page at [SiteURL] was opened.</p>'),
   ('Emergency Access - Successful Login', 'Emergency Access login succeeded', '<p>Someone logged in to [SiteURL] with the Emergency Access account.</p>'),
   ('Emergency Access - Failed Login', 'Emergency Access login failed', '<p>A login with the Emergency Access account at [SiteURL] failed.</p>'),
-  ('Delta Permissions Report', 'Permissions changed', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] changed the permissions of [SharedPasswordList].</p>'),
+  ('Delta Permissions Report', 'Permissions changed', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] changed the permissions of [SharedPasswordList].</p><p>[Details]</p>'),
   ('Password Viewed', 'Password viewed', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] viewed the password [SharedPassword] in [SharedPasswordList].</p>'),
   ('Password Copied To Clipboard', 'Password copied', '<p>Hi [ToFirstName],</p><p>[FromFirstName] [FromSurname] copied the password [SharedPassword] in [SharedPasswordList].</p>'),
   ('Password Authentication Details', 'Your authentication details', '<p>Hi [ToFirstName],</p><p>[Details]</p><p>[SiteURL]</p>'),
