@@ -208,8 +208,11 @@ Partial Public Module cs_lib
     End Function
 
     ' The user's own permission on one password (highest first).
+    ' The user's permission on a password: its own ACL, else the ACL of the list it is in.
     Public Function QueryPasswordsACLForUser(ByVal ParamArray Params() As String) As DataTable
-        Return ListsQuery("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        Dim dt As DataTable = ListsQuery("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        If dt.Rows.Count > 0 Then Return dt
+        Return ListsQuery("SELECT ACL.* FROM [PasswordListsACL] ACL INNER JOIN [Passwords] ON Passwords.PasswordListID = ACL.PasswordListID WHERE Passwords.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
     End Function
 
     Public Function QueryPasswordsACL_AccessNote(ByVal PasswordsACLID As Integer) As DataTable
