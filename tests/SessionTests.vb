@@ -45,6 +45,17 @@ Public Class SessionTests
         Assert.EndsWith("\EmergencyAccess", SessionValue(site, "UserID"))
     End Sub
 
+    <Fact>
+    Public Sub HomePage_ShowsTheNewerBuildThatTheUpdateCheckFetchesThroughTheProxySetting()
+        Installed.Ensure()
+        Sql("UPDATE SystemSettings SET CheckForNewUpdates = 7, LastUpdateCheck = NULL, NewBuildNo = '', ProxyServer = '" & Installed.DbServer & ":" & If(Environment.GetEnvironmentVariable("PROXY_PORT"), "3128") & "'")
+        Dim site As New Site()
+        site.Get("/logins/eaccess.aspx")
+        site.Post(New Dictionary(Of String, String) From {{"Password", "Emergency-Pass1"}}, "LogonButton")
+        site.Get("/")
+        Assert.Contains("New Version Available (V5.7 Build 5700)", site.Html)
+    End Sub
+
     Private Shared Sub Sql(ByVal statement As String)
         Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 passwordstate5 -e """ & statement & """") With {.UseShellExecute = False}).WaitForExit()
     End Sub
