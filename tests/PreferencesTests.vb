@@ -1,5 +1,4 @@
 Imports System.Diagnostics
-Imports System.Security.Cryptography
 Imports System.Text.RegularExpressions
 
 ' Preferences, the ScramblePad PIN, the help pages and the build upgrade.
@@ -18,12 +17,6 @@ Public Class PreferencesTests
         Return Regex.Matches(s.Html, "<input[^>]*name=""" & name & """[^>]*value=""([^""]*)""[^>]*checked").Cast(Of Match)().Last().Groups(1).Value
     End Function
 
-    ' The value a combo box posts for the item with this text.
-    Private Shared Function Item(ByVal s As Site, ByVal name As String, ByVal text As String) As String
-        Dim list = Regex.Match(s.Html, "<select[^>]*name=""" & name & """.*?</select>", RegexOptions.Singleline).Value
-        Return Regex.Match(list, "<option[^>]*value=""([^""]*)""[^>]*>\s*" & Regex.Escape(text) & "\s*<").Groups(1).Value
-    End Function
-
     <Fact>
     Public Sub TwoPreferences_AreKeptAfterSigningInAgain()
         SignIn.CreateFormsUser("prefsuser", "Prefs-Pass1")
@@ -38,34 +31,29 @@ Public Class PreferencesTests
         Assert.Equal("2", Checked(again, "ShowActionsToolbar"))
     End Sub
 
-    ' The Google Authenticator code of now for the secret GEZDGNBVGY3TQOJQ (RFC 6238).
-    Private Shared Function TotpCode() As String
-        Dim counter As Byte() = BitConverter.GetBytes(CLng(Math.Floor((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalSeconds / 30)))
-        Array.Reverse(counter)
-        Dim hash As Byte() = New HMACSHA1(Text.Encoding.ASCII.GetBytes("1234567890")).ComputeHash(counter)
-        Dim o As Integer = hash(19) And 15
-        Return ((((hash(o) And &H7F) << 24) Or (CInt(hash(o + 1)) << 16) Or (CInt(hash(o + 2)) << 8) Or hash(o + 3)) Mod 1000000).ToString("D6")
-    End Function
+    ' Forms-based sessions (all of them here: no Windows logon) skip the PIN checks; the generator button
+    ' still gives a PIN of the system's minimum length, and Save keeps it for the next sign-in.
+    <Fact>
+    Public Sub ScramblePadPin_IsGeneratedAtTheMinimumLength_SavedAndKept()
+        SignIn.CreateFormsUser("pinuser", "Pin-Pass1")
+        Dim minimum = Sql("SELECT ScramblePadMinPinLength FROM SystemSettings")
+        Sql("UPDATE SystemSettings SET ScramblePadMinPinLength = 6; UPDATE UserAccounts SET ScramblePadPin = '' WHERE UserID = 'pinuser'")
+        Try
+            Dim s = SignIn.AsUser("pinuser", "Pin-Pass1")
+            s.Get("/preferences/")
+            s.Post(New Dictionary(Of String, String) From {{"GeneratePinButton.x", "1"}, {"GeneratePinButton.y", "1"}})
+            Dim shown = Function(site As Site) Regex.Match(Regex.Match(site.Html, "<input[^>]*name=""ScramblePadPin""[^>]*>").Value, "value=""([^""]*)""").Groups(1).Value
+            Dim pin = shown(s)
+            Assert.Matches("^[0-9]{6}$", pin)
+            s.PostBack("SaveButton")
+            Assert.Equal(pin, Sql("SELECT ScramblePadPin FROM UserAccounts WHERE UserID = 'pinuser'"))
 
-    ' The PIN is checked for a domain user only (forms-based sessions skip the check and hide the tab).
-    <Fact(Skip:="needs a domain sign-in whose session is not forms-based (QueryADAuthenticationDetails leaves FormsBasedAuthentication True) and an LDAP bind that does not stop the server")>
-    Public Sub ScramblePadPin_TooShortIsRefused_ThenAValidOneIsSaved()
-        Installed.Ensure()
-        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example'); INSERT IGNORE INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\alice', 'Alice', 'Smith', 'GEZDGNBVGY3TQOJQ')")
-        Dim s As New Site()
-        s.Get("/")
-        s.Get("/logins/googlead.aspx")
-        s.Post(New Dictionary(Of String, String) From {{"UserID", "example\alice"}, {"Password", "Alice-Pass1"}, {"GoogleVerificationCode", TotpCode()}}, "LogonButton2")
-        s.Get("/preferences/")
-        Dim minimum = CInt(Sql("SELECT ScramblePadMinPinLength FROM SystemSettings"))
-        Dim scramblePad = Item(s, "SecondaryAuthentication", "Use ScramblePad Authentication")
-
-        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", scramblePad}, {"ScramblePadPin", New String("7"c, minimum - 1)}})
-        Assert.Contains("Please ensure the ScramblePad Pin Number is of the required length.", s.Html)
-        Assert.Equal("0:", Sql("SELECT CONCAT(SecondaryAuthentication, ':', ScramblePadPin) FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
-
-        s.PostBack("SaveButton", "", New Dictionary(Of String, String) From {{"SecondaryAuthentication", scramblePad}, {"ScramblePadPin", New String("7"c, minimum)}})
-        Assert.Equal("3:" & New String("7"c, minimum), Sql("SELECT CONCAT(SecondaryAuthentication, ':', ScramblePadPin) FROM UserAccounts WHERE UserID = 'example\\\\alice'"))
+            Dim again = SignIn.AsUser("pinuser", "Pin-Pass1")
+            again.Get("/preferences/")
+            Assert.Equal(pin, shown(again))
+        Finally
+            Sql("UPDATE SystemSettings SET ScramblePadMinPinLength = " & minimum)
+        End Try
     End Sub
 
     <Fact>
