@@ -1,5 +1,4 @@
 ' The program's password generator (characters, word phrases, brackets, special characters).
-Imports System.Data.OleDb
 Imports System.Security.Cryptography
 
 Public Class RandomPassword
@@ -64,17 +63,9 @@ Public Class RandomPassword
             Case "S" : Separator = " "
         End Select
         Dim Words As New List(Of String)
-        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            oleDbConnection.Open()
-            Using oleDbCommand As New OleDbCommand("SELECT Word FROM [Words] WHERE CHAR_LENGTH(Word) <= ? ORDER BY RAND() LIMIT " & NumberOfWords, oleDbConnection)
-                oleDbCommand.Parameters.AddWithValue("MaxWordLength", MaxWordLength)
-                Using oleDbDataReader As OleDbDataReader = oleDbCommand.ExecuteReader()
-                    While oleDbDataReader.Read()
-                        Words.Add(oleDbDataReader("Word").ToString)
-                    End While
-                End Using
-            End Using
-        End Using
+        For Each Row As DataRow In cs_lib.QueryCoreSql("SELECT Word FROM [Words] WHERE CHAR_LENGTH(Word) <= ? ORDER BY RAND() LIMIT " & NumberOfWords, MaxWordLength).Rows
+            Words.Add(Row("Word").ToString)
+        Next
         If Characters <> "" Then
             ' "I": the words go in at a random place among the characters.
             If PrefixAppend = "I" Then Return Characters.Insert(RandomNumber(Characters.Length + 1), String.Join(Separator, Words))

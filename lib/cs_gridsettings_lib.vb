@@ -1,5 +1,4 @@
 ' Saves and restores a user's grid layout (page size, columns) per grid and screen resolution.
-Imports System.Data.OleDb
 
 Public Module cs_gridsettings_lib
 
@@ -23,18 +22,11 @@ Public Module cs_gridsettings_lib
 
     ' Runs SQL whose first parameter is the signed-in user, then the given values.
     Private Function GridSettingsQuery(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable
-        Using connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            connection.Open()
-            Using command As New OleDbCommand(SQL, connection)
-                command.Parameters.AddWithValue("UserID", CStr(HttpContext.Current.Session("UserID")))
-                For Each Value As Object In Values
-                    command.Parameters.AddWithValue("?", Value)
-                Next
-                If SQL.StartsWith("SELECT") Then dt.Load(command.ExecuteReader()) Else command.ExecuteNonQuery()
-            End Using
-        End Using
-        Return dt
+        Dim All As New List(Of Object) From {CStr(HttpContext.Current.Session("UserID"))}
+        All.AddRange(Values)
+        If SQL.StartsWith("SELECT") Then Return cs_lib.QueryCoreSql(SQL, All.ToArray())
+        cs_lib.ExecuteCoreSql(SQL, All.ToArray())
+        Return New DataTable
     End Function
 
 End Module

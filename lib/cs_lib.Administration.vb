@@ -2,43 +2,6 @@
 ' account policies, system settings, auditing, backups, statistics.
 Partial Public Module cs_lib
 
-    ' Runs one SELECT with positional ? parameters and returns its rows.
-    Private Function Admin_Query(ByVal strSQL As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable
-        Dim conn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-        conn.Open()
-        Dim comm As New OleDb.OleDbCommand(strSQL, conn)
-        For Each v As Object In Values
-            comm.Parameters.AddWithValue("?", If(v Is Nothing, DBNull.Value, v))
-        Next
-        Dim dr As OleDb.OleDbDataReader = comm.ExecuteReader()
-        For i As Integer = 0 To dr.FieldCount - 1
-            dt.Columns.Add(dr.GetName(i), dr.GetFieldType(i))
-        Next
-        Do While dr.Read()
-            Dim row(dr.FieldCount - 1) As Object
-            dr.GetValues(row)
-            dt.Rows.Add(row)
-        Loop
-        dr.Dispose()
-        comm.Dispose()
-        conn.Dispose()
-        Return dt
-    End Function
-
-    ' Runs one INSERT, UPDATE or DELETE with positional ? parameters.
-    Private Sub Admin_Execute(ByVal strSQL As String, ByVal ParamArray Values() As Object)
-        Dim conn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-        conn.Open()
-        Dim comm As New OleDb.OleDbCommand(strSQL, conn)
-        For Each v As Object In Values
-            comm.Parameters.AddWithValue("?", If(v Is Nothing, DBNull.Value, v))
-        Next
-        comm.ExecuteNonQuery()
-        comm.Dispose()
-        conn.Dispose()
-    End Sub
-
     ' A yes/no value as the pages post it ("True"/"False", "1"/"0") for a bit column.
     Private Function Admin_Bit(ByVal Value As String) As Boolean
         Return Value = "1" OrElse String.Equals(Value, "True", StringComparison.OrdinalIgnoreCase)
@@ -51,7 +14,7 @@ Partial Public Module cs_lib
     End Function
 
     Private Sub Admin_AddUser(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Password As String, ByVal Locale As String)
-        Admin_Execute("INSERT INTO [UserAccounts] (UserID, FirstName, Surname, EmailAddress, Password, CultureInfo) VALUES (?, ?, ?, ?, ?, ?)", UserID, FirstName, Surname, EmailAddress, Password, Locale)
+        ExecuteCoreSql("INSERT INTO [UserAccounts] (UserID, FirstName, Surname, EmailAddress, Password, CultureInfo) VALUES (?, ?, ?, ?, ?, ?)", UserID, FirstName, Surname, EmailAddress, Password, Locale)
         AddAuditing("User Account Added", Admin_Who() & " added the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
@@ -68,34 +31,34 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryUser(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT * FROM [UserAccounts] WHERE (UserID = ?)", Params(0))
+        Return QueryCoreSql("SELECT * FROM [UserAccounts] WHERE (UserID = ?)", Params(0))
     End Function
 
     Public Function QueryUsers(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT UserID, FirstName, Surname, EmailAddress, Enabled, DateCreated, ExpiryDate, ExpiryType FROM [UserAccounts] WHERE (? = '' OR UserID = ?) ORDER BY FirstName, Surname", Params(0), Params(0))
+        Return QueryCoreSql("SELECT UserID, FirstName, Surname, EmailAddress, Enabled, DateCreated, ExpiryDate, ExpiryType FROM [UserAccounts] WHERE (? = '' OR UserID = ?) ORDER BY FirstName, Surname", Params(0), Params(0))
     End Function
 
     Public Function QueryUsersForExporting(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT UserID, FirstName, Surname, EmailAddress, Enabled, DateCreated, ExpiryDate, ExpiryType, CultureInfo FROM [UserAccounts] WHERE (? = '' OR UserID = ?) ORDER BY FirstName, Surname", Params(0), Params(0))
+        Return QueryCoreSql("SELECT UserID, FirstName, Surname, EmailAddress, Enabled, DateCreated, ExpiryDate, ExpiryType, CultureInfo FROM [UserAccounts] WHERE (? = '' OR UserID = ?) ORDER BY FirstName, Surname", Params(0), Params(0))
     End Function
 
     Public Sub UpdateUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Locale As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As Boolean, ByVal AutoGeneratePasswords As Boolean, ByVal ShowActionsToolbar As String, ByVal ForceTabsPassword As Boolean, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String, ByVal SeparatePassword As String)
-        Admin_Execute("UPDATE [UserAccounts] SET FirstName = ?, Surname = ?, EmailAddress = ?, CultureInfo = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, ShowActionsToolbar = ?, AuthenticationOptionMandatory = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = IFNULL(?, SeparatePassword) WHERE (UserID = ?)",
+        ExecuteCoreSql("UPDATE [UserAccounts] SET FirstName = ?, Surname = ?, EmailAddress = ?, CultureInfo = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, ShowActionsToolbar = ?, AuthenticationOptionMandatory = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = IFNULL(?, SeparatePassword) WHERE (UserID = ?)",
                       FirstName, Surname, EmailAddress, Locale, Admin_Bit(NotifyExpiringPasswords), ExpiringPasswordsFrequency, PasswordVisibility, AutoGeneratePasswords, Val(ShowActionsToolbar), ForceTabsPassword, Admin_Bit(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabSecurity, Val(TabsAuthenticationType), TabsPassword, Admin_Bit(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, UserID)
         AddAuditing("User Account Updated", Admin_Who() & " updated the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub UpdateUserAccountForms(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Password As String, ByVal Locale As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As Boolean, ByVal AutoGeneratePasswords As Boolean, ByVal ShowActionsToolbar As String, ByVal ForceTabsPassword As Boolean, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String)
-        Admin_Execute("UPDATE [UserAccounts] SET Password = ? WHERE (UserID = ?)", Password, UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET Password = ? WHERE (UserID = ?)", Password, UserID)
         UpdateUserAccount(UserID, FirstName, Surname, EmailAddress, Locale, NotifyExpiringPasswords, ExpiringPasswordsFrequency, PasswordVisibility, AutoGeneratePasswords, ShowActionsToolbar, ForceTabsPassword, ReceiveDailyAuditReport, DefaultPasswordListTemplate, TabSecurity, TabsAuthenticationType, TabsPassword, EnableSearchStickiness, SecondaryAuthentication, Nothing)
     End Sub
 
     Public Sub UpdateSeparatePassword(ByVal SeparatePassword As String, ByVal UserID As String, ByVal SecondaryAuthentication As String, ByVal AuthenticationOptionMandatory As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String)
-        Admin_Execute("UPDATE [UserAccounts] SET SeparatePassword = ?, SecondaryAuthentication = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, TabsAuthenticationType = ? WHERE (UserID = ?)", SeparatePassword, Val(SecondaryAuthentication), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(TabsAuthenticationType), UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET SeparatePassword = ?, SecondaryAuthentication = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, TabsAuthenticationType = ? WHERE (UserID = ?)", SeparatePassword, Val(SecondaryAuthentication), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(TabsAuthenticationType), UserID)
     End Sub
 
     Public Sub UpdateTabsPassword(ByVal TabsPassword As String, ByVal UserID As String, ByVal TabsAuthenticationType As String, ByVal AuthenticationOptionMandatory As String, ByVal TabSecurity As String, ByVal SecondaryAuthentication As String)
-        Admin_Execute("UPDATE [UserAccounts] SET TabsPassword = ?, TabsAuthenticationType = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, SecondaryAuthentication = ? WHERE (UserID = ?)", TabsPassword, Val(TabsAuthenticationType), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(SecondaryAuthentication), UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET TabsPassword = ?, TabsAuthenticationType = ?, AuthenticationOptionMandatory = ?, TabsToSecure = ?, SecondaryAuthentication = ? WHERE (UserID = ?)", TabsPassword, Val(TabsAuthenticationType), Admin_Bit(AuthenticationOptionMandatory), TabSecurity, Val(SecondaryAuthentication), UserID)
     End Sub
 
     Public Sub ToggleAccountStatus(ByVal UserID As String)
@@ -110,33 +73,33 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub EnableUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String)
-        Admin_Execute("UPDATE [UserAccounts] SET Enabled = 1 WHERE (UserID = ?)", UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET Enabled = 1 WHERE (UserID = ?)", UserID)
         AddAuditing("User Account Enabled", Admin_Who() & " enabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub DisableUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String)
-        Admin_Execute("UPDATE [UserAccounts] SET Enabled = 0 WHERE (UserID = ?)", UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET Enabled = 0 WHERE (UserID = ?)", UserID)
         AddAuditing("User Account Disabled", Admin_Who() & " disabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub DeleteUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String)
         For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "FavoritePasswords", "AcceptedUAPs", "GridSettings", "HomePageColumns", "EmailNotificationGroupsMembership", "UserAccounts"}
-            Admin_Execute("DELETE FROM [" & t & "] WHERE (UserID = ?)", UserID)
+            ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (UserID = ?)", UserID)
         Next
         AddAuditing("User Account Deleted", Admin_Who() & " deleted the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub ResetAcceptedUAP(ByVal UserOrSecurityGroup As String, ByVal ID As String)
         If UserOrSecurityGroup = "User" Then
-            Admin_Execute("DELETE FROM [AcceptedUAPs] WHERE (UserID = ?)", ID)
+            ExecuteCoreSql("DELETE FROM [AcceptedUAPs] WHERE (UserID = ?)", ID)
         Else
-            Admin_Execute("DELETE FROM [AcceptedUAPs] WHERE (SecurityGroupID = ?)", Val(ID))
+            ExecuteCoreSql("DELETE FROM [AcceptedUAPs] WHERE (SecurityGroupID = ?)", Val(ID))
         End If
     End Sub
 
     ' Lists and folders the user reaches, directly or through a security group.
     Public Function ExportUsersPermissionsReport(ByVal UserID As String) As DataTable
-        Return Admin_Query("SELECT PasswordLists.PasswordList, PasswordLists.TreePath, PasswordLists.Folder, PasswordListsACL.Permissions, 'User Account' AS GrantedVia " &
+        Return QueryCoreSql("SELECT PasswordLists.PasswordList, PasswordLists.TreePath, PasswordLists.Folder, PasswordListsACL.Permissions, 'User Account' AS GrantedVia " &
                            "FROM [PasswordListsACL] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID WHERE (PasswordListsACL.UserID = ?) " &
                            "UNION SELECT PasswordLists.PasswordList, PasswordLists.TreePath, PasswordLists.Folder, PasswordListsACL.Permissions, SecurityGroups.SecurityGroupName " &
                            "FROM [SecurityGroupsMembership] INNER JOIN [PasswordListsACL] ON PasswordListsACL.SecurityGroupID = SecurityGroupsMembership.SecurityGroupID " &
@@ -145,7 +108,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryHistoricalPasswordActivity(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (UserID = ?) AND (PasswordID <> 0) ORDER BY AuditDate DESC", Params(0))
+        Return QueryCoreSql("SELECT AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (UserID = ?) AND (PasswordID <> 0) ORDER BY AuditDate DESC", Params(0))
     End Function
 
     ' Restricted: only users sharing a security group with the signed-in user.
@@ -155,7 +118,7 @@ Partial Public Module cs_lib
         If RestrictUserSearchToCommonGroups Then
             strSQL &= " AND UserID IN (SELECT m1.UserID FROM [SecurityGroupsMembership] m1 INNER JOIN [SecurityGroupsMembership] m2 ON m1.SecurityGroupID = m2.SecurityGroupID WHERE m2.UserID = ?)"
         End If
-        Return Admin_Query(strSQL & " ORDER BY FirstName, Surname", strLike, strLike, strLike, HttpContext.Current.Session("UserID"))
+        Return QueryCoreSql(strSQL & " ORDER BY FirstName, Surname", strLike, strLike, strLike, HttpContext.Current.Session("UserID"))
     End Function
 
     Public Function SearchForSecurityGroups(ByVal SearchString As String, ByVal RestrictUserSearchToCommonGroups As Boolean) As DataTable
@@ -163,71 +126,71 @@ Partial Public Module cs_lib
         If RestrictUserSearchToCommonGroups Then
             strSQL &= " AND SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)"
         End If
-        Return Admin_Query(strSQL & " ORDER BY SecurityGroupName", "%" & SearchString & "%", HttpContext.Current.Session("UserID"))
+        Return QueryCoreSql(strSQL & " ORDER BY SecurityGroupName", "%" & SearchString & "%", HttpContext.Current.Session("UserID"))
     End Function
 
     Public Sub AddSecurityGroup(ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal ADDomainNetBIOS As String, ByVal LastSynchronized As Object, ByVal SecondaryAuthentication As String, ByVal UAPEnabled As String, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
-        Admin_Execute("INSERT INTO [SecurityGroups] (SecurityGroupName, ObjectSID, Description, ADSecurityGroup, ADDomainNetBIOS, ADSyncTime, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+        ExecuteCoreSql("INSERT INTO [SecurityGroups] (SecurityGroupName, ObjectSID, Description, ADSecurityGroup, ADDomainNetBIOS, ADSyncTime, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
                       SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, #1/1/1900#), Val(SecondaryAuthentication), Admin_Bit(UAPEnabled), UAPDescription, UserAcceptancePolicy)
         AddAuditing("Security Group Added", Admin_Who() & " added the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub UpdateSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal SecondaryAuthentication As Integer, ByVal UAPEnabled As Boolean, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
-        Admin_Execute("UPDATE [SecurityGroups] SET SecurityGroupName = ?, Description = ?, ADSecurityGroup = ?, SecondaryAuthentication = ?, UAPEnabled = ?, UAPDescription = ?, UserAcceptancePolicy = ? WHERE (SecurityGroupID = ?)",
+        ExecuteCoreSql("UPDATE [SecurityGroups] SET SecurityGroupName = ?, Description = ?, ADSecurityGroup = ?, SecondaryAuthentication = ?, UAPEnabled = ?, UAPDescription = ?, UserAcceptancePolicy = ? WHERE (SecurityGroupID = ?)",
                       SecurityGroupName, Description, ADGroup, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy, SecurityGroupID)
         AddAuditing("Security Group Updated", Admin_Who() & " updated the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub DeleteSecurityGroup(ByVal SecurityGroupID As String, ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String)
         For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "AcceptedUAPs", "SecurityGroups"}
-            Admin_Execute("DELETE FROM [" & t & "] WHERE (SecurityGroupID = ?)", Val(SecurityGroupID))
+            ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (SecurityGroupID = ?)", Val(SecurityGroupID))
         Next
         AddAuditing("Security Group Deleted", Admin_Who() & " deleted the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QuerySecurityGroups(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT SecurityGroups.*, (SELECT COUNT(*) FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.SecurityGroupID = SecurityGroups.SecurityGroupID) AS Members FROM [SecurityGroups] WHERE (? = '' OR SecurityGroupID = ?) ORDER BY SecurityGroupName", Params(0), Params(0))
+        Return QueryCoreSql("SELECT SecurityGroups.*, (SELECT COUNT(*) FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.SecurityGroupID = SecurityGroups.SecurityGroupID) AS Members FROM [SecurityGroups] WHERE (? = '' OR SecurityGroupID = ?) ORDER BY SecurityGroupName", Params(0), Params(0))
     End Function
 
     Public Function QuerySecurityGroupMembership(ByVal SecurityGroupID As Integer) As DataTable
-        Return Admin_Query("SELECT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [SecurityGroupsMembership] INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID WHERE (SecurityGroupsMembership.SecurityGroupID = ?) ORDER BY FirstName, Surname", SecurityGroupID)
+        Return QueryCoreSql("SELECT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [SecurityGroupsMembership] INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID WHERE (SecurityGroupsMembership.SecurityGroupID = ?) ORDER BY FirstName, Surname", SecurityGroupID)
     End Function
 
     Public Sub AddUserToSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal DisplayName As String, ByVal UserID As String)
-        Admin_Execute("INSERT INTO [SecurityGroupsMembership] (SecurityGroupID, UserID) VALUES (?, ?)", SecurityGroupID, UserID)
+        ExecuteCoreSql("INSERT INTO [SecurityGroupsMembership] (SecurityGroupID, UserID) VALUES (?, ?)", SecurityGroupID, UserID)
         AddAuditing("User Account Added to Security Group", Admin_Who() & " added '" & DisplayName & " (" & UserID & ")' to the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub RemoveUserFromSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal DisplayName As String, ByVal UserID As String)
-        Admin_Execute("DELETE FROM [SecurityGroupsMembership] WHERE (SecurityGroupID = ?) AND (UserID = ?)", SecurityGroupID, UserID)
+        ExecuteCoreSql("DELETE FROM [SecurityGroupsMembership] WHERE (SecurityGroupID = ?) AND (UserID = ?)", SecurityGroupID, UserID)
         AddAuditing("User Removed From Security Group", Admin_Who() & " removed '" & DisplayName & " (" & UserID & ")' from the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QueryIfSecurityGroupExists(ByVal SecurityGroupName As String) As Boolean
-        Return Admin_Query("SELECT SecurityGroupID FROM [SecurityGroups] WHERE (SecurityGroupName = ?)", SecurityGroupName).Rows.Count > 0
+        Return QueryCoreSql("SELECT SecurityGroupID FROM [SecurityGroups] WHERE (SecurityGroupName = ?)", SecurityGroupName).Rows.Count > 0
     End Function
 
     Public Function QueryIfUserExistsInSecurityGroupsMembership(ByVal SecurityGroupID As Integer, ByVal UserID As String) As Boolean
-        Return Admin_Query("SELECT UserID FROM [SecurityGroupsMembership] WHERE (SecurityGroupID = ?) AND (UserID = ?)", SecurityGroupID, UserID).Rows.Count > 0
+        Return QueryCoreSql("SELECT UserID FROM [SecurityGroupsMembership] WHERE (SecurityGroupID = ?) AND (UserID = ?)", SecurityGroupID, UserID).Rows.Count > 0
     End Function
 
     Public Function QueryNewADSecurityGroupID(ByVal SecurityGroupName As String, ByVal ADDomainNetBIOS As String) As Integer
-        Dim dt As DataTable = Admin_Query("SELECT SecurityGroupID FROM [SecurityGroups] WHERE (SecurityGroupName = ?) AND (ADDomainNetBIOS = ?) AND (ADSecurityGroup = 1) ORDER BY SecurityGroupID DESC", SecurityGroupName, ADDomainNetBIOS)
+        Dim dt As DataTable = QueryCoreSql("SELECT SecurityGroupID FROM [SecurityGroups] WHERE (SecurityGroupName = ?) AND (ADDomainNetBIOS = ?) AND (ADSecurityGroup = 1) ORDER BY SecurityGroupID DESC", SecurityGroupName, ADDomainNetBIOS)
         If dt.Rows.Count = 0 Then Return 0
         Return dt.Rows(0)("SecurityGroupID")
     End Function
 
     Public Sub UpdateADSyncTime(ByVal SecurityGroupID As Integer)
-        Admin_Execute("UPDATE [SecurityGroups] SET ADSyncTime = NOW() WHERE (SecurityGroupID = ?)", SecurityGroupID)
+        ExecuteCoreSql("UPDATE [SecurityGroups] SET ADSyncTime = NOW() WHERE (SecurityGroupID = ?)", SecurityGroupID)
     End Sub
 
     Public Function ExportSecurityGroupsMemberships_Admin() As DataTable
-        Return Admin_Query("SELECT SecurityGroups.SecurityGroupName, SecurityGroups.ADSecurityGroup, SecurityGroups.ADDomainNetBIOS, UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [SecurityGroups] INNER JOIN [SecurityGroupsMembership] ON SecurityGroupsMembership.SecurityGroupID = SecurityGroups.SecurityGroupID INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID ORDER BY SecurityGroupName, FirstName, Surname")
+        Return QueryCoreSql("SELECT SecurityGroups.SecurityGroupName, SecurityGroups.ADSecurityGroup, SecurityGroups.ADDomainNetBIOS, UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [SecurityGroups] INNER JOIN [SecurityGroupsMembership] ON SecurityGroupsMembership.SecurityGroupID = SecurityGroups.SecurityGroupID INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID ORDER BY SecurityGroupName, FirstName, Surname")
     End Function
 
     ' One administrator ("" = all), or those whose name contains SearchText. SecurityGroupID is empty for a user.
     Public Function QuerySecurityAdmins(ByVal SecurityAdminID As String, ByVal SearchText As String) As DataTable
-        Return Admin_Query("SELECT SecurityAdminID, SecurityAdministrators.UserID, UserSecurityGroup, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, NULLIF(SecurityAdministrators.SecurityGroupID, 0) AS SecurityGroupID, IFNULL(SecurityGroups.ADSecurityGroup, 0) AS ADSecurityGroup FROM [SecurityAdministrators] LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = SecurityAdministrators.SecurityGroupID WHERE (? = '' OR SecurityAdminID = ?) AND (UserSecurityGroup LIKE ?) ORDER BY UserSecurityGroup",
+        Return QueryCoreSql("SELECT SecurityAdminID, SecurityAdministrators.UserID, UserSecurityGroup, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, NULLIF(SecurityAdministrators.SecurityGroupID, 0) AS SecurityGroupID, IFNULL(SecurityGroups.ADSecurityGroup, 0) AS ADSecurityGroup FROM [SecurityAdministrators] LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = SecurityAdministrators.SecurityGroupID WHERE (? = '' OR SecurityAdminID = ?) AND (UserSecurityGroup LIKE ?) ORDER BY UserSecurityGroup",
                            SecurityAdminID, SecurityAdminID, "%" & SearchText & "%")
     End Function
 
@@ -235,64 +198,64 @@ Partial Public Module cs_lib
     Public Function QueryIfSecurityAdmin(ByVal UserID As String, ByVal Role As String) As Boolean
         Dim strSQL As String = "SELECT SecurityAdminID FROM [SecurityAdministrators] WHERE (UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?))"
         If Role <> "" Then strSQL &= " AND (Role_" & Role & " = 1)"
-        Return Admin_Query(strSQL, UserID, UserID).Rows.Count > 0
+        Return QueryCoreSql(strSQL, UserID, UserID).Rows.Count > 0
     End Function
 
     Public Sub UpdateSecurityAdministratorRole(ByVal SecurityAdminID As String, ByVal UserSGType As String, ByVal UserSGID As String, ByVal UserOrSecurityGroupName As String, ByVal Role_UserAccounts As Boolean, ByVal Role_SecurityAdministrators As Boolean, ByVal Role_SecurityGroups As Boolean, ByVal Role_PasswordLists As Boolean, ByVal Role_Reporting As Boolean, ByVal Role_ExportPasswords As Boolean, ByVal Role_Auditing As Boolean, ByVal Role_EmailTemplates As Boolean, ByVal Role_PasswordStrengthPolicy As Boolean, ByVal Role_BadPasswords As Boolean, ByVal Role_PasswordGenerator As Boolean, ByVal Role_ADDomains As Boolean, ByVal Role_SystemSettings As Boolean, ByVal Role_EmergencyAccess As Boolean, ByVal Role_Licensing As Boolean)
-        Admin_Execute("UPDATE [SecurityAdministrators] SET Role_UserAccounts = ?, Role_SecurityAdministrators = ?, Role_SecurityGroups = ?, Role_PasswordLists = ?, Role_Reporting = ?, Role_ExportPasswords = ?, Role_Auditing = ?, Role_EmailTemplates = ?, Role_PasswordStrengthPolicy = ?, Role_BadPasswords = ?, Role_PasswordGenerator = ?, Role_ADDomains = ?, Role_SystemSettings = ?, Role_EmergencyAccess = ?, Role_Licensing = ? WHERE (SecurityAdminID = ?)",
+        ExecuteCoreSql("UPDATE [SecurityAdministrators] SET Role_UserAccounts = ?, Role_SecurityAdministrators = ?, Role_SecurityGroups = ?, Role_PasswordLists = ?, Role_Reporting = ?, Role_ExportPasswords = ?, Role_Auditing = ?, Role_EmailTemplates = ?, Role_PasswordStrengthPolicy = ?, Role_BadPasswords = ?, Role_PasswordGenerator = ?, Role_ADDomains = ?, Role_SystemSettings = ?, Role_EmergencyAccess = ?, Role_Licensing = ? WHERE (SecurityAdminID = ?)",
                       Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, Val(SecurityAdminID))
         AddAuditing("Security Administrator Role Updated", Admin_Who() & " updated the roles of the security administrator '" & UserOrSecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QueryPasswordListTemplates_Admin(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT * FROM [PasswordListTemplates] WHERE (? = '' OR PasswordListTemplateID = ?) ORDER BY PasswordList", Params(0), Params(0))
+        Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE (? = '' OR PasswordListTemplateID = ?) ORDER BY PasswordList", Params(0), Params(0))
     End Function
 
     Public Sub UpdatePasswordListTemplate(ByVal PasswordListTemplateID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal ImageFileName As String, ByVal Guide As String, ByVal AllowExport As Boolean, ByVal TimeBasedAccessRequired As Boolean, ByVal HandshakeApprovalRequired As Boolean, ByVal PrivatePasswordList As Boolean, ByVal PasswordStrengthPolicyID As String, ByVal PasswordGeneratorID As String, ByVal CodePage As String, ByVal PreventPasswordReuse As Integer, ByVal AuthenticationType As String, ByVal AuthenticationPerSession As Boolean, ByVal Password As String, ByVal PreventExpiryDateModification As Boolean, ByVal ResetExpiryDate As String, ByVal PreventDragDrop As Boolean, ByVal PreventBadPasswordUse As Boolean, ByVal ProvideAccessReason As Boolean)
-        Admin_Execute("UPDATE [PasswordListTemplates] SET PasswordList = ?, Description = ?, ImageFileName = ?, Guide = ?, AllowExport = ?, TimeBasedAccessRequired = ?, HandshakeApprovalRequired = ?, PrivatePasswordList = ?, PasswordStrengthPolicyID = ?, PasswordGeneratorID = ?, CodePage = ?, PreventPasswordReuse = ?, AuthenticationType = ?, AuthenticationPerSession = ?, AuthenticationPassword = ?, PreventExpiryDateModification = ?, ResetExpiryDate = ?, PreventDragDrop = ?, PreventBadPasswordUse = ?, ProvideAccessReason = ? WHERE (PasswordListTemplateID = ?)",
+        ExecuteCoreSql("UPDATE [PasswordListTemplates] SET PasswordList = ?, Description = ?, ImageFileName = ?, Guide = ?, AllowExport = ?, TimeBasedAccessRequired = ?, HandshakeApprovalRequired = ?, PrivatePasswordList = ?, PasswordStrengthPolicyID = ?, PasswordGeneratorID = ?, CodePage = ?, PreventPasswordReuse = ?, AuthenticationType = ?, AuthenticationPerSession = ?, AuthenticationPassword = ?, PreventExpiryDateModification = ?, ResetExpiryDate = ?, PreventDragDrop = ?, PreventBadPasswordUse = ?, ProvideAccessReason = ? WHERE (PasswordListTemplateID = ?)",
                       PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, Val(PasswordStrengthPolicyID), Val(PasswordGeneratorID), CodePage, PreventPasswordReuse, Val(AuthenticationType), AuthenticationPerSession, Password, PreventExpiryDateModification, Val(ResetExpiryDate), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason, PasswordListTemplateID)
         AddAuditing("Template Updated", Admin_Who() & " updated the password list template '" & PasswordList & "'.", 0, 0)
     End Sub
 
     Public Sub UpdatePasswordListTemplateCustomisations(ByVal PasswordListTemplateID As Integer, ByVal UserName_Visible As Boolean, ByVal UserName_Required As Boolean, ByVal Description_Visible As Boolean, ByVal Description_Required As Boolean, ByVal GenericField1_Visible As Boolean, ByVal GenericField1_Required As Boolean, ByVal GenericField2_Visible As Boolean, ByVal GenericField2_Required As Boolean, ByVal GenericField3_Visible As Boolean, ByVal GenericField3_Required As Boolean, ByVal AccountType_Visible As Boolean, ByVal AccountType_Required As Boolean, ByVal URL_Visible As Boolean, ByVal URL_Required As Boolean, ByVal Password_Visible As Boolean, ByVal Password_Required As Boolean, ByVal PasswordStrength_Visible As Boolean, ByVal ExpiryDate_Visible As Boolean, ByVal ExpiryDate_Required As Boolean, ByVal Notes_Visible As Boolean, ByVal Notes_Required As Boolean, ByVal GenericField1_Label As String, ByVal GenericField2_Label As String, ByVal GenericField3_Label As String)
-        Admin_Execute("REPLACE INTO [PasswordListTemplateCustomisations] (PasswordListTemplateID, UserName_Visible, UserName_Required, Description_Visible, Description_Required, GenericField1_Visible, GenericField1_Required, GenericField2_Visible, GenericField2_Required, GenericField3_Visible, GenericField3_Required, AccountType_Visible, AccountType_Required, URL_Visible, URL_Required, Password_Visible, Password_Required, PasswordStrength_Visible, ExpiryDate_Visible, ExpiryDate_Required, Notes_Visible, Notes_Required, GenericField1_Label, GenericField2_Label, GenericField3_Label) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+        ExecuteCoreSql("REPLACE INTO [PasswordListTemplateCustomisations] (PasswordListTemplateID, UserName_Visible, UserName_Required, Description_Visible, Description_Required, GenericField1_Visible, GenericField1_Required, GenericField2_Visible, GenericField2_Required, GenericField3_Visible, GenericField3_Required, AccountType_Visible, AccountType_Required, URL_Visible, URL_Required, Password_Visible, Password_Required, PasswordStrength_Visible, ExpiryDate_Visible, ExpiryDate_Required, Notes_Visible, Notes_Required, GenericField1_Label, GenericField2_Label, GenericField3_Label) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
                       PasswordListTemplateID, UserName_Visible, UserName_Required, Description_Visible, Description_Required, GenericField1_Visible, GenericField1_Required, GenericField2_Visible, GenericField2_Required, GenericField3_Visible, GenericField3_Required, AccountType_Visible, AccountType_Required, URL_Visible, URL_Required, Password_Visible, Password_Required, PasswordStrength_Visible, ExpiryDate_Visible, ExpiryDate_Required, Notes_Visible, Notes_Required, GenericField1_Label, GenericField2_Label, GenericField3_Label)
     End Sub
 
     Public Sub DeletePasswordListTemplate(ByVal PasswordListTemplateID As String, ByVal PasswordListTemplate As String)
         For Each t As String In New String() {"PasswordListTemplatesACL", "PasswordListTemplateCustomisations", "PasswordListTemplates"}
-            Admin_Execute("DELETE FROM [" & t & "] WHERE (PasswordListTemplateID = ?)", Val(PasswordListTemplateID))
+            ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (PasswordListTemplateID = ?)", Val(PasswordListTemplateID))
         Next
         AddAuditing("Template Deleted", Admin_Who() & " deleted the password list template '" & PasswordListTemplate & "'.", 0, 0)
     End Sub
 
     Public Function QueryEmailTemplate(ByVal EmailTemplateID As String) As DataTable
-        Return Admin_Query("SELECT * FROM [EmailTemplates] WHERE (EmailTemplateID = ?)", Val(EmailTemplateID))
+        Return QueryCoreSql("SELECT * FROM [EmailTemplates] WHERE (EmailTemplateID = ?)", Val(EmailTemplateID))
     End Function
 
     Public Sub UpdateEmailTemplate(ByVal EmailTemplateID As Integer, ByVal Category As String, ByVal EmailSubject As String, ByVal EmailBody As String)
-        Admin_Execute("UPDATE [EmailTemplates] SET EmailSubject = ?, EmailBody = ? WHERE (EmailTemplateID = ?)", EmailSubject, EmailBody, EmailTemplateID)
+        ExecuteCoreSql("UPDATE [EmailTemplates] SET EmailSubject = ?, EmailBody = ? WHERE (EmailTemplateID = ?)", EmailSubject, EmailBody, EmailTemplateID)
         AddAuditing("Email Template Updated", Admin_Who() & " updated the email template '" & Category & "'.", 0, 0)
     End Sub
 
     ' (Nothing, Nothing) goes back to the standard logo.
     Public Sub UpdateCustomLogo(ByVal CustomLogoFileName As String, ByVal CustomLogo() As Byte)
-        Admin_Execute("UPDATE [SystemSettings] SET CustomLogoFileName = ?, CustomLogoImage = ?", If(CustomLogoFileName, ""), CustomLogo)
+        ExecuteCoreSql("UPDATE [SystemSettings] SET CustomLogoFileName = ?, CustomLogoImage = ?", If(CustomLogoFileName, ""), CustomLogo)
         HttpContext.Current.Session("CustomLogoFileName") = If(CustomLogoFileName, "")
     End Sub
 
     Public Function QueryUserAccountPolicies_Admin(ByVal ParamArray Params() As String) As DataTable
-        Return Admin_Query("SELECT * FROM [UserAccountPolicies] WHERE (? = '' OR UserAccountPolicyID = ?) ORDER BY PolicyName", Params(0), Params(0))
+        Return QueryCoreSql("SELECT * FROM [UserAccountPolicies] WHERE (? = '' OR UserAccountPolicyID = ?) ORDER BY PolicyName", Params(0), Params(0))
     End Function
 
     Public Sub UpdateUserAccountPolicy(ByVal UserAccountPolicyID As Integer, ByVal PolicyName As String, ByVal PolicyDescription As String, ByVal PasswordVisibility As String, ByVal AutoGeneratePasswords As String, ByVal EnableSearchStickiness As String, ByVal ShowActionsToolbar As String, ByVal ClickToOpenNavMenu As String, ByVal Locale As String, ByVal AuthenticationOption As String, ByVal Passwords_ShowHeader As String, ByVal Passwords_ShowFilters As String, ByVal RecentActivity_ShowHeader As String, ByVal RecentActivity_Visible As String, ByVal PagerStyle As String, ByVal Charts_Visible As String, ByVal HideFavoritePasswords As String, ByVal Statistics_Visible As String, ByVal StatisticsGraphType As String, ByVal StatisticsGraphStacked As String, ByVal StatisticsGraphTheme As String)
-        Admin_Execute("UPDATE [UserAccountPolicies] SET PolicyName = ?, PolicyDescription = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, EnableSearchStickiness = ?, ShowActionsToolbar = ?, ClickToOpenNavMenu = ?, CultureInfo = ?, AuthenticationOption = ?, P_ShowHeader = ?, P_ShowFilters = ?, RA_ShowHeader = ?, RA_Visible = ?, PagerStyle = ?, Charts_Visible = ?, HideFavoritePasswords = ?, Statistics_Visible = ?, StatisticsGraphType = ?, StatisticsGraphStacked = ?, StatisticsGraphTheme = ? WHERE (UserAccountPolicyID = ?)",
+        ExecuteCoreSql("UPDATE [UserAccountPolicies] SET PolicyName = ?, PolicyDescription = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, EnableSearchStickiness = ?, ShowActionsToolbar = ?, ClickToOpenNavMenu = ?, CultureInfo = ?, AuthenticationOption = ?, P_ShowHeader = ?, P_ShowFilters = ?, RA_ShowHeader = ?, RA_Visible = ?, PagerStyle = ?, Charts_Visible = ?, HideFavoritePasswords = ?, Statistics_Visible = ?, StatisticsGraphType = ?, StatisticsGraphStacked = ?, StatisticsGraphTheme = ? WHERE (UserAccountPolicyID = ?)",
                       PolicyName, PolicyDescription, PasswordVisibility, AutoGeneratePasswords, EnableSearchStickiness, ShowActionsToolbar, ClickToOpenNavMenu, Locale, AuthenticationOption, Passwords_ShowHeader, Passwords_ShowFilters, RecentActivity_ShowHeader, RecentActivity_Visible, PagerStyle, Charts_Visible, HideFavoritePasswords, Statistics_Visible, StatisticsGraphType, StatisticsGraphStacked, StatisticsGraphTheme, UserAccountPolicyID)
     End Sub
 
     ' Saves the system settings page and reloads the Session keys it changed.
     Public Sub UpdateSystemSettings(ByVal Locale As String, ByVal InactivityTimeout As String, ByVal DailyTasksSchedule As String, ByVal NewPasswordListPermissions As String, ByVal MailServer As String, ByVal MailServerPort As String, ByVal MB_SMTPAddress As String, ByVal MB_SendViaMB As String, ByVal MB_UserName As String, ByVal MB_Password As String, ByVal MB_DomainName As String, ByVal ScramblePadMinPinLength As Integer, ByVal ADSyncAutoAddUsers As String, ByVal ADSyncSchedule As String, ByVal UAPOption As String, ByVal UserAcceptancePolicy As String, ByVal BadPasswordStrengthIndicator As String, ByVal UseRegExMatchingBadPasswords As String, ByVal RestrictUserSearchToCommonGroups As String, ByVal CheckForNewUpdates As String, ByVal ShowNewBuildsTo As String, ByVal SecondaryAuthentication As String, ByVal FailedLoginAttemptsAlert As String, ByVal AutoClearClipboard As String, ByVal AutoListAdminAccess As String, ByVal ProxyServer As String, ByVal ExportPrivatePasswordLists As String, ByVal AutoHidePasswords As String, ByVal AutoHidePasswordsComplexity As String, ByVal AutoHidePasswordsLength As String, ByVal AlertExportedPasswords As String, ByVal RecentActivitySettings As String, ByVal Permissions As String, ByVal GuestCanCreatePasswords As String, ByVal SyncADEnabledStatus As String, ByVal SyncADDeleteStatus As String, ByVal AllowAuditPurging As String, ByVal SyncLinkedPasswordDeleteStatus As String, ByVal ProxyUserName As String, ByVal ProxyPassword As String, ByVal HACheckForImages As String, ByVal CodePage As String, ByVal ConflictingAuthentication As String, ByVal SGPolicyAlertOption As String, ByVal SendAccessRequestsTo As String, ByVal PasswordMaskingLength As String, ByVal WindowsSyncUserID As String, ByVal WindowsSyncPassword As String, ByVal SendAuditLogTamperAlertsTo As String, ByVal GlobalAuthenticationMandatory As String, ByVal HideFieldsRequestAccess As String, ByVal ExcessiveEvents As String, ByVal ExcessiveMinutes As String, ByVal AutoPopManualUserID As String, ByVal SyslogServer As String, ByVal SyslogServerPort As String, ByVal CopyMoveForViewAccess As String, ByVal CopyMoveViewAllLists As String, ByVal AllowMultiplePermissions As String, ByVal AllowViewPasswordListPermissions As String)
-        Admin_Execute("UPDATE [SystemSettings] SET CultureInfo = ?, InactivityTimeout = ?, DailyTasksSchedule = ?, NewPasswordListPermissions = ?, MailServer = ?, MailServerPort = ?, MB_SMTPAddress = ?, MB_SendViaMB = ?, MB_UserName = ?, MB_Password = ?, MB_DomainName = ?, ScramblePadMinPinLength = ?, " &
+        ExecuteCoreSql("UPDATE [SystemSettings] SET CultureInfo = ?, InactivityTimeout = ?, DailyTasksSchedule = ?, NewPasswordListPermissions = ?, MailServer = ?, MailServerPort = ?, MB_SMTPAddress = ?, MB_SendViaMB = ?, MB_UserName = ?, MB_Password = ?, MB_DomainName = ?, ScramblePadMinPinLength = ?, " &
                       "ADSyncAutoAddUsers = ?, ADSyncSchedule = ?, PolicyAlertOption = ?, UserAcceptancePolicy = ?, BadPasswordStrengthIndicator = ?, UseRegExMatchingBadPasswords = ?, RestrictUserSearchToCommonGroups = ?, CheckForNewUpdates = ?, ShowNewBuildsTo = ?, GlobalSecondaryAuthentication = ?, FailedLoginAttemptsAlert = ?, AutoClearClipboard = ?, " &
                       "AutoListAdminAccess = ?, ProxyServer = ?, ExportPrivatePasswordLists = ?, AutoHidePasswords = ?, AutoHidePasswordsComplexity = ?, AutoHidePasswordsLength = ?, AlertExportedPasswords = ?, ShowRecentActivityGridTo = ?, ModifyPermissions = ?, GuestCanCreatePasswords = ?, SyncADEnabledStatus = ?, SyncADDeleteStatus = ?, " &
                       "AllowAuditPurging = ?, SyncLinkedPasswordDeleteStatus = ?, ProxyUserName = ?, ProxyPassword = ?, HACheckForImages = ?, CodePage = ?, ConflictingAuthentication = ?, SGPolicyAlertOption = ?, SendAccessRequestsTo = ?, PasswordMaskingLength = ?, WindowsSyncUserID = ?, WindowsSyncPassword = ?, " &
@@ -306,17 +269,17 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryWindowsSyncAccountDetails() As DataTable
-        Return Admin_Query("SELECT WindowsSyncUserID, WindowsSyncPassword FROM [SystemSettings]")
+        Return QueryCoreSql("SELECT WindowsSyncUserID, WindowsSyncPassword FROM [SystemSettings]")
     End Function
 
     Public Sub UpdateProxyBuildCheckingDetails(ByVal CheckForNewUpdates As Integer, ByVal ProxyServer As String, ByVal ProxyUserName As String, ByVal ProxyPassword As String)
-        Admin_Execute("UPDATE [SystemSettings] SET CheckForNewUpdates = ?, ProxyServer = ?, ProxyUserName = ?, ProxyPassword = ?", CheckForNewUpdates, ProxyServer, ProxyUserName, ProxyPassword)
+        ExecuteCoreSql("UPDATE [SystemSettings] SET CheckForNewUpdates = ?, ProxyServer = ?, ProxyUserName = ?, ProxyPassword = ?", CheckForNewUpdates, ProxyServer, ProxyUserName, ProxyPassword)
         QuerySystemSettings()
     End Sub
 
     ' Recent activity of one password list, searched in the descriptions.
     Public Function QueryAuditing(ByVal PasswordListID As Integer, ByVal SearchString As String, ByVal Param3 As String, ByVal Param4 As String, ByVal Param5 As String, ByVal AuditingSource As String) As DataTable
-        Return Admin_Query("SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (PasswordListID = ?) AND (Description LIKE ?) ORDER BY AuditDate DESC", PasswordListID, "%" & SearchString & "%")
+        Return QueryCoreSql("SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (PasswordListID = ?) AND (Description LIKE ?) ORDER BY AuditDate DESC", PasswordListID, "%" & SearchString & "%")
     End Function
 
     ' QueryType "Password Lists" = events of lists (one list when PasswordListID is set); else the administrators' events (no list).
@@ -333,16 +296,16 @@ Partial Public Module cs_lib
         If ActivityType <> "" Then strSQL &= " AND (Activity = ?)" : values.Add(ActivityType)
         If BeginDate <> "" Then strSQL &= " AND (AuditDate >= ?)" : values.Add(BeginDate)
         If EndDate <> "" Then strSQL &= " AND (AuditDate < DATE_ADD(?, INTERVAL 1 DAY))" : values.Add(EndDate)
-        Return Admin_Query(strSQL & " ORDER BY AuditDate DESC, AuditID DESC", values.ToArray())
+        Return QueryCoreSql(strSQL & " ORDER BY AuditDate DESC, AuditID DESC", values.ToArray())
     End Function
 
     ' "General" = events outside password lists, "Passwords" = events of lists and passwords.
     Public Function QueryAuditing_Admin_Reporting(ByVal ReportType As String) As DataTable
-        Return Admin_Query("SELECT AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID FROM [Auditing] WHERE (PasswordListID " & If(ReportType = "General", "=", "<>") & " 0) ORDER BY AuditDate DESC")
+        Return QueryCoreSql("SELECT AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID FROM [Auditing] WHERE (PasswordListID " & If(ReportType = "General", "=", "<>") & " 0) ORDER BY AuditDate DESC")
     End Function
 
     Public Function ExportAllAuditRecords() As DataTable
-        Return Admin_Query("SELECT AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID FROM [Auditing] ORDER BY AuditDate DESC")
+        Return QueryCoreSql("SELECT AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID FROM [Auditing] ORDER BY AuditDate DESC")
     End Function
 
     ' "0" = all, "1".."5" = older than 3 or 6 months, 1, 2 or 3 years. Purged rows are not tampering:
@@ -351,9 +314,9 @@ Partial Public Module cs_lib
         Dim strWhere As String = ""
         Dim intMonths() As Integer = {0, 3, 6, 12, 24, 36}
         If PurgeAuditValue <> "0" Then strWhere = " AND (AuditDate < DATE_SUB(NOW(), INTERVAL " & intMonths(CInt(PurgeAuditValue)) & " MONTH))"
-        Dim dtStart As Date = Admin_Query("SELECT NOW() AS Started").Rows(0)(0)
-        Admin_Execute("DELETE FROM [Auditing] WHERE (1 = 1)" & strWhere)
-        Admin_Execute("DELETE FROM [AuditingDeleted] WHERE (DateDeleted >= ?)" & strWhere, dtStart)
+        Dim dtStart As Date = QueryCoreSql("SELECT NOW() AS Started").Rows(0)(0)
+        ExecuteCoreSql("DELETE FROM [Auditing] WHERE (1 = 1)" & strWhere)
+        ExecuteCoreSql("DELETE FROM [AuditingDeleted] WHERE (DateDeleted >= ?)" & strWhere, dtStart)
     End Sub
 
     ' True when the GUID copy (date¿user¿first¿surname¿activity¿description¿ip¿listID¿passwordID) no longer matches the row.
@@ -372,12 +335,12 @@ Partial Public Module cs_lib
 
     ' "" = every record not yet ignored that was modified (IssueType 0) or deleted (IssueType 1); an AuditID = that audit row.
     Public Function QueryAuditLogTamperRecords(ByVal AuditID As String) As DataTable
-        If AuditID <> "" Then Return Admin_Query("SELECT * FROM [Auditing] WHERE (AuditID = ?)", Val(AuditID))
-        Dim dt As DataTable = Admin_Query("SELECT AuditID, AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID, GUID, 0 AS IssueType FROM [Auditing] WHERE (TamperIgnored = 0)")
+        If AuditID <> "" Then Return QueryCoreSql("SELECT * FROM [Auditing] WHERE (AuditID = ?)", Val(AuditID))
+        Dim dt As DataTable = QueryCoreSql("SELECT AuditID, AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID, GUID, 0 AS IssueType FROM [Auditing] WHERE (TamperIgnored = 0)")
         For Each r As DataRow In dt.Select()
             If Not Admin_AuditRowModified(r) Then dt.Rows.Remove(r)
         Next
-        dt.Merge(Admin_Query("SELECT AuditID, AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID, GUID, 1 AS IssueType FROM [AuditingDeleted] WHERE (Ignored = 0)"))
+        dt.Merge(QueryCoreSql("SELECT AuditID, AuditDate, UserID, FirstName, Surname, IPAddress, Activity, Description, PasswordListID, PasswordID, GUID, 1 AS IssueType FROM [AuditingDeleted] WHERE (Ignored = 0)"))
         dt.DefaultView.Sort = "AuditDate DESC"
         Return dt.DefaultView.ToTable()
     End Function
@@ -386,36 +349,36 @@ Partial Public Module cs_lib
     Public Sub IgnoreAuditTeamperRecord(ByVal AuditID As String, ByVal IssueType As String)
         If AuditID <> "" Then
             If IssueType = "1" Then
-                Admin_Execute("UPDATE [AuditingDeleted] SET Ignored = 1 WHERE (AuditID = ?)", Val(AuditID))
+                ExecuteCoreSql("UPDATE [AuditingDeleted] SET Ignored = 1 WHERE (AuditID = ?)", Val(AuditID))
             Else
-                Admin_Execute("UPDATE [Auditing] SET TamperIgnored = 1 WHERE (AuditID = ?)", Val(AuditID))
+                ExecuteCoreSql("UPDATE [Auditing] SET TamperIgnored = 1 WHERE (AuditID = ?)", Val(AuditID))
             End If
         ElseIf IssueType = "1" Then
-            Admin_Execute("UPDATE [AuditingDeleted] SET Ignored = 1")
+            ExecuteCoreSql("UPDATE [AuditingDeleted] SET Ignored = 1")
         Else
             For Each r As DataRow In QueryAuditLogTamperRecords("").Select("IssueType = 0")
-                Admin_Execute("UPDATE [Auditing] SET TamperIgnored = 1 WHERE (AuditID = ?)", r("AuditID"))
+                ExecuteCoreSql("UPDATE [Auditing] SET TamperIgnored = 1 WHERE (AuditID = ?)", r("AuditID"))
             Next
         End If
     End Sub
 
     Public Function QueryBackupSettings() As DataTable
-        Return Admin_Query("SELECT BackupsToKeep, BackupInterval, BackupStartTime, BackupFilePath, BackupUsername, BackupPassword, EnableSchedule FROM [SystemSettings]")
+        Return QueryCoreSql("SELECT BackupsToKeep, BackupInterval, BackupStartTime, BackupFilePath, BackupUsername, BackupPassword, EnableSchedule FROM [SystemSettings]")
     End Function
 
     Public Sub UpdateBackupSettings(ByVal BackupsToKeep As String, ByVal BackupInterval As String, ByVal StartTime As String, ByVal BackupPath As String, ByVal BackupUsername As String, ByVal BackupPassword As String, ByVal EnableSchedule As Boolean)
-        Admin_Execute("UPDATE [SystemSettings] SET BackupsToKeep = ?, BackupInterval = ?, BackupStartTime = ?, BackupFilePath = ?, BackupUsername = ?, BackupPassword = ?, EnableSchedule = ?", Val(BackupsToKeep), Val(BackupInterval), StartTime, BackupPath, BackupUsername, BackupPassword, EnableSchedule)
+        ExecuteCoreSql("UPDATE [SystemSettings] SET BackupsToKeep = ?, BackupInterval = ?, BackupStartTime = ?, BackupFilePath = ?, BackupUsername = ?, BackupPassword = ?, EnableSchedule = ?", Val(BackupsToKeep), Val(BackupInterval), StartTime, BackupPath, BackupUsername, BackupPassword, EnableSchedule)
     End Sub
 
     Public Function QueryStatistics() As DataTable
-        Return Admin_Query("SELECT (SELECT COUNT(*) FROM [UserAccounts]) AS Users, (SELECT COUNT(*) FROM [Passwords] WHERE Deleted = 0) AS SharedPasswords, " &
+        Return QueryCoreSql("SELECT (SELECT COUNT(*) FROM [UserAccounts]) AS Users, (SELECT COUNT(*) FROM [Passwords] WHERE Deleted = 0) AS SharedPasswords, " &
                            "(SELECT COUNT(*) FROM [Passwords] WHERE Deleted = 0 AND ExpiryDate < NOW()) AS ExpiredSharedPasswords, (SELECT COUNT(*) FROM [PasswordLists] WHERE Folder = 0) AS SharedPasswordLists, " &
                            "(SELECT COUNT(*) FROM [SecurityAdministrators]) AS SecurityAdministrators, (SELECT COUNT(*) FROM [Auditing]) AS AuditEvents")
     End Function
 
     ' Each password with its strength (0-4) under its list's strength policy and whether it meets the policy's compliance level.
     Public Function PasswordStrengthReport_Admin(ByVal ParamArray Params() As String) As DataTable
-        Dim dt As DataTable = Admin_Query("SELECT Passwords.PasswordID, Passwords.PasswordListID, PasswordLists.PasswordList, PasswordLists.TreePath, Passwords.Title, Passwords.UserName, Passwords.Password, PasswordStrengthPolicies.PolicyName, PasswordStrengthPolicies.PasswordStrengthCompliance, " &
+        Dim dt As DataTable = QueryCoreSql("SELECT Passwords.PasswordID, Passwords.PasswordListID, PasswordLists.PasswordList, PasswordLists.TreePath, Passwords.Title, Passwords.UserName, Passwords.Password, PasswordStrengthPolicies.PolicyName, PasswordStrengthPolicies.PasswordStrengthCompliance, " &
                                           "PasswordStrengthPolicies.CalculationWeightings, PasswordStrengthPolicies.PreferredPasswordLength, PasswordStrengthPolicies.MinimumLowerCaseCharacters, PasswordStrengthPolicies.MinimumNumericCharacters, PasswordStrengthPolicies.MinimumSymbolCharacters, PasswordStrengthPolicies.MinimumUpperCaseCharacters, PasswordStrengthPolicies.RequiresUpperAndLowerCase " &
                                           "FROM [Passwords] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID INNER JOIN [PasswordStrengthPolicies] ON PasswordStrengthPolicies.PasswordStrengthPolicyID = PasswordLists.PasswordStrengthPolicyID WHERE (Passwords.Deleted = 0) ORDER BY TreePath, PasswordList, Title")
         dt.Columns.Add("PasswordStrength", GetType(Integer))

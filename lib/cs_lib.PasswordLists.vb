@@ -1,46 +1,6 @@
 ' cs_lib: password lists, folders, permissions, list templates, documents, CSV import, recycle bin,
 ' access requests, linked passwords.
-Imports System.Data.OleDb
-
 Partial Public Module cs_lib
-
-    ' ---- data access of this area (the pages' OleDb style) ----
-
-    Private Function ListsConnection() As OleDbConnection
-        Dim objConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-        objConnection.Open()
-        Return objConnection
-    End Function
-
-    ' Rows of a query; the table is filled column by column, so joined rows that repeat a key load as they are.
-    Private Function ListsQuery(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
-        Dim dt As New DataTable()
-        Using objConnection = ListsConnection(), objCommand As New OleDbCommand(sql, objConnection)
-            For Each value In values
-                objCommand.Parameters.AddWithValue("", value)
-            Next
-            Using objReader = objCommand.ExecuteReader()
-                For i As Integer = 0 To objReader.FieldCount - 1
-                    dt.Columns.Add(objReader.GetName(i), objReader.GetFieldType(i))
-                Next
-                Dim rowValues(objReader.FieldCount - 1) As Object
-                While objReader.Read()
-                    objReader.GetValues(rowValues)
-                    dt.Rows.Add(rowValues)
-                End While
-            End Using
-        End Using
-        Return dt
-    End Function
-
-    Private Function ListsExecute(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Using objConnection = ListsConnection(), objCommand As New OleDbCommand(sql, objConnection)
-            For Each value In values
-                objCommand.Parameters.AddWithValue("", value)
-            Next
-            Return objCommand.ExecuteNonQuery()
-        End Using
-    End Function
 
     ' The non-empty IDs of a ParamArray call as "?, ?" and their values.
     Private Function ListsIDs(ByVal Params() As String, ByRef values As List(Of Object)) As String
@@ -82,51 +42,45 @@ Partial Public Module cs_lib
 
     ' Users (direct or through a group) with Admin permission on a list, as mail recipients.
     Private Function ListsAdministrators(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT DISTINCT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [UserAccounts] INNER JOIN [PasswordListsACL] ACL ON (ACL.UserID = UserAccounts.UserID OR ACL.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.UserID = UserAccounts.UserID)) WHERE ACL.PasswordListID = ? AND ACL.Permissions = 'A' AND UserAccounts.Enabled = 1", PasswordListID)
+        Return QueryCoreSql("SELECT DISTINCT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, UserAccounts.EmailAddress FROM [UserAccounts] INNER JOIN [PasswordListsACL] ACL ON (ACL.UserID = UserAccounts.UserID OR ACL.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.UserID = UserAccounts.UserID)) WHERE ACL.PasswordListID = ? AND ACL.Permissions = 'A' AND UserAccounts.Enabled = 1", PasswordListID)
     End Function
 
     ' ---- password lists ----
 
     Public Function AddPasswordList(ByVal PasswordList As String, ByVal Description As String, ByVal ImageFileName As String, ByVal Guide As String, ByVal AllowExport As Boolean, ByVal TimeBasedAccessRequired As Boolean, ByVal HandshakeApprovalRequired As Boolean, ByVal PrivatePasswordList As Boolean, ByVal PasswordStrengthPolicyID As String, ByVal PasswordGeneratorID As String, ByVal CodePage As String, ByVal PreventPasswordReuse As Integer, ByVal AuthenticationType As String, ByVal AuthenticationPerSession As Boolean, ByVal Password As String, ByVal PreventExpiryDateModification As Boolean, ByVal ResetExpiryDate As String, ByVal PreventDragDrop As Boolean, ByVal PreventBadPasswordUse As Boolean, ByVal ProvideAccessReason As Boolean) As Integer
         Dim PasswordListID As Integer
-        Using objConnection = ListsConnection(), objCommand As New OleDbCommand("INSERT INTO [PasswordLists] (PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, PasswordStrengthPolicyID, PasswordGeneratorID, CodePage, PreventPasswordReuse, AuthenticationType, AuthenticationPerSession, AuthenticationPassword, PreventExpiryDateModification, ResetExpiryDate, PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", objConnection)
-            For Each value As Object In New Object() {PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, Val(PasswordStrengthPolicyID), Val(PasswordGeneratorID), CodePage, PreventPasswordReuse, Val(AuthenticationType), AuthenticationPerSession, Password, PreventExpiryDateModification, Val(ResetExpiryDate), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason}
-                objCommand.Parameters.AddWithValue("", value)
-            Next
-            objCommand.ExecuteNonQuery()
-            PasswordListID = CInt(New OleDbCommand("SELECT LAST_INSERT_ID()", objConnection).ExecuteScalar())
-        End Using
-        ListsExecute("INSERT INTO [PasswordListCustomisations] (PasswordListID) VALUES (?)", PasswordListID)
-        ListsExecute("INSERT INTO [PasswordListColumnSettings] (PasswordListID) VALUES (?)", PasswordListID)
-        ListsExecute("INSERT INTO [PasswordListColumns] (PasswordListID) VALUES (?)", PasswordListID)
+        PasswordListID = InsertCoreSql("INSERT INTO [PasswordLists] (PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, PasswordStrengthPolicyID, PasswordGeneratorID, CodePage, PreventPasswordReuse, AuthenticationType, AuthenticationPerSession, AuthenticationPassword, PreventExpiryDateModification, ResetExpiryDate, PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, Val(PasswordStrengthPolicyID), Val(PasswordGeneratorID), CodePage, PreventPasswordReuse, Val(AuthenticationType), AuthenticationPerSession, Password, PreventExpiryDateModification, Val(ResetExpiryDate), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason)
+        ExecuteCoreSql("INSERT INTO [PasswordListCustomisations] (PasswordListID) VALUES (?)", PasswordListID)
+        ExecuteCoreSql("INSERT INTO [PasswordListColumnSettings] (PasswordListID) VALUES (?)", PasswordListID)
+        ExecuteCoreSql("INSERT INTO [PasswordListColumns] (PasswordListID) VALUES (?)", PasswordListID)
 
         ' The creator gets the system's permission for new lists (Administrator for a private list or when none is set).
         Dim Permissions As String = CStr(HttpContext.Current.Session("NewPasswordListPermissions"))
         If PrivatePasswordList Or (Permissions <> "V" And Permissions <> "M" And Permissions <> "A") Then Permissions = "A"
-        ListsExecute("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, Permissions) VALUES (?, ?, ?)", PasswordListID, ListsUserID(), Permissions)
+        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, Permissions) VALUES (?, ?, ?)", PasswordListID, ListsUserID(), Permissions)
 
         AddAuditing("Password List Added", "Password List '" & PasswordList & "' was added.", PasswordListID, 0)
         Return PasswordListID
     End Function
 
     Public Sub UpdatePasswordList(ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal ImageFileName As String, ByVal Guide As String, ByVal AllowExport As Boolean, ByVal TimeBasedAccessRequired As Boolean, ByVal HandshakeApprovalRequired As Boolean, ByVal PrivatePasswordList As Boolean, ByVal PasswordStrengthPolicyID As String, ByVal PasswordGeneratorID As String, ByVal CodePage As String, ByVal PreventPasswordReuse As Integer, ByVal AuthenticationType As String, ByVal AuthenticationPerSession As Boolean, ByVal Password As String, ByVal PreventExpiryDateModification As Boolean, ByVal SetExpiryDate As String, ByVal ResetExpiryDate As String, ByVal PreventDragDrop As Boolean, ByVal PreventBadPasswordUse As Boolean, ByVal ProvideAccessReason As Boolean, ByVal ShowActiveDirectoryActions As Boolean, ByVal AutoGenerateExpiredPassword As Boolean, ByVal AutoGenerateHourMin As String, ByVal AutoGenerateAddDays As String, ByVal AutoGenerateUnlockAD As Boolean, ByVal AutoGenerateAlert As String, ByVal APIKey As String, ByVal API_String As String)
-        ListsExecute("UPDATE [PasswordLists] SET PasswordList = ?, Description = ?, ImageFileName = ?, Guide = ?, AllowExport = ?, TimeBasedAccessRequired = ?, HandshakeApprovalRequired = ?, PrivatePasswordList = ?, PasswordStrengthPolicyID = ?, PasswordGeneratorID = ?, CodePage = ?, PreventPasswordReuse = ?, AuthenticationType = ?, AuthenticationPerSession = ?, AuthenticationPassword = ?, PreventExpiryDateModification = ?, SetExpiryDate = ?, ResetExpiryDate = ?, PreventDragDrop = ?, PreventBadPasswordUse = ?, ProvideAccessReason = ?, ShowActiveDirectoryActions = ?, AutoGenerateExpiredPassword = ?, AutoGenerateExpiredTime = ?, AutoGenerateAddDays = ?, AutoGenerateUnlockAD = ?, AutoGenerateEmailAlerts = ?, APIKey = ?, AuthorisedAPICalls = ? WHERE PasswordListID = ?",
+        ExecuteCoreSql("UPDATE [PasswordLists] SET PasswordList = ?, Description = ?, ImageFileName = ?, Guide = ?, AllowExport = ?, TimeBasedAccessRequired = ?, HandshakeApprovalRequired = ?, PrivatePasswordList = ?, PasswordStrengthPolicyID = ?, PasswordGeneratorID = ?, CodePage = ?, PreventPasswordReuse = ?, AuthenticationType = ?, AuthenticationPerSession = ?, AuthenticationPassword = ?, PreventExpiryDateModification = ?, SetExpiryDate = ?, ResetExpiryDate = ?, PreventDragDrop = ?, PreventBadPasswordUse = ?, ProvideAccessReason = ?, ShowActiveDirectoryActions = ?, AutoGenerateExpiredPassword = ?, AutoGenerateExpiredTime = ?, AutoGenerateAddDays = ?, AutoGenerateUnlockAD = ?, AutoGenerateEmailAlerts = ?, APIKey = ?, AuthorisedAPICalls = ? WHERE PasswordListID = ?",
                      PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, Val(PasswordStrengthPolicyID), Val(PasswordGeneratorID), CodePage, PreventPasswordReuse, Val(AuthenticationType), AuthenticationPerSession, Password, PreventExpiryDateModification, Val(SetExpiryDate), Val(ResetExpiryDate), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason, ShowActiveDirectoryActions, AutoGenerateExpiredPassword, AutoGenerateHourMin, Val(AutoGenerateAddDays), AutoGenerateUnlockAD, AutoGenerateAlert, APIKey, API_String, PasswordListID)
         AddAuditing("Password List Updated", "Password List '" & PasswordList & "' was updated.", PasswordListID, 0)
     End Sub
 
     Public Sub DeletePasswordList(ByVal PasswordListID As Integer, ByVal PasswordList As String)
         For Each table As String In New String() {"PasswordsACL", "PasswordHistory", "PasswordDocuments", "FavoritePasswords"}
-            ListsExecute("DELETE FROM [" & table & "] WHERE PasswordID IN (SELECT PasswordID FROM [Passwords] WHERE PasswordListID = ?)", PasswordListID)
+            ExecuteCoreSql("DELETE FROM [" & table & "] WHERE PasswordID IN (SELECT PasswordID FROM [Passwords] WHERE PasswordListID = ?)", PasswordListID)
         Next
         For Each table As String In New String() {"Passwords", "PasswordListsACL", "PasswordListCustomisations", "PasswordListColumnSettings", "PasswordListColumns", "PasswordListDocuments", "AccessRequests", "PasswordLists"}
-            ListsExecute("DELETE FROM [" & table & "] WHERE PasswordListID = ?", PasswordListID)
+            ExecuteCoreSql("DELETE FROM [" & table & "] WHERE PasswordListID = ?", PasswordListID)
         Next
         AddAuditing("Password List Deleted", "Password List '" & PasswordList & "' was deleted.", PasswordListID, 0)
     End Sub
 
     Public Function ReturnPasswordListName(ByVal PasswordListID As Integer) As String
-        Dim dt As DataTable = ListsQuery("SELECT PasswordList FROM [PasswordLists] WHERE PasswordListID = ?", PasswordListID)
+        Dim dt As DataTable = QueryCoreSql("SELECT PasswordList FROM [PasswordLists] WHERE PasswordListID = ?", PasswordListID)
         If dt.Rows.Count = 0 Then Return ""
         Return dt.Rows(0)("PasswordList").ToString
     End Function
@@ -135,7 +89,7 @@ Partial Public Module cs_lib
     Public Function QueryPasswordLists(ByVal ParamArray Params() As String) As DataTable
         Dim values As List(Of Object) = Nothing
         Dim ids As String = ListsIDs(Params, values)
-        Return ListsQuery("SELECT * FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")") & " ORDER BY TreePath, PasswordList", values.ToArray())
+        Return QueryCoreSql("SELECT * FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")") & " ORDER BY TreePath, PasswordList", values.ToArray())
     End Function
 
     Public Function QueryPasswordLists_Admin(ByVal ParamArray Params() As String) As DataTable
@@ -156,19 +110,19 @@ Partial Public Module cs_lib
         Dim values As List(Of Object) = Nothing
         Dim ids As String = ListsIDs(Params, values)
         values.InsertRange(0, New Object() {ListsUserID(), ListsUserID()})
-        Return ListsBestPermission(ListsQuery("SELECT PasswordLists.*, ACL.Permissions, ACL.SecurityGroupID, SecurityGroups.ADSecurityGroup, SecurityGroups.SecurityGroupName FROM [PasswordLists] INNER JOIN [PasswordListsACL] ACL ON ACL.PasswordListID = PasswordLists.PasswordListID LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE " & ListsACLForUser & If(ids = "", "", " AND PasswordLists.PasswordListID IN (" & ids & ")") & " ORDER BY PasswordLists.PasswordList", values.ToArray()))
+        Return ListsBestPermission(QueryCoreSql("SELECT PasswordLists.*, ACL.Permissions, ACL.SecurityGroupID, SecurityGroups.ADSecurityGroup, SecurityGroups.SecurityGroupName FROM [PasswordLists] INNER JOIN [PasswordListsACL] ACL ON ACL.PasswordListID = PasswordLists.PasswordListID LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE " & ListsACLForUser & If(ids = "", "", " AND PasswordLists.PasswordListID IN (" & ids & ")") & " ORDER BY PasswordLists.PasswordList", values.ToArray()))
     End Function
 
     ' From Administration: any list, with Admin permission.
     Public Function QueryPasswordListAccess_Admin(ByVal ParamArray Params() As String) As DataTable
         Dim values As List(Of Object) = Nothing
         Dim ids As String = ListsIDs(Params, values)
-        Return ListsQuery("SELECT PasswordLists.*, 'A' AS Permissions, 0 AS SecurityGroupID, '' AS ADSecurityGroup, '' AS SecurityGroupName FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")"), values.ToArray())
+        Return QueryCoreSql("SELECT PasswordLists.*, 'A' AS Permissions, 0 AS SecurityGroupID, '' AS ADSecurityGroup, '' AS SecurityGroupName FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")"), values.ToArray())
     End Function
 
     ' Every list and folder; Permissions is the user's, or "" where he has none.
     Public Function QueryPasswordListAccess_All() As DataTable
-        Dim dt As DataTable = ListsQuery("SELECT PasswordLists.*, '' AS Permissions FROM [PasswordLists] ORDER BY PasswordList")
+        Dim dt As DataTable = QueryCoreSql("SELECT PasswordLists.*, '' AS Permissions FROM [PasswordLists] ORDER BY PasswordList")
         For Each row As DataRow In QueryPasswordListAccess("").Rows
             For Each match As DataRow In dt.Select("PasswordListID = " & row("PasswordListID"))
                 match("Permissions") = row("Permissions")
@@ -178,57 +132,57 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryPasswordListAccessForUser(ByVal UserID As String) As DataTable
-        Return ListsQuery("SELECT PasswordListACLID, PasswordListID, Permissions FROM [PasswordListsACL] WHERE UserID = ?", UserID)
+        Return QueryCoreSql("SELECT PasswordListACLID, PasswordListID, Permissions FROM [PasswordListsACL] WHERE UserID = ?", UserID)
     End Function
 
     Public Function QueryPasswordListAccessForSecurityGroup(ByVal SecurityGroupID As String) As DataTable
-        Return ListsQuery("SELECT PasswordListACLID, PasswordListID, Permissions FROM [PasswordListsACL] WHERE SecurityGroupID = ?", Val(SecurityGroupID))
+        Return QueryCoreSql("SELECT PasswordListACLID, PasswordListID, Permissions FROM [PasswordListsACL] WHERE SecurityGroupID = ?", Val(SecurityGroupID))
     End Function
 
     Public Function AuthenticatePasswordListPassword(ByVal PasswordListID As Integer, ByVal Password As String) As Boolean
-        Return ListsQuery("SELECT PasswordListID FROM [PasswordLists] WHERE PasswordListID = ? AND AuthenticationPassword = ? AND AuthenticationPassword <> ''", PasswordListID, Password).Rows.Count > 0
+        Return QueryCoreSql("SELECT PasswordListID FROM [PasswordLists] WHERE PasswordListID = ? AND AuthenticationPassword = ? AND AuthenticationPassword <> ''", PasswordListID, Password).Rows.Count > 0
     End Function
 
     ' ---- permissions ----
 
     Public Function QueryPasswordListsACL(ByVal ParamArray Params() As String) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT * FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryPasswordListsACL_AccessNote(ByVal PasswordListACLID As Integer) As DataTable
-        Return ListsQuery("SELECT AccessNotes FROM [PasswordListsACL] WHERE PasswordListACLID = ?", PasswordListACLID)
+        Return QueryCoreSql("SELECT AccessNotes FROM [PasswordListsACL] WHERE PasswordListACLID = ?", PasswordListACLID)
     End Function
 
     Public Sub UpdatePasswordListsACL_AccessNote(ByVal PasswordListACLID As Integer, ByVal AccessNotes As String)
-        ListsExecute("UPDATE [PasswordListsACL] SET AccessNotes = ? WHERE PasswordListACLID = ?", AccessNotes, PasswordListACLID)
+        ExecuteCoreSql("UPDATE [PasswordListsACL] SET AccessNotes = ? WHERE PasswordListACLID = ?", AccessNotes, PasswordListACLID)
     End Sub
 
     Public Function QueryPasswordsACL(ByVal ParamArray Params() As String) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordsACL] WHERE PasswordID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT * FROM [PasswordsACL] WHERE PasswordID = ?", Val(Params(0)))
     End Function
 
     ' The user's own permission on one password (highest first).
     ' The user's permission on a password: its own ACL, else the ACL of the list it is in.
     Public Function QueryPasswordsACLForUser(ByVal ParamArray Params() As String) As DataTable
-        Dim dt As DataTable = ListsQuery("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        Dim dt As DataTable = QueryCoreSql("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
         If dt.Rows.Count > 0 Then Return dt
-        Return ListsQuery("SELECT ACL.* FROM [PasswordListsACL] ACL INNER JOIN [Passwords] ON Passwords.PasswordListID = ACL.PasswordListID WHERE Passwords.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        Return QueryCoreSql("SELECT ACL.* FROM [PasswordListsACL] ACL INNER JOIN [Passwords] ON Passwords.PasswordListID = ACL.PasswordListID WHERE Passwords.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
     End Function
 
     Public Function QueryPasswordsACL_AccessNote(ByVal PasswordsACLID As Integer) As DataTable
-        Return ListsQuery("SELECT AccessNotes FROM [PasswordsACL] WHERE PasswordsACLID = ?", PasswordsACLID)
+        Return QueryCoreSql("SELECT AccessNotes FROM [PasswordsACL] WHERE PasswordsACLID = ?", PasswordsACLID)
     End Function
 
     Public Sub UpdatePasswordsACL_AccessNote(ByVal PasswordsACLID As Integer, ByVal AccessNotes As String)
-        ListsExecute("UPDATE [PasswordsACL] SET AccessNotes = ? WHERE PasswordsACLID = ?", AccessNotes, PasswordsACLID)
+        ExecuteCoreSql("UPDATE [PasswordsACL] SET AccessNotes = ? WHERE PasswordsACLID = ?", AccessNotes, PasswordsACLID)
     End Sub
 
     ' Returns True when the member already has access (nothing is added).
     Public Function GrantListAccess(ByVal MemberType As String, ByVal UserOrSecurityGroupID As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal SecurityGroupName As String, ByVal Permissions As String, ByVal AccessExpiresAt As String, ByVal AccessNotes As String) As Boolean
         Dim UserID As String = If(MemberType = "User Account", UserOrSecurityGroupID, "")
         Dim SecurityGroupID As Integer = If(MemberType = "User Account", 0, CInt(Val(UserOrSecurityGroupID)))
-        If ListsQuery("SELECT PasswordListACLID FROM [PasswordListsACL] WHERE PasswordListID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordListID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
-        ListsExecute("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessNotes) VALUES (?, ?, ?, ?, ?, ?)", Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessNotes)
+        If QueryCoreSql("SELECT PasswordListACLID FROM [PasswordListsACL] WHERE PasswordListID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordListID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
+        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessNotes) VALUES (?, ?, ?, ?, ?, ?)", Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessNotes)
         AddAuditing("Access Granted", MemberType & " '" & If(UserID <> "", UserID, SecurityGroupName) & "' was granted '" & Permissions & "' access to Password List '" & PasswordList & "'.", CInt(Val(PasswordListID)), 0)
         SynchronizeFolderAccess(CInt(Val(PasswordListID)))
         Return False
@@ -237,14 +191,14 @@ Partial Public Module cs_lib
     Public Function GrantPasswordAccess(ByVal MemberType As String, ByVal UserOrSecurityGroupID As String, ByVal PasswordListID As String, ByVal PasswordID As String, ByVal Title As String, ByVal PasswordList As String, ByVal SecurityGroupName As String, ByVal Permissions As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As Boolean, ByVal AccessNotes As String, ByVal OneTimeAccess As Boolean, ByVal ResetPasswordOneTimeAccess As Boolean) As Boolean
         Dim UserID As String = If(MemberType = "User Account", UserOrSecurityGroupID, "")
         Dim SecurityGroupID As Integer = If(MemberType = "User Account", 0, CInt(Val(UserOrSecurityGroupID)))
-        If ListsQuery("SELECT PasswordsACLID FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
-        ListsExecute("INSERT INTO [PasswordsACL] (PasswordID, PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordID), Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess)
+        If QueryCoreSql("SELECT PasswordsACLID FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
+        ExecuteCoreSql("INSERT INTO [PasswordsACL] (PasswordID, PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordID), Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess)
         AddAuditing("Access Granted", MemberType & " '" & If(UserID <> "", UserID, SecurityGroupName) & "' was granted '" & Permissions & "' access to Password '" & Title & "' in Password List '" & PasswordList & "'.", CInt(Val(PasswordListID)), CInt(Val(PasswordID)))
         Return False
     End Function
 
     Public Sub RemoveListAccess(ByVal PasswordListACLID As String, ByVal MemberType As String, ByVal UserOrSecurityGroupID As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal SecurityGroupName As String, ByVal Permissions As String)
-        ListsExecute("DELETE FROM [PasswordListsACL] WHERE PasswordListACLID = ?", Val(PasswordListACLID))
+        ExecuteCoreSql("DELETE FROM [PasswordListsACL] WHERE PasswordListACLID = ?", Val(PasswordListACLID))
         AddAuditing("Access Removed", MemberType & " '" & If(MemberType = "User Account", UserOrSecurityGroupID, SecurityGroupName) & "' no longer has access to Password List '" & PasswordList & "'.", CInt(Val(PasswordListID)), 0)
         SynchronizeFolderAccess(CInt(Val(PasswordListID)))
     End Sub
@@ -252,9 +206,9 @@ Partial Public Module cs_lib
     ' Without a PasswordsACLID: the password's access that ends when the password changes.
     Public Sub RemovePasswordAccess(ByVal PasswordsACLID As String, ByVal PasswordID As String, ByVal Title As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal UserID As String, ByVal SecurityGroupID As String)
         If PasswordsACLID <> "" Then
-            ListsExecute("DELETE FROM [PasswordsACL] WHERE PasswordsACLID = ?", Val(PasswordsACLID))
+            ExecuteCoreSql("DELETE FROM [PasswordsACL] WHERE PasswordsACLID = ?", Val(PasswordsACLID))
         Else
-            ListsExecute("DELETE FROM [PasswordsACL] WHERE PasswordID = ? AND AccessExpiresOnPasswordChange = 1", Val(PasswordID))
+            ExecuteCoreSql("DELETE FROM [PasswordsACL] WHERE PasswordID = ? AND AccessExpiresOnPasswordChange = 1", Val(PasswordID))
         End If
         AddAuditing("Access Removed", "Access to Password '" & Title & "' in Password List '" & PasswordList & "' was removed.", CInt(Val(PasswordListID)), CInt(Val(PasswordID)))
     End Sub
@@ -270,16 +224,16 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub CopyPermissions(ByVal SourcePasswordListID As String, ByVal PasswordListID As Integer, ByVal PasswordList As String)
-        ListsCopyACL(ListsQuery("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(SourcePasswordListID)), PasswordListID, PasswordList)
+        ListsCopyACL(QueryCoreSql("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(SourcePasswordListID)), PasswordListID, PasswordList)
     End Sub
 
     Public Sub CopyTemplatePermissions(ByVal PasswordListTemplateID As String, ByVal PasswordListID As Integer, ByVal PasswordList As String)
-        ListsCopyACL(ListsQuery("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListTemplatesACL] WHERE PasswordListTemplateID = ?", Val(PasswordListTemplateID)), PasswordListID, PasswordList)
+        ListsCopyACL(QueryCoreSql("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListTemplatesACL] WHERE PasswordListTemplateID = ?", Val(PasswordListTemplateID)), PasswordListID, PasswordList)
     End Sub
 
     ' Security administrators with the Password Lists role (users or groups) get Admin access.
     Public Sub AddAdminAccessForSecurityAdmins(ByVal PasswordListID As Integer, ByVal PasswordList As String)
-        ListsCopyACL(ListsQuery("SELECT UserID, SecurityGroupID, 'A' AS Permissions FROM [SecurityAdministrators] WHERE Role_PasswordLists = 1"), PasswordListID, PasswordList)
+        ListsCopyACL(QueryCoreSql("SELECT UserID, SecurityGroupID, 'A' AS Permissions FROM [SecurityAdministrators] WHERE Role_PasswordLists = 1"), PasswordListID, PasswordList)
     End Sub
 
     ' Mails the list's administrators what changed against the permissions read before the change.
@@ -305,7 +259,7 @@ Partial Public Module cs_lib
     Private Function ListsMemberText(ByVal entry As String) As String
         Dim parts() As String = entry.Split("|"c)
         If parts(1) = "0" Then Return "user " & parts(0) & " (" & parts(2) & ")"
-        Dim dt As DataTable = ListsQuery("SELECT SecurityGroupName FROM [SecurityGroups] WHERE SecurityGroupID = ?", Val(parts(1)))
+        Dim dt As DataTable = QueryCoreSql("SELECT SecurityGroupName FROM [SecurityGroups] WHERE SecurityGroupID = ?", Val(parts(1)))
         Return "security group " & If(dt.Rows.Count > 0, dt.Rows(0)(0).ToString, parts(1)) & " (" & parts(2) & ")"
     End Function
 
@@ -317,7 +271,7 @@ Partial Public Module cs_lib
 
     ' Folders without manual permissions take the members of the lists beneath them, each with his highest permission.
     Public Sub SynchronizeFolderAccess(ByVal PasswordListID As Integer)
-        Dim nodes As DataTable = ListsQuery("SELECT PasswordListID, ParentListID, Folder, ManualFolderPermissions FROM [PasswordLists]")
+        Dim nodes As DataTable = QueryCoreSql("SELECT PasswordListID, ParentListID, Folder, ManualFolderPermissions FROM [PasswordLists]")
         Dim id As Integer = PasswordListID
         Dim visited As New List(Of Integer)
         While id <> 0 And Not visited.Contains(id)
@@ -335,10 +289,10 @@ Partial Public Module cs_lib
                 End While
                 ' A folder with no lists beneath it keeps its own permissions.
                 If lists.Count > 0 Then
-                    ListsExecute("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", id)
-                    Dim members As DataTable = ListsBestMembers(ListsQuery("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListsACL] WHERE PasswordListID IN (" & String.Join(",", lists) & ")"))
+                    ExecuteCoreSql("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", id)
+                    Dim members As DataTable = ListsBestMembers(QueryCoreSql("SELECT UserID, SecurityGroupID, Permissions FROM [PasswordListsACL] WHERE PasswordListID IN (" & String.Join(",", lists) & ")"))
                     For Each member As DataRow In members.Rows
-                        ListsExecute("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions) VALUES (?, ?, ?, ?)", id, member("UserID"), member("SecurityGroupID"), member("Permissions"))
+                        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions) VALUES (?, ?, ?, ?)", id, member("UserID"), member("SecurityGroupID"), member("Permissions"))
                     Next
                 End If
             End If
@@ -360,19 +314,19 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub UpdateFolder(ByVal PasswordListID As Integer, ByVal Folder As String, ByVal Description As String, ByVal PreventDragDrop As Boolean, ByVal ManualFolderPermissions As Boolean)
-        ListsExecute("UPDATE [PasswordLists] SET PasswordList = ?, Description = ?, PreventDragDrop = ?, ManualFolderPermissions = ? WHERE PasswordListID = ?", Folder, Description, PreventDragDrop, ManualFolderPermissions, PasswordListID)
+        ExecuteCoreSql("UPDATE [PasswordLists] SET PasswordList = ?, Description = ?, PreventDragDrop = ?, ManualFolderPermissions = ? WHERE PasswordListID = ?", Folder, Description, PreventDragDrop, ManualFolderPermissions, PasswordListID)
         AddAuditing("Password List Updated", "Folder '" & Folder & "' was updated.", PasswordListID, 0)
         SynchronizeFolderAccess(PasswordListID)
     End Sub
 
     ' The folder's children move up to its parent.
     Public Sub DeleteFolder(ByVal PasswordListID As Integer)
-        Dim folder As DataTable = ListsQuery("SELECT PasswordList, ParentListID FROM [PasswordLists] WHERE PasswordListID = ? AND Folder = 1", PasswordListID)
+        Dim folder As DataTable = QueryCoreSql("SELECT PasswordList, ParentListID FROM [PasswordLists] WHERE PasswordListID = ? AND Folder = 1", PasswordListID)
         If folder.Rows.Count = 0 Then Return
         Dim children As DataTable = QueryNestedNodes(PasswordListID)
-        ListsExecute("UPDATE [PasswordLists] SET ParentListID = ? WHERE ParentListID = ?", folder.Rows(0)("ParentListID"), PasswordListID)
-        ListsExecute("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", PasswordListID)
-        ListsExecute("DELETE FROM [PasswordLists] WHERE PasswordListID = ?", PasswordListID)
+        ExecuteCoreSql("UPDATE [PasswordLists] SET ParentListID = ? WHERE ParentListID = ?", folder.Rows(0)("ParentListID"), PasswordListID)
+        ExecuteCoreSql("DELETE FROM [PasswordListsACL] WHERE PasswordListID = ?", PasswordListID)
+        ExecuteCoreSql("DELETE FROM [PasswordLists] WHERE PasswordListID = ?", PasswordListID)
         For Each child As DataRow In children.Rows
             UpdateTreePath(child("PasswordListID"))
         Next
@@ -390,7 +344,7 @@ Partial Public Module cs_lib
 
     ' The nodes directly beneath a folder.
     Public Function QueryNestedNodes(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT PasswordListID, PasswordList, Folder FROM [PasswordLists] WHERE ParentListID = ? AND PasswordListID <> ?", PasswordListID, PasswordListID)
+        Return QueryCoreSql("SELECT PasswordListID, PasswordList, Folder FROM [PasswordLists] WHERE ParentListID = ? AND PasswordListID <> ?", PasswordListID, PasswordListID)
     End Function
 
     ' ---- list templates ----
@@ -398,21 +352,21 @@ Partial Public Module cs_lib
     ' {TemplateID or "", UserID}: shared templates and the user's own.
     Public Function QueryPasswordListTemplates(ByVal ParamArray Params() As String) As DataTable
         Dim UserID As String = If(Params.Length > 1, Params(1), ListsUserID())
-        If Params(0) = "" Then Return ListsQuery("SELECT * FROM [PasswordListTemplates] WHERE UserID = '' OR UserID = ? ORDER BY PasswordList", UserID)
-        Return ListsQuery("SELECT * FROM [PasswordListTemplates] WHERE (UserID = '' OR UserID = ?) AND PasswordListTemplateID = ?", UserID, Val(Params(0)))
+        If Params(0) = "" Then Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE UserID = '' OR UserID = ? ORDER BY PasswordList", UserID)
+        Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE (UserID = '' OR UserID = ?) AND PasswordListTemplateID = ?", UserID, Val(Params(0)))
     End Function
 
     Public Function QueryAllPasswordListTemplates(ByVal ParamArray Params() As String) As DataTable
-        If Params(0) = "" Then Return ListsQuery("SELECT * FROM [PasswordListTemplates] ORDER BY PasswordList")
-        Return ListsQuery("SELECT * FROM [PasswordListTemplates] WHERE PasswordListTemplateID = ?", Val(Params(0)))
+        If Params(0) = "" Then Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] ORDER BY PasswordList")
+        Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE PasswordListTemplateID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryLinkedTemplate(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT PasswordListTemplates.PasswordList, PasswordListTemplates.PasswordListTemplateID FROM [PasswordLists] INNER JOIN [PasswordListTemplates] ON PasswordListTemplates.PasswordListTemplateID = PasswordLists.PasswordListTemplateID WHERE PasswordLists.PasswordListID = ?", PasswordListID)
+        Return QueryCoreSql("SELECT PasswordListTemplates.PasswordList, PasswordListTemplates.PasswordListTemplateID FROM [PasswordLists] INNER JOIN [PasswordListTemplates] ON PasswordListTemplates.PasswordListTemplateID = PasswordLists.PasswordListTemplateID WHERE PasswordLists.PasswordListID = ?", PasswordListID)
     End Function
 
     Public Function QueryPasswordListTemplateCustomisations(ByVal PasswordListTemplateID As Integer) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordListTemplateCustomisations] WHERE PasswordListTemplateID = ?", PasswordListTemplateID)
+        Return QueryCoreSql("SELECT * FROM [PasswordListTemplateCustomisations] WHERE PasswordListTemplateID = ?", PasswordListTemplateID)
     End Function
 
     ' ---- field customisations (v5) and column settings (v6), kept in step ----
@@ -436,12 +390,12 @@ Partial Public Module cs_lib
                 customisations.Add(parts(2))
             End If
         Next
-        ListsExecute("REPLACE INTO [PasswordListCustomisations] (" & columns & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", customisations.Count)) & ")", customisations.ToArray())
+        ExecuteCoreSql("REPLACE INTO [PasswordListCustomisations] (" & columns & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", customisations.Count)) & ")", customisations.ToArray())
         Dim values As New List(Of Object)({PasswordListID})
         For Each field In ListsFields
             values.Add(settings(field))
         Next
-        ListsExecute("REPLACE INTO [PasswordListColumnSettings] (PasswordListID, " & String.Join(", ", ListsFields.Select(Function(f) f & "_Settings")) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", values.Count)) & ")", values.ToArray())
+        ExecuteCoreSql("REPLACE INTO [PasswordListColumnSettings] (PasswordListID, " & String.Join(", ", ListsFields.Select(Function(f) f & "_Settings")) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", values.Count)) & ")", values.ToArray())
     End Sub
 
     ' The list's current settings strings by field.
@@ -455,7 +409,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryPasswordListCustomisations(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordListCustomisations] WHERE PasswordListID = ?", PasswordListID)
+        Return QueryCoreSql("SELECT * FROM [PasswordListCustomisations] WHERE PasswordListID = ?", PasswordListID)
     End Function
 
     Public Sub UpdatePasswordListCustomisations(ByVal PasswordListID As Integer, ByVal UserName_Visible As Boolean, ByVal UserName_Required As Boolean, ByVal Description_Visible As Boolean, ByVal Description_Required As Boolean, ByVal GenericField1_Visible As Boolean, ByVal GenericField1_Required As Boolean, ByVal GenericField2_Visible As Boolean, ByVal GenericField2_Required As Boolean, ByVal GenericField3_Visible As Boolean, ByVal GenericField3_Required As Boolean, ByVal AccountType_Visible As Boolean, ByVal AccountType_Required As Boolean, ByVal URL_Visible As Boolean, ByVal URL_Required As Boolean, ByVal Password_Visible As Boolean, ByVal Password_Required As Boolean, ByVal PasswordStrength_Visible As Boolean, ByVal ExpiryDate_Visible As Boolean, ByVal ExpiryDate_Required As Boolean, ByVal Notes_Visible As Boolean, ByVal Notes_Required As Boolean, ByVal GenericField1_Label As String, ByVal GenericField2_Label As String, ByVal GenericField3_Label As String)
@@ -475,15 +429,15 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryPasswordListColumns(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordListColumns] WHERE PasswordListID = ?", PasswordListID)
+        Return QueryCoreSql("SELECT * FROM [PasswordListColumns] WHERE PasswordListID = ?", PasswordListID)
     End Function
 
     Public Sub UpdatePasswordListColumns(ByVal PasswordListID As String, ByVal ShowUserNameColumn As Boolean, ByVal ShowDescriptionColumn As Boolean, ByVal ShowGenericField1Column As Boolean, ByVal ShowGenericField2Column As Boolean, ByVal ShowGenericField3Column As Boolean, ByVal ShowAccountTypeColumn As Boolean, ByVal ShowURLColumn As Boolean, ByVal ShowPasswordColumn As Boolean, ByVal ShowPasswordStrengthColumn As Boolean, ByVal ShowExpiryDateColumn As Boolean)
-        ListsExecute("UPDATE [PasswordListColumns] SET UserName_Visible = ?, Description_Visible = ?, GenericField1_Visible = ?, GenericField2_Visible = ?, GenericField3_Visible = ?, AccountType_Visible = ?, URL_Visible = ?, Password_Visible = ?, PasswordStrength_Visible = ?, ExpiryDate_Visible = ? WHERE PasswordListID = ?", ShowUserNameColumn, ShowDescriptionColumn, ShowGenericField1Column, ShowGenericField2Column, ShowGenericField3Column, ShowAccountTypeColumn, ShowURLColumn, ShowPasswordColumn, ShowPasswordStrengthColumn, ShowExpiryDateColumn, Val(PasswordListID))
+        ExecuteCoreSql("UPDATE [PasswordListColumns] SET UserName_Visible = ?, Description_Visible = ?, GenericField1_Visible = ?, GenericField2_Visible = ?, GenericField3_Visible = ?, AccountType_Visible = ?, URL_Visible = ?, Password_Visible = ?, PasswordStrength_Visible = ?, ExpiryDate_Visible = ? WHERE PasswordListID = ?", ShowUserNameColumn, ShowDescriptionColumn, ShowGenericField1Column, ShowGenericField2Column, ShowGenericField3Column, ShowAccountTypeColumn, ShowURLColumn, ShowPasswordColumn, ShowPasswordStrengthColumn, ShowExpiryDateColumn, Val(PasswordListID))
     End Sub
 
     Public Function QueryPasswordListColumnSettings(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT * FROM [PasswordListColumnSettings] WHERE PasswordListID = ?", PasswordListID)
+        Return QueryCoreSql("SELECT * FROM [PasswordListColumnSettings] WHERE PasswordListID = ?", PasswordListID)
     End Function
 
     Public Sub UpdatePasswordListColumnsSettings(ByVal PasswordListID As Integer, ByVal UserName_Settings As String, ByVal Description_Settings As String, ByVal AccountType_Settings As String, ByVal URL_Settings As String, ByVal Password_Settings As String, ByVal PasswordStrength_Settings As String, ByVal ExpiryDate_Settings As String, ByVal Notes_Settings As String, ByVal GenericField1_Settings As String, ByVal GenericField2_Settings As String, ByVal GenericField3_Settings As String, ByVal GenericField4_Settings As String, ByVal GenericField5_Settings As String, ByVal GenericField6_Settings As String, ByVal GenericField7_Settings As String, ByVal GenericField8_Settings As String, ByVal GenericField9_Settings As String, ByVal GenericField10_Settings As String)
@@ -499,32 +453,32 @@ Partial Public Module cs_lib
     ' Clears one generic field of every password in the list (its field type changed).
     Public Sub ResetGenericFieldValues(ByVal PasswordListID As Integer, ByVal GenericField As String)
         If Not ListsFields.Contains(GenericField) Then Return
-        ListsExecute("UPDATE [Passwords] SET [" & GenericField & "] = '' WHERE PasswordListID = ?", PasswordListID)
+        ExecuteCoreSql("UPDATE [Passwords] SET [" & GenericField & "] = '' WHERE PasswordListID = ?", PasswordListID)
     End Sub
 
     ' ---- documents ----
 
     Public Function QueryPasswordListDocuments(ByVal PasswordListID As Integer) As DataTable
-        Return ListsQuery("SELECT DocumentID, PasswordListID, DocumentName, DocumentDescription, Modified FROM [PasswordListDocuments] WHERE PasswordListID = ? ORDER BY DocumentName", PasswordListID)
+        Return QueryCoreSql("SELECT DocumentID, PasswordListID, DocumentName, DocumentDescription, Modified FROM [PasswordListDocuments] WHERE PasswordListID = ? ORDER BY DocumentName", PasswordListID)
     End Function
 
     Public Function QueryPasswordListDocument(ByVal DocumentID As Integer) As DataTable
-        Return ListsQuery("SELECT DocumentID, PasswordListID, DocumentName, DocumentDescription, DocumentContent FROM [PasswordListDocuments] WHERE DocumentID = ?", DocumentID)
+        Return QueryCoreSql("SELECT DocumentID, PasswordListID, DocumentName, DocumentDescription, DocumentContent FROM [PasswordListDocuments] WHERE DocumentID = ?", DocumentID)
     End Function
 
     Public Sub DeletePasswordListDocument(ByVal DocumentID As Integer, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal DocumentName As String)
-        ListsExecute("DELETE FROM [PasswordListDocuments] WHERE DocumentID = ? AND PasswordListID = ?", DocumentID, PasswordListID)
+        ExecuteCoreSql("DELETE FROM [PasswordListDocuments] WHERE DocumentID = ? AND PasswordListID = ?", DocumentID, PasswordListID)
         AddAuditing("Document Deleted", "Document '" & DocumentName & "' was deleted from Password List '" & PasswordList & "'.", PasswordListID, 0)
     End Sub
 
     Public Sub SavePasswordListDocumentProperties(ByVal DocumentID As Integer, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal DocumentName As String)
-        ListsExecute("UPDATE [PasswordListDocuments] SET DocumentName = ?, DocumentDescription = ?, Modified = NOW() WHERE DocumentID = ?", DocumentName, Description, DocumentID)
+        ExecuteCoreSql("UPDATE [PasswordListDocuments] SET DocumentName = ?, DocumentDescription = ?, Modified = NOW() WHERE DocumentID = ?", DocumentName, Description, DocumentID)
         AddAuditing("Document Updated", "Document '" & DocumentName & "' of Password List '" & PasswordList & "' was updated.", PasswordListID, 0)
     End Sub
 
     ' A linked copy's document is found by its original name.
     Public Sub SavePasswordDocumentProperties(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal Description As String, ByVal DocumentName As String, ByVal OriginalDocumentName As String)
-        ListsExecute("UPDATE [PasswordDocuments] SET DocumentName = ?, DocumentDescription = ?, Modified = NOW() WHERE PasswordID = ? AND DocumentName = ?", DocumentName, Description, PasswordID, OriginalDocumentName)
+        ExecuteCoreSql("UPDATE [PasswordDocuments] SET DocumentName = ?, DocumentDescription = ?, Modified = NOW() WHERE PasswordID = ? AND DocumentName = ?", DocumentName, Description, PasswordID, OriginalDocumentName)
         AddAuditing("Document Updated", "Document '" & DocumentName & "' of Password '" & Title & "' in Password List '" & PasswordList & "' was updated.", PasswordListID, PasswordID)
     End Sub
 
@@ -545,7 +499,7 @@ Partial Public Module cs_lib
         Next
         labels("Title") = "Title"
 
-        ListsExecute("DELETE FROM [ImportFailures] WHERE UserID = ?", ListsUserID())
+        ExecuteCoreSql("DELETE FROM [ImportFailures] WHERE UserID = ?", ListsUserID())
         Dim successes As Integer = 0, failures As Integer = 0
         Using parser As New FileIO.TextFieldParser(context.Server.MapPath("~/Upload/" & CSVFileName))
             parser.SetDelimiters(",")
@@ -564,7 +518,7 @@ Partial Public Module cs_lib
                             If Not labels.ContainsKey(header(i).Trim) Then
                                 problem = "column '" & header(i) & "' is not a field of this Password List"
                             ElseIf labels(header(i).Trim) = "AccountType" Then
-                                Dim types As DataTable = ListsQuery("SELECT AccountTypeID FROM [AccountTypes] WHERE AccountType = ?", fields(i))
+                                Dim types As DataTable = QueryCoreSql("SELECT AccountTypeID FROM [AccountTypes] WHERE AccountType = ?", fields(i))
                                 If fields(i) <> "" And types.Rows.Count = 0 Then problem = "account type '" & fields(i) & "' does not exist" Else values("AccountTypeID") = If(types.Rows.Count > 0, types.Rows(0)(0), 0)
                             ElseIf labels(header(i).Trim) = "ExpiryDate" Then
                                 If fields(i) <> "" And Not IsDate(fields(i)) Then problem = "expiry date '" & fields(i) & "' is not a date" Else values("ExpiryDate") = ListsDate(fields(i))
@@ -580,12 +534,12 @@ Partial Public Module cs_lib
 
                 If problem <> "" Then
                     failures += 1
-                    ListsExecute("INSERT INTO [ImportFailures] (UserID, ImportTable, Description) VALUES (?, 'Passwords', ?)", ListsUserID(), "Line " & lineNumber & " " & problem & ".")
+                    ExecuteCoreSql("INSERT INTO [ImportFailures] (UserID, ImportTable, Description) VALUES (?, 'Passwords', ?)", ListsUserID(), "Line " & lineNumber & " " & problem & ".")
                 Else
                     successes += 1
                     If Not Validate Then
                         values("PasswordListID") = PasswordListID
-                        ListsExecute("INSERT INTO [Passwords] (" & String.Join(", ", values.Keys.Select(Function(k) "[" & k & "]")) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", values.Count)) & ")", values.Values.ToArray())
+                        ExecuteCoreSql("INSERT INTO [Passwords] (" & String.Join(", ", values.Keys.Select(Function(k) "[" & k & "]")) & ") VALUES (" & String.Join(", ", Enumerable.Repeat("?", values.Count)) & ")", values.Values.ToArray())
                         AddAuditing("Password Added", "Password '" & values("Title") & "' was imported into Password List '" & PasswordList & "'.", PasswordListID, 0)
                     End If
                 End If
@@ -612,31 +566,31 @@ Partial Public Module cs_lib
     ' ---- recycle bin ----
 
     Public Function QueryPasswordsInRecycleBin(ByVal ParamArray Params() As String) As DataTable
-        Return ListsQuery("SELECT Passwords.*, AccountTypes.AccountType, AccountTypes.ImageFileName, (SELECT COUNT(*) FROM [PasswordHistory] WHERE PasswordHistory.PasswordID = Passwords.PasswordID) AS History FROM [Passwords] LEFT JOIN [AccountTypes] ON AccountTypes.AccountTypeID = Passwords.AccountTypeID WHERE Passwords.PasswordListID = ? AND Passwords.Deleted = 1 ORDER BY Passwords.Title", Val(Params(0)))
+        Return QueryCoreSql("SELECT Passwords.*, AccountTypes.AccountType, AccountTypes.ImageFileName, (SELECT COUNT(*) FROM [PasswordHistory] WHERE PasswordHistory.PasswordID = Passwords.PasswordID) AS History FROM [Passwords] LEFT JOIN [AccountTypes] ON AccountTypes.AccountTypeID = Passwords.AccountTypeID WHERE Passwords.PasswordListID = ? AND Passwords.Deleted = 1 ORDER BY Passwords.Title", Val(Params(0)))
     End Function
 
     Public Sub MovePasswordRecycleBin(ByVal PasswordID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal UserName As String, ByVal Description As String)
-        ListsExecute("UPDATE [Passwords] SET Deleted = 1 WHERE PasswordID = ?", PasswordID)
+        ExecuteCoreSql("UPDATE [Passwords] SET Deleted = 1 WHERE PasswordID = ?", PasswordID)
         AddAuditing("Password Deleted", "Password '" & Title & "' (" & UserName & ") was moved to the Recycle Bin of Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub RestorePassword(ByVal PasswordID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal UserName As String, ByVal Description As String)
-        ListsExecute("UPDATE [Passwords] SET Deleted = 0 WHERE PasswordID = ?", PasswordID)
+        ExecuteCoreSql("UPDATE [Passwords] SET Deleted = 0 WHERE PasswordID = ?", PasswordID)
         AddAuditing("Password Restored", "Password '" & Title & "' (" & UserName & ") was restored from the Recycle Bin of Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub DeletePassword(ByVal PasswordID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal LinkID As String, ByVal UserName As String, ByVal Description As String)
         For Each table As String In New String() {"PasswordsACL", "PasswordHistory", "PasswordDocuments", "FavoritePasswords", "Passwords"}
-            ListsExecute("DELETE FROM [" & table & "] WHERE PasswordID = ?", PasswordID)
+            ExecuteCoreSql("DELETE FROM [" & table & "] WHERE PasswordID = ?", PasswordID)
         Next
         AddAuditing("Password Deleted", "Password '" & Title & "' (" & UserName & ") was permanently deleted from Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     ' Also removes the copies the delete trigger makes of them, so they do not show as tampering.
     Public Sub DeleteAuditRecordsForPassword(ByVal PasswordID As Integer)
-        Dim started As Object = ListsQuery("SELECT NOW()").Rows(0)(0)
-        ListsExecute("DELETE FROM [Auditing] WHERE PasswordID = ?", PasswordID)
-        ListsExecute("DELETE FROM [AuditingDeleted] WHERE PasswordID = ? AND DateDeleted >= ?", PasswordID, started)
+        Dim started As Object = QueryCoreSql("SELECT NOW()").Rows(0)(0)
+        ExecuteCoreSql("DELETE FROM [Auditing] WHERE PasswordID = ?", PasswordID)
+        ExecuteCoreSql("DELETE FROM [AuditingDeleted] WHERE PasswordID = ? AND DateDeleted >= ?", PasswordID, started)
     End Sub
 
     ' ---- access requests ----
@@ -644,20 +598,14 @@ Partial Public Module cs_lib
     Public Sub RequestPasswordListAccess(ByVal PasswordListID As String, ByVal PasswordList As String, ByVal Description As String, ByVal PasswordID As String, ByVal PasswordTitle As String, ByVal Reason As String, ByVal Permissions As String)
         Dim session = HttpContext.Current.Session
         Dim AccessRequestID As Integer
-        Using objConnection = ListsConnection(), objCommand As New OleDbCommand("INSERT INTO [AccessRequests] (PasswordListID, PasswordList, PasswordID, Title, Description, Permissions, UserID, Username, Reason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", objConnection)
-            For Each value As Object In New Object() {Val(PasswordListID), PasswordList, Val(PasswordID), PasswordTitle, Description, Permissions, ListsUserID(), session("FirstName") & " " & session("Surname"), Reason}
-                objCommand.Parameters.AddWithValue("", value)
-            Next
-            objCommand.ExecuteNonQuery()
-            AccessRequestID = CInt(New OleDbCommand("SELECT LAST_INSERT_ID()", objConnection).ExecuteScalar())
-        End Using
+        AccessRequestID = InsertCoreSql("INSERT INTO [AccessRequests] (PasswordListID, PasswordList, PasswordID, Title, Description, Permissions, UserID, Username, Reason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordListID), PasswordList, Val(PasswordID), PasswordTitle, Description, Permissions, ListsUserID(), session("FirstName") & " " & session("Surname"), Reason)
         Dim SiteURL As String = CStr(session("SiteURL"))
         If SiteURL = "" Then SiteURL = HttpContext.Current.Request.Url.GetLeftPart(UriPartial.Authority)
         QueueTemplateEmail("Access Request", ListsAdministrators(CInt(Val(PasswordListID))), Reason & " - " & SiteURL.TrimEnd("/"c) & "/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & AccessRequestID & "&NavFromEmail=True", PasswordList, PasswordTitle)
     End Sub
 
     Public Sub DeleteAccessRequest(ByVal AccessRequestID As String, ByVal Declined As Boolean, ByVal DeclineReason As String)
-        ListsExecute("DELETE FROM [AccessRequests] WHERE AccessRequestID = ?", Val(AccessRequestID))
+        ExecuteCoreSql("DELETE FROM [AccessRequests] WHERE AccessRequestID = ?", Val(AccessRequestID))
     End Sub
 
     ' Session AccessRequestCount / AccessRequestID: pending requests on the lists the user administers.
@@ -666,7 +614,7 @@ Partial Public Module cs_lib
         For Each row As DataRow In QueryPasswordListAccess("").Select("Permissions = 'A'")
             ids.Add(CInt(row("PasswordListID")).ToString)
         Next
-        Dim requests As DataTable = If(ids.Count = 0, New DataTable(), ListsQuery("SELECT AccessRequestID FROM [AccessRequests] WHERE PasswordListID IN (" & String.Join(",", ids) & ") ORDER BY RequestDate"))
+        Dim requests As DataTable = If(ids.Count = 0, New DataTable(), QueryCoreSql("SELECT AccessRequestID FROM [AccessRequests] WHERE PasswordListID IN (" & String.Join(",", ids) & ") ORDER BY RequestDate"))
         HttpContext.Current.Session("AccessRequestCount") = requests.Rows.Count
         HttpContext.Current.Session("AccessRequestID") = If(requests.Rows.Count > 0, requests.Rows(0)(0).ToString, "")
     End Sub
@@ -675,7 +623,7 @@ Partial Public Module cs_lib
 
     Public Function QueryLinkedPasswords(ByVal LinkID As String) As DataTable
         Dim dt As DataTable = QueryPasswordListAccess("")
-        Dim lists As DataTable = ListsQuery("SELECT DISTINCT PasswordListID FROM [Passwords] WHERE LinkID = ? AND LinkID <> ''", LinkID)
+        Dim lists As DataTable = QueryCoreSql("SELECT DISTINCT PasswordListID FROM [Passwords] WHERE LinkID = ? AND LinkID <> ''", LinkID)
         For Each row As DataRow In dt.Select()
             If lists.Select("PasswordListID = " & row("PasswordListID")).Length = 0 Then dt.Rows.Remove(row)
         Next
@@ -683,6 +631,6 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub UnlinkPassword(ByVal PasswordID As Integer, ByVal LinkID As String)
-        ListsExecute("UPDATE [Passwords] SET LinkID = '' WHERE PasswordID = ? AND LinkID = ?", PasswordID, LinkID)
+        ExecuteCoreSql("UPDATE [Passwords] SET LinkID = '' WHERE PasswordID = ? AND LinkID = ?", PasswordID, LinkID)
     End Sub
 End Module

@@ -1,45 +1,8 @@
 ' cs_lib: passwords, history, strength and bad passwords, generator options, handshake requests,
 ' one-time and time-based access, exports and reports, favourites.
-Imports System.Data.OleDb
 Imports System.Web
 
 Partial Public Module cs_lib
-
-    ' Runs one statement of this area on a new connection; the values go to the "?" markers in order.
-    Private Function PW_Table(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable
-        Using myConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            myConnection.Open()
-            Dim myCommand As New OleDbCommand(SQL, myConnection)
-            For Each v As Object In Values
-                myCommand.Parameters.AddWithValue("", v)
-            Next
-            Using dr As OleDbDataReader = myCommand.ExecuteReader()
-                For i As Integer = 0 To dr.FieldCount - 1
-                    dt.Columns.Add(dr.GetName(i), dr.GetFieldType(i))
-                Next
-                Dim row(dr.FieldCount - 1) As Object
-                While dr.Read()
-                    dr.GetValues(row)
-                    dt.Rows.Add(row)
-                End While
-            End Using
-        End Using
-        Return dt
-    End Function
-
-    ' Runs one statement and returns LAST_INSERT_ID() of its connection.
-    Private Function PW_Execute(ByVal SQL As String, ByVal ParamArray Values() As Object) As Integer
-        Using myConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            myConnection.Open()
-            Dim myCommand As New OleDbCommand(SQL, myConnection)
-            For Each v As Object In Values
-                myCommand.Parameters.AddWithValue("", v)
-            Next
-            myCommand.ExecuteNonQuery()
-            Return CInt(New OleDbCommand("SELECT LAST_INSERT_ID()", myConnection).ExecuteScalar())
-        End Using
-    End Function
 
     Private Function PW_UserID() As String
         Return CStr(HttpContext.Current.Session("UserID"))
@@ -96,14 +59,14 @@ Partial Public Module cs_lib
                 Values.Add("%" & SearchText & "%")
             Next
         End If
-        Return PW_Table(SQL & " ORDER BY g.Title", Values.ToArray())
+        Return QueryCoreSql(SQL & " ORDER BY g.Title", Values.ToArray())
     End Function
 
     ' Keeps a copy of the password row as it now stands (the newest history row is the current version).
     Private Sub PW_AddHistory(ByVal PasswordID As Integer)
         Const Fields As String = "PasswordID, PasswordListID, Title, UserName, Description, GenericField1, GenericField2, GenericField3, GenericField4, GenericField5, " &
             "GenericField6, GenericField7, GenericField8, GenericField9, GenericField10, AccountTypeID, URL, Password, Notes, ExpiryDate"
-        PW_Execute("INSERT INTO [PasswordHistory] (UserID, " & Fields & ") SELECT ?, " & Fields & " FROM [Passwords] WHERE PasswordID = ?", PW_UserID(), PasswordID)
+        ExecuteCoreSql("INSERT INTO [PasswordHistory] (UserID, " & Fields & ") SELECT ?, " & Fields & " FROM [Passwords] WHERE PasswordID = ?", PW_UserID(), PasswordID)
     End Sub
 
     ' Generic field values are stored as text (dates as yyyy-MM-dd).
@@ -119,7 +82,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub AddPassword(ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal GenericField1 As Object, ByVal GenericField2 As Object, ByVal GenericField3 As Object, ByVal GenericField4 As Object, ByVal GenericField5 As Object, ByVal GenericField6 As Object, ByVal GenericField7 As Object, ByVal GenericField8 As Object, ByVal GenericField9 As Object, ByVal GenericField10 As Object, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal URL As String, ByVal Password As String, ByVal ExpiryDate As Object, ByVal AllowExport As Boolean, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal AuditEvent As Boolean, ByVal AutoGenerateExpiredPassword As Boolean, ByVal AutoGenerateExpiredTime As String, ByVal AutoGenerateAddDays As String, ByVal AutoGenerateUnlockAD As Boolean, ByVal AutoGenerateEmailAlerts As String)
-        Dim PasswordID As Integer = PW_Execute("INSERT INTO [Passwords] (PasswordListID, Title, UserName, Description, GenericField1, GenericField2, GenericField3, GenericField4, " &
+        Dim PasswordID As Integer = InsertCoreSql("INSERT INTO [Passwords] (PasswordListID, Title, UserName, Description, GenericField1, GenericField2, GenericField3, GenericField4, " &
             "GenericField5, GenericField6, GenericField7, GenericField8, GenericField9, GenericField10, AccountTypeID, Notes, URL, Password, ExpiryDate, AllowExport, " &
             "AutoGenerateExpiredPassword, AutoGenerateExpiredTime, AutoGenerateAddDays, AutoGenerateUnlockAD, AutoGenerateEmailAlerts) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
             PasswordListID, Title, UserName, Description, PW_Field(GenericField1), PW_Field(GenericField2), PW_Field(GenericField3), PW_Field(GenericField4),
@@ -133,21 +96,21 @@ Partial Public Module cs_lib
     Public Function QueryPassword(ByVal ParamArray Params() As String) As DataTable
         ' Rows only for a user with access to the list or the password (or an administrator working from Administration).
         Dim Admin As Boolean = HttpContext.Current.Session("NavigatedFromAdministration") = True AndAlso HttpContext.Current.Session("UserIsAdministrator") = True
-        Return PW_Table("SELECT p.*, l.PasswordList FROM [Passwords] p INNER JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID " &
+        Return QueryCoreSql("SELECT p.*, l.PasswordList FROM [Passwords] p INNER JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID " &
             "CROSS JOIN (SELECT ? AS U) me WHERE p.PasswordListID = ? AND p.PasswordID = ? AND (? = 1 OR " & PW_Perm("PasswordListsACL", "PasswordListID", "p.PasswordListID") &
             " IS NOT NULL OR " & PW_Perm("PasswordsACL", "PasswordID", "p.PasswordID") & " IS NOT NULL)", PW_UserID(), Val(Params(0)), Val(Params(1)), If(Admin, 1, 0))
     End Function
 
     Public Function QueryPasswords(ByVal ParamArray Params() As String) As DataTable
-        Return PW_Table(PW_Grid(False, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
+        Return QueryCoreSql(PW_Grid(False, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
     End Function
 
     Public Function QueryPasswords_Admin(ByVal ParamArray Params() As String) As DataTable
-        Return PW_Table(PW_Grid(True, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
+        Return QueryCoreSql(PW_Grid(True, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
     End Function
 
     Public Sub UpdatePassword(ByVal PasswordID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal GenericField1 As Object, ByVal GenericField2 As Object, ByVal GenericField3 As Object, ByVal GenericField4 As Object, ByVal GenericField5 As Object, ByVal GenericField6 As Object, ByVal GenericField7 As Object, ByVal GenericField8 As Object, ByVal GenericField9 As Object, ByVal GenericField10 As Object, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal URL As String, ByVal Password As String, ByVal ExpiryDate As Object, ByVal AllowExport As Boolean, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal LinkedPasswordUpdate As Boolean)
-        PW_Execute("UPDATE [Passwords] SET Title = ?, UserName = ?, Description = ?, GenericField1 = ?, GenericField2 = ?, GenericField3 = ?, GenericField4 = ?, GenericField5 = ?, " &
+        ExecuteCoreSql("UPDATE [Passwords] SET Title = ?, UserName = ?, Description = ?, GenericField1 = ?, GenericField2 = ?, GenericField3 = ?, GenericField4 = ?, GenericField5 = ?, " &
             "GenericField6 = ?, GenericField7 = ?, GenericField8 = ?, GenericField9 = ?, GenericField10 = ?, AccountTypeID = ?, Notes = ?, URL = ?, Password = ?, ExpiryDate = ?, " &
             "AllowExport = ? WHERE PasswordID = ?", Title, UserName, Description, PW_Field(GenericField1), PW_Field(GenericField2), PW_Field(GenericField3), PW_Field(GenericField4),
             PW_Field(GenericField5), PW_Field(GenericField6), PW_Field(GenericField7), PW_Field(GenericField8), PW_Field(GenericField9), PW_Field(GenericField10),
@@ -157,15 +120,15 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub ExpirePasswordNow(ByVal PasswordID As Integer, ByVal PasswordListID As Integer)
-        PW_Execute("UPDATE [Passwords] SET ExpiryDate = CURDATE() WHERE PasswordID = ?", PasswordID)
+        ExecuteCoreSql("UPDATE [Passwords] SET ExpiryDate = CURDATE() WHERE PasswordID = ?", PasswordID)
         AddAuditing("Password Updated", PW_Who() & " set the password with ID " & PasswordID & " to expire now.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub ToggleFavoriteStatus(ByVal PasswordID As Integer, ByVal FavoritePassword As Boolean)
         If FavoritePassword Then
-            PW_Execute("DELETE FROM [FavoritePasswords] WHERE PasswordID = ? AND UserID = ?", PasswordID, PW_UserID())
+            ExecuteCoreSql("DELETE FROM [FavoritePasswords] WHERE PasswordID = ? AND UserID = ?", PasswordID, PW_UserID())
         Else
-            PW_Execute("INSERT INTO [FavoritePasswords] (UserID, PasswordID) VALUES (?, ?)", PW_UserID(), PasswordID)
+            ExecuteCoreSql("INSERT INTO [FavoritePasswords] (UserID, PasswordID) VALUES (?, ?)", PW_UserID(), PasswordID)
         End If
     End Sub
 
@@ -174,7 +137,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub UpdateHideFavoritePasswords(ByVal HideFavoritePasswords As Boolean)
-        PW_Execute("UPDATE [UserAccounts] SET HideFavoritePasswords = ? WHERE UserID = ?", HideFavoritePasswords, PW_UserID())
+        ExecuteCoreSql("UPDATE [UserAccounts] SET HideFavoritePasswords = ? WHERE UserID = ?", HideFavoritePasswords, PW_UserID())
     End Sub
 
     Public Function SearchAllPasswords(ByVal SearchText As String, ByVal PasswordListsToSearch() As String) As DataTable
@@ -182,7 +145,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryTopActivity(ByVal ParamArray Params() As String) As DataTable
-        Return PW_Table("SELECT FirstName, Surname, COUNT(*) AS ActivityCount FROM [Auditing] WHERE PasswordListID = ? GROUP BY UserID, FirstName, Surname " &
+        Return QueryCoreSql("SELECT FirstName, Surname, COUNT(*) AS ActivityCount FROM [Auditing] WHERE PasswordListID = ? GROUP BY UserID, FirstName, Surname " &
             "ORDER BY ActivityCount DESC LIMIT 5", Val(Params(0)))
     End Function
 
@@ -198,7 +161,7 @@ Partial Public Module cs_lib
         Else
             SQL &= PW_Perm("PasswordListsACL", "PasswordListID", "a.PasswordListID") & " IS NOT NULL"
         End If
-        Return PW_Table(SQL & " GROUP BY DATE(a.AuditDate), " & GroupBy & " ORDER BY ActivityCount", Values.ToArray())
+        Return QueryCoreSql(SQL & " GROUP BY DATE(a.AuditDate), " & GroupBy & " ORDER BY ActivityCount", Values.ToArray())
     End Function
 
     Public Function QueryTopPasswords30Days(ByVal PasswordListsToSearch() As String) As DataTable
@@ -210,12 +173,12 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryAccountTypes(ByVal ParamArray Params() As String) As DataTable
-        If Params.Length = 0 OrElse Params(0) = "" Then Return PW_Table("SELECT AccountTypeID, AccountType, ImageFileName FROM [AccountTypes] ORDER BY AccountType")
-        Return PW_Table("SELECT AccountTypeID, AccountType, ImageFileName FROM [AccountTypes] WHERE AccountTypeID = ?", Val(Params(0)))
+        If Params.Length = 0 OrElse Params(0) = "" Then Return QueryCoreSql("SELECT AccountTypeID, AccountType, ImageFileName FROM [AccountTypes] ORDER BY AccountType")
+        Return QueryCoreSql("SELECT AccountTypeID, AccountType, ImageFileName FROM [AccountTypes] WHERE AccountTypeID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryPasswordHistoryForExport(ByVal PasswordListID As Integer) As DataTable
-        Return PW_Table("SELECT h.Title, h.UserName, h.Description, h.GenericField1, h.GenericField2, h.GenericField3, IFNULL(t.AccountType, '') AS [Account Type], " &
+        Return QueryCoreSql("SELECT h.Title, h.UserName, h.Description, h.GenericField1, h.GenericField2, h.GenericField3, IFNULL(t.AccountType, '') AS [Account Type], " &
             "h.Notes, h.URL, h.Password, h.ExpiryDate AS [Expiry Date], h.DateChanged AS [Date Changed], h.UserID AS [Changed By] FROM [PasswordHistory] h " &
             "INNER JOIN [Passwords] p ON p.PasswordID = h.PasswordID LEFT JOIN [AccountTypes] t ON t.AccountTypeID = h.AccountTypeID " &
             "WHERE p.PasswordListID = ? AND p.Deleted = 0 ORDER BY h.Title, h.PasswordHistoryID DESC", PasswordListID)
@@ -228,15 +191,15 @@ Partial Public Module cs_lib
             "IFNULL(t.ImageFileName, '') AS ImageFileName, (SELECT MAX(x.PasswordHistoryID) FROM [PasswordHistory] x WHERE x.PasswordID = h.PasswordID) AS MaxPasswordHistoryID, " &
             "(SELECT MIN(x.PasswordHistoryID) FROM [PasswordHistory] x WHERE x.PasswordID = h.PasswordID) AS MinPasswordHistoryID FROM [PasswordHistory] h " &
             "LEFT JOIN [UserAccounts] u ON u.UserID = h.UserID LEFT JOIN [AccountTypes] t ON t.AccountTypeID = h.AccountTypeID WHERE h.PasswordID = ? "
-        If Params(2) = "" Then Return PW_Table(SQL & "ORDER BY h.PasswordHistoryID DESC LIMIT 2", Val(Params(1)))
-        If Params(0) = "Next" Then Return PW_Table(SQL & "AND h.PasswordHistoryID <= ? ORDER BY h.PasswordHistoryID DESC LIMIT 2", Val(Params(1)), Val(Params(2)))
-        Return PW_Table(SQL & "AND h.PasswordHistoryID >= ? ORDER BY h.PasswordHistoryID LIMIT 2", Val(Params(1)), Val(Params(2)))
+        If Params(2) = "" Then Return QueryCoreSql(SQL & "ORDER BY h.PasswordHistoryID DESC LIMIT 2", Val(Params(1)))
+        If Params(0) = "Next" Then Return QueryCoreSql(SQL & "AND h.PasswordHistoryID <= ? ORDER BY h.PasswordHistoryID DESC LIMIT 2", Val(Params(1)), Val(Params(2)))
+        Return QueryCoreSql(SQL & "AND h.PasswordHistoryID >= ? ORDER BY h.PasswordHistoryID LIMIT 2", Val(Params(1)), Val(Params(2)))
     End Function
 
     ' How many versions back (1 = the current one) the password was last used within the last
     ' PreventPasswordReuse versions; 0 when not.
     Public Function OldPasswordMatch(ByVal PreventPasswordReuse As Integer, ByVal PasswordID As Integer, ByVal Password As String) As Integer
-        Dim dt As DataTable = PW_Table("SELECT Password FROM [PasswordHistory] WHERE PasswordID = ? ORDER BY PasswordHistoryID DESC LIMIT ?", PasswordID, PreventPasswordReuse)
+        Dim dt As DataTable = QueryCoreSql("SELECT Password FROM [PasswordHistory] WHERE PasswordID = ? ORDER BY PasswordHistoryID DESC LIMIT ?", PasswordID, PreventPasswordReuse)
         For i As Integer = 0 To dt.Rows.Count - 1
             If dt.Rows(i)("Password").ToString = Password Then Return i + 1
         Next
@@ -261,12 +224,12 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryPasswordStrengthPolicy(ByVal ParamArray Params() As String) As DataTable
-        If Params.Length = 0 OrElse Params(0) = "" Then Return PW_Table("SELECT * FROM [PasswordStrengthPolicies] ORDER BY PolicyName")
-        Return PW_Table("SELECT * FROM [PasswordStrengthPolicies] WHERE PasswordStrengthPolicyID = ?", Val(Params(0)))
+        If Params.Length = 0 OrElse Params(0) = "" Then Return QueryCoreSql("SELECT * FROM [PasswordStrengthPolicies] ORDER BY PolicyName")
+        Return QueryCoreSql("SELECT * FROM [PasswordStrengthPolicies] WHERE PasswordStrengthPolicyID = ?", Val(Params(0)))
     End Function
 
     Public Function PasswordStrengthReport(ByVal PasswordListID As Integer) As DataTable
-        Dim dt As DataTable = PW_Table("SELECT p.PasswordID, p.PasswordListID, l.PasswordList, p.Title, p.UserName, p.Description, p.Password, s.* FROM [Passwords] p " &
+        Dim dt As DataTable = QueryCoreSql("SELECT p.PasswordID, p.PasswordListID, l.PasswordList, p.Title, p.UserName, p.Description, p.Password, s.* FROM [Passwords] p " &
             "INNER JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID INNER JOIN [PasswordStrengthPolicies] s ON s.PasswordStrengthPolicyID = l.PasswordStrengthPolicyID " &
             "WHERE p.PasswordListID = ? AND p.Deleted = 0 ORDER BY p.Title", PasswordListID)
         Dim Report As DataTable = dt.DefaultView.ToTable(False, "PasswordID", "PasswordListID", "PasswordList", "Title", "UserName", "Description")
@@ -280,7 +243,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryBadPasswords(ByVal ParamArray Params() As String) As DataTable
-        Return PW_Table("SELECT BadPassword FROM [BadPasswords] ORDER BY BadPassword")
+        Return QueryCoreSql("SELECT BadPassword FROM [BadPasswords] ORDER BY BadPassword")
     End Function
 
     ' The bad password the password is (or, with RegEx matching on, contains); "" when none.
@@ -303,13 +266,13 @@ Partial Public Module cs_lib
 
     ' Generator 0 is the user's own options.
     Public Function QueryPasswordGeneratorOptions(ByVal PasswordGeneratorID As String) As DataTable
-        If Val(PasswordGeneratorID) = 0 Then Return PW_Table("SELECT " & PW_Options & " FROM [UserAccounts] WHERE UserID = ?", PW_UserID())
-        Return PW_Table("SELECT " & PW_Options & " FROM [PasswordGenerators] WHERE PasswordGeneratorID = ?", Val(PasswordGeneratorID))
+        If Val(PasswordGeneratorID) = 0 Then Return QueryCoreSql("SELECT " & PW_Options & " FROM [UserAccounts] WHERE UserID = ?", PW_UserID())
+        Return QueryCoreSql("SELECT " & PW_Options & " FROM [PasswordGenerators] WHERE PasswordGeneratorID = ?", Val(PasswordGeneratorID))
     End Function
 
     Public Function QueryPasswordGenerators(ByVal ParamArray Params() As String) As DataTable
-        If Params.Length = 0 OrElse Params(0) = "" Then Return PW_Table("SELECT * FROM [PasswordGenerators] ORDER BY GeneratorName")
-        Return PW_Table("SELECT * FROM [PasswordGenerators] WHERE PasswordGeneratorID = ?", Val(Params(0)))
+        If Params.Length = 0 OrElse Params(0) = "" Then Return QueryCoreSql("SELECT * FROM [PasswordGenerators] ORDER BY GeneratorName")
+        Return QueryCoreSql("SELECT * FROM [PasswordGenerators] WHERE PasswordGeneratorID = ?", Val(Params(0)))
     End Function
 
     ' A request ("" = all of them); PasswordID and SecurityGroupID are empty when the request is for
@@ -318,13 +281,13 @@ Partial Public Module cs_lib
         Const SQL As String = "SELECT HandshakeRequestID, RequestDate, MemberType, PasswordListID, PasswordList, NULLIF(PasswordID, 0) AS PasswordID, Title, Permission, " &
             "Approver1UserID, Approver1Name, Approver2UserID, Approver2Name, ExpiresInMinutes, ExpiresInSeconds, UserID, UserName, NULLIF(SecurityGroupID, 0) AS SecurityGroupID, " &
             "SecurityGroupName, AccessExpiresAt, AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess FROM [HandshakeRequests]"
-        If Params.Length = 0 OrElse Params(0) = "" Then Return PW_Table(SQL & " ORDER BY HandshakeRequestID")
-        Return PW_Table(SQL & " WHERE HandshakeRequestID = ?", Val(Params(0)))
+        If Params.Length = 0 OrElse Params(0) = "" Then Return QueryCoreSql(SQL & " ORDER BY HandshakeRequestID")
+        Return QueryCoreSql(SQL & " WHERE HandshakeRequestID = ?", Val(Params(0)))
     End Function
 
     ' Stores the request, opens its shared state for the two approvers' status pages and mails them.
     Public Sub AddHandshakeApprovalRequest(ByVal MemberType As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal PasswordID As String, ByVal Title As String, ByVal Permissions As String, ByVal Approver1ID As String, ByVal Approver1Name As String, ByVal Approver2ID As String, ByVal Approver2Name As String, ByVal ExpiresInMinutes As String, ByVal ExpiresInSeconds As String, ByVal UserID As String, ByVal UserName As String, ByVal SecurityGroupID As String, ByVal SecurityGroupName As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As Boolean, ByVal AccessNotes As String, ByVal OneTimeAccess As Boolean, ByVal ResetPasswordOneTimeAccess As Boolean)
-        Dim ID As Integer = PW_Execute("INSERT INTO [HandshakeRequests] (MemberType, PasswordListID, PasswordList, PasswordID, Title, Permission, Approver1UserID, Approver1Name, " &
+        Dim ID As Integer = InsertCoreSql("INSERT INTO [HandshakeRequests] (MemberType, PasswordListID, PasswordList, PasswordID, Title, Permission, Approver1UserID, Approver1Name, " &
             "Approver2UserID, Approver2Name, ExpiresInMinutes, ExpiresInSeconds, UserID, UserName, SecurityGroupID, SecurityGroupName, AccessExpiresAt, " &
             "AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
             MemberType, Val(PasswordListID), PasswordList, Val(PasswordID), Title, Permissions, Approver1ID, Approver1Name, Approver2ID, Approver2Name, Val(ExpiresInMinutes),
@@ -340,13 +303,13 @@ Partial Public Module cs_lib
         App(ID & "HR_TimerStarted") = "False"
         App(ID & "HR_Approver1Approved") = "Pending"
         App(ID & "HR_Approver2Approved") = "Pending"
-        QueueTemplateEmail("Handshake Approval Request", PW_Table("SELECT UserID, FirstName, Surname, EmailAddress FROM [UserAccounts] WHERE UserID IN (?, ?)", Approver1ID, Approver2ID), "", PasswordList, Title)
+        QueueTemplateEmail("Handshake Approval Request", QueryCoreSql("SELECT UserID, FirstName, Surname, EmailAddress FROM [UserAccounts] WHERE UserID IN (?, ?)", Approver1ID, Approver2ID), "", PasswordList, Title)
         AddAuditing("Handshake Approval Requested", PW_Who() & " requested approval from " & Approver1Name & " and " & Approver2Name & " to grant " & If(UserName <> "", UserName, SecurityGroupName) &
             " access to '" & If(Title <> "", Title & "' in '", "") & PasswordList & "'.", Val(PasswordListID), Val(PasswordID))
     End Sub
 
     Public Sub ApproveHandshakeRequest(ByVal HandshakeRequestID As String, ByVal PasswordListID As String, ByVal PasswordID As String, ByVal PasswordList As String, ByVal Title As String, ByVal UserID As String, ByVal UserName As String, ByVal SecurityGroupID As String, ByVal SecurityGroupName As String, ByVal Permission As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As String, ByVal AccessNotes As String, ByVal OneTimeAccess As String, ByVal ResetPasswordOneTimeAccess As String)
-        Dim dt As DataTable = PW_Table("SELECT MemberType FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
+        Dim dt As DataTable = QueryCoreSql("SELECT MemberType FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
         If dt.Rows.Count = 0 Then Exit Sub
         Dim MemberType As String = dt.Rows(0)("MemberType").ToString
         Dim Member As String = If(UserID <> "", UserID, SecurityGroupID)
@@ -355,11 +318,11 @@ Partial Public Module cs_lib
         Else
             GrantListAccess(MemberType, Member, PasswordListID, PasswordList, SecurityGroupName, Permission, AccessExpiresAt, AccessNotes)
         End If
-        PW_Execute("DELETE FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
+        ExecuteCoreSql("DELETE FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
     End Sub
 
     Public Sub DeclineHandshakeRequest(ByVal HandshakeRequestID As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal Title As String, ByVal UserID As String, ByVal UserName As String, ByVal SecurityGroupID As String, ByVal SecurityGroupName As String)
-        PW_Execute("DELETE FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
+        ExecuteCoreSql("DELETE FROM [HandshakeRequests] WHERE HandshakeRequestID = ?", Val(HandshakeRequestID))
         AddAuditing("Handshake Approval Requested", "The Handshake request to grant " & If(UserName <> "", UserName & " (" & UserID & ")", SecurityGroupName) & " access to '" &
             If(Title <> "", Title & "' in '", "") & PasswordList & "' was declined.", Val(PasswordListID), 0)
     End Sub
@@ -367,14 +330,14 @@ Partial Public Module cs_lib
     ' One-time access ends with its first use: the user's grant is removed and, if asked for, the
     ' password is reset with the list's generator.
     Public Sub CheckIfOneTimeAccess(ByVal PasswordID As String, ByVal Title As String, ByVal PasswordListID As String, ByVal PasswordList As String)
-        Dim dt As DataTable = PW_Table("SELECT PasswordsACLID, ResetPasswordOneTimeAccess FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND OneTimeAccess = 1", Val(PasswordID), PW_UserID())
+        Dim dt As DataTable = QueryCoreSql("SELECT PasswordsACLID, ResetPasswordOneTimeAccess FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND OneTimeAccess = 1", Val(PasswordID), PW_UserID())
         For Each row As DataRow In dt.Rows
-            PW_Execute("DELETE FROM [PasswordsACL] WHERE PasswordsACLID = ?", row("PasswordsACLID"))
+            ExecuteCoreSql("DELETE FROM [PasswordsACL] WHERE PasswordsACLID = ?", row("PasswordsACLID"))
             AddAuditing("Access Removed", "One-time access of " & PW_Who() & " to the password '" & Title & "' (" & PasswordList & ") was used and removed.", Val(PasswordListID), Val(PasswordID))
             If row("ResetPasswordOneTimeAccess") = True Then
-                Dim g As DataTable = PW_Table("SELECT PasswordGeneratorID FROM [PasswordLists] WHERE PasswordListID = ?", Val(PasswordListID))
+                Dim g As DataTable = QueryCoreSql("SELECT PasswordGeneratorID FROM [PasswordLists] WHERE PasswordListID = ?", Val(PasswordListID))
                 Dim o As DataRow = QueryPasswordGeneratorOptions(g.Rows(0)(0).ToString).Rows(0)
-                PW_Execute("UPDATE [Passwords] SET Password = ? WHERE PasswordID = ?", RandomPassword.Generate(o(0), o(1), o(2), o(3), o(4), o(5), o(6), o(7), o(8), o(9), o(10), o(11), o(12), o(13), o(14), o(15), o(16)), Val(PasswordID))
+                ExecuteCoreSql("UPDATE [Passwords] SET Password = ? WHERE PasswordID = ?", RandomPassword.Generate(o(0), o(1), o(2), o(3), o(4), o(5), o(6), o(7), o(8), o(9), o(10), o(11), o(12), o(13), o(14), o(15), o(16)), Val(PasswordID))
                 PW_AddHistory(Val(PasswordID))
                 AddAuditing("Password Updated", "The password '" & Title & "' (" & PasswordList & ") was reset after its one-time access.", Val(PasswordListID), Val(PasswordID))
             End If
@@ -382,18 +345,18 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub ModifyTimeBasedAccessPassword(ByVal PasswordACLID As String, ByVal MemberType As String, ByVal UserOrSecurityGroupID As String, ByVal PasswordListID As String, ByVal Title As String, ByVal PasswordList As String, ByVal SecurityGroupName As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As Boolean, ByVal PasswordID As String)
-        PW_Execute("UPDATE [PasswordsACL] SET AccessExpiresAt = ?, AccessExpiresOnPasswordChange = ? WHERE PasswordsACLID = ?", PW_Date(AccessExpiresAt), AccessExpiresOnPasswordChange, Val(PasswordACLID))
+        ExecuteCoreSql("UPDATE [PasswordsACL] SET AccessExpiresAt = ?, AccessExpiresOnPasswordChange = ? WHERE PasswordsACLID = ?", PW_Date(AccessExpiresAt), AccessExpiresOnPasswordChange, Val(PasswordACLID))
         AddAuditing("Access Updated", PW_Who() & " changed the time-based access of " & MemberType & " '" & If(SecurityGroupName <> "", SecurityGroupName, UserOrSecurityGroupID) &
             "' to the password '" & Title & "' (" & PasswordList & ") to expire " & If(AccessExpiresAt <> "", "at " & AccessExpiresAt, "never") & If(AccessExpiresOnPasswordChange, " and on password change", "") & ".",
             Val(PasswordListID), Val(PasswordID))
     End Sub
 
     Public Function QueryAccessExpiresOnPasswordChange(ByVal PasswordID As Integer) As Boolean
-        Return PW_Table("SELECT PasswordsACLID FROM [PasswordsACL] WHERE PasswordID = ? AND AccessExpiresOnPasswordChange = 1", PasswordID).Rows.Count > 0
+        Return QueryCoreSql("SELECT PasswordsACLID FROM [PasswordsACL] WHERE PasswordID = ? AND AccessExpiresOnPasswordChange = 1", PasswordID).Rows.Count > 0
     End Function
 
     Public Sub UpdatePasswordExpiryResetOptions(ByVal PasswordID As Integer, ByVal AutoGenerateExpiredPassword As Boolean, ByVal AutoGenerateExpiredTime As String, ByVal AutoGenerateAddDays As String, ByVal AutoGenerateUnlockAD As Boolean, ByVal AutoGenerateEmailAlerts As String)
-        PW_Execute("UPDATE [Passwords] SET AutoGenerateExpiredPassword = ?, AutoGenerateExpiredTime = ?, AutoGenerateAddDays = ?, AutoGenerateUnlockAD = ?, AutoGenerateEmailAlerts = ? " &
+        ExecuteCoreSql("UPDATE [Passwords] SET AutoGenerateExpiredPassword = ?, AutoGenerateExpiredTime = ?, AutoGenerateAddDays = ?, AutoGenerateUnlockAD = ?, AutoGenerateEmailAlerts = ? " &
             "WHERE PasswordID = ?", AutoGenerateExpiredPassword, AutoGenerateExpiredTime, CInt(Val(AutoGenerateAddDays)), AutoGenerateUnlockAD, AutoGenerateEmailAlerts, PasswordID)
     End Sub
 
@@ -429,7 +392,7 @@ Partial Public Module cs_lib
 
     ' Who holds which permission on the list ("" and False: on every list).
     Public Function ExportPermissionsReport(ByVal PasswordListID As String, ByVal ForPasswordList As Boolean) As DataTable
-        Return PW_Table("SELECT l.PasswordList, l.TreePath, IF(a.UserID <> '', 'User Account', 'Security Group') AS MemberType, IF(a.UserID <> '', a.UserID, s.SecurityGroupName) AS Member, " &
+        Return QueryCoreSql("SELECT l.PasswordList, l.TreePath, IF(a.UserID <> '', 'User Account', 'Security Group') AS MemberType, IF(a.UserID <> '', a.UserID, s.SecurityGroupName) AS Member, " &
             "a.Permissions, a.AccessExpiresAt FROM [PasswordListsACL] a INNER JOIN [PasswordLists] l ON l.PasswordListID = a.PasswordListID " &
             "LEFT JOIN [SecurityGroups] s ON s.SecurityGroupID = a.SecurityGroupID WHERE (? = 0 OR a.PasswordListID = ?) ORDER BY l.PasswordList, Member",
             If(ForPasswordList, 1, 0), Val(PasswordListID))
@@ -437,7 +400,7 @@ Partial Public Module cs_lib
 
     ' Every user's permission on each password of the list, directly or through a security group.
     Public Function ExportEnumeratedPasswordsPermissionsReport(ByVal PasswordListID As String) As DataTable
-        Return PW_Table("SELECT l.PasswordList, p.Title, p.UserName, u.UserID, u.FirstName, u.Surname, MIN(a.Permissions) AS Permissions FROM [Passwords] p " &
+        Return QueryCoreSql("SELECT l.PasswordList, p.Title, p.UserName, u.UserID, u.FirstName, u.Surname, MIN(a.Permissions) AS Permissions FROM [Passwords] p " &
             "INNER JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID INNER JOIN [PasswordListsACL] a ON a.PasswordListID = p.PasswordListID " &
             "INNER JOIN [UserAccounts] u ON u.UserID = a.UserID OR u.UserID IN (SELECT m.UserID FROM [SecurityGroupsMembership] m WHERE m.SecurityGroupID = a.SecurityGroupID) " &
             "WHERE p.Deleted = 0 AND (? = '' OR p.PasswordListID = ?) GROUP BY l.PasswordList, p.PasswordID, p.Title, p.UserName, u.UserID, u.FirstName, u.Surname " &

@@ -1,43 +1,13 @@
 ' cs_lib: user preferences, ScramblePad PIN, notification groups, screen options.
-Imports System.Data.OleDb
 
 Partial Public Module cs_lib
-
-    ' Runs one statement with its values as ? parameters, in the order given.
-    Private Sub ExecutePreferencesSql(ByVal Sql As String, ByVal ParamArray Values() As Object)
-        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            oleDbConnection.Open()
-            Using oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
-                For i As Integer = 0 To Values.Length - 1
-                    oleDbCommand.Parameters.AddWithValue("p" & i, Values(i))
-                Next
-                oleDbCommand.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function QueryPreferencesSql(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable
-        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            oleDbConnection.Open()
-            Using oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
-                For i As Integer = 0 To Values.Length - 1
-                    oleDbCommand.Parameters.AddWithValue("p" & i, Values(i))
-                Next
-                Using oleDbDataReader As OleDbDataReader = oleDbCommand.ExecuteReader()
-                    dt.Load(oleDbDataReader)
-                End Using
-            End Using
-        End Using
-        Return dt
-    End Function
 
     ' Saves the signed-in user's preferences and sets the session variables of the same names (an empty
     ' number, e.g. no template or tree node selected, is 0).
     Public Sub UpdateUserPreferences(ByVal HomePasswordListID As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As String, ByVal AutoGeneratePasswords As String, ByVal Locale As String, ByVal ShowActionsToolbar As String, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabsToSecure As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String, ByVal SeparatePassword As String)
         Dim session As HttpSessionState = HttpContext.Current.Session
 
-        ExecutePreferencesSql("UPDATE [UserAccounts] SET HP_PasswordListID = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, CultureInfo = ?, ShowActionsToolbar = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = ? WHERE UserID = ?",
+        ExecuteCoreSql("UPDATE [UserAccounts] SET HP_PasswordListID = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, CultureInfo = ?, ShowActionsToolbar = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = ? WHERE UserID = ?",
             Val(HomePasswordListID), CBool(NotifyExpiringPasswords), ExpiringPasswordsFrequency, CBool(PasswordVisibility), CBool(AutoGeneratePasswords), Locale, Val(ShowActionsToolbar), CBool(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabsToSecure, Val(TabsAuthenticationType), TabsPassword, CBool(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, session("UserID").ToString)
 
         ' numbers as text, as the sign-in's QueryUserSettings leaves them
@@ -59,12 +29,12 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub UpdateScramblePadPin(ByVal ScramblePadPin As String, ByVal UserID As String)
-        ExecutePreferencesSql("UPDATE [UserAccounts] SET ScramblePadPin = ? WHERE UserID = ?", ScramblePadPin, UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET ScramblePadPin = ? WHERE UserID = ?", ScramblePadPin, UserID)
     End Sub
 
     ' True when the PIN is the signed-in user's stored ScramblePad PIN (an empty stored PIN matches nothing).
     Public Function ValidateScramblePadPin(ByVal PinNo As String) As Boolean
-        Dim dt As DataTable = QueryPreferencesSql("SELECT ScramblePadPin FROM [UserAccounts] WHERE UserID = ?", HttpContext.Current.Session("UserID").ToString)
+        Dim dt As DataTable = QueryCoreSql("SELECT ScramblePadPin FROM [UserAccounts] WHERE UserID = ?", HttpContext.Current.Session("UserID").ToString)
         Return dt.Rows.Count > 0 AndAlso dt.Rows(0)("ScramblePadPin").ToString <> "" AndAlso dt.Rows(0)("ScramblePadPin").ToString = PinNo
     End Function
 
@@ -72,38 +42,38 @@ Partial Public Module cs_lib
     Public Function QueryUserHasNotificationGroups(ByVal NotificationGroup As String, ByVal UserID As String) As Boolean
         Dim dt As DataTable
         If NotificationGroup = "" Then
-            dt = QueryPreferencesSql("SELECT EmailNotificationGroupID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID)
+            dt = QueryCoreSql("SELECT EmailNotificationGroupID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID)
         Else
-            dt = QueryPreferencesSql("SELECT m.EmailNotificationGroupID FROM [EmailNotificationGroupsMembership] m INNER JOIN [EmailNotificationGroupsTemplates] t ON m.EmailNotificationGroupID = t.EmailNotificationGroupID INNER JOIN [EmailTemplates] e ON t.EmailTemplateID = e.EmailTemplateID WHERE m.UserID = ? AND e.Category = ?", UserID, NotificationGroup)
+            dt = QueryCoreSql("SELECT m.EmailNotificationGroupID FROM [EmailNotificationGroupsMembership] m INNER JOIN [EmailNotificationGroupsTemplates] t ON m.EmailNotificationGroupID = t.EmailNotificationGroupID INNER JOIN [EmailTemplates] e ON t.EmailTemplateID = e.EmailTemplateID WHERE m.UserID = ? AND e.Category = ?", UserID, NotificationGroup)
         End If
         Return dt.Rows.Count > 0
     End Function
 
     ' The signed-in user's personal password generator options (PG_* columns).
     Public Sub UpdatePasswordGeneratorOptions(ByVal IncludeAlphaSpecial As Boolean, ByVal IncludeWordPhrases As Boolean, ByVal MinLength As String, ByVal MaxLength As String, ByVal LowerCaseChars As Boolean, ByVal UpperCaseChars As Boolean, ByVal NumberChars As Boolean, ByVal IncludeHigherAlphaRatio As Boolean, ByVal IncludeAmbiguousChars As Boolean, ByVal IncludeSpecialChars As Boolean, ByVal IncludeBrackets As Boolean, ByVal SpecialChars As String, ByVal BracketChars As String, ByVal NumberOfWords As String, ByVal MaxWordLength As String, ByVal PrefixAppend As String, ByVal SeparateWords As String)
-        ExecutePreferencesSql("UPDATE [UserAccounts] SET PG_IncludeAlphaSpecial = ?, PG_IncludeWordPhrases = ?, PG_MinLength = ?, PG_MaxLength = ?, PG_LowerCaseChars = ?, PG_UpperCaseChars = ?, PG_NumericChars = ?, PG_HigherAlphaRatio = ?, PG_AmbiguousChars = ?, PG_SpecialChars = ?, PG_BracketChars = ?, PG_SpecialCharsText = ?, PG_BracketCharsText = ?, PG_NumberOfWords = ?, PG_MaximumWordLength = ?, PG_PrefixAppendWords = ?, PG_SeparateWordsWith = ? WHERE UserID = ?",
+        ExecuteCoreSql("UPDATE [UserAccounts] SET PG_IncludeAlphaSpecial = ?, PG_IncludeWordPhrases = ?, PG_MinLength = ?, PG_MaxLength = ?, PG_LowerCaseChars = ?, PG_UpperCaseChars = ?, PG_NumericChars = ?, PG_HigherAlphaRatio = ?, PG_AmbiguousChars = ?, PG_SpecialChars = ?, PG_BracketChars = ?, PG_SpecialCharsText = ?, PG_BracketCharsText = ?, PG_NumberOfWords = ?, PG_MaximumWordLength = ?, PG_PrefixAppendWords = ?, PG_SeparateWordsWith = ? WHERE UserID = ?",
             IncludeAlphaSpecial, IncludeWordPhrases, Val(MinLength), Val(MaxLength), LowerCaseChars, UpperCaseChars, NumberChars, IncludeHigherAlphaRatio, IncludeAmbiguousChars, IncludeSpecialChars, IncludeBrackets, SpecialChars, BracketChars, Val(NumberOfWords), Val(MaxWordLength), PrefixAppend, SeparateWords, HttpContext.Current.Session("UserID").ToString)
     End Sub
 
     ' The signed-in user's visible columns of a home page grid (GridType S = search results, F = favourites).
     Public Function QueryHomePageColumns(ByVal GridType As String) As DataTable
-        Return QueryPreferencesSql("SELECT * FROM [HomePageColumns] WHERE UserID = ? AND GridType = ?", HttpContext.Current.Session("UserID").ToString, GridType)
+        Return QueryCoreSql("SELECT * FROM [HomePageColumns] WHERE UserID = ? AND GridType = ?", HttpContext.Current.Session("UserID").ToString, GridType)
     End Function
 
     Public Sub UpdateHomePageColumns(ByVal GridType As String, ByVal UserName As Boolean, ByVal Description As Boolean, ByVal GenericField1 As Boolean, ByVal GenericField2 As Boolean, ByVal GenericField3 As Boolean, ByVal AccountType As Boolean, ByVal URL As Boolean, ByVal Password As Boolean, ByVal PasswordStrength As Boolean, ByVal ExpiryDate As Boolean)
         Dim strUserID As String = HttpContext.Current.Session("UserID").ToString
-        ExecutePreferencesSql("DELETE FROM [HomePageColumns] WHERE UserID = ? AND GridType = ?", strUserID, GridType)
-        ExecutePreferencesSql("INSERT INTO [HomePageColumns] (UserID, GridType, UserName_Visible, Description_Visible, GenericField1_Visible, GenericField2_Visible, GenericField3_Visible, AccountType_Visible, URL_Visible, Password_Visible, PasswordStrength_Visible, ExpiryDate_Visible) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
+        ExecuteCoreSql("DELETE FROM [HomePageColumns] WHERE UserID = ? AND GridType = ?", strUserID, GridType)
+        ExecuteCoreSql("INSERT INTO [HomePageColumns] (UserID, GridType, UserName_Visible, Description_Visible, GenericField1_Visible, GenericField2_Visible, GenericField3_Visible, AccountType_Visible, URL_Visible, Password_Visible, PasswordStrength_Visible, ExpiryDate_Visible) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
             strUserID, GridType, UserName, Description, GenericField1, GenericField2, GenericField3, AccountType, URL, Password, PasswordStrength, ExpiryDate)
     End Sub
 
     Public Sub UpdateHomePageScreenOptions(ByVal HomePage_Records As Integer, ByVal PagerStyle As Integer, ByVal Statistics_Visible As Boolean, ByVal TopUsersColor As String, ByVal TopPasswordsColor As String)
-        ExecutePreferencesSql("UPDATE [UserAccounts] SET HomePage_Records = ?, PagerStyle = ?, Statistics_Visible = ?, TopUsersColor = ?, TopPasswordsColor = ? WHERE UserID = ?",
+        ExecuteCoreSql("UPDATE [UserAccounts] SET HomePage_Records = ?, PagerStyle = ?, Statistics_Visible = ?, TopUsersColor = ?, TopPasswordsColor = ? WHERE UserID = ?",
             HomePage_Records, PagerStyle, Statistics_Visible, TopUsersColor, TopPasswordsColor, HttpContext.Current.Session("UserID").ToString)
     End Sub
 
     Public Sub UpdateScreenOptions(ByVal Passwords_Records As Integer, ByVal Passwords_ShowHeader As Boolean, ByVal Passwords_ShowFooter As Boolean, ByVal Passwords_ShowFilters As Boolean, ByVal RecentActivity_Records As Integer, ByVal RecentActivity_ShowHeader As Boolean, ByVal RecentActivity_ShowFooter As Boolean, ByVal RecentActivity_Visible As Boolean, ByVal Charts_Visible As Boolean, ByVal Charts_Width As Integer, ByVal Charts_Height As Integer, ByVal PagerStyle As Integer)
-        ExecutePreferencesSql("UPDATE [UserAccounts] SET Passwords_Records = ?, Passwords_ShowHeader = ?, Passwords_ShowFooter = ?, Passwords_ShowFilters = ?, RecentActivity_Records = ?, RecentActivity_ShowHeader = ?, RecentActivity_ShowFooter = ?, RecentActivity_Visible = ?, Charts_Visible = ?, Charts_Width = ?, Charts_Height = ?, PagerStyle = ? WHERE UserID = ?",
+        ExecuteCoreSql("UPDATE [UserAccounts] SET Passwords_Records = ?, Passwords_ShowHeader = ?, Passwords_ShowFooter = ?, Passwords_ShowFilters = ?, RecentActivity_Records = ?, RecentActivity_ShowHeader = ?, RecentActivity_ShowFooter = ?, RecentActivity_Visible = ?, Charts_Visible = ?, Charts_Width = ?, Charts_Height = ?, PagerStyle = ? WHERE UserID = ?",
             Passwords_Records, Passwords_ShowHeader, Passwords_ShowFooter, Passwords_ShowFilters, RecentActivity_Records, RecentActivity_ShowHeader, RecentActivity_ShowFooter, RecentActivity_Visible, Charts_Visible, Charts_Width, Charts_Height, PagerStyle, HttpContext.Current.Session("UserID").ToString)
     End Sub
 End Module

@@ -1,5 +1,4 @@
 ' cs_lib: sign-in, session status, user settings, user acceptance policies, features access and the navigation tree.
-Imports System.Data.OleDb
 
 Partial Public Module cs_lib
 
@@ -19,7 +18,7 @@ Partial Public Module cs_lib
         Read_HighAvailabilityOption()
         Dim LogonUser As String = LCase(HttpContext.Current.Request.ServerVariables("LOGON_USER"))
         Session("FormsBasedAuthentication") = (LogonUser = "")
-        If LogonUser <> "" AndAlso SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND Enabled = 1", LogonUser).Rows.Count > 0 Then
+        If LogonUser <> "" AndAlso QueryCoreSql("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND Enabled = 1", LogonUser).Rows.Count > 0 Then
             SignInUser(LogonUser)
         ElseIf LogonUser <> "" Then
             HttpContext.Current.Response.Redirect("/loggedout.aspx")
@@ -53,7 +52,7 @@ Partial Public Module cs_lib
         Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
         Dim UserID As String = CStr(Session("UserID"))
 
-        Dim dt As DataTable = SessionQuery("SELECT * FROM [UserAccounts] WHERE UserID = ?", UserID)
+        Dim dt As DataTable = QueryCoreSql("SELECT * FROM [UserAccounts] WHERE UserID = ?", UserID)
         For Each row As DataRow In dt.Rows
             For Each column As DataColumn In dt.Columns
                 Select Case column.ColumnName
@@ -69,7 +68,7 @@ Partial Public Module cs_lib
         Next
 
         ' Security administrator roles, given to the user or to one of the user's security groups
-        Dim roles As DataTable = SessionQuery("SELECT * FROM [SecurityAdministrators] WHERE UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)", UserID, UserID)
+        Dim roles As DataTable = QueryCoreSql("SELECT * FROM [SecurityAdministrators] WHERE UserID = ? OR SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?)", UserID, UserID)
         Session("UserIsAdministrator") = roles.Rows.Count > 0
         For Each column As DataColumn In roles.Columns
             If column.ColumnName.StartsWith("Role_") Then
@@ -80,15 +79,15 @@ Partial Public Module cs_lib
             End If
         Next
 
-        Session("UAPAccepted") = SessionQuery("SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0", UserID).Rows.Count > 0
-        Session("UserHasNotificationGroups") = SessionQuery("SELECT UserID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID).Rows.Count > 0
+        Session("UAPAccepted") = QueryCoreSql("SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0", UserID).Rows.Count > 0
+        Session("UserHasNotificationGroups") = QueryCoreSql("SELECT UserID FROM [EmailNotificationGroupsMembership] WHERE UserID = ?", UserID).Rows.Count > 0
     End Sub
 
     ' Forms-based check of a UserID and password. A wrong one is counted in the session; a right one signs
     ' the forms account in (if the session has not signed in yet).
     Public Function AuthenticateUser(ByVal UserID As String, ByVal Password As String) As Boolean
         Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
-        Dim dt As DataTable = SessionQuery("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND [Password] = ? AND Enabled = 1 AND [Password] <> ''", UserID, Password)
+        Dim dt As DataTable = QueryCoreSql("SELECT UserID FROM [UserAccounts] WHERE UserID = ? AND [Password] = ? AND Enabled = 1 AND [Password] <> ''", UserID, Password)
         If dt.Rows.Count = 0 Then
             Session("LoginFailureCount") = CInt(Val(CStr(Session("LoginFailureCount")))) + 1
             Return False
@@ -107,7 +106,7 @@ Partial Public Module cs_lib
 
     Public Sub QueryUsersPasswordsKeys(ByVal UserID As String)
         Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
-        For Each row As DataRow In SessionQuery("SELECT SeparatePassword, GoogleTFSecretKey, ScramblePadPin FROM [UserAccounts] WHERE UserID = ?", UserID).Rows
+        For Each row As DataRow In QueryCoreSql("SELECT SeparatePassword, GoogleTFSecretKey, ScramblePadPin FROM [UserAccounts] WHERE UserID = ?", UserID).Rows
             Session("SeparatePassword") = row("SeparatePassword")
             Session("ScramblePadPin") = row("ScramblePadPin")
             Session("GoogleTFSecretKey") = If(row("GoogleTFSecretKey").ToString() = "", Nothing, row("GoogleTFSecretKey"))
@@ -117,7 +116,7 @@ Partial Public Module cs_lib
     ' AllowedIPRanges: addresses or ranges (a.b.c.d-e.f.g.h) separated by commas or semicolons; empty allows all.
     Public Function IsIpAddressValid(ByVal IPAddress As String) As Boolean
         Dim Ranges As String = ""
-        For Each row As DataRow In SessionQuery("SELECT AllowedIPRanges FROM [SystemSettings]").Rows
+        For Each row As DataRow In QueryCoreSql("SELECT AllowedIPRanges FROM [SystemSettings]").Rows
             Ranges = row("AllowedIPRanges").ToString()
         Next
         If Ranges.Trim() = "" Then Return True
@@ -138,11 +137,11 @@ Partial Public Module cs_lib
     End Function
 
     Public Function QueryEmergencyAccessPassword() As DataTable
-        Return SessionQuery("SELECT EA_Password FROM [SystemSettings]")
+        Return QueryCoreSql("SELECT EA_Password FROM [SystemSettings]")
     End Function
 
     Public Function QueryUserAcceptancePolicy() As DataTable
-        Return SessionQuery("SELECT UserAcceptancePolicy FROM [SystemSettings]")
+        Return QueryCoreSql("SELECT UserAcceptancePolicy FROM [SystemSettings]")
     End Function
 
     ' The policies of the user's security groups that the user has not accepted yet ("" = all of them).
@@ -150,23 +149,23 @@ Partial Public Module cs_lib
         Dim UserID As String = CStr(HttpContext.Current.Session("UserID"))
         Dim SQL As String = "SELECT g.SecurityGroupID, g.UAPDescription, g.UserAcceptancePolicy FROM [SecurityGroups] g INNER JOIN [SecurityGroupsMembership] m ON m.SecurityGroupID = g.SecurityGroupID " &
             "WHERE m.UserID = ? AND g.UAPEnabled = 1 AND g.SecurityGroupID NOT IN (SELECT SecurityGroupID FROM [AcceptedUAPs] WHERE UserID = ?)"
-        If SecurityGroupID = "" Then Return SessionQuery(SQL, UserID, UserID)
-        Return SessionQuery(SQL & " AND g.SecurityGroupID = ?", UserID, UserID, SecurityGroupID)
+        If SecurityGroupID = "" Then Return QueryCoreSql(SQL, UserID, UserID)
+        Return QueryCoreSql(SQL & " AND g.SecurityGroupID = ?", UserID, UserID, SecurityGroupID)
     End Function
 
     ' The user accepts the system-wide policy and the security group policies shown.
     Public Sub UAPAccepted()
         Dim UserID As String = CStr(HttpContext.Current.Session("UserID"))
         Dim Groups As DataTable = QuerySecurityGroupUAPs("")
-        SessionExecute("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) SELECT ?, 0 FROM DUAL WHERE NOT EXISTS (SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0)", UserID, UserID)
+        ExecuteCoreSql("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) SELECT ?, 0 FROM DUAL WHERE NOT EXISTS (SELECT AcceptedUAPID FROM [AcceptedUAPs] WHERE UserID = ? AND SecurityGroupID = 0)", UserID, UserID)
         For Each row As DataRow In Groups.Rows
-            SessionExecute("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) VALUES (?, ?)", UserID, row("SecurityGroupID"))
+            ExecuteCoreSql("INSERT INTO [AcceptedUAPs] (UserID, SecurityGroupID) VALUES (?, ?)", UserID, row("SecurityGroupID"))
         Next
         HttpContext.Current.Session("UAPAccepted") = True
     End Sub
 
     Public Function QueryFeaturesAccess(ByVal Feature As String) As Boolean
-        For Each row As DataRow In SessionQuery("SELECT Enabled FROM [FeaturesAccess] WHERE Feature = ?", Feature).Rows
+        For Each row As DataRow In QueryCoreSql("SELECT Enabled FROM [FeaturesAccess] WHERE Feature = ?", Feature).Rows
             Return CBool(row("Enabled"))
         Next
         Return False
@@ -174,12 +173,12 @@ Partial Public Module cs_lib
 
     ' ParentID "" is the root of the tree.
     Public Sub UpdateTreeViewState(ByVal PasswordListID As Integer, ByVal ParentID As String, ByVal Expanded As Boolean)
-        SessionExecute("UPDATE [PasswordLists] SET ParentListID = ?, Expanded = ? WHERE PasswordListID = ?", CInt(Val(ParentID)), Expanded, PasswordListID)
+        ExecuteCoreSql("UPDATE [PasswordLists] SET ParentListID = ?, Expanded = ? WHERE PasswordListID = ?", CInt(Val(ParentID)), Expanded, PasswordListID)
     End Sub
 
     ' Rewrites the TreePath (\folder\...\list) of the list or folder and of everything below it.
     Public Sub UpdateTreePath(ByVal PasswordListID As Integer, Optional ByVal PasswordList As String = "")
-        Dim Tree As DataTable = SessionQuery("SELECT PasswordListID, ParentListID, PasswordList FROM [PasswordLists]")
+        Dim Tree As DataTable = QueryCoreSql("SELECT PasswordListID, ParentListID, PasswordList FROM [PasswordLists]")
         SetTreePath(Tree, PasswordListID)
     End Sub
 
@@ -196,45 +195,19 @@ Partial Public Module cs_lib
             ID = CInt(Rows(0)("ParentListID"))
         Loop
         Path = "\" & Path
-        SessionExecute("UPDATE [PasswordLists] SET TreePath = ? WHERE PasswordListID = ?", Path, PasswordListID)
+        ExecuteCoreSql("UPDATE [PasswordLists] SET TreePath = ? WHERE PasswordListID = ?", Path, PasswordListID)
         For Each Child As DataRow In Tree.Select("ParentListID = " & PasswordListID & " AND PasswordListID <> " & PasswordListID)
             SetTreePath(Tree, CInt(Child("PasswordListID")))
         Next
     End Sub
 
     Public Sub UpdateScreenResolution(ByVal UserID As String, ByVal Width As Integer, ByVal Height As Integer)
-        SessionExecute("UPDATE [UserAccounts] SET ScreenWidth = ?, ScreenHeight = ? WHERE UserID = ?", Width, Height, UserID)
+        ExecuteCoreSql("UPDATE [UserAccounts] SET ScreenWidth = ?, ScreenHeight = ? WHERE UserID = ?", Width, Height, UserID)
     End Sub
 
     Public Sub UpdatePaneWidth(ByVal Width As Integer)
-        SessionExecute("UPDATE [UserAccounts] SET PaneWidth = ? WHERE UserID = ?", Width, CStr(HttpContext.Current.Session("UserID")))
+        ExecuteCoreSql("UPDATE [UserAccounts] SET PaneWidth = ? WHERE UserID = ?", Width, CStr(HttpContext.Current.Session("UserID")))
         HttpContext.Current.Session("PaneWidth") = Width
-    End Sub
-
-    Private Function SessionQuery(ByVal SQL As String, ByVal ParamArray Values() As Object) As DataTable
-        Dim dt As New DataTable
-        Using connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            connection.Open()
-            Using command As New OleDbCommand(SQL, connection)
-                For Each Value As Object In Values
-                    command.Parameters.AddWithValue("?", Value)
-                Next
-                dt.Load(command.ExecuteReader())
-            End Using
-        End Using
-        Return dt
-    End Function
-
-    Private Sub SessionExecute(ByVal SQL As String, ByVal ParamArray Values() As Object)
-        Using connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            connection.Open()
-            Using command As New OleDbCommand(SQL, connection)
-                For Each Value As Object In Values
-                    command.Parameters.AddWithValue("?", Value)
-                Next
-                command.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
 End Module

@@ -7,33 +7,56 @@ Imports System.Xml
 
 Partial Public Module cs_lib
 
-    ' Runs one statement with its values as ? parameters, in the order given.
-    Private Sub ExecuteCoreSql(ByVal Sql As String, ByVal ParamArray Values() As Object)
-        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            oleDbConnection.Open()
-            Using oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
-                For i As Integer = 0 To Values.Length - 1
-                    oleDbCommand.Parameters.AddWithValue("p" & i, Values(i))
-                Next
-                oleDbCommand.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Function QueryCoreSql(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
+    ' The database helpers of every area of cs_lib: one statement on a new connection, its values going
+    ' to the "?" markers in order.
+    Friend Function QueryCoreSql(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
         Dim dt As New DataTable
         Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             oleDbConnection.Open()
-            Using oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
-                For i As Integer = 0 To Values.Length - 1
-                    oleDbCommand.Parameters.AddWithValue("p" & i, Values(i))
+            Using oleDbCommand As OleDbCommand = CoreCommand(Sql, oleDbConnection, Values), oleDbDataReader As OleDbDataReader = oleDbCommand.ExecuteReader()
+                ' filled column by column, so joined rows that repeat a key load as they are
+                For i As Integer = 0 To oleDbDataReader.FieldCount - 1
+                    dt.Columns.Add(oleDbDataReader.GetName(i), oleDbDataReader.GetFieldType(i))
                 Next
-                Using oleDbDataReader As OleDbDataReader = oleDbCommand.ExecuteReader()
-                    dt.Load(oleDbDataReader)
-                End Using
+                Dim Row(oleDbDataReader.FieldCount - 1) As Object
+                While oleDbDataReader.Read()
+                    oleDbDataReader.GetValues(Row)
+                    dt.Rows.Add(Row)
+                End While
             End Using
         End Using
         Return dt
+    End Function
+
+    ' Returns the number of rows the statement affected.
+    Friend Function ExecuteCoreSql(ByVal Sql As String, ByVal ParamArray Values() As Object) As Integer
+        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            oleDbConnection.Open()
+            Using oleDbCommand As OleDbCommand = CoreCommand(Sql, oleDbConnection, Values)
+                Return oleDbCommand.ExecuteNonQuery()
+            End Using
+        End Using
+    End Function
+
+    ' Runs an INSERT and returns the ID it gave the new row.
+    Friend Function InsertCoreSql(ByVal Sql As String, ByVal ParamArray Values() As Object) As Integer
+        Using oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            oleDbConnection.Open()
+            Using oleDbCommand As OleDbCommand = CoreCommand(Sql, oleDbConnection, Values)
+                oleDbCommand.ExecuteNonQuery()
+            End Using
+            Using oleDbCommand As New OleDbCommand("SELECT LAST_INSERT_ID()", oleDbConnection)
+                Return CInt(oleDbCommand.ExecuteScalar())
+            End Using
+        End Using
+    End Function
+
+    Private Function CoreCommand(ByVal Sql As String, ByVal oleDbConnection As OleDbConnection, ByVal Values() As Object) As OleDbCommand
+        Dim oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
+        For i As Integer = 0 To Values.Length - 1
+            oleDbCommand.Parameters.AddWithValue("p" & i, Values(i))
+        Next
+        Return oleDbCommand
     End Function
 
     ' Mono's ASP.NET keeps web.config in memory and, on a change to the file, unloads the application
