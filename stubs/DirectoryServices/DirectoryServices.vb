@@ -78,7 +78,7 @@ Namespace System.DirectoryServices
                 port = CInt(host.Substring(host.IndexOf(":"c) + 1))
                 host = host.Substring(0, host.IndexOf(":"c))
             End If
-            Dim conn As New LdapConnection()
+            Dim conn As New ReaderSafeConnection()
             conn.Connect(host, port)
             Try
                 conn.Bind(If(Username, ""), If(Password, ""))
@@ -208,6 +208,21 @@ Namespace System.DirectoryServices
             Next
             Return result
         End Function
+    End Class
+
+    ' Mono's LDAP library, disconnecting a bound connection, closes its stream before it stops the
+    ' connection's reader thread, which may then read the closed stream: the exception there ends
+    ' the process. Bound anonymously again first, the reader is stopped before the stream closes.
+    Friend Class ReaderSafeConnection
+        Inherits LdapConnection
+
+        Public Overrides Sub Disconnect()
+            Try
+                If Bound Then Bind("", "")
+            Catch
+            End Try
+            MyBase.Disconnect()
+        End Sub
     End Class
 
     Public Class DirectoryEntries
