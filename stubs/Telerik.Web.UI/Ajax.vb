@@ -72,8 +72,9 @@ Namespace Telerik.Web.UI
 
         Public Event AjaxRequest As RadAjaxControl_AjaxRequestEventHandler
 
+        ' The pages write a line break in the message as the script escape \n.
         Public Sub Alert(message As String)
-            ResponseScripts.Add("alert(" & HttpUtility.JavaScriptStringEncode(message, True) & ");")
+            ResponseScripts.Add("alert(" & HttpUtility.JavaScriptStringEncode(Replace(message, "\n", vbLf), True) & ");")
         End Sub
 
         Protected Overrides Sub OnLoad(e As EventArgs)
