@@ -185,8 +185,11 @@ Namespace Telerik.Web.UI
             _text = Nothing
         End Sub
 
+        ' The item selected for want of another (the first) stays selected once sorted.
         Public Sub SortItems()
+            Dim selected As RadComboBoxItem = SelectedItem
             _items.Sort()
+            If selected IsNot Nothing Then selected.Selected = True
         End Sub
 
         Protected Overrides Sub PerformDataBinding(data As IEnumerable)
@@ -237,7 +240,7 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
-            If Sort = RadComboBoxSort.Ascending Then _items.Sort()
+            If Sort = RadComboBoxSort.Ascending Then SortItems()
         End Sub
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)
