@@ -87,7 +87,7 @@ Namespace Telerik.Web.UI
         Private _value As String
         Public Property ImageUrl As String = ""
         Public Property NavigateUrl As String = ""
-        Public Property Selected As Boolean
+        Public Overridable Property Selected As Boolean
 
         ''' <summary>The item's own flag: its owner decides what to render, so a hidden parent must not
         ''' hide the item for good once its state is saved.</summary>

@@ -55,6 +55,17 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
+        ''' <summary>A tree has one selected node: selecting a node deselects the one selected before.</summary>
+        Public Overrides Property Selected As Boolean
+            Get
+                Return MyBase.Selected
+            End Get
+            Set(value As Boolean)
+                If value AndAlso TreeView IsNot Nothing Then TreeView.UnselectAllNodes()
+                MyBase.Selected = value
+            End Set
+        End Property
+
         Public Property Expanded As Boolean
         Public Property ExpandMode As TreeNodeExpandMode
         Public Property PostBack As Boolean = True
