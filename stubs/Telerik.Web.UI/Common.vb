@@ -89,6 +89,9 @@ Namespace Telerik.Web.UI
         Public Property NavigateUrl As String = ""
         Public Overridable Property Selected As Boolean
 
+        ''' <summary>The items collection holding the item: adding it to another one moves it there.</summary>
+        Friend Property Collection As IList
+
         ''' <summary>The item's own flag: its owner decides what to render, so a hidden parent must not
         ''' hide the item for good once its state is saved.</summary>
         Public Overrides Property Visible As Boolean = True
@@ -153,19 +156,23 @@ Namespace Telerik.Web.UI
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As T)
+            If item.Collection IsNot Nothing AndAlso item.Collection IsNot Me Then item.Collection.Remove(item)
             MyBase.InsertItem(index, item)
             If item.Parent IsNot Nothing Then item.Parent.Controls.Remove(item)
             _owner.Controls.Add(item)
+            item.Collection = Me
         End Sub
 
         Protected Overrides Sub RemoveItem(index As Integer)
             _owner.Controls.Remove(Me(index))
+            Me(index).Collection = Nothing
             MyBase.RemoveItem(index)
         End Sub
 
         Protected Overrides Sub ClearItems()
             For Each item As T In Me
                 _owner.Controls.Remove(item)
+                item.Collection = Nothing
             Next
             MyBase.ClearItems()
         End Sub
