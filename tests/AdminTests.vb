@@ -18,14 +18,6 @@ Public Class AdminTests
         s.Get(path)
     End Sub
 
-    ' One value from the database, through the mariadb client as the setup login.
-    Private Shared Function Sql(ByVal statement As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return result
-    End Function
-
     ' Posts back the link (grid command or menu item) with this text, in the table row that holds rowText.
     Private Shared Sub Click(ByVal s As Site, ByVal rowText As String, ByVal linkText As String)
         Dim html = WebUtility.HtmlDecode(s.Html)
@@ -33,14 +25,6 @@ Public Class AdminTests
         Dim link = Regex.Match(row, "__doPostBack\('([^']*)','([^']*)'\)[^>]*>(?:<img[^>]*>)?\s*" & Regex.Escape(linkText) & "\s*<")
         s.PostBack(link.Groups(1).Value, link.Groups(2).Value)
     End Sub
-
-    Private Shared Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2
-            d(pairs(i)) = pairs(i + 1)
-        Next
-        Return d
-    End Function
 
     ' A name no earlier run has used (the tests share one database).
     Private Shared Function Unique(ByVal name As String) As String

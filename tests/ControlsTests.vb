@@ -8,14 +8,6 @@ Imports System.Text.RegularExpressions
 ' (AdminTests.EmergencyAccess_DetailsArePrinted).
 Public Class ControlsTests
 
-    ' One value from the database, through the mariadb client as the setup login.
-    Private Shared Function Sql(ByVal statement As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & Installed.DbServer & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return result
-    End Function
-
     <Fact>
     Public Sub UsersGrid_PagerShowsTheSecondPage()
         Installed.Ensure()

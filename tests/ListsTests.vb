@@ -8,22 +8,6 @@ Imports System.Text.RegularExpressions
 ' Password lists and folders: create, edit, folders, permissions, CSV import, documents, recycle bin, access requests.
 Public Class ListsTests
 
-    ' One value from the database, through the mariadb client as the setup login.
-    Private Shared Function Sql(ByVal statement As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return result
-    End Function
-
-    Private Shared Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2
-            d(pairs(i)) = pairs(i + 1)
-        Next
-        Return d
-    End Function
-
     ' The value the page gives the option with this text in a select list (the list controls post option positions).
     Private Shared Function OptionValue(ByVal s As Site, ByVal selectName As String, ByVal text As String) As String
         Dim list = Regex.Match(s.Html, "<select[^>]*name=""" & Regex.Escape(selectName) & """[^>]*>(.*?)</select>", RegexOptions.Singleline).Groups(1).Value

@@ -7,22 +7,6 @@ Imports System.Text.RegularExpressions
 ' e-mailed link, handshake approval.
 Public Class PasswordsTests
 
-    ' One value from the database, through the mariadb client as the setup login.
-    Private Shared Function Sql(ByVal statement As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return result
-    End Function
-
-    Private Shared Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
-        Dim d As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2
-            d(pairs(i)) = pairs(i + 1)
-        Next
-        Return d
-    End Function
-
     ' A new password list, the setup's administrator its list administrator, with the given list settings.
     Private Shared Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
         Installed.Ensure()

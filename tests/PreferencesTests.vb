@@ -4,14 +4,6 @@ Imports System.Text.RegularExpressions
 ' Preferences, the ScramblePad PIN, the help pages and the build upgrade.
 Public Class PreferencesTests
 
-    ' One value from the database, through the mariadb client as the setup login.
-    Private Shared Function Sql(ByVal statement As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & Installed.DbServer & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim result = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return result
-    End Function
-
     ' The value of the checked radio button of a list (the last one marked, as a browser shows it).
     Private Shared Function Checked(ByVal s As Site, ByVal name As String) As String
         Return Regex.Matches(s.Html, "<input[^>]*name=""" & name & """[^>]*value=""([^""]*)""[^>]*checked").Cast(Of Match)().Last().Groups(1).Value

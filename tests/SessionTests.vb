@@ -56,10 +56,6 @@ Public Class SessionTests
         Assert.Contains("New Version Available (V5.7 Build 5700)", site.Html)
     End Sub
 
-    Private Shared Sub Sql(ByVal statement As String)
-        Process.Start(New ProcessStartInfo("mariadb", "-h " & If(Environment.GetEnvironmentVariable("DB_SERVER"), "127.0.0.1") & " -u sa -pSetupAdmin1 passwordstate5 -e """ & statement & """") With {.UseShellExecute = False}).WaitForExit()
-    End Sub
-
     ' The Google Authenticator code of now for the secret JBSWY3DPEHPK3PXP (RFC 6238).
     Private Shared Function TotpCode() As String
         Dim counter As Byte() = BitConverter.GetBytes(CLng(Math.Floor((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalSeconds / 30)))

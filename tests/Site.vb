@@ -31,9 +31,13 @@ Public Class Site
             add(name, If((type = "checkbox" OrElse type = "radio") AndAlso Not Regex.IsMatch(m.Value, "\svalue\s*=", RegexOptions.IgnoreCase), "on", Attr(m.Value, "value")))
         Next
         For Each m As Match In Regex.Matches(Html, "<select[^>]*name=""([^""]+)""[^>]*>(.*?)</select>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            For Each sel As Match In Regex.Matches(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)
+            Dim chosen = Regex.Matches(m.Groups(2).Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected", RegexOptions.IgnoreCase)
+            For Each sel As Match In chosen
                 add(m.Groups(1).Value, sel.Groups(1).Value & sel.Groups(2).Value)
             Next
+            ' a list with nothing marked posts its first option, as a browser does
+            Dim first = Regex.Match(m.Groups(2).Value, "<option[^>]*value=""([^""]*)""", RegexOptions.IgnoreCase)
+            If chosen.Count = 0 AndAlso first.Success AndAlso Not m.Value.ToLower().Contains(" multiple") Then add(m.Groups(1).Value, first.Groups(1).Value)
         Next
         For Each m As Match In Regex.Matches(Html, "<textarea[^>]*name=""([^""]+)""[^>]*>(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             add(m.Groups(1).Value, m.Groups(2).Value)

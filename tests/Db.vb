@@ -1,0 +1,23 @@
+Imports System.Diagnostics
+
+''' <summary>What the tests share: the database of the running site and form values.</summary>
+Public Module Db
+
+    ''' <summary>Runs SQL through the mariadb client as the setup login; returns its output (tab-separated, no headers).</summary>
+    Public Function Sql(ByVal statement As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("mariadb", "-h " & Installed.DbServer & " -u sa -pSetupAdmin1 -N -B passwordstate5 -e """ & statement.Replace("""", "\""") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim result = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return result
+    End Function
+
+    ''' <summary>Form values from name, value pairs.</summary>
+    Public Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
+        Dim d As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 1 Step 2
+            d(pairs(i)) = pairs(i + 1)
+        Next
+        Return d
+    End Function
+
+End Module
