@@ -7,15 +7,9 @@ Partial Public Module cs_lib
         Return Value = "1" OrElse String.Equals(Value, "True", StringComparison.OrdinalIgnoreCase)
     End Function
 
-    ' "First Surname (UserID)" of the signed-in user, as the audit descriptions begin.
-    Private Function Admin_Who() As String
-        Dim s As HttpSessionState = HttpContext.Current.Session
-        Return s("FirstName") & " " & s("Surname") & " (" & s("UserID") & ")"
-    End Function
-
     Private Sub Admin_AddUser(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Password As String, ByVal Locale As String)
         ExecuteCoreSql("INSERT INTO [UserAccounts] (UserID, FirstName, Surname, EmailAddress, Password, CultureInfo) VALUES (?, ?, ?, ?, ?, ?)", UserID, FirstName, Surname, EmailAddress, Password, Locale)
-        AddAuditing("User Account Added", Admin_Who() & " added the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
+        AddAuditing("User Account Added", SignedInUser() & " added the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub AddNewADUser(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Locale As String)
@@ -45,7 +39,7 @@ Partial Public Module cs_lib
     Public Sub UpdateUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Locale As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As Boolean, ByVal AutoGeneratePasswords As Boolean, ByVal ShowActionsToolbar As String, ByVal ForceTabsPassword As Boolean, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String, ByVal SeparatePassword As String)
         ExecuteCoreSql("UPDATE [UserAccounts] SET FirstName = ?, Surname = ?, EmailAddress = ?, CultureInfo = ?, NotifyExpiringPasswords = ?, ExpiringPasswordsFrequency = ?, PasswordVisibility = ?, AutoGeneratePasswords = ?, ShowActionsToolbar = ?, AuthenticationOptionMandatory = ?, ReceiveDailyAuditReport = ?, DefaultPasswordListTemplate = ?, TabsToSecure = ?, TabsAuthenticationType = ?, TabsPassword = ?, EnableSearchStickiness = ?, SecondaryAuthentication = ?, SeparatePassword = IFNULL(?, SeparatePassword) WHERE (UserID = ?)",
                       FirstName, Surname, EmailAddress, Locale, Admin_Bit(NotifyExpiringPasswords), ExpiringPasswordsFrequency, PasswordVisibility, AutoGeneratePasswords, Val(ShowActionsToolbar), ForceTabsPassword, Admin_Bit(ReceiveDailyAuditReport), Val(DefaultPasswordListTemplate), TabSecurity, Val(TabsAuthenticationType), TabsPassword, Admin_Bit(EnableSearchStickiness), Val(SecondaryAuthentication), SeparatePassword, UserID)
-        AddAuditing("User Account Updated", Admin_Who() & " updated the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
+        AddAuditing("User Account Updated", SignedInUser() & " updated the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub UpdateUserAccountForms(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, ByVal Password As String, ByVal Locale As String, ByVal NotifyExpiringPasswords As String, ByVal ExpiringPasswordsFrequency As String, ByVal PasswordVisibility As Boolean, ByVal AutoGeneratePasswords As Boolean, ByVal ShowActionsToolbar As String, ByVal ForceTabsPassword As Boolean, ByVal ReceiveDailyAuditReport As String, ByVal DefaultPasswordListTemplate As String, ByVal TabSecurity As String, ByVal TabsAuthenticationType As String, ByVal TabsPassword As String, ByVal EnableSearchStickiness As String, ByVal SecondaryAuthentication As String)
@@ -74,19 +68,19 @@ Partial Public Module cs_lib
 
     Public Sub EnableUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String)
         ExecuteCoreSql("UPDATE [UserAccounts] SET Enabled = 1 WHERE (UserID = ?)", UserID)
-        AddAuditing("User Account Enabled", Admin_Who() & " enabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
+        AddAuditing("User Account Enabled", SignedInUser() & " enabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub DisableUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String)
         ExecuteCoreSql("UPDATE [UserAccounts] SET Enabled = 0 WHERE (UserID = ?)", UserID)
-        AddAuditing("User Account Disabled", Admin_Who() & " disabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
+        AddAuditing("User Account Disabled", SignedInUser() & " disabled the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub DeleteUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String)
         For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "FavoritePasswords", "AcceptedUAPs", "GridSettings", "HomePageColumns", "EmailNotificationGroupsMembership", "UserAccounts"}
             ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (UserID = ?)", UserID)
         Next
-        AddAuditing("User Account Deleted", Admin_Who() & " deleted the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
+        AddAuditing("User Account Deleted", SignedInUser() & " deleted the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)
     End Sub
 
     Public Sub ResetAcceptedUAP(ByVal UserOrSecurityGroup As String, ByVal ID As String)
@@ -132,20 +126,20 @@ Partial Public Module cs_lib
     Public Sub AddSecurityGroup(ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal ADDomainNetBIOS As String, ByVal LastSynchronized As Object, ByVal SecondaryAuthentication As String, ByVal UAPEnabled As String, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
         ExecuteCoreSql("INSERT INTO [SecurityGroups] (SecurityGroupName, ObjectSID, Description, ADSecurityGroup, ADDomainNetBIOS, ADSyncTime, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
                       SecurityGroupName, If(ADSecurityGroup, ""), Description, ADGroup, ADDomainNetBIOS, If(TypeOf LastSynchronized Is Date, LastSynchronized, #1/1/1900#), Val(SecondaryAuthentication), Admin_Bit(UAPEnabled), UAPDescription, UserAcceptancePolicy)
-        AddAuditing("Security Group Added", Admin_Who() & " added the security group '" & SecurityGroupName & "'.", 0, 0)
+        AddAuditing("Security Group Added", SignedInUser() & " added the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub UpdateSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal Description As String, ByVal ADGroup As Boolean, ByVal SecondaryAuthentication As Integer, ByVal UAPEnabled As Boolean, ByVal UAPDescription As String, ByVal UserAcceptancePolicy As String)
         ExecuteCoreSql("UPDATE [SecurityGroups] SET SecurityGroupName = ?, Description = ?, ADSecurityGroup = ?, SecondaryAuthentication = ?, UAPEnabled = ?, UAPDescription = ?, UserAcceptancePolicy = ? WHERE (SecurityGroupID = ?)",
                       SecurityGroupName, Description, ADGroup, SecondaryAuthentication, UAPEnabled, UAPDescription, UserAcceptancePolicy, SecurityGroupID)
-        AddAuditing("Security Group Updated", Admin_Who() & " updated the security group '" & SecurityGroupName & "'.", 0, 0)
+        AddAuditing("Security Group Updated", SignedInUser() & " updated the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub DeleteSecurityGroup(ByVal SecurityGroupID As String, ByVal SecurityGroupName As String, ByVal ADSecurityGroup As String)
         For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "AcceptedUAPs", "SecurityGroups"}
             ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (SecurityGroupID = ?)", Val(SecurityGroupID))
         Next
-        AddAuditing("Security Group Deleted", Admin_Who() & " deleted the security group '" & SecurityGroupName & "'.", 0, 0)
+        AddAuditing("Security Group Deleted", SignedInUser() & " deleted the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QuerySecurityGroups(ByVal ParamArray Params() As String) As DataTable
@@ -158,12 +152,12 @@ Partial Public Module cs_lib
 
     Public Sub AddUserToSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal DisplayName As String, ByVal UserID As String)
         ExecuteCoreSql("INSERT INTO [SecurityGroupsMembership] (SecurityGroupID, UserID) VALUES (?, ?)", SecurityGroupID, UserID)
-        AddAuditing("User Account Added to Security Group", Admin_Who() & " added '" & DisplayName & " (" & UserID & ")' to the security group '" & SecurityGroupName & "'.", 0, 0)
+        AddAuditing("User Account Added to Security Group", SignedInUser() & " added '" & DisplayName & " (" & UserID & ")' to the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Sub RemoveUserFromSecurityGroup(ByVal SecurityGroupID As Integer, ByVal SecurityGroupName As String, ByVal DisplayName As String, ByVal UserID As String)
         ExecuteCoreSql("DELETE FROM [SecurityGroupsMembership] WHERE (SecurityGroupID = ?) AND (UserID = ?)", SecurityGroupID, UserID)
-        AddAuditing("User Removed From Security Group", Admin_Who() & " removed '" & DisplayName & " (" & UserID & ")' from the security group '" & SecurityGroupName & "'.", 0, 0)
+        AddAuditing("User Removed From Security Group", SignedInUser() & " removed '" & DisplayName & " (" & UserID & ")' from the security group '" & SecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QueryIfSecurityGroupExists(ByVal SecurityGroupName As String) As Boolean
@@ -204,7 +198,7 @@ Partial Public Module cs_lib
     Public Sub UpdateSecurityAdministratorRole(ByVal SecurityAdminID As String, ByVal UserSGType As String, ByVal UserSGID As String, ByVal UserOrSecurityGroupName As String, ByVal Role_UserAccounts As Boolean, ByVal Role_SecurityAdministrators As Boolean, ByVal Role_SecurityGroups As Boolean, ByVal Role_PasswordLists As Boolean, ByVal Role_Reporting As Boolean, ByVal Role_ExportPasswords As Boolean, ByVal Role_Auditing As Boolean, ByVal Role_EmailTemplates As Boolean, ByVal Role_PasswordStrengthPolicy As Boolean, ByVal Role_BadPasswords As Boolean, ByVal Role_PasswordGenerator As Boolean, ByVal Role_ADDomains As Boolean, ByVal Role_SystemSettings As Boolean, ByVal Role_EmergencyAccess As Boolean, ByVal Role_Licensing As Boolean)
         ExecuteCoreSql("UPDATE [SecurityAdministrators] SET Role_UserAccounts = ?, Role_SecurityAdministrators = ?, Role_SecurityGroups = ?, Role_PasswordLists = ?, Role_Reporting = ?, Role_ExportPasswords = ?, Role_Auditing = ?, Role_EmailTemplates = ?, Role_PasswordStrengthPolicy = ?, Role_BadPasswords = ?, Role_PasswordGenerator = ?, Role_ADDomains = ?, Role_SystemSettings = ?, Role_EmergencyAccess = ?, Role_Licensing = ? WHERE (SecurityAdminID = ?)",
                       Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, Val(SecurityAdminID))
-        AddAuditing("Security Administrator Role Updated", Admin_Who() & " updated the roles of the security administrator '" & UserOrSecurityGroupName & "'.", 0, 0)
+        AddAuditing("Security Administrator Role Updated", SignedInUser() & " updated the roles of the security administrator '" & UserOrSecurityGroupName & "'.", 0, 0)
     End Sub
 
     Public Function QueryPasswordListTemplates_Admin(ByVal ParamArray Params() As String) As DataTable
@@ -214,7 +208,7 @@ Partial Public Module cs_lib
     Public Sub UpdatePasswordListTemplate(ByVal PasswordListTemplateID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal ImageFileName As String, ByVal Guide As String, ByVal AllowExport As Boolean, ByVal TimeBasedAccessRequired As Boolean, ByVal HandshakeApprovalRequired As Boolean, ByVal PrivatePasswordList As Boolean, ByVal PasswordStrengthPolicyID As String, ByVal PasswordGeneratorID As String, ByVal CodePage As String, ByVal PreventPasswordReuse As Integer, ByVal AuthenticationType As String, ByVal AuthenticationPerSession As Boolean, ByVal Password As String, ByVal PreventExpiryDateModification As Boolean, ByVal ResetExpiryDate As String, ByVal PreventDragDrop As Boolean, ByVal PreventBadPasswordUse As Boolean, ByVal ProvideAccessReason As Boolean)
         ExecuteCoreSql("UPDATE [PasswordListTemplates] SET PasswordList = ?, Description = ?, ImageFileName = ?, Guide = ?, AllowExport = ?, TimeBasedAccessRequired = ?, HandshakeApprovalRequired = ?, PrivatePasswordList = ?, PasswordStrengthPolicyID = ?, PasswordGeneratorID = ?, CodePage = ?, PreventPasswordReuse = ?, AuthenticationType = ?, AuthenticationPerSession = ?, AuthenticationPassword = ?, PreventExpiryDateModification = ?, ResetExpiryDate = ?, PreventDragDrop = ?, PreventBadPasswordUse = ?, ProvideAccessReason = ? WHERE (PasswordListTemplateID = ?)",
                       PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, Val(PasswordStrengthPolicyID), Val(PasswordGeneratorID), CodePage, PreventPasswordReuse, Val(AuthenticationType), AuthenticationPerSession, Password, PreventExpiryDateModification, Val(ResetExpiryDate), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason, PasswordListTemplateID)
-        AddAuditing("Template Updated", Admin_Who() & " updated the password list template '" & PasswordList & "'.", 0, 0)
+        AddAuditing("Template Updated", SignedInUser() & " updated the password list template '" & PasswordList & "'.", 0, 0)
     End Sub
 
     Public Sub UpdatePasswordListTemplateCustomisations(ByVal PasswordListTemplateID As Integer, ByVal UserName_Visible As Boolean, ByVal UserName_Required As Boolean, ByVal Description_Visible As Boolean, ByVal Description_Required As Boolean, ByVal GenericField1_Visible As Boolean, ByVal GenericField1_Required As Boolean, ByVal GenericField2_Visible As Boolean, ByVal GenericField2_Required As Boolean, ByVal GenericField3_Visible As Boolean, ByVal GenericField3_Required As Boolean, ByVal AccountType_Visible As Boolean, ByVal AccountType_Required As Boolean, ByVal URL_Visible As Boolean, ByVal URL_Required As Boolean, ByVal Password_Visible As Boolean, ByVal Password_Required As Boolean, ByVal PasswordStrength_Visible As Boolean, ByVal ExpiryDate_Visible As Boolean, ByVal ExpiryDate_Required As Boolean, ByVal Notes_Visible As Boolean, ByVal Notes_Required As Boolean, ByVal GenericField1_Label As String, ByVal GenericField2_Label As String, ByVal GenericField3_Label As String)
@@ -226,7 +220,7 @@ Partial Public Module cs_lib
         For Each t As String In New String() {"PasswordListTemplatesACL", "PasswordListTemplateCustomisations", "PasswordListTemplates"}
             ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (PasswordListTemplateID = ?)", Val(PasswordListTemplateID))
         Next
-        AddAuditing("Template Deleted", Admin_Who() & " deleted the password list template '" & PasswordListTemplate & "'.", 0, 0)
+        AddAuditing("Template Deleted", SignedInUser() & " deleted the password list template '" & PasswordListTemplate & "'.", 0, 0)
     End Sub
 
     Public Function QueryEmailTemplate(ByVal EmailTemplateID As String) As DataTable
@@ -235,7 +229,7 @@ Partial Public Module cs_lib
 
     Public Sub UpdateEmailTemplate(ByVal EmailTemplateID As Integer, ByVal Category As String, ByVal EmailSubject As String, ByVal EmailBody As String)
         ExecuteCoreSql("UPDATE [EmailTemplates] SET EmailSubject = ?, EmailBody = ? WHERE (EmailTemplateID = ?)", EmailSubject, EmailBody, EmailTemplateID)
-        AddAuditing("Email Template Updated", Admin_Who() & " updated the email template '" & Category & "'.", 0, 0)
+        AddAuditing("Email Template Updated", SignedInUser() & " updated the email template '" & Category & "'.", 0, 0)
     End Sub
 
     ' (Nothing, Nothing) goes back to the standard logo.

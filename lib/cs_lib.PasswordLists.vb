@@ -13,15 +13,6 @@ Partial Public Module cs_lib
         Return String.Join(", ", Enumerable.Repeat("?", values.Count))
     End Function
 
-    Private Function ListsDate(ByVal value As String) As Object
-        If value = "" Then Return DBNull.Value
-        Return CDate(value)
-    End Function
-
-    Private Function ListsUserID() As String
-        Return CStr(HttpContext.Current.Session("UserID"))
-    End Function
-
     ' ACL rows that reach the signed-in user: his own or his security groups', not expired.
     Private Const ListsACLForUser As String = "(ACL.UserID = ? OR (ACL.SecurityGroupID <> 0 AND ACL.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = ?))) AND (ACL.AccessExpiresAt IS NULL OR ACL.AccessExpiresAt > NOW())"
 
@@ -57,7 +48,7 @@ Partial Public Module cs_lib
         ' The creator gets the system's permission for new lists (Administrator for a private list or when none is set).
         Dim Permissions As String = CStr(HttpContext.Current.Session("NewPasswordListPermissions"))
         If PrivatePasswordList Or (Permissions <> "V" And Permissions <> "M" And Permissions <> "A") Then Permissions = "A"
-        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, Permissions) VALUES (?, ?, ?)", PasswordListID, ListsUserID(), Permissions)
+        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, Permissions) VALUES (?, ?, ?)", PasswordListID, SignedInUserID(), Permissions)
 
         AddAuditing("Password List Added", "Password List '" & PasswordList & "' was added.", PasswordListID, 0)
         Return PasswordListID
@@ -109,7 +100,7 @@ Partial Public Module cs_lib
     Public Function QueryPasswordListAccess(ByVal ParamArray Params() As String) As DataTable
         Dim values As List(Of Object) = Nothing
         Dim ids As String = ListsIDs(Params, values)
-        values.InsertRange(0, New Object() {ListsUserID(), ListsUserID()})
+        values.InsertRange(0, New Object() {SignedInUserID(), SignedInUserID()})
         Return ListsBestPermission(QueryCoreSql("SELECT PasswordLists.*, ACL.Permissions, ACL.SecurityGroupID, SecurityGroups.ADSecurityGroup, SecurityGroups.SecurityGroupName FROM [PasswordLists] INNER JOIN [PasswordListsACL] ACL ON ACL.PasswordListID = PasswordLists.PasswordListID LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE " & ListsACLForUser & If(ids = "", "", " AND PasswordLists.PasswordListID IN (" & ids & ")") & " ORDER BY PasswordLists.PasswordList", values.ToArray()))
     End Function
 
@@ -164,9 +155,9 @@ Partial Public Module cs_lib
     ' The user's own permission on one password (highest first).
     ' The user's permission on a password: its own ACL, else the ACL of the list it is in.
     Public Function QueryPasswordsACLForUser(ByVal ParamArray Params() As String) As DataTable
-        Dim dt As DataTable = QueryCoreSql("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        Dim dt As DataTable = QueryCoreSql("SELECT ACL.* FROM [PasswordsACL] ACL WHERE ACL.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), SignedInUserID(), SignedInUserID())
         If dt.Rows.Count > 0 Then Return dt
-        Return QueryCoreSql("SELECT ACL.* FROM [PasswordListsACL] ACL INNER JOIN [Passwords] ON Passwords.PasswordListID = ACL.PasswordListID WHERE Passwords.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), ListsUserID(), ListsUserID())
+        Return QueryCoreSql("SELECT ACL.* FROM [PasswordListsACL] ACL INNER JOIN [Passwords] ON Passwords.PasswordListID = ACL.PasswordListID WHERE Passwords.PasswordID = ? AND " & ListsACLForUser & " ORDER BY LOCATE(ACL.Permissions, 'AMVG') LIMIT 1", Val(Params(0)), SignedInUserID(), SignedInUserID())
     End Function
 
     Public Function QueryPasswordsACL_AccessNote(ByVal PasswordsACLID As Integer) As DataTable
@@ -182,7 +173,7 @@ Partial Public Module cs_lib
         Dim UserID As String = If(MemberType = "User Account", UserOrSecurityGroupID, "")
         Dim SecurityGroupID As Integer = If(MemberType = "User Account", 0, CInt(Val(UserOrSecurityGroupID)))
         If QueryCoreSql("SELECT PasswordListACLID FROM [PasswordListsACL] WHERE PasswordListID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordListID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
-        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessNotes) VALUES (?, ?, ?, ?, ?, ?)", Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessNotes)
+        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessNotes) VALUES (?, ?, ?, ?, ?, ?)", Val(PasswordListID), UserID, SecurityGroupID, Permissions, DateOrNull(AccessExpiresAt), AccessNotes)
         AddAuditing("Access Granted", MemberType & " '" & If(UserID <> "", UserID, SecurityGroupName) & "' was granted '" & Permissions & "' access to Password List '" & PasswordList & "'.", CInt(Val(PasswordListID)), 0)
         SynchronizeFolderAccess(CInt(Val(PasswordListID)))
         Return False
@@ -192,7 +183,7 @@ Partial Public Module cs_lib
         Dim UserID As String = If(MemberType = "User Account", UserOrSecurityGroupID, "")
         Dim SecurityGroupID As Integer = If(MemberType = "User Account", 0, CInt(Val(UserOrSecurityGroupID)))
         If QueryCoreSql("SELECT PasswordsACLID FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND SecurityGroupID = ?", Val(PasswordID), UserID, SecurityGroupID).Rows.Count > 0 Then Return True
-        ExecuteCoreSql("INSERT INTO [PasswordsACL] (PasswordID, PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordID), Val(PasswordListID), UserID, SecurityGroupID, Permissions, ListsDate(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess)
+        ExecuteCoreSql("INSERT INTO [PasswordsACL] (PasswordID, PasswordListID, UserID, SecurityGroupID, Permissions, AccessExpiresAt, AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordID), Val(PasswordListID), UserID, SecurityGroupID, Permissions, DateOrNull(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess)
         AddAuditing("Access Granted", MemberType & " '" & If(UserID <> "", UserID, SecurityGroupName) & "' was granted '" & Permissions & "' access to Password '" & Title & "' in Password List '" & PasswordList & "'.", CInt(Val(PasswordListID)), CInt(Val(PasswordID)))
         Return False
     End Function
@@ -351,7 +342,7 @@ Partial Public Module cs_lib
 
     ' {TemplateID or "", UserID}: shared templates and the user's own.
     Public Function QueryPasswordListTemplates(ByVal ParamArray Params() As String) As DataTable
-        Dim UserID As String = If(Params.Length > 1, Params(1), ListsUserID())
+        Dim UserID As String = If(Params.Length > 1, Params(1), SignedInUserID())
         If Params(0) = "" Then Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE UserID = '' OR UserID = ? ORDER BY PasswordList", UserID)
         Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE (UserID = '' OR UserID = ?) AND PasswordListTemplateID = ?", UserID, Val(Params(0)))
     End Function
@@ -499,7 +490,7 @@ Partial Public Module cs_lib
         Next
         labels("Title") = "Title"
 
-        ExecuteCoreSql("DELETE FROM [ImportFailures] WHERE UserID = ?", ListsUserID())
+        ExecuteCoreSql("DELETE FROM [ImportFailures] WHERE UserID = ?", SignedInUserID())
         Dim successes As Integer = 0, failures As Integer = 0
         Using parser As New FileIO.TextFieldParser(context.Server.MapPath("~/Upload/" & CSVFileName))
             parser.SetDelimiters(",")
@@ -521,7 +512,7 @@ Partial Public Module cs_lib
                                 Dim types As DataTable = QueryCoreSql("SELECT AccountTypeID FROM [AccountTypes] WHERE AccountType = ?", fields(i))
                                 If fields(i) <> "" And types.Rows.Count = 0 Then problem = "account type '" & fields(i) & "' does not exist" Else values("AccountTypeID") = If(types.Rows.Count > 0, types.Rows(0)(0), 0)
                             ElseIf labels(header(i).Trim) = "ExpiryDate" Then
-                                If fields(i) <> "" And Not IsDate(fields(i)) Then problem = "expiry date '" & fields(i) & "' is not a date" Else values("ExpiryDate") = ListsDate(fields(i))
+                                If fields(i) <> "" And Not IsDate(fields(i)) Then problem = "expiry date '" & fields(i) & "' is not a date" Else values("ExpiryDate") = DateOrNull(fields(i))
                             Else
                                 values(labels(header(i).Trim)) = fields(i)
                             End If
@@ -534,7 +525,7 @@ Partial Public Module cs_lib
 
                 If problem <> "" Then
                     failures += 1
-                    ExecuteCoreSql("INSERT INTO [ImportFailures] (UserID, ImportTable, Description) VALUES (?, 'Passwords', ?)", ListsUserID(), "Line " & lineNumber & " " & problem & ".")
+                    ExecuteCoreSql("INSERT INTO [ImportFailures] (UserID, ImportTable, Description) VALUES (?, 'Passwords', ?)", SignedInUserID(), "Line " & lineNumber & " " & problem & ".")
                 Else
                     successes += 1
                     If Not Validate Then
@@ -598,7 +589,7 @@ Partial Public Module cs_lib
     Public Sub RequestPasswordListAccess(ByVal PasswordListID As String, ByVal PasswordList As String, ByVal Description As String, ByVal PasswordID As String, ByVal PasswordTitle As String, ByVal Reason As String, ByVal Permissions As String)
         Dim session = HttpContext.Current.Session
         Dim AccessRequestID As Integer
-        AccessRequestID = InsertCoreSql("INSERT INTO [AccessRequests] (PasswordListID, PasswordList, PasswordID, Title, Description, Permissions, UserID, Username, Reason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordListID), PasswordList, Val(PasswordID), PasswordTitle, Description, Permissions, ListsUserID(), session("FirstName") & " " & session("Surname"), Reason)
+        AccessRequestID = InsertCoreSql("INSERT INTO [AccessRequests] (PasswordListID, PasswordList, PasswordID, Title, Description, Permissions, UserID, Username, Reason) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", Val(PasswordListID), PasswordList, Val(PasswordID), PasswordTitle, Description, Permissions, SignedInUserID(), session("FirstName") & " " & session("Surname"), Reason)
         Dim SiteURL As String = CStr(session("SiteURL"))
         If SiteURL = "" Then SiteURL = HttpContext.Current.Request.Url.GetLeftPart(UriPartial.Authority)
         QueueTemplateEmail("Access Request", ListsAdministrators(CInt(Val(PasswordListID))), Reason & " - " & SiteURL.TrimEnd("/"c) & "/passwords/shared/accessrequestprep.aspx?AccessRequestID=" & AccessRequestID & "&NavFromEmail=True", PasswordList, PasswordTitle)

@@ -4,15 +4,6 @@ Imports System.Web
 
 Partial Public Module cs_lib
 
-    Private Function PW_UserID() As String
-        Return CStr(HttpContext.Current.Session("UserID"))
-    End Function
-
-    Private Function PW_Who() As String
-        Dim s = HttpContext.Current.Session
-        Return s("FirstName") & " " & s("Surname") & " (" & s("UserID") & ")"
-    End Function
-
     ' The user's highest permission (A, M, V, G) on a list or a password, from his own and his
     ' security groups' rows that have not expired; "me.U" is the user (see PW_Grid).
     Private Function PW_Perm(ByVal ACLTable As String, ByVal KeyColumn As String, ByVal KeyExpression As String) As String
@@ -46,7 +37,7 @@ Partial Public Module cs_lib
     ' The home page's grids: the lists given (none = every list the user can reach).
     Private Function PW_Search(ByVal SearchText As String, ByVal PasswordListsToSearch() As String, ByVal FavoritesOnly As Boolean) As DataTable
         Dim SQL As String = PW_Grid(False, True)
-        Dim Values As New List(Of Object) From {PW_UserID()}
+        Dim Values As New List(Of Object) From {SignedInUserID()}
         Dim Lists = PasswordListsToSearch.Where(Function(x) x <> "").ToList()
         If Lists.Count > 0 Then
             SQL &= " AND g.PasswordListID IN (" & String.Join(", ", Lists.Select(Function(x) "?")) & ")"
@@ -66,7 +57,7 @@ Partial Public Module cs_lib
     Private Sub PW_AddHistory(ByVal PasswordID As Integer)
         Const Fields As String = "PasswordID, PasswordListID, Title, UserName, Description, GenericField1, GenericField2, GenericField3, GenericField4, GenericField5, " &
             "GenericField6, GenericField7, GenericField8, GenericField9, GenericField10, AccountTypeID, URL, Password, Notes, ExpiryDate"
-        ExecuteCoreSql("INSERT INTO [PasswordHistory] (UserID, " & Fields & ") SELECT ?, " & Fields & " FROM [Passwords] WHERE PasswordID = ?", PW_UserID(), PasswordID)
+        ExecuteCoreSql("INSERT INTO [PasswordHistory] (UserID, " & Fields & ") SELECT ?, " & Fields & " FROM [Passwords] WHERE PasswordID = ?", SignedInUserID(), PasswordID)
     End Sub
 
     ' Generic field values are stored as text (dates as yyyy-MM-dd).
@@ -76,21 +67,16 @@ Partial Public Module cs_lib
         Return CStr(Value)
     End Function
 
-    Private Function PW_Date(ByVal Value As Object) As Object
-        If Value Is Nothing OrElse IsDBNull(Value) OrElse CStr(Value) = "" Then Return DBNull.Value
-        Return CDate(Value)
-    End Function
-
     Public Sub AddPassword(ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal GenericField1 As Object, ByVal GenericField2 As Object, ByVal GenericField3 As Object, ByVal GenericField4 As Object, ByVal GenericField5 As Object, ByVal GenericField6 As Object, ByVal GenericField7 As Object, ByVal GenericField8 As Object, ByVal GenericField9 As Object, ByVal GenericField10 As Object, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal URL As String, ByVal Password As String, ByVal ExpiryDate As Object, ByVal AllowExport As Boolean, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal AuditEvent As Boolean, ByVal AutoGenerateExpiredPassword As Boolean, ByVal AutoGenerateExpiredTime As String, ByVal AutoGenerateAddDays As String, ByVal AutoGenerateUnlockAD As Boolean, ByVal AutoGenerateEmailAlerts As String)
         Dim PasswordID As Integer = InsertCoreSql("INSERT INTO [Passwords] (PasswordListID, Title, UserName, Description, GenericField1, GenericField2, GenericField3, GenericField4, " &
             "GenericField5, GenericField6, GenericField7, GenericField8, GenericField9, GenericField10, AccountTypeID, Notes, URL, Password, ExpiryDate, AllowExport, " &
             "AutoGenerateExpiredPassword, AutoGenerateExpiredTime, AutoGenerateAddDays, AutoGenerateUnlockAD, AutoGenerateEmailAlerts) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
             PasswordListID, Title, UserName, Description, PW_Field(GenericField1), PW_Field(GenericField2), PW_Field(GenericField3), PW_Field(GenericField4),
             PW_Field(GenericField5), PW_Field(GenericField6), PW_Field(GenericField7), PW_Field(GenericField8), PW_Field(GenericField9), PW_Field(GenericField10),
-            AccountTypeID, Notes, URL, Password, PW_Date(ExpiryDate), AllowExport, AutoGenerateExpiredPassword, AutoGenerateExpiredTime, CInt(Val(AutoGenerateAddDays)),
+            AccountTypeID, Notes, URL, Password, DateOrNull(ExpiryDate), AllowExport, AutoGenerateExpiredPassword, AutoGenerateExpiredTime, CInt(Val(AutoGenerateAddDays)),
             AutoGenerateUnlockAD, AutoGenerateEmailAlerts)
         PW_AddHistory(PasswordID)
-        If AuditEvent Then AddAuditing("Password Added", PW_Who() & " added the password '" & Title & "' to the Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
+        If AuditEvent Then AddAuditing("Password Added", SignedInUser() & " added the password '" & Title & "' to the Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     Public Function QueryPassword(ByVal ParamArray Params() As String) As DataTable
@@ -98,15 +84,15 @@ Partial Public Module cs_lib
         Dim Admin As Boolean = HttpContext.Current.Session("NavigatedFromAdministration") = True AndAlso HttpContext.Current.Session("UserIsAdministrator") = True
         Return QueryCoreSql("SELECT p.*, l.PasswordList FROM [Passwords] p INNER JOIN [PasswordLists] l ON l.PasswordListID = p.PasswordListID " &
             "CROSS JOIN (SELECT ? AS U) me WHERE p.PasswordListID = ? AND p.PasswordID = ? AND (? = 1 OR " & PW_Perm("PasswordListsACL", "PasswordListID", "p.PasswordListID") &
-            " IS NOT NULL OR " & PW_Perm("PasswordsACL", "PasswordID", "p.PasswordID") & " IS NOT NULL)", PW_UserID(), Val(Params(0)), Val(Params(1)), If(Admin, 1, 0))
+            " IS NOT NULL OR " & PW_Perm("PasswordsACL", "PasswordID", "p.PasswordID") & " IS NOT NULL)", SignedInUserID(), Val(Params(0)), Val(Params(1)), If(Admin, 1, 0))
     End Function
 
     Public Function QueryPasswords(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql(PW_Grid(False, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
+        Return QueryCoreSql(PW_Grid(False, False) & " AND g.PasswordListID = ? ORDER BY g.Title", SignedInUserID(), Val(Params(0)))
     End Function
 
     Public Function QueryPasswords_Admin(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql(PW_Grid(True, False) & " AND g.PasswordListID = ? ORDER BY g.Title", PW_UserID(), Val(Params(0)))
+        Return QueryCoreSql(PW_Grid(True, False) & " AND g.PasswordListID = ? ORDER BY g.Title", SignedInUserID(), Val(Params(0)))
     End Function
 
     Public Sub UpdatePassword(ByVal PasswordID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal GenericField1 As Object, ByVal GenericField2 As Object, ByVal GenericField3 As Object, ByVal GenericField4 As Object, ByVal GenericField5 As Object, ByVal GenericField6 As Object, ByVal GenericField7 As Object, ByVal GenericField8 As Object, ByVal GenericField9 As Object, ByVal GenericField10 As Object, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal URL As String, ByVal Password As String, ByVal ExpiryDate As Object, ByVal AllowExport As Boolean, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal LinkedPasswordUpdate As Boolean)
@@ -114,21 +100,21 @@ Partial Public Module cs_lib
             "GenericField6 = ?, GenericField7 = ?, GenericField8 = ?, GenericField9 = ?, GenericField10 = ?, AccountTypeID = ?, Notes = ?, URL = ?, Password = ?, ExpiryDate = ?, " &
             "AllowExport = ? WHERE PasswordID = ?", Title, UserName, Description, PW_Field(GenericField1), PW_Field(GenericField2), PW_Field(GenericField3), PW_Field(GenericField4),
             PW_Field(GenericField5), PW_Field(GenericField6), PW_Field(GenericField7), PW_Field(GenericField8), PW_Field(GenericField9), PW_Field(GenericField10),
-            AccountTypeID, Notes, URL, Password, PW_Date(ExpiryDate), AllowExport, PasswordID)
+            AccountTypeID, Notes, URL, Password, DateOrNull(ExpiryDate), AllowExport, PasswordID)
         PW_AddHistory(PasswordID)
-        AddAuditing("Password Updated", PW_Who() & " updated the password '" & Title & "' in the Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
+        AddAuditing("Password Updated", SignedInUser() & " updated the password '" & Title & "' in the Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub ExpirePasswordNow(ByVal PasswordID As Integer, ByVal PasswordListID As Integer)
         ExecuteCoreSql("UPDATE [Passwords] SET ExpiryDate = CURDATE() WHERE PasswordID = ?", PasswordID)
-        AddAuditing("Password Updated", PW_Who() & " set the password with ID " & PasswordID & " to expire now.", PasswordListID, PasswordID)
+        AddAuditing("Password Updated", SignedInUser() & " set the password with ID " & PasswordID & " to expire now.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub ToggleFavoriteStatus(ByVal PasswordID As Integer, ByVal FavoritePassword As Boolean)
         If FavoritePassword Then
-            ExecuteCoreSql("DELETE FROM [FavoritePasswords] WHERE PasswordID = ? AND UserID = ?", PasswordID, PW_UserID())
+            ExecuteCoreSql("DELETE FROM [FavoritePasswords] WHERE PasswordID = ? AND UserID = ?", PasswordID, SignedInUserID())
         Else
-            ExecuteCoreSql("INSERT INTO [FavoritePasswords] (UserID, PasswordID) VALUES (?, ?)", PW_UserID(), PasswordID)
+            ExecuteCoreSql("INSERT INTO [FavoritePasswords] (UserID, PasswordID) VALUES (?, ?)", SignedInUserID(), PasswordID)
         End If
     End Sub
 
@@ -137,7 +123,7 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub UpdateHideFavoritePasswords(ByVal HideFavoritePasswords As Boolean)
-        ExecuteCoreSql("UPDATE [UserAccounts] SET HideFavoritePasswords = ? WHERE UserID = ?", HideFavoritePasswords, PW_UserID())
+        ExecuteCoreSql("UPDATE [UserAccounts] SET HideFavoritePasswords = ? WHERE UserID = ?", HideFavoritePasswords, SignedInUserID())
     End Sub
 
     Public Function SearchAllPasswords(ByVal SearchText As String, ByVal PasswordListsToSearch() As String) As DataTable
@@ -152,7 +138,7 @@ Partial Public Module cs_lib
     ' Audit events of the last 30 days per day in the lists given (none = the user's lists), smallest count first.
     Private Function PW_Activity30Days(ByVal GroupBy As String, ByVal Condition As String, ByVal PasswordListsToSearch() As String) As DataTable
         Dim Lists = PasswordListsToSearch.Where(Function(x) x <> "").ToList()
-        Dim Values As New List(Of Object) From {PW_UserID()}
+        Dim Values As New List(Of Object) From {SignedInUserID()}
         Dim SQL As String = "SELECT DATE(a.AuditDate) AS AuditDate, COUNT(*) AS ActivityCount, " & GroupBy & " FROM [Auditing] a LEFT JOIN [Passwords] p ON p.PasswordID = a.PasswordID " &
             "LEFT JOIN [PasswordLists] l ON l.PasswordListID = a.PasswordListID CROSS JOIN (SELECT ? AS U) me WHERE a.AuditDate >= CURDATE() - INTERVAL 30 DAY AND " & Condition
         If Lists.Count > 0 Then
@@ -266,7 +252,7 @@ Partial Public Module cs_lib
 
     ' Generator 0 is the user's own options.
     Public Function QueryPasswordGeneratorOptions(ByVal PasswordGeneratorID As String) As DataTable
-        If Val(PasswordGeneratorID) = 0 Then Return QueryCoreSql("SELECT " & PW_Options & " FROM [UserAccounts] WHERE UserID = ?", PW_UserID())
+        If Val(PasswordGeneratorID) = 0 Then Return QueryCoreSql("SELECT " & PW_Options & " FROM [UserAccounts] WHERE UserID = ?", SignedInUserID())
         Return QueryCoreSql("SELECT " & PW_Options & " FROM [PasswordGenerators] WHERE PasswordGeneratorID = ?", Val(PasswordGeneratorID))
     End Function
 
@@ -291,7 +277,7 @@ Partial Public Module cs_lib
             "Approver2UserID, Approver2Name, ExpiresInMinutes, ExpiresInSeconds, UserID, UserName, SecurityGroupID, SecurityGroupName, AccessExpiresAt, " &
             "AccessExpiresOnPasswordChange, AccessNotes, OneTimeAccess, ResetPasswordOneTimeAccess) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
             MemberType, Val(PasswordListID), PasswordList, Val(PasswordID), Title, Permissions, Approver1ID, Approver1Name, Approver2ID, Approver2Name, Val(ExpiresInMinutes),
-            Val(ExpiresInSeconds), UserID, UserName, Val(SecurityGroupID), SecurityGroupName, PW_Date(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes,
+            Val(ExpiresInSeconds), UserID, UserName, Val(SecurityGroupID), SecurityGroupName, DateOrNull(AccessExpiresAt), AccessExpiresOnPasswordChange, AccessNotes,
             OneTimeAccess, ResetPasswordOneTimeAccess)
         Dim App = HttpContext.Current.Application
         App(ID & "HR_Approver1Name") = Approver1Name
@@ -304,7 +290,7 @@ Partial Public Module cs_lib
         App(ID & "HR_Approver1Approved") = "Pending"
         App(ID & "HR_Approver2Approved") = "Pending"
         QueueTemplateEmail("Handshake Approval Request", QueryCoreSql("SELECT UserID, FirstName, Surname, EmailAddress FROM [UserAccounts] WHERE UserID IN (?, ?)", Approver1ID, Approver2ID), "", PasswordList, Title)
-        AddAuditing("Handshake Approval Requested", PW_Who() & " requested approval from " & Approver1Name & " and " & Approver2Name & " to grant " & If(UserName <> "", UserName, SecurityGroupName) &
+        AddAuditing("Handshake Approval Requested", SignedInUser() & " requested approval from " & Approver1Name & " and " & Approver2Name & " to grant " & If(UserName <> "", UserName, SecurityGroupName) &
             " access to '" & If(Title <> "", Title & "' in '", "") & PasswordList & "'.", Val(PasswordListID), Val(PasswordID))
     End Sub
 
@@ -330,10 +316,10 @@ Partial Public Module cs_lib
     ' One-time access ends with its first use: the user's grant is removed and, if asked for, the
     ' password is reset with the list's generator.
     Public Sub CheckIfOneTimeAccess(ByVal PasswordID As String, ByVal Title As String, ByVal PasswordListID As String, ByVal PasswordList As String)
-        Dim dt As DataTable = QueryCoreSql("SELECT PasswordsACLID, ResetPasswordOneTimeAccess FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND OneTimeAccess = 1", Val(PasswordID), PW_UserID())
+        Dim dt As DataTable = QueryCoreSql("SELECT PasswordsACLID, ResetPasswordOneTimeAccess FROM [PasswordsACL] WHERE PasswordID = ? AND UserID = ? AND OneTimeAccess = 1", Val(PasswordID), SignedInUserID())
         For Each row As DataRow In dt.Rows
             ExecuteCoreSql("DELETE FROM [PasswordsACL] WHERE PasswordsACLID = ?", row("PasswordsACLID"))
-            AddAuditing("Access Removed", "One-time access of " & PW_Who() & " to the password '" & Title & "' (" & PasswordList & ") was used and removed.", Val(PasswordListID), Val(PasswordID))
+            AddAuditing("Access Removed", "One-time access of " & SignedInUser() & " to the password '" & Title & "' (" & PasswordList & ") was used and removed.", Val(PasswordListID), Val(PasswordID))
             If row("ResetPasswordOneTimeAccess") = True Then
                 Dim g As DataTable = QueryCoreSql("SELECT PasswordGeneratorID FROM [PasswordLists] WHERE PasswordListID = ?", Val(PasswordListID))
                 Dim o As DataRow = QueryPasswordGeneratorOptions(g.Rows(0)(0).ToString).Rows(0)
@@ -345,8 +331,8 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub ModifyTimeBasedAccessPassword(ByVal PasswordACLID As String, ByVal MemberType As String, ByVal UserOrSecurityGroupID As String, ByVal PasswordListID As String, ByVal Title As String, ByVal PasswordList As String, ByVal SecurityGroupName As String, ByVal AccessExpiresAt As String, ByVal AccessExpiresOnPasswordChange As Boolean, ByVal PasswordID As String)
-        ExecuteCoreSql("UPDATE [PasswordsACL] SET AccessExpiresAt = ?, AccessExpiresOnPasswordChange = ? WHERE PasswordsACLID = ?", PW_Date(AccessExpiresAt), AccessExpiresOnPasswordChange, Val(PasswordACLID))
-        AddAuditing("Access Updated", PW_Who() & " changed the time-based access of " & MemberType & " '" & If(SecurityGroupName <> "", SecurityGroupName, UserOrSecurityGroupID) &
+        ExecuteCoreSql("UPDATE [PasswordsACL] SET AccessExpiresAt = ?, AccessExpiresOnPasswordChange = ? WHERE PasswordsACLID = ?", DateOrNull(AccessExpiresAt), AccessExpiresOnPasswordChange, Val(PasswordACLID))
+        AddAuditing("Access Updated", SignedInUser() & " changed the time-based access of " & MemberType & " '" & If(SecurityGroupName <> "", SecurityGroupName, UserOrSecurityGroupID) &
             "' to the password '" & Title & "' (" & PasswordList & ") to expire " & If(AccessExpiresAt <> "", "at " & AccessExpiresAt, "never") & If(AccessExpiresOnPasswordChange, " and on password change", "") & ".",
             Val(PasswordListID), Val(PasswordID))
     End Sub

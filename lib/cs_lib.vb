@@ -51,6 +51,22 @@ Partial Public Module cs_lib
         End Using
     End Function
 
+    Private Function SignedInUserID() As String
+        Return CStr(HttpContext.Current.Session("UserID"))
+    End Function
+
+    ' "First Surname (UserID)" of the signed-in user, as the audit descriptions begin.
+    Private Function SignedInUser() As String
+        Dim s As HttpSessionState = HttpContext.Current.Session
+        Return s("FirstName") & " " & s("Surname") & " (" & s("UserID") & ")"
+    End Function
+
+    ' A date as the pages post it, or NULL when empty.
+    Private Function DateOrNull(ByVal Value As Object) As Object
+        If Value Is Nothing OrElse IsDBNull(Value) OrElse CStr(Value) = "" Then Return DBNull.Value
+        Return CDate(Value)
+    End Function
+
     Private Function CoreCommand(ByVal Sql As String, ByVal oleDbConnection As OleDbConnection, ByVal Values() As Object) As OleDbCommand
         Dim oleDbCommand As New OleDbCommand(Sql, oleDbConnection)
         For i As Integer = 0 To Values.Length - 1
