@@ -364,6 +364,15 @@ Partial Public Module cs_lib
         ExecuteCoreSql("UPDATE [SystemSettings] SET BackupsToKeep = ?, BackupInterval = ?, BackupStartTime = ?, BackupFilePath = ?, BackupUsername = ?, BackupPassword = ?, EnableSchedule = ?", Val(BackupsToKeep), Val(BackupInterval), StartTime, BackupPath, BackupUsername, BackupPassword, EnableSchedule)
     End Sub
 
+    ' The backups made (newest first), as the upgrade's first step and the backups page record them.
+    Public Function QueryBackupStatus() As DataTable
+        Return QueryCoreSql("SELECT BackupStatusID, BackupDate, DBBackupName, WebBackupName, BackupDetail, BackupStatus FROM [BackupStatus] ORDER BY BackupDate DESC, BackupStatusID DESC")
+    End Function
+
+    Public Sub AddBackupStatus(ByVal DBBackupName As String, ByVal WebBackupName As String, ByVal BackupDetail As String, ByVal BackupStatus As Boolean)
+        ExecuteCoreSql("INSERT INTO [BackupStatus] (BackupDate, DBBackupName, WebBackupName, BackupDetail, BackupStatus) VALUES (?, ?, ?, ?, ?)", Now(), DBBackupName, WebBackupName, BackupDetail, BackupStatus)
+    End Sub
+
     Public Function QueryStatistics() As DataTable
         Return QueryCoreSql("SELECT (SELECT COUNT(*) FROM [UserAccounts]) AS Users, (SELECT COUNT(*) FROM [Passwords] WHERE Deleted = 0) AS SharedPasswords, " &
                            "(SELECT COUNT(*) FROM [Passwords] WHERE Deleted = 0 AND ExpiryDate < NOW()) AS ExpiredSharedPasswords, (SELECT COUNT(*) FROM [PasswordLists] WHERE Folder = 0) AS SharedPasswordLists, " &
