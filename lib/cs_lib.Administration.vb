@@ -196,6 +196,12 @@ Partial Public Module cs_lib
     End Function
 
     Public Sub UpdateSecurityAdministratorRole(ByVal SecurityAdminID As String, ByVal UserSGType As String, ByVal UserSGID As String, ByVal UserOrSecurityGroupName As String, ByVal Role_UserAccounts As Boolean, ByVal Role_SecurityAdministrators As Boolean, ByVal Role_SecurityGroups As Boolean, ByVal Role_PasswordLists As Boolean, ByVal Role_Reporting As Boolean, ByVal Role_ExportPasswords As Boolean, ByVal Role_Auditing As Boolean, ByVal Role_EmailTemplates As Boolean, ByVal Role_PasswordStrengthPolicy As Boolean, ByVal Role_BadPasswords As Boolean, ByVal Role_PasswordGenerator As Boolean, ByVal Role_ADDomains As Boolean, ByVal Role_SystemSettings As Boolean, ByVal Role_EmergencyAccess As Boolean, ByVal Role_Licensing As Boolean)
+        ' No SecurityAdminID: the add page's new administrator, a user (UserSGID = UserID) or a security group (its SecurityGroupID)
+        If SecurityAdminID = "" Then
+            SecurityAdminID = InsertCoreSql("INSERT INTO [SecurityAdministrators] (UserID, SecurityGroupID, UserSecurityGroup) VALUES (?, ?, ?)",
+                                            If(UserSGType = "User", UserSGID, ""), If(UserSGType = "User", 0, Val(UserSGID)), UserOrSecurityGroupName)
+            AddAuditing("Security Administrator Added", SignedInUser() & " made '" & UserOrSecurityGroupName & "' a security administrator.", 0, 0)
+        End If
         ExecuteCoreSql("UPDATE [SecurityAdministrators] SET Role_UserAccounts = ?, Role_SecurityAdministrators = ?, Role_SecurityGroups = ?, Role_PasswordLists = ?, Role_Reporting = ?, Role_ExportPasswords = ?, Role_Auditing = ?, Role_EmailTemplates = ?, Role_PasswordStrengthPolicy = ?, Role_BadPasswords = ?, Role_PasswordGenerator = ?, Role_ADDomains = ?, Role_SystemSettings = ?, Role_EmergencyAccess = ?, Role_Licensing = ? WHERE (SecurityAdminID = ?)",
                       Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing, Val(SecurityAdminID))
         AddAuditing("Security Administrator Role Updated", SignedInUser() & " updated the roles of the security administrator '" & UserOrSecurityGroupName & "'.", 0, 0)
@@ -203,6 +209,12 @@ Partial Public Module cs_lib
 
     Public Function QueryPasswordListTemplates_Admin(ByVal ParamArray Params() As String) As DataTable
         Return QueryCoreSql("SELECT * FROM [PasswordListTemplates] WHERE (? = '' OR PasswordListTemplateID = ?) ORDER BY PasswordList", Params(0), Params(0))
+    End Function
+
+    ' A shared template (no UserID) with the table's defaults, which its edit page then changes.
+    Public Function AddPasswordListTemplate(ByVal PasswordList As String, ByVal Description As String) As Integer
+        AddPasswordListTemplate = InsertCoreSql("INSERT INTO [PasswordListTemplates] (PasswordList, Description) VALUES (?, ?)", PasswordList, Description)
+        AddAuditing("Template Added", SignedInUser() & " added the password list template '" & PasswordList & "'.", 0, 0)
     End Function
 
     Public Sub UpdatePasswordListTemplate(ByVal PasswordListTemplateID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal ImageFileName As String, ByVal Guide As String, ByVal AllowExport As Boolean, ByVal TimeBasedAccessRequired As Boolean, ByVal HandshakeApprovalRequired As Boolean, ByVal PrivatePasswordList As Boolean, ByVal PasswordStrengthPolicyID As String, ByVal PasswordGeneratorID As String, ByVal CodePage As String, ByVal PreventPasswordReuse As Integer, ByVal AuthenticationType As String, ByVal AuthenticationPerSession As Boolean, ByVal Password As String, ByVal PreventExpiryDateModification As Boolean, ByVal ResetExpiryDate As String, ByVal PreventDragDrop As Boolean, ByVal PreventBadPasswordUse As Boolean, ByVal ProvideAccessReason As Boolean)
@@ -226,6 +238,18 @@ Partial Public Module cs_lib
     Public Function QueryEmailTemplate(ByVal EmailTemplateID As String) As DataTable
         Return QueryCoreSql("SELECT * FROM [EmailTemplates] WHERE (EmailTemplateID = ?)", Val(EmailTemplateID))
     End Function
+
+    Public Function QueryEmailTemplates_Admin() As DataTable
+        Return QueryCoreSql("SELECT EmailTemplateID, Category, EmailSubject, Enabled FROM [EmailTemplates] ORDER BY Category")
+    End Function
+
+    ' Turns an e-mail template on or off, and the signed-in session's switch of its Category with it.
+    Public Sub ToggleEmailTemplateStatus(ByVal EmailTemplateID As String)
+        ExecuteCoreSql("UPDATE [EmailTemplates] SET Enabled = 1 - Enabled WHERE (EmailTemplateID = ?)", Val(EmailTemplateID))
+        Dim dr As DataRow = QueryEmailTemplate(EmailTemplateID).Rows(0)
+        HttpContext.Current.Session(dr("Category").ToString) = dr("Enabled")
+        AddAuditing("Email Template Updated", SignedInUser() & If(dr("Enabled"), " enabled", " disabled") & " the email template '" & dr("Category") & "'.", 0, 0)
+    End Sub
 
     Public Sub UpdateEmailTemplate(ByVal EmailTemplateID As Integer, ByVal Category As String, ByVal EmailSubject As String, ByVal EmailBody As String)
         ExecuteCoreSql("UPDATE [EmailTemplates] SET EmailSubject = ?, EmailBody = ? WHERE (EmailTemplateID = ?)", EmailSubject, EmailBody, EmailTemplateID)

@@ -202,10 +202,10 @@ Partial Public Module cs_lib
         ExecuteCoreSql("INSERT INTO [ADDomains] (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) VALUES (?, ?, ?)", ADDomainNetBIOS, ADDomainLDAP, DefaultDomain)
     End Sub
 
-    ' The first user is a security administrator with every role. Password: forms-based sign-in only.
+    ' The first user is a security administrator with every role, named in that grid as the add page names a user. Password: forms-based sign-in only.
     Public Sub Setup_AddFirstUser(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, Optional ByVal Password As String = "")
         ExecuteCoreSql("INSERT INTO [UserAccounts] (UserID, FirstName, Surname, EmailAddress, Password, CultureInfo) SELECT ?, ?, ?, ?, ?, CultureInfo FROM [SystemSettings]", UserID, FirstName, Surname, EmailAddress, Password)
-        ExecuteCoreSql("INSERT INTO [SecurityAdministrators] (UserID, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing) VALUES (?, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", UserID)
+        ExecuteCoreSql("INSERT INTO [SecurityAdministrators] (UserID, UserSecurityGroup, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing) VALUES (?, ?, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", UserID, FirstName & " " & Surname & " (" & UserID & ")")
     End Sub
 
     Public Sub Setup_CleanupTmpTables()
