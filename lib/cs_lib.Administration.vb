@@ -77,7 +77,7 @@ Partial Public Module cs_lib
     End Sub
 
     Public Sub DeleteUserAccount(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String)
-        For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "FavoritePasswords", "AcceptedUAPs", "GridSettings", "HomePageColumns", "EmailNotificationGroupsMembership", "UserAccounts"}
+        For Each t As String In New String() {"SecurityGroupsMembership", "PasswordListsACL", "PasswordsACL", "PasswordListTemplatesACL", "SecurityAdministrators", "FavoritePasswords", "AcceptedUAPs", "GridSettings", "HomePageColumns", "EmailNotificationGroupsMembership", "UserEmailNotifications", "UserAccounts"}
             ExecuteCoreSql("DELETE FROM [" & t & "] WHERE (UserID = ?)", UserID)
         Next
         AddAuditing("User Account Deleted", SignedInUser() & " deleted the user account '" & FirstName & " " & Surname & " (" & UserID & ")'.", 0, 0)

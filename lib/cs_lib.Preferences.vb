@@ -49,6 +49,20 @@ Partial Public Module cs_lib
         Return dt.Rows.Count > 0
     End Function
 
+    ' The e-mail templates of the events sent to subscribers (see QuerySubscribers), Chosen when the user
+    ' receives them; for the notifications pages of Preferences and of Administration's user accounts.
+    Public Function QueryUserEmailNotifications(ByVal UserID As String) As DataTable
+        Return QueryCoreSql("SELECT e.EmailTemplateID, e.Category, (n.UserID IS NOT NULL) AS Chosen FROM [EmailTemplates] e LEFT JOIN [UserEmailNotifications] n ON n.EmailTemplateID = e.EmailTemplateID AND n.UserID = ? " &
+            "WHERE e.Enabled = 1 AND e.Category IN ('Password Viewed', 'Password Copied To Clipboard', 'Password Navigation Tree Updated') ORDER BY e.Category", UserID)
+    End Function
+
+    Public Sub UpdateUserEmailNotifications(ByVal UserID As String, ByVal EmailTemplateIDs As List(Of String))
+        ExecuteCoreSql("DELETE FROM [UserEmailNotifications] WHERE UserID = ?", UserID)
+        For Each EmailTemplateID As String In EmailTemplateIDs
+            ExecuteCoreSql("INSERT INTO [UserEmailNotifications] (UserID, EmailTemplateID) VALUES (?, ?)", UserID, CInt(EmailTemplateID))
+        Next
+    End Sub
+
     ' The signed-in user's personal password generator options (PG_* columns).
     Public Sub UpdatePasswordGeneratorOptions(ByVal IncludeAlphaSpecial As Boolean, ByVal IncludeWordPhrases As Boolean, ByVal MinLength As String, ByVal MaxLength As String, ByVal LowerCaseChars As Boolean, ByVal UpperCaseChars As Boolean, ByVal NumberChars As Boolean, ByVal IncludeHigherAlphaRatio As Boolean, ByVal IncludeAmbiguousChars As Boolean, ByVal IncludeSpecialChars As Boolean, ByVal IncludeBrackets As Boolean, ByVal SpecialChars As String, ByVal BracketChars As String, ByVal NumberOfWords As String, ByVal MaxWordLength As String, ByVal PrefixAppend As String, ByVal SeparateWords As String)
         ExecuteCoreSql("UPDATE [UserAccounts] SET PG_IncludeAlphaSpecial = ?, PG_IncludeWordPhrases = ?, PG_MinLength = ?, PG_MaxLength = ?, PG_LowerCaseChars = ?, PG_UpperCaseChars = ?, PG_NumericChars = ?, PG_HigherAlphaRatio = ?, PG_AmbiguousChars = ?, PG_SpecialChars = ?, PG_BracketChars = ?, PG_SpecialCharsText = ?, PG_BracketCharsText = ?, PG_NumberOfWords = ?, PG_MaximumWordLength = ?, PG_PrefixAppendWords = ?, PG_SeparateWordsWith = ? WHERE UserID = ?",

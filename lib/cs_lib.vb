@@ -345,17 +345,20 @@ Partial Public Module cs_lib
             AuthenticationType & " login from the IP Address " & HttpContext.Current.Request.UserHostAddress & " at " & Now.ToString() & ".")
     End Sub
 
-    ' Subscribers of an event: the members of the e-mail notification groups that receive its template.
-    Private Function QuerySubscribers(ByVal EventName As String) As DataTable
-        Return QueryCoreSql("SELECT DISTINCT u.UserID, u.FirstName, u.Surname, u.EmailAddress FROM [UserAccounts] u INNER JOIN [EmailNotificationGroupsMembership] m ON m.UserID = u.UserID INNER JOIN [EmailNotificationGroupsTemplates] t ON t.EmailNotificationGroupID = m.EmailNotificationGroupID INNER JOIN [EmailTemplates] e ON e.EmailTemplateID = t.EmailTemplateID WHERE e.Category = ?", EventName)
+    ' Subscribers of an event: the members of the e-mail notification groups that receive its template, and
+    ' the users with access to the password list who chose it for themselves (UserEmailNotifications).
+    Private Function QuerySubscribers(ByVal EventName As String, ByVal PasswordListID As Integer) As DataTable
+        Return QueryCoreSql("SELECT u.UserID, u.FirstName, u.Surname, u.EmailAddress FROM [UserAccounts] u INNER JOIN [EmailNotificationGroupsMembership] m ON m.UserID = u.UserID INNER JOIN [EmailNotificationGroupsTemplates] t ON t.EmailNotificationGroupID = m.EmailNotificationGroupID INNER JOIN [EmailTemplates] e ON e.EmailTemplateID = t.EmailTemplateID WHERE e.Category = ? " &
+            "UNION SELECT u.UserID, u.FirstName, u.Surname, u.EmailAddress FROM [UserAccounts] u INNER JOIN [UserEmailNotifications] n ON n.UserID = u.UserID INNER JOIN [EmailTemplates] e ON e.EmailTemplateID = n.EmailTemplateID WHERE e.Category = ? " &
+            "AND EXISTS (SELECT 1 FROM [PasswordListsACL] a WHERE a.PasswordListID = ? AND (a.UserID = u.UserID OR a.SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE SecurityGroupsMembership.UserID = u.UserID)))", EventName, EventName, PasswordListID)
     End Function
 
     Public Sub NotifySubscribers(ByVal EventName As String, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal PasswordID As Integer, ByVal Title As String, Optional ByVal AuditLogReason As String = "")
-        QueueTemplateEmail(EventName, QuerySubscribers(EventName), AuditLogReason, PasswordList, Title)
+        QueueTemplateEmail(EventName, QuerySubscribers(EventName, PasswordListID), AuditLogReason, PasswordList, Title)
     End Sub
 
     Public Sub NotifyUserNavigationTreeUpdated(ByVal EventName As String, ByVal PasswordListID As String, ByVal PasswordList As String)
-        QueueTemplateEmail(EventName, QuerySubscribers(EventName), "", PasswordList)
+        QueueTemplateEmail(EventName, QuerySubscribers(EventName, CInt(Val(PasswordListID))), "", PasswordList)
     End Sub
 
     ' Exports are reported to the administrators of the password list.

@@ -301,6 +301,9 @@ CREATE TABLE IF NOT EXISTS [EmailNotificationGroupsMembership] (
 CREATE TABLE IF NOT EXISTS [EmailNotificationGroupsTemplates] (
   [EmailNotificationGroupID] INT NOT NULL, [EmailTemplateID] INT NOT NULL, PRIMARY KEY ([EmailNotificationGroupID], [EmailTemplateID]));
 
+CREATE TABLE IF NOT EXISTS [UserEmailNotifications] (
+  [UserID] VARCHAR(255) NOT NULL, [EmailTemplateID] INT NOT NULL, PRIMARY KEY ([UserID], [EmailTemplateID]));
+
 CREATE TABLE IF NOT EXISTS [UserAccountPolicies] (
   [UserAccountPolicyID] INT NOT NULL AUTO_INCREMENT PRIMARY KEY, [PolicyName] VARCHAR(255) NOT NULL DEFAULT '', [PolicyDescription] VARCHAR(1000) NOT NULL DEFAULT '',
   [PasswordVisibility] VARCHAR(10) NOT NULL DEFAULT '', [AutoGeneratePasswords] VARCHAR(10) NOT NULL DEFAULT '', [EnableSearchStickiness] VARCHAR(10) NOT NULL DEFAULT '',
