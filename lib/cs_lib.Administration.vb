@@ -24,6 +24,48 @@ Partial Public Module cs_lib
         Admin_AddUser(UserID, FirstName, Surname, EmailAddress, "", "")
     End Sub
 
+    ' The user accounts of an uploaded CSV file with the header UserID,FirstName,Surname,EmailAddress (and
+    ' Password for forms accounts); an AD account's UserID is NetBIOS\name of a domain in ADDomains. Rows
+    ' that can't be added are described in Failures.
+    Public Function ReadUsersCSV(ByVal CSVFile As IO.Stream, ByVal FormsAccounts As Boolean, ByVal Failures As List(Of String)) As DataTable
+        Dim Users As New DataTable
+        For Each Column As String In If(FormsAccounts, {"UserID", "FirstName", "Surname", "EmailAddress", "Password"}, {"UserID", "FirstName", "Surname", "EmailAddress"})
+            Users.Columns.Add(Column)
+        Next
+        Using parser As New FileIO.TextFieldParser(CSVFile)
+            parser.SetDelimiters(",")
+            parser.HasFieldsEnclosedInQuotes = True
+            Dim header() As String = If(parser.EndOfData, New String() {}, parser.ReadFields())
+            If String.Join(",", header).Replace(" ", "").ToLower <> String.Join(",", Users.Columns.Cast(Of DataColumn)).ToLower Then
+                Failures.Add("Line 1 is not the header " & String.Join(",", Users.Columns.Cast(Of DataColumn)) & ".")
+                Return Users
+            End If
+            While Not parser.EndOfData
+                Dim lineNumber As Long = parser.LineNumber
+                Dim problem As String = ""
+                Try
+                    Dim fields() As String = parser.ReadFields()
+                    fields(0) = LCase(fields(0).Trim)
+                    If fields.Length <> Users.Columns.Count Then
+                        problem = "has " & fields.Length & " values where the header has " & Users.Columns.Count
+                    ElseIf fields(0) = "" Or fields(1) = "" Or fields(2) = "" Or (FormsAccounts AndAlso fields(4) = "") Then
+                        problem = "lacks a UserID, FirstName, Surname" & If(FormsAccounts, " or Password", "")
+                    ElseIf Not FormsAccounts AndAlso Not (fields(0) Like "?*\?*" AndAlso QueryIfADDomain(Split(fields(0), "\")(0))) Then
+                        problem = "UserID '" & fields(0) & "' is not domain\name of an Active Directory domain of the system"
+                    ElseIf QueryUser(fields(0)).Rows.Count > 0 Or Users.Rows.Cast(Of DataRow).Any(Function(r) r(0) = fields(0)) Then
+                        problem = "UserID '" & fields(0) & "' exists already"
+                    Else
+                        Users.Rows.Add(fields)
+                    End If
+                Catch ex As FileIO.MalformedLineException
+                    problem = "cannot be read (" & ex.Message & ")"
+                End Try
+                If problem <> "" Then Failures.Add("Line " & lineNumber & " " & problem & ".")
+            End While
+        End Using
+        Return Users
+    End Function
+
     Public Function QueryUser(ByVal ParamArray Params() As String) As DataTable
         Return QueryCoreSql("SELECT * FROM [UserAccounts] WHERE (UserID = ?)", Params(0))
     End Function
