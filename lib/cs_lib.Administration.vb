@@ -271,9 +271,21 @@ Partial Public Module cs_lib
         QuerySystemSettings()
     End Sub
 
-    ' Recent activity of one password list, searched in the descriptions.
-    Public Function QueryAuditing(ByVal PasswordListID As Integer, ByVal SearchString As String, ByVal Param3 As String, ByVal Param4 As String, ByVal Param5 As String, ByVal AuditingSource As String) As DataTable
-        Return QueryCoreSql("SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (PasswordListID = ?) AND (Description LIKE ?) ORDER BY AuditDate DESC", PasswordListID, "%" & SearchString & "%")
+    ' Recent activity of one password list, searched in the descriptions. From the Auditing tab
+    ' (AuditingSource "Auditing") the records of the lists and passwords the user may see (or of one
+    ' list); both narrowed to one activity type and to dates ("yyyy-MM-dd", the end date whole) when given.
+    Public Function QueryAuditing(ByVal PasswordListID As Integer, ByVal SearchString As String, ByVal ActivityType As String, ByVal BeginDate As String, ByVal EndDate As String, ByVal AuditingSource As String) As DataTable
+        Dim strSQL As String = "SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (Description LIKE ?)"
+        Dim values As New List(Of Object) From {"%" & SearchString & "%"}
+        If AuditingSource <> "Auditing" Or PasswordListID <> 0 Then strSQL &= " AND (PasswordListID = ?)" : values.Add(PasswordListID)
+        If AuditingSource = "Auditing" Then
+            strSQL &= " AND (PasswordListID IN (SELECT ACL.PasswordListID FROM [PasswordListsACL] ACL WHERE " & ListsACLForUser & ") OR PasswordID IN (SELECT ACL.PasswordID FROM [PasswordsACL] ACL WHERE " & ListsACLForUser & "))"
+            values.AddRange(New Object() {SignedInUserID(), SignedInUserID(), SignedInUserID(), SignedInUserID()})
+        End If
+        If ActivityType <> "" Then strSQL &= " AND (Activity = ?)" : values.Add(ActivityType)
+        If BeginDate <> "" Then strSQL &= " AND (AuditDate >= ?)" : values.Add(BeginDate)
+        If EndDate <> "" Then strSQL &= " AND (AuditDate < DATE_ADD(?, INTERVAL 1 DAY))" : values.Add(EndDate)
+        Return QueryCoreSql(strSQL & " ORDER BY AuditDate DESC, AuditID DESC", values.ToArray())
     End Function
 
     ' QueryType "Password Lists" = events of lists (one list when PasswordListID is set); else the administrators' events (no list).

@@ -325,6 +325,42 @@ Partial Public Module cs_lib
         AddAuditing("Password List Deleted", "Folder '" & folder.Rows(0)("PasswordList").ToString & "' was deleted.", PasswordListID, 0)
     End Sub
 
+    ' A copy of the folder beside it under the name given, with the folders and lists beneath it: their
+    ' settings, field and column settings and permissions (not their passwords). Returns its ID (0: no such folder).
+    Public Function CloneFolder(ByVal PasswordListID As Integer, ByVal Folder As String) As Integer
+        Dim source As DataTable = QueryCoreSql("SELECT ParentListID FROM [PasswordLists] WHERE PasswordListID = ? AND Folder = 1", PasswordListID)
+        If source.Rows.Count = 0 Then Return 0
+        Dim NewID As Integer = ListsCloneNode(PasswordListID, source.Rows(0)("ParentListID"), Folder)
+        UpdateTreePath(NewID)
+        SynchronizeFolderAccess(NewID)
+        Return NewID
+    End Function
+
+    Private Function ListsCloneNode(ByVal SourceID As Integer, ByVal ParentListID As Integer, ByVal PasswordList As String) As Integer
+        Dim NewID As Integer = ListsCopyRow("PasswordLists", SourceID, 0)
+        ExecuteCoreSql("UPDATE [PasswordLists] SET PasswordList = ?, ParentListID = ? WHERE PasswordListID = ?", PasswordList, ParentListID, NewID)
+        For Each table As String In New String() {"PasswordListCustomisations", "PasswordListColumnSettings", "PasswordListColumns"}
+            ListsCopyRow(table, SourceID, NewID)
+        Next
+        AddAuditing("Password List Added", "'" & PasswordList & "' was added as a copy of '" & ReturnPasswordListName(SourceID) & "'.", NewID, 0)
+        CopyPermissions(SourceID, NewID, PasswordList)
+        For Each child As DataRow In QueryNestedNodes(SourceID).Rows
+            ListsCloneNode(child("PasswordListID"), NewID, child("PasswordList").ToString)
+        Next
+        Return NewID
+    End Function
+
+    ' Copies the list's row of a table to the list NewID (to a new row of its own when NewID is 0); returns the ID.
+    Private Function ListsCopyRow(ByVal Table As String, ByVal SourceID As Integer, ByVal NewID As Integer) As Integer
+        Dim dt As DataTable = QueryCoreSql("SELECT * FROM [" & Table & "] WHERE PasswordListID = ?", SourceID)
+        If dt.Rows.Count = 0 Then Return NewID
+        Dim names As List(Of String) = dt.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).Where(Function(n) n <> "PasswordListID").ToList()
+        Dim values As List(Of Object) = names.Select(Function(n) dt.Rows(0)(n)).ToList()
+        If NewID <> 0 Then names.Add("PasswordListID") : values.Add(NewID)
+        Dim id As Integer = InsertCoreSql("INSERT INTO [" & Table & "] ([" & String.Join("], [", names) & "]) VALUES (" & String.Join(", ", names.Select(Function(n) "?")) & ")", values.ToArray())
+        Return If(NewID <> 0, NewID, id)
+    End Function
+
     Public Function QueryPasswordFolders_Admin(ByVal ParamArray Params() As String) As DataTable
         Dim dt As DataTable = QueryPasswordLists(Params)
         For Each row As DataRow In dt.Select("Folder = False")

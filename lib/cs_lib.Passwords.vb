@@ -130,6 +130,11 @@ Partial Public Module cs_lib
         Return PW_Search(SearchText, PasswordListsToSearch, False)
     End Function
 
+    ' The passwords the user may see that have expired or expire by the day given, soonest first.
+    Public Function QueryExpiringPasswords(ByVal ExpiresBy As Date) As DataTable
+        Return QueryCoreSql(PW_Grid(False, True) & " AND g.ExpiryDate < ? ORDER BY g.ExpiryDate, g.Title", SignedInUserID(), ExpiresBy.Date.AddDays(1))
+    End Function
+
     Public Function QueryTopActivity(ByVal ParamArray Params() As String) As DataTable
         Return QueryCoreSql("SELECT FirstName, Surname, COUNT(*) AS ActivityCount FROM [Auditing] WHERE PasswordListID = ? GROUP BY UserID, FirstName, Surname " &
             "ORDER BY ActivityCount DESC LIMIT 5", Val(Params(0)))
