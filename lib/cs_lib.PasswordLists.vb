@@ -137,7 +137,7 @@ Partial Public Module cs_lib
     ' ---- permissions ----
 
     Public Function QueryPasswordListsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT * FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordListsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordListID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryPasswordListsACL_AccessNote(ByVal PasswordListACLID As Integer) As DataTable
@@ -149,7 +149,7 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryPasswordsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT * FROM [PasswordsACL] WHERE PasswordID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordID = ?", Val(Params(0)))
     End Function
 
     ' The user's own permission on one password (highest first).

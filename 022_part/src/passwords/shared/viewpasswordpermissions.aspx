@@ -1,4 +1,4 @@
-<%@ Page Language="VB" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="viewpasswordpermissions.aspx.vb" Inherits="passwords_shared_viewpasswordpermissions" %>
 
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
@@ -7,7 +7,28 @@
     <title></title>
 </head>
 <body>
-    <div class="title">Password Permissions</div>
-    <p>The permissions for this password have been saved.</p>
+    <form id="form1" runat="server">
+    <telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+    <div class="title">Password Permissions - <%= HttpUtility.HtmlEncode(Session("Title")) %> (<%= HttpUtility.HtmlEncode(Session("PasswordList")) %>)</div>
+    <div id="PopUpMessage" runat="server"></div>
+    <div>
+        <asp:LinkButton ID="ReturnPasswordsButton" runat="server" CssClass="stLink" CausesValidation="false">Return to Passwords</asp:LinkButton>&nbsp;|&nbsp;
+        <asp:LinkButton ID="AddButton" runat="server" CssClass="stLink" CausesValidation="false">Add Permissions</asp:LinkButton>
+    </div>
+    <telerik:RadGrid ID="RadGrid1" runat="server" AutoGenerateColumns="false">
+        <MasterTableView DataKeyNames="PasswordsACLID,UserID,SecurityGroupID" NoMasterRecordsText="No individual permissions have been granted to this password.">
+            <Columns>
+                <telerik:GridTemplateColumn UniqueName="Actions">
+                    <ItemTemplate><asp:LinkButton ID="RemoveButton" runat="server" CommandName="Delete" CausesValidation="false" OnClientClick="return confirm('Remove this permission from the password?');">Remove</asp:LinkButton></ItemTemplate>
+                </telerik:GridTemplateColumn>
+                <telerik:GridBoundColumn UniqueName="UserID" DataField="UserID" HeaderText="User" />
+                <telerik:GridBoundColumn UniqueName="SecurityGroupName" DataField="SecurityGroupName" HeaderText="Security Group" />
+                <telerik:GridBoundColumn UniqueName="Permissions" DataField="Permissions" HeaderText="Permissions" />
+                <telerik:GridBoundColumn UniqueName="AccessExpiresAt" DataField="AccessExpiresAt" HeaderText="Access Expires" />
+                <telerik:GridBoundColumn UniqueName="AccessNotes" DataField="AccessNotes" HeaderText="Access Notes" />
+            </Columns>
+        </MasterTableView>
+    </telerik:RadGrid>
+    </form>
 </body>
 </html>
