@@ -462,6 +462,19 @@ Partial Public Module cs_lib
         AddAuditing("Document Deleted", "Document '" & DocumentName & "' was deleted from Password List '" & PasswordList & "'.", PasswordListID, 0)
     End Sub
 
+    Public Function QueryPasswordDocuments(ByVal PasswordID As Integer) As DataTable
+        Return QueryCoreSql("SELECT DocumentID, PasswordID, DocumentName, DocumentDescription, Modified FROM [PasswordDocuments] WHERE PasswordID = ? ORDER BY DocumentName", PasswordID)
+    End Function
+
+    Public Function QueryPasswordDocument(ByVal DocumentID As Integer, ByVal PasswordID As Integer) As DataTable
+        Return QueryCoreSql("SELECT DocumentID, PasswordID, DocumentName, DocumentDescription, DocumentContent FROM [PasswordDocuments] WHERE DocumentID = ? AND PasswordID = ?", DocumentID, PasswordID)
+    End Function
+
+    Public Sub DeletePasswordDocument(ByVal DocumentID As Integer, ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal DocumentName As String)
+        ExecuteCoreSql("DELETE FROM [PasswordDocuments] WHERE DocumentID = ? AND PasswordID = ?", DocumentID, PasswordID)
+        AddAuditing("Document Deleted", "Document '" & DocumentName & "' was deleted from Password '" & Title & "' in Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
+    End Sub
+
     Public Sub SavePasswordListDocumentProperties(ByVal DocumentID As Integer, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal DocumentName As String)
         ExecuteCoreSql("UPDATE [PasswordListDocuments] SET DocumentName = ?, DocumentDescription = ?, Modified = NOW() WHERE DocumentID = ?", DocumentName, Description, DocumentID)
         AddAuditing("Document Updated", "Document '" & DocumentName & "' of Password List '" & PasswordList & "' was updated.", PasswordListID, 0)

@@ -6,7 +6,15 @@
 <head id="Head1" runat="server">
 <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
 <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" /><title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        // After saving: the page that opened this window shows the new document.
+        function CloseAndRebind(message) {
+            if (window.opener) { window.opener.location.href = window.opener.location.href; }
+            window.close();
+        }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server" enctype="multipart/form-data">
