@@ -62,13 +62,13 @@ Public Class PasswordPagesTests
 
     <Fact>
     Public Sub FolderPermissions_AreShownFromEditFolder()
-        Installed.Ensure()
-        Sql("INSERT INTO SecurityGroups (SecurityGroupName) VALUES ('Folder Readers')")
+        Dim s = SignIn.Administrator()
+        s.Get("/admin/securitygroups/addlocalsg.aspx")
+        s.PostBack("SaveButton", "", Form("SecurityGroupName", "Folder Readers", "Description", "Read the folder"))
         Sql("INSERT INTO PasswordLists (PasswordList, Description, Folder) VALUES ('Shared Infra', 'Infrastructure', 1)")
         Dim folder = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = 'Shared Infra'")
         Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & folder & ", '" & Installed.AdminUserID & "', 'A')")
         Sql("INSERT INTO PasswordListsACL (PasswordListID, SecurityGroupID, Permissions) SELECT " & folder & ", MAX(SecurityGroupID), 'V' FROM SecurityGroups WHERE SecurityGroupName = 'Folder Readers'")
-        Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         s.PostBack("ViewPermissionsButton")
         Assert.Equal("/passwords/shared/viewfolderpermissions.aspx", s.Url.AbsolutePath.ToLower())
