@@ -137,7 +137,7 @@ Partial Public Module cs_lib
     ' ---- permissions ----
 
     Public Function QueryPasswordListsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT * FROM [PasswordListsACL] WHERE PasswordListID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordListsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordListID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryPasswordListsACL_AccessNote(ByVal PasswordListACLID As Integer) As DataTable
@@ -149,7 +149,7 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryPasswordsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT * FROM [PasswordsACL] WHERE PasswordID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordID = ?", Val(Params(0)))
     End Function
 
     ' The user's own permission on one password (highest first).
@@ -496,6 +496,19 @@ Partial Public Module cs_lib
     Public Sub DeletePasswordListDocument(ByVal DocumentID As Integer, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal DocumentName As String)
         ExecuteCoreSql("DELETE FROM [PasswordListDocuments] WHERE DocumentID = ? AND PasswordListID = ?", DocumentID, PasswordListID)
         AddAuditing("Document Deleted", "Document '" & DocumentName & "' was deleted from Password List '" & PasswordList & "'.", PasswordListID, 0)
+    End Sub
+
+    Public Function QueryPasswordDocuments(ByVal PasswordID As Integer) As DataTable
+        Return QueryCoreSql("SELECT DocumentID, PasswordID, DocumentName, DocumentDescription, Modified FROM [PasswordDocuments] WHERE PasswordID = ? ORDER BY DocumentName", PasswordID)
+    End Function
+
+    Public Function QueryPasswordDocument(ByVal DocumentID As Integer, ByVal PasswordID As Integer) As DataTable
+        Return QueryCoreSql("SELECT DocumentID, PasswordID, DocumentName, DocumentDescription, DocumentContent FROM [PasswordDocuments] WHERE DocumentID = ? AND PasswordID = ?", DocumentID, PasswordID)
+    End Function
+
+    Public Sub DeletePasswordDocument(ByVal DocumentID As Integer, ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal DocumentName As String)
+        ExecuteCoreSql("DELETE FROM [PasswordDocuments] WHERE DocumentID = ? AND PasswordID = ?", DocumentID, PasswordID)
+        AddAuditing("Document Deleted", "Document '" & DocumentName & "' was deleted from Password '" & Title & "' in Password List '" & PasswordList & "'.", PasswordListID, PasswordID)
     End Sub
 
     Public Sub SavePasswordListDocumentProperties(ByVal DocumentID As Integer, ByVal PasswordListID As Integer, ByVal PasswordList As String, ByVal Description As String, ByVal DocumentName As String)
