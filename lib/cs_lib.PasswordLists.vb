@@ -76,15 +76,19 @@ Partial Public Module cs_lib
         Return dt.Rows(0)("PasswordList").ToString
     End Function
 
-    ' Lists and folders by ID (all of them when no ID is given).
+    ' The signed-in user's lists and folders by ID (all of his when no ID is given).
     Public Function QueryPasswordLists(ByVal ParamArray Params() As String) As DataTable
         Dim values As List(Of Object) = Nothing
         Dim ids As String = ListsIDs(Params, values)
-        Return QueryCoreSql("SELECT * FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")") & " ORDER BY TreePath, PasswordList", values.ToArray())
+        values.InsertRange(0, New Object() {SignedInUserID(), SignedInUserID()})
+        Return QueryCoreSql("SELECT * FROM [PasswordLists] WHERE PasswordListID IN (SELECT ACL.PasswordListID FROM [PasswordListsACL] ACL WHERE " & ListsACLForUser & ")" & If(ids = "", "", " AND PasswordListID IN (" & ids & ")") & " ORDER BY TreePath, PasswordList", values.ToArray())
     End Function
 
+    ' From Administration: any list or folder by ID (all of them when no ID is given).
     Public Function QueryPasswordLists_Admin(ByVal ParamArray Params() As String) As DataTable
-        Return QueryPasswordLists(Params)
+        Dim values As List(Of Object) = Nothing
+        Dim ids As String = ListsIDs(Params, values)
+        Return QueryCoreSql("SELECT * FROM [PasswordLists]" & If(ids = "", "", " WHERE PasswordListID IN (" & ids & ")") & " ORDER BY TreePath, PasswordList", values.ToArray())
     End Function
 
     ' The lists (not folders) the signed-in user administers.
@@ -326,7 +330,7 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryPasswordFolders_Admin(ByVal ParamArray Params() As String) As DataTable
-        Dim dt As DataTable = QueryPasswordLists(Params)
+        Dim dt As DataTable = QueryPasswordLists_Admin(Params)
         For Each row As DataRow In dt.Select("Folder = False")
             dt.Rows.Remove(row)
         Next

@@ -83,7 +83,7 @@ Partial Class passwords_shared_editpasswordlist
     Public Sub PopulateFields()
 
         Dim oData As New DataTable
-        oData = QueryPasswordLists(New String() {Request.QueryString("PasswordListID")})
+        oData = If(Session("NavigatedFromAdministration") = "True", QueryPasswordLists_Admin(New String() {Request.QueryString("PasswordListID")}), QueryPasswordLists(New String() {Request.QueryString("PasswordListID")}))
 
         If oData.Rows.Count = 0 Then
             Response.Redirect("/error/recordnotfound.aspx?FunctionCall=PopulateFields")
