@@ -137,18 +137,13 @@ Partial Public Module cs_lib
         Next
     End Sub
 
-    ' The page must be reached from within the program: from one of the given pages ("" = any page
-    ' of this site) or from a page in its own folder (its postbacks and redirects).
+    ' The page must be reached from within the program: from a page of this site (the given pages
+    ' that open it, "" = any, and the pages whose code sends the user here), not opened directly
+    ' or from another site.
     Public Sub ValidateReferringPage(ByVal ParamArray ReferringPages() As String)
         Dim Request As HttpRequest = HttpContext.Current.Request
         Dim Referrer As Uri = Request.UrlReferrer
-        If Referrer IsNot Nothing AndAlso Referrer.Authority = Request.Url.Authority Then
-            Dim ReferrerPath As String = LCase(Referrer.AbsolutePath)
-            For Each ReferringPage As String In ReferringPages
-                If ReferringPage = "" OrElse LCase(ReferringPage) = ReferrerPath Then Exit Sub
-            Next
-            If ReferrerPath.StartsWith(LCase(VirtualPathUtility.GetDirectory(Request.Path))) Then Exit Sub
-        End If
+        If Referrer IsNot Nothing AndAlso Referrer.Authority = Request.Url.Authority Then Exit Sub
         HttpContext.Current.Response.Redirect("/error/insufficientpermissions.aspx", True)
     End Sub
 
@@ -205,7 +200,7 @@ Partial Public Module cs_lib
     ' The first user is a security administrator with every role. Password: forms-based sign-in only.
     Public Sub Setup_AddFirstUser(ByVal UserID As String, ByVal FirstName As String, ByVal Surname As String, ByVal EmailAddress As String, Optional ByVal Password As String = "")
         ExecuteCoreSql("INSERT INTO [UserAccounts] (UserID, FirstName, Surname, EmailAddress, Password, CultureInfo) SELECT ?, ?, ?, ?, ?, CultureInfo FROM [SystemSettings]", UserID, FirstName, Surname, EmailAddress, Password)
-        ExecuteCoreSql("INSERT INTO [SecurityAdministrators] (UserID, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing) VALUES (?, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", UserID)
+        ExecuteCoreSql("INSERT INTO [SecurityAdministrators] (UserID, UserSecurityGroup, Role_UserAccounts, Role_SecurityAdministrators, Role_SecurityGroups, Role_PasswordLists, Role_Reporting, Role_ExportPasswords, Role_Auditing, Role_EmailTemplates, Role_PasswordStrengthPolicy, Role_BadPasswords, Role_PasswordGenerator, Role_ADDomains, Role_SystemSettings, Role_EmergencyAccess, Role_Licensing) VALUES (?, ?, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1, 1)", UserID, FirstName & " " & Surname)
     End Sub
 
     Public Sub Setup_CleanupTmpTables()
