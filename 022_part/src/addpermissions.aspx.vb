@@ -159,7 +159,7 @@ Partial Class passwords_Shared_addpermissions
 
         Dim dt As New DataTable
 
-        dt = QueryPasswordLists(New String() {Request.QueryString("PasswordListID")})
+        dt = If(Session("NavigatedFromAdministration") = "True", QueryPasswordLists_Admin(New String() {Request.QueryString("PasswordListID")}), QueryPasswordLists(New String() {Request.QueryString("PasswordListID")}))
 
         If dt.Rows.Count = 0 Then
 
@@ -483,9 +483,11 @@ Partial Class passwords_Shared_addpermissions
         ' "0" as list level.
         If Request.QueryString("PasswordID") = "" Then
             SavePasswordListPermissions()
+            If Not Page.IsValid Then Exit Sub
             Response.Redirect("viewpasswordlistpermissions.aspx?passwordlistid=" & Request.QueryString("PasswordListID"))
         Else
             SavePasswordPermissions()
+            If Not Page.IsValid Then Exit Sub
             Response.Redirect("viewpasswordpermissions.aspx?PasswordListID=" & Request.QueryString("PasswordListID") & "&PasswordID=" & Request.QueryString("PasswordID") & "&PasswordList=" & Session("PasswordList") & "&NavFrom=" & Request.QueryString("NavFrom") & "&PasswordFolderID=" & Request.QueryString("PasswordFolderID"))
         End If
 
@@ -503,6 +505,7 @@ Partial Class passwords_Shared_addpermissions
         Else
             SavePasswordPermissions()
         End If
+        If Not Page.IsValid Then Exit Sub
 
         'Delete the Access Request, just to ensure the user is not presented with the same matter
         'if they browse back again
@@ -535,6 +538,8 @@ Partial Class passwords_Shared_addpermissions
                 Me.Validator_TBA_Expires_In_Days.Enabled = True
                 Me.Validator_TBA_Expires_In_Hours.Enabled = True
                 Me.Validator_TBA_Expires_In_Minutes.Enabled = True
+                Page.Validate()
+                If Not Page.IsValid Then Exit Sub
                 strDateTime = DateAdd("d", CType(Me.TBA_Expires_In_Days.Text, Integer), Now)
                 strDateTime = DateAdd("h", CType(Me.TBA_Expires_In_Hours.Text, Integer), strDateTime)
                 strDateTime = DateAdd("n", CType(Me.TBA_Expires_In_Minutes.Text, Integer), strDateTime)
@@ -548,7 +553,7 @@ Partial Class passwords_Shared_addpermissions
         ' The three adds run in order: days, then hours, then minutes, each added to the result of
         ' the one before. "n" is the VB interval for minutes, because "m" means months. Example:
         ' at 10:00 with 1 day, 2 hours and 30 minutes, the expiry is 12:30 the next day. Each box
-        ' must hold an integer, or CType throws before anything is saved.
+        ' must hold a whole number: the validators enabled above refuse anything else before it is converted.
         Select Case strCountdownTimerRadioListOption
             Case "NoHandshake"
                 Me.Validator_HA_Counter_Expires_In_Minutes.Enabled = False
@@ -713,6 +718,8 @@ Partial Class passwords_Shared_addpermissions
                 Me.Validator_TBA_Expires_In_Days.Enabled = True
                 Me.Validator_TBA_Expires_In_Hours.Enabled = True
                 Me.Validator_TBA_Expires_In_Minutes.Enabled = True
+                Page.Validate()
+                If Not Page.IsValid Then Exit Sub
                 ' The same expiry arithmetic as the list save. For example, 0 days, 4 hours and 15
                 ' minutes at 09:50 gives 14:05 today.
                 strDateTime = DateAdd("d", CType(Me.TBA_Expires_In_Days.Text, Integer), Now)
