@@ -4,7 +4,12 @@
 <head ID="Head1" runat="server">
     <link Href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" runat="server" />
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        // The Save button calls this before it posts back (it posts with CausesValidation off).
+        function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
 <form ID="form1" runat="server">
