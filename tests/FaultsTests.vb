@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 ' Faults found by use: each test opens the page as its caller does and checks the code's own rule.
 Public Class FaultsTests
 
@@ -22,6 +24,16 @@ Public Class FaultsTests
         Dim u = SignIn.AsUser("outsider", "Secret-123")
         u.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         Assert.Equal("/error/recordnotfound.aspx", u.Url.AbsolutePath.ToLower())
+    End Sub
+
+    ' Administration reads any list, also one the administrator has no access to.
+    <Fact>
+    Public Sub ListOutsideTheAdministratorsAccess_OpensForEditFromAdministration()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description) VALUES ('Unshared', 'No access')")
+        Dim s = FromShell("/admin/passwords/default.aspx")
+        s.PostBack(Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*ViewButton)&#39;,&#39;&#39;\)"">Unshared<").Groups(1).Value)
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = 'Unshared'"))
+        Assert.Equal("/passwords/shared/editpasswordlist.aspx", s.Url.AbsolutePath.ToLower())
     End Sub
 
     <Fact>
