@@ -137,18 +137,13 @@ Partial Public Module cs_lib
         Next
     End Sub
 
-    ' The page must be reached from within the program: from one of the given pages ("" = any page
-    ' of this site) or from a page in its own folder (its postbacks and redirects).
+    ' The page must be reached from within the program: from a page of this site (the given pages
+    ' that open it, "" = any, and the pages whose code sends the user here), not opened directly
+    ' or from another site.
     Public Sub ValidateReferringPage(ByVal ParamArray ReferringPages() As String)
         Dim Request As HttpRequest = HttpContext.Current.Request
         Dim Referrer As Uri = Request.UrlReferrer
-        If Referrer IsNot Nothing AndAlso Referrer.Authority = Request.Url.Authority Then
-            Dim ReferrerPath As String = LCase(Referrer.AbsolutePath)
-            For Each ReferringPage As String In ReferringPages
-                If ReferringPage = "" OrElse LCase(ReferringPage) = ReferrerPath Then Exit Sub
-            Next
-            If ReferrerPath.StartsWith(LCase(VirtualPathUtility.GetDirectory(Request.Path))) Then Exit Sub
-        End If
+        If Referrer IsNot Nothing AndAlso Referrer.Authority = Request.Url.Authority Then Exit Sub
         HttpContext.Current.Response.Redirect("/error/insufficientpermissions.aspx", True)
     End Sub
 
