@@ -42,7 +42,7 @@ Public Class FaultsTests
         s.PostBack("AddPasswordListButton")
         s.PostBack("SaveButton", "", Form("PasswordList", "Admin Added", "Description", "From Administration", "HiddenSelectedTreeNode", "0"))
         Assert.Equal("/admin/passwords/default.aspx", s.Url.AbsolutePath.ToLower())
-        Assert.Contains("Admin Added", s.Html)
+        Assert.NotEqual("0", Sql("SELECT COUNT(*) FROM PasswordLists WHERE PasswordList = 'Admin Added'"))
 
         s.Url = Nothing
         s.Get("/admin/passwords/default.aspx")
