@@ -140,8 +140,11 @@ Partial Public Module cs_lib
 
     ' ---- permissions ----
 
+    ' The MemberType an ACL row's member is granted and changed under (the permission pages' rows).
+    Private Const ListsMemberType As String = "CASE WHEN ACL.UserID <> '' THEN 'User Account' WHEN SecurityGroups.ADSecurityGroup = 1 THEN 'Active Directory Security Group' ELSE 'Local Security Group' END AS MemberType"
+
     Public Function QueryPasswordListsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordListsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordListID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName, " & ListsMemberType & " FROM [PasswordListsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordListID = ?", Val(Params(0)))
     End Function
 
     Public Function QueryPasswordListsACL_AccessNote(ByVal PasswordListACLID As Integer) As DataTable
@@ -153,7 +156,7 @@ Partial Public Module cs_lib
     End Sub
 
     Public Function QueryPasswordsACL(ByVal ParamArray Params() As String) As DataTable
-        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName FROM [PasswordsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordID = ?", Val(Params(0)))
+        Return QueryCoreSql("SELECT ACL.*, SecurityGroups.SecurityGroupName, " & ListsMemberType & " FROM [PasswordsACL] ACL LEFT JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = ACL.SecurityGroupID WHERE ACL.PasswordID = ?", Val(Params(0)))
     End Function
 
     ' The user's own permission on one password (highest first).

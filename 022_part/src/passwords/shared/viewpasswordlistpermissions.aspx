@@ -8,16 +8,27 @@
 </head>
 <body>
     <form id="form1" runat="server">
-    <div class="title">Permissions - <%= HttpUtility.HtmlEncode(Session("PasswordList")) %></div>
-    <asp:GridView ID="PermissionsGrid" runat="server" AutoGenerateColumns="false">
-        <Columns>
-            <asp:BoundField DataField="UserID" HeaderText="User" />
-            <asp:BoundField DataField="SecurityGroupID" HeaderText="Security Group" />
-            <asp:BoundField DataField="Permissions" HeaderText="Permissions" />
-            <asp:BoundField DataField="AccessExpiresAt" HeaderText="Access Expires" />
-            <asp:BoundField DataField="AccessNotes" HeaderText="Access Notes" />
-        </Columns>
-    </asp:GridView>
+    <telerik:RadScriptManager ID="RadScriptManager1" runat="server" />
+    <div class="title">Password List Permissions - <%= HttpUtility.HtmlEncode(Session("PasswordList")) %></div>
+    <div id="PopUpMessage" runat="server"></div>
+    <div>
+        <asp:LinkButton ID="ReturnPasswordsButton" runat="server" CssClass="stLink" CausesValidation="false">Return to Passwords</asp:LinkButton>&nbsp;|&nbsp;
+        <asp:LinkButton ID="AddButton" runat="server" CssClass="stLink" CausesValidation="false">Add Permissions</asp:LinkButton>
+    </div>
+    <telerik:RadGrid ID="RadGrid1" runat="server" AutoGenerateColumns="false">
+        <MasterTableView DataKeyNames="PasswordListACLID,MemberType,UserID,SecurityGroupID,SecurityGroupName,Permissions" NoMasterRecordsText="No permissions have been granted to this Password List.">
+            <Columns>
+                <telerik:GridTemplateColumn UniqueName="Actions">
+                    <ItemTemplate><asp:LinkButton ID="RemoveButton" runat="server" CommandName="Delete" CausesValidation="false" OnClientClick="return confirm('Remove this permission from the Password List?');">Remove</asp:LinkButton>&nbsp;|&nbsp;<a href='updateaccessnotes.aspx?PasswordListACLID=<%# Eval("PasswordListACLID") %>' onclick="window.open(this.href, '_blank', 'width=480,height=320'); return false;">Access Notes</a></ItemTemplate>
+                </telerik:GridTemplateColumn>
+                <telerik:GridBoundColumn UniqueName="UserID" DataField="UserID" HeaderText="User" />
+                <telerik:GridBoundColumn UniqueName="SecurityGroupName" DataField="SecurityGroupName" HeaderText="Security Group" />
+                <telerik:GridBoundColumn UniqueName="Permissions" DataField="Permissions" HeaderText="Permissions" />
+                <telerik:GridBoundColumn UniqueName="AccessExpiresAt" DataField="AccessExpiresAt" HeaderText="Access Expires" />
+                <telerik:GridBoundColumn UniqueName="AccessNotes" DataField="AccessNotes" HeaderText="Access Notes" />
+            </Columns>
+        </MasterTableView>
+    </telerik:RadGrid>
     </form>
 </body>
 </html>
