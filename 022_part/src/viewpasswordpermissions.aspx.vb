@@ -61,6 +61,13 @@ Partial Public Class passwords_shared_viewpasswordpermissions
         RadGrid1.Rebind()
     End Sub
 
+    ' A row's "Time Based Access": edittbapassword.aspx with the member and access it changes.
+    Protected Function TimeBasedAccessUrl(ByVal row As DataRowView) As String
+        Return "edittbapassword.aspx?PasswordACLID=" & row("PasswordsACLID") & "&MemberType=" & HttpUtility.UrlEncode(row("MemberType")) & "&UserID=" & HttpUtility.UrlEncode(row("UserID")) &
+            "&SecurityGroupID=" & row("SecurityGroupID") & "&SecurityGroupName=" & HttpUtility.UrlEncode(row("SecurityGroupName").ToString) & "&PasswordListID=" & Request.QueryString("PasswordListID") &
+            "&PasswordID=" & Request.QueryString("PasswordID") & "&AccessExpiresAt=" & HttpUtility.UrlEncode(row("AccessExpiresAt").ToString) & "&AccessExpiresOnPasswordChange=" & row("AccessExpiresOnPasswordChange")
+    End Function
+
     Protected Sub AddButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddButton.Click
         Response.Redirect("addpermissions.aspx?PasswordListID=" & Request.QueryString("PasswordListID") & "&PasswordID=" & Request.QueryString("PasswordID") & "&Title=" & HttpUtility.UrlEncode(Session("Title")) & "&NavFrom=" & Request.QueryString("NavFrom") & "&PasswordFolderID=" & Request.QueryString("PasswordFolderID"))
     End Sub

@@ -19,7 +19,7 @@
         <MasterTableView DataKeyNames="PasswordsACLID,UserID,SecurityGroupID" NoMasterRecordsText="No individual permissions have been granted to this password.">
             <Columns>
                 <telerik:GridTemplateColumn UniqueName="Actions">
-                    <ItemTemplate><asp:LinkButton ID="RemoveButton" runat="server" CommandName="Delete" CausesValidation="false" OnClientClick="return confirm('Remove this permission from the password?');">Remove</asp:LinkButton></ItemTemplate>
+                    <ItemTemplate><asp:LinkButton ID="RemoveButton" runat="server" CommandName="Delete" CausesValidation="false" OnClientClick="return confirm('Remove this permission from the password?');">Remove</asp:LinkButton>&nbsp;|&nbsp;<a href='updateaccessnotes.aspx?PasswordsACLID=<%# Eval("PasswordsACLID") %>' onclick="window.open(this.href, '_blank', 'width=480,height=320'); return false;">Access Notes</a>&nbsp;|&nbsp;<a href='<%# HttpUtility.HtmlAttributeEncode(TimeBasedAccessUrl(Container.DataItem)) %>' onclick="window.open(this.href, '_blank', 'width=520,height=620'); return false;">Time Based Access</a></ItemTemplate>
                 </telerik:GridTemplateColumn>
                 <telerik:GridBoundColumn UniqueName="UserID" DataField="UserID" HeaderText="User" />
                 <telerik:GridBoundColumn UniqueName="SecurityGroupName" DataField="SecurityGroupName" HeaderText="Security Group" />
