@@ -1,0 +1,67 @@
+Imports System.Net
+Imports System.Text.RegularExpressions
+
+' The permission pages of a list and of a password, and the row actions they open (access notes, time-based access).
+Public Class PermissionsTests
+
+    ' A list with the administrator its list administrator; its ID.
+    Private Shared Function NewList(ByVal name As String) As String
+        Installed.Ensure()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description) VALUES ('" & name & "', 'test list')")
+        Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
+        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
+        Return id
+    End Function
+
+    ' The address of the row link that opens the page.
+    Private Shared Function Link(ByVal s As Site, ByVal page As String) As String
+        Return WebUtility.HtmlDecode(Regex.Match(s.Html, "href='(" & page & "[^']*)'").Groups(1).Value)
+    End Function
+
+    <Fact>
+    Public Sub ListPermission_IsAddedFromTheListPermissions_ShownByName_AndRemoved()
+        Dim id = NewList("Routers")
+        Dim s = SignIn.Administrator()
+        s.Get("/admin/securitygroups/addlocalsg.aspx")
+        s.PostBack("SaveButton", "", Form("SecurityGroupName", "Router Team", "Description", "Network"))
+        s.Get("/passwords/shared/viewpasswordlistpermissions.aspx?PasswordListID=" & id)
+        s.PostBack("AddButton")
+        s.Post(Form("SearchForRadioButton", "SecurityGroup", "SearchTextBox", "Router", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.Post(Form("SearchResultsListBox", "0"), "GrantModifyButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("/passwords/shared/viewpasswordlistpermissions.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains(">Router Team<", s.Html)
+
+        s.PostBack(Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*RemoveButton)&#39;(?:(?!<tr).)*>Router Team<").Groups(1).Value)
+        Assert.DoesNotContain("Router Team", s.Html)
+        Assert.Equal("1", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE PasswordListID = " & id))
+        Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Access Removed' AND PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub AccessNote_IsEditedFromTheListPermissionsRow()
+        Dim id = NewList("Firewalls")
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/viewpasswordlistpermissions.aspx?PasswordListID=" & id)
+        s.Get("/passwords/shared/" & Link(s, "updateaccessnotes.aspx"))
+        s.PostBack("SaveButton", "", Form("AccessNotes", "Owner of the list"))
+        Assert.Contains("Close_Window();", s.Html)
+        Assert.Equal("Owner of the list", Sql("SELECT AccessNotes FROM PasswordListsACL WHERE PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordPermission_TimeBasedAccess_IsChangedFromItsRow()
+        Dim id = NewList("Switches")
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Core', 'root', 'C0re-Pass')")
+        Dim pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
+        Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions) VALUES (" & pw & ", " & id & ", 'tbauser', 'V')")
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/viewpasswordpermissions.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        s.Get("/passwords/shared/" & Link(s, "edittbapassword.aspx"))
+        s.PostBack("TimeBasedRadioList$1", "", Form("TimeBasedRadioList", "Expires_In"))
+        s.PostBack("SaveButton", "", Form("TBA_Expires_In_Days", "2"))
+        Assert.Contains("CloseAndRebind();", s.Html)
+        Assert.Equal("2", Sql("SELECT ROUND(TIMESTAMPDIFF(HOUR, NOW(), AccessExpiresAt) / 24) FROM PasswordsACL WHERE PasswordID = " & pw))
+    End Sub
+
+End Class
