@@ -1,4 +1,5 @@
-' Stand-in for the Telerik control library: RadTabStrip (tabs post back), RadMultiPage and RadPageView (the selected view shows).
+' Stand-in for the Telerik control library: RadTabStrip (a click on a tab shows its view in the browser; the
+' selected tab is posted with the form), RadMultiPage and RadPageView (the selected view shows).
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -33,7 +34,7 @@ Namespace Telerik.Web.UI
     <ParseChildren(True), PersistChildren(False)>
     Public Class RadTabStrip
         Inherits RadWebControl
-        Implements IPostBackEventHandler
+        Implements IPostBackDataHandler
 
         Private ReadOnly _tabs As RadTabCollection
 
@@ -75,21 +76,42 @@ Namespace Telerik.Web.UI
             _tabs.LoadState(p.Second, Function() New RadTab())
         End Sub
 
-        Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
-            If CausesValidation Then
-                Page.Validate()
-                If Not Page.IsValid Then Return
-            End If
-            Dim index As Integer = CInt(eventArgument)
+        ''' <summary>The tab selected in the browser comes back in a hidden field; its view is selected too.</summary>
+        Public Function LoadPostData(postDataKey As String, postCollection As Specialized.NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            Dim index As Integer
+            If Not Integer.TryParse(postCollection(postDataKey), index) Then Return False
             SelectedIndex = index
             Dim multiPage As RadMultiPage = TryCast(NamingContainer.FindControl(MultiPageID), RadMultiPage)
             If multiPage IsNot Nothing Then multiPage.SelectedIndex = index
+            Return False
+        End Function
+
+        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+        End Sub
+
+        ''' <summary>A click on a tab shows its view and marks it, in the browser, without a postback.</summary>
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            Page.ClientScript.RegisterClientScriptBlock(GetType(RadTabStrip), "select",
+                "function radTabSelect(tab,index,field,pages){document.getElementById(field).value=index;" &
+                "for(var t=tab.parentNode.firstChild;t;t=t.nextSibling)if(t.tagName=='A'){t.style.fontWeight='';t.style.backgroundColor='';}" &
+                "tab.style.fontWeight='bold';tab.style.backgroundColor='#DFE9F5';var views=document.getElementById(pages);" &
+                "if(views)for(var i=0;i<views.children.length;i++)views.children[i].style.display=i==index?'':'none';return false;}", True)
         End Sub
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)
             AddAttributesToRender(writer)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "RadTabStrip")
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
+            Dim field As String = ClientID & "_SelectedIndex"
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, field)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, SelectedIndex.ToString())
+            writer.RenderBeginTag(HtmlTextWriterTag.Input)
+            writer.RenderEndTag()
+            Dim multiPage As Control = NamingContainer.FindControl(MultiPageID)
+            Dim pages As String = If(multiPage Is Nothing, "", multiPage.ClientID)
             Dim vertical As Boolean = Orientation = TabStripOrientation.VerticalLeft OrElse Orientation = TabStripOrientation.VerticalRight
             For i As Integer = 0 To _tabs.Count - 1
                 Dim tab As RadTab = _tabs(i)
@@ -101,12 +123,13 @@ Namespace Telerik.Web.UI
                 If i = SelectedIndex Then
                     writer.AddStyleAttribute(HtmlTextWriterStyle.FontWeight, "bold")
                     writer.AddStyleAttribute(HtmlTextWriterStyle.BackgroundColor, "#DFE9F5")
-                    writer.RenderBeginTag(HtmlTextWriterTag.Span)
-                ElseIf Not tab.Enabled Then
+                End If
+                If Not tab.Enabled Then
                     writer.AddStyleAttribute(HtmlTextWriterStyle.Color, "gray")
                     writer.RenderBeginTag(HtmlTextWriterTag.Span)
                 Else
-                    writer.AddAttribute(HtmlTextWriterAttribute.Href, If(tab.NavigateUrl <> "", tab.Url(tab.NavigateUrl), "javascript:" & PostBackScript(i.ToString())))
+                    writer.AddAttribute(HtmlTextWriterAttribute.Href, If(tab.NavigateUrl <> "", tab.Url(tab.NavigateUrl), "#"))
+                    If tab.NavigateUrl = "" Then writer.AddAttribute(HtmlTextWriterAttribute.Onclick, "return radTabSelect(this," & i & ",'" & field & "','" & pages & "');")
                     writer.RenderBeginTag(HtmlTextWriterTag.A)
                 End If
                 tab.RenderImage(writer)
