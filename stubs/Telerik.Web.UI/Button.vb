@@ -27,7 +27,15 @@ Namespace Telerik.Web.UI
             MyBase.New(HtmlTextWriterTag.Button)
         End Sub
 
-        Public Property Text As String = ""
+        ''' <summary>Kept in view state: pages set it at run time and read it back on the next postback.</summary>
+        Public Property Text As String
+            Get
+                Return CStr(If(ViewState("Text"), ""))
+            End Get
+            Set(value As String)
+                ViewState("Text") = value
+            End Set
+        End Property
         Public Property AutoPostBack As Boolean = True
         Public Property CausesValidation As Boolean = True
         Public Property ValidationGroup As String = ""
