@@ -503,7 +503,8 @@ Namespace Telerik.Web.UI
 
     ''' <summary>
     ''' The table of a grid: header, filter row, data rows (each followed by its nested view), and the pager.
-    ''' Rows are rebuilt on every bind; settings and column changes live in view state.
+    ''' Rows are rebuilt on every bind and made again from view state on a postback; settings and column
+    ''' changes live in view state.
     ''' </summary>
     <ParseChildren(True), PersistChildren(False)>
     Public Class GridTableView
@@ -686,6 +687,9 @@ Namespace Telerik.Web.UI
                 Dim at As Integer = s.LastIndexOf(" "c)
                 SortExpressions.Add(New GridSortExpression With {.FieldName = s.Substring(0, at), .SortOrder = CType(CInt(s.Substring(at + 1)), SortDirection)})
             Next
+            If ViewState("Keys") Is Nothing Then Return
+            CreateItems(Nothing, 0)
+            OwnerGrid.Bound = True
         End Sub
 
 #End Region
@@ -715,11 +719,10 @@ Namespace Telerik.Web.UI
             Return rows
         End Function
 
-        ''' <summary>Adds a row under a fixed ID (so a rebind gives the same IDs); rows are rebuilt from data
-        ''' on every request, so they keep no view state.</summary>
+        ''' <summary>Adds a row under a fixed ID, so that the rows made again from view state on a postback
+        ''' take back the state of their controls.</summary>
         Private Function AddItem(item As GridItem, id As String) As GridItem
             item.ID = id
-            item.EnableViewState = False
             Controls.Add(item)
             If item.ItemType <> GridItemType.NestedView Then OwnerGrid.OnItemCreated(New GridItemEventArgs(item))
             Return item
@@ -731,37 +734,53 @@ Namespace Telerik.Web.UI
             Return cell
         End Function
 
+        ''' <summary>Binds the current page's rows of the data; their count, total and key values go to view state.</summary>
         Friend Sub BindTable(data As Object)
+            Dim rows As IList = ShapeData(data)
+            ViewState("Total") = rows.Count
+            PageCount = If(AllowPaging, Math.Max(1, CInt(Math.Ceiling(rows.Count / Math.Max(1, PageSize)))), 1)
+            If CurrentPageIndex >= PageCount Then CurrentPageIndex = PageCount - 1
+            If CurrentPageIndex < 0 Then CurrentPageIndex = 0
+            Dim first As Integer = If(AllowPaging, CurrentPageIndex * Math.Max(1, PageSize), 0)
+            Dim count As Integer = If(AllowPaging, Math.Min(Math.Max(1, PageSize), rows.Count - first), rows.Count)
+            ViewState("Keys") = Enumerable.Range(first, count).Select(Function(r) DataKeyNames.Select(Function(name) DataBinder.Eval(rows(r), name)).ToArray()).ToArray()
+            CreateItems(rows, first)
+        End Sub
+
+        ''' <summary>Makes the rows: bound from data, or, with rows Nothing, the same rows again from view state
+        ''' (a postback), whose controls then load their own state; a nested view then sees its keys as DataItem.</summary>
+        Private Sub CreateItems(rows As IList, first As Integer)
             Controls.Clear()
             DataKeyValues.Clear()
             Items.Clear()
-            Dim rows As IList = ShapeData(data)
-            Dim pageSize As Integer = Math.Max(1, Me.PageSize)
-            PageCount = If(AllowPaging, Math.Max(1, CInt(Math.Ceiling(rows.Count / pageSize))), 1)
-            If CurrentPageIndex >= PageCount Then CurrentPageIndex = PageCount - 1
-            If CurrentPageIndex < 0 Then CurrentPageIndex = 0
-            Dim first As Integer = If(AllowPaging, CurrentPageIndex * pageSize, 0)
-            Dim count As Integer = If(AllowPaging, Math.Min(pageSize, rows.Count - first), rows.Count)
+            Dim keys As Object() = GetVS("Keys", New Object() {})
+            Dim keyRows As New DataTable()
+            For Each name As String In DataKeyNames
+                keyRows.Columns.Add(name, GetType(Object))
+            Next
+            PageCount = If(AllowPaging, Math.Max(1, CInt(Math.Ceiling(GetVS("Total", 0) / Math.Max(1, PageSize)))), 1)
 
             If CommandItemTemplate IsNot Nothing AndAlso CommandItemDisplay <> GridCommandItemDisplay.None Then
                 Dim commandItem As GridItem = AddItem(New GridItem(Me, -1, GridItemType.CommandItem), "c")
                 CommandItemTemplate.InstantiateIn(SpanCell(commandItem))
-                commandItem.DataBind()
+                If rows IsNot Nothing Then commandItem.DataBind()
             End If
             If OwnerGrid.ShowHeader Then BuildHeader()
-            If AllowFilteringByColumn Then BuildFilterRow()
+            If AllowFilteringByColumn Then BuildFilterRow(rows IsNot Nothing)
 
             Dim expanded As String = ExpandedIndexes
-            For i As Integer = 0 To count - 1
-                Dim row As Object = rows(first + i)
+            For i As Integer = 0 To keys.Length - 1
+                Dim row As Object = If(rows Is Nothing, Nothing, rows(first + i))
                 Dim item As GridDataItem = CType(AddItem(New GridDataItem(Me, i, If(i Mod 2 = 0, GridItemType.Item, GridItemType.AlternatingItem)), "i" & i), GridDataItem)
                 Items.Add(item)
                 item.DataItem = row
-                Dim keys As New Hashtable(StringComparer.OrdinalIgnoreCase)
-                For Each name As String In DataKeyNames
-                    keys(name) = DataBinder.Eval(row, name)
+                Dim values As Object() = CType(keys(i), Object())
+                Dim keyValues As New Hashtable(StringComparer.OrdinalIgnoreCase)
+                For k As Integer = 0 To DataKeyNames.Length - 1
+                    keyValues(DataKeyNames(k)) = values(k)
                 Next
-                DataKeyValues.Add(keys)
+                DataKeyValues.Add(keyValues)
+                keyRows.Rows.Add(values)
                 If HasExpandColumn Then
                     item.Expanded = expanded.Contains("," & i & ",")
                     Dim toggle As New LinkButton With {.ID = "ExpandButton", .CommandName = "ExpandCollapse", .Text = If(item.Expanded, "&#9662;", "&#9656;"), .CausesValidation = False}
@@ -774,19 +793,21 @@ Namespace Telerik.Web.UI
                     Dim cell As New TableCell()
                     cell.ApplyStyle(column.ItemStyle)
                     item.Cells.Add(cell)
-                    column.InitializeCell(cell, item)
+                    If row IsNot Nothing OrElse TypeOf column Is GridTemplateColumn Then column.InitializeCell(cell, item)
                 Next
-                item.DataBind()
-                OwnerGrid.OnItemDataBound(New GridItemEventArgs(item))
+                If row IsNot Nothing Then
+                    item.DataBind()
+                    OwnerGrid.OnItemDataBound(New GridItemEventArgs(item))
+                End If
                 If HasExpandColumn Then
                     Dim nested As GridNestedViewItem = CType(AddItem(New GridNestedViewItem(Me, item), "n" & i), GridNestedViewItem)
-                    nested.DataItem = row
+                    nested.DataItem = If(row, keyRows.DefaultView(i))
                     NestedViewTemplate.InstantiateIn(SpanCell(nested))
-                    BindNestedView(nested)
+                    If row IsNot Nothing Then BindNestedView(nested)
                 End If
             Next
 
-            If count = 0 Then
+            If keys.Length = 0 Then
                 Dim empty As GridItem = AddItem(New GridItem(Me, -1, GridItemType.NoRecordsItem), "e")
                 If NoRecordsTemplate IsNot Nothing Then
                     NoRecordsTemplate.InstantiateIn(SpanCell(empty))
@@ -795,7 +816,7 @@ Namespace Telerik.Web.UI
                 End If
             End If
             If AllowPaging AndAlso PagerStyle.Visible AndAlso (PageCount > 1 OrElse PagerStyle.AlwaysVisible) Then
-                BuildPager(rows.Count)
+                BuildPager(GetVS("Total", 0))
             End If
         End Sub
 
@@ -831,7 +852,7 @@ Namespace Telerik.Web.UI
             Next
         End Sub
 
-        Private Sub BuildFilterRow()
+        Private Sub BuildFilterRow(bind As Boolean)
             Dim filterItem As GridItem = AddItem(New GridFilteringItem(Me), "f")
             If HasExpandColumn Then filterItem.Cells.Add(New TableCell())
             For Each column As GridColumn In _columns
@@ -848,7 +869,7 @@ Namespace Telerik.Web.UI
                 AddHandler box.TextChanged, AddressOf OwnerGrid.FilterBoxChanged
                 cell.Controls.Add(box)
             Next
-            filterItem.DataBind()
+            If bind Then filterItem.DataBind()
         End Sub
 
         Private Sub BuildPager(total As Integer)
@@ -911,8 +932,8 @@ Namespace Telerik.Web.UI
     End Class
 
     ''' <summary>
-    ''' Raises NeedDataSource and binds whenever it needs rows: on a postback before the page's events
-    ''' (so that commands from its rows find their controls), on Rebind, and before PreRender if not yet bound.
+    ''' Raises NeedDataSource and binds whenever it needs rows: on Rebind (paging, sorting and filter commands
+    ''' call it) and before PreRender if its rows were neither bound nor made again from view state.
     ''' Pager and sort links post back to the grid ("Page$Next", "Sort$Field").
     ''' </summary>
     <ParseChildren(True), PersistChildren(False)>
@@ -921,7 +942,7 @@ Namespace Telerik.Web.UI
         Implements IPostBackEventHandler, INamingContainer
 
         Private ReadOnly _master As GridTableView
-        Private _bound As Boolean
+        Friend Bound As Boolean
 
         Public Sub New()
             MyBase.New(HtmlTextWriterTag.Div)
@@ -1040,7 +1061,7 @@ Namespace Telerik.Web.UI
 
         ''' <summary>Asks the page for data (NeedDataSource) and rebuilds the rows.</summary>
         Public Sub Rebind()
-            _bound = True
+            Bound = True
             RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs())
             _master.BindTable(DataSource)
             RaiseEvent DataBound(Me, EventArgs.Empty)
@@ -1118,13 +1139,8 @@ Namespace Telerik.Web.UI
             Return _master.GetItems(type).FirstOrDefault()
         End Function
 
-        Protected Overrides Sub OnLoad(e As EventArgs)
-            MyBase.OnLoad(e)
-            If Page.IsPostBack Then Rebind()
-        End Sub
-
         Protected Overrides Sub OnPreRender(e As EventArgs)
-            If Not _bound Then Rebind()
+            If Not Bound Then Rebind()
             MyBase.OnPreRender(e)
         End Sub
 
