@@ -1,4 +1,4 @@
-<%@ Page Language="VB" %>
+<%@ Page Language="VB" ValidateRequest="false" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head><title>Error</title></head>
