@@ -22,7 +22,7 @@ Public Class ListsTests
     End Function
 
     ' Posts the page's form with a file, as a browser does for an upload control.
-    Private Shared Sub PostFile(ByVal s As Site, ByVal field As String, ByVal fileName As String, ByVal content As String, ByVal button As String, ByVal ParamArray values() As String)
+    Friend Shared Sub PostFile(ByVal s As Site, ByVal field As String, ByVal fileName As String, ByVal content As String, ByVal button As String, ByVal ParamArray values() As String)
         Dim body As New MultipartFormDataContent()
         For Each m As Match In Regex.Matches(s.Html, "<input type=""hidden"" name=""([^""]+)""[^>]*value=""([^""]*)""")
             body.Add(New StringContent(WebUtility.HtmlDecode(m.Groups(2).Value)), m.Groups(1).Value)

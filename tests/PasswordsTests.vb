@@ -8,7 +8,7 @@ Imports System.Text.RegularExpressions
 Public Class PasswordsTests
 
     ' A new password list, the setup's administrator its list administrator, with the given list settings.
-    Private Shared Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
+    Friend Shared Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
         Installed.Ensure()
         Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
         Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
@@ -27,7 +27,7 @@ Public Class PasswordsTests
         Return s
     End Function
 
-    Private Shared Sub AddPassword(ByVal s As Site, ByVal listID As String, ByVal title As String, ByVal password As String)
+    Friend Shared Sub AddPassword(ByVal s As Site, ByVal listID As String, ByVal title As String, ByVal password As String)
         s.Get("/passwords/shared/addpassword.aspx?PasswordListID=" & listID)
         s.PostBack("SaveButton", "", Form("Title_Field", title, "Username", "admin", "Password", password, "ConfirmPassword", password))
     End Sub
