@@ -54,9 +54,12 @@ Public Class StandInsTests
 
     ' The upgrade page's licence check reads the licences through a SqlDataSource made in code: with no
     ' client access licences recorded it ends on record-not-found (it threw SQL Server's connection error).
+    ' With them, it asks sp_helpuser for the login's role and shows the upgrade page.
     <Fact>
     Public Sub UpgradePage_ReadsTheLicencesThroughASqlDataSourceMadeInCode()
         Dim s = SignIn.Administrator()
+        s.Get("/upgrades/step2.aspx")
+        Assert.Equal("/upgrades/step2.aspx", s.Url.AbsolutePath)
         Sql("UPDATE Licenses SET LicenseType = 'Client Access Licenses (test)' WHERE LicenseType = 'Client Access Licenses'")
         Try
             s.Get("/upgrades/step2.aspx")

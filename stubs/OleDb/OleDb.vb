@@ -138,6 +138,7 @@ Namespace System.Data.OleDb
 
         Private ReadOnly m_Inner As New MySqlCommand()
         Private m_Connection As OleDbConnection
+        Private m_Procedure As String
 
         Public Sub New()
         End Sub
@@ -162,10 +163,11 @@ Namespace System.Data.OleDb
 
         Public Property CommandType As CommandType
             Get
-                Return m_Inner.CommandType
+                Return If(m_Procedure Is Nothing, m_Inner.CommandType, CommandType.StoredProcedure)
             End Get
             Set(value As CommandType)
-                m_Inner.CommandType = value
+                m_Procedure = If(value = CommandType.StoredProcedure, m_Inner.CommandText, Nothing)
+                If m_Procedure Is Nothing Then m_Inner.CommandType = value
             End Set
         End Property
 
@@ -185,16 +187,22 @@ Namespace System.Data.OleDb
             End Get
         End Property
 
+        ' OLE DB passes a stored procedure's parameters by position, as "CALL name(?, ...)" does.
+        Private Function Ready() As MySqlCommand
+            If m_Procedure IsNot Nothing Then m_Inner.CommandText = "CALL " & m_Procedure & "(" & String.Join(", ", Enumerable.Repeat("?", m_Inner.Parameters.Count)) & ")"
+            Return m_Inner
+        End Function
+
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(m_Inner.ExecuteReader())
+            Return New OleDbDataReader(Ready().ExecuteReader())
         End Function
 
         Public Function ExecuteNonQuery() As Integer
-            Return m_Inner.ExecuteNonQuery()
+            Return Ready().ExecuteNonQuery()
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return m_Inner.ExecuteScalar()
+            Return Ready().ExecuteScalar()
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -341,3 +341,9 @@ CREATE TABLE IF NOT EXISTS [ImportFailures] (
 
 CREATE TABLE IF NOT EXISTS [TmpSetupPermissions] (
   [ServerName] VARCHAR(255) NOT NULL DEFAULT '', [SQLLoginName] VARCHAR(255) NOT NULL DEFAULT '', [SQLPassword] VARCHAR(255) NOT NULL DEFAULT '');
+
+-- SQL Server's sp_helpuser, which the upgrade wizard asks for the application login's role: db_owner where
+-- the login holds every privilege on this database (the account script grants them).
+CREATE OR REPLACE PROCEDURE sp_helpuser(IN name_in_db VARCHAR(128))
+SELECT name_in_db AS UserName, CASE WHEN COUNT(*) > 0 THEN 'db_owner' ELSE 'public' END AS RoleName FROM information_schema.SCHEMA_PRIVILEGES
+WHERE GRANTEE LIKE CONCAT('''', name_in_db, '''@%') AND TABLE_SCHEMA = DATABASE() AND PRIVILEGE_TYPE = 'ALTER';
