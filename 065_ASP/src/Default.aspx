@@ -16,6 +16,16 @@
         if (emails != '0') document.getElementById('<%= QueuedEmailsDiv.ClientID %>').style.display = 'block';
         document.getElementById('<%= ActiveUsersLabel.ClientID %>').innerHTML = '(' + users + ')';
     }
+    // The logged out page signs the session out.
+    function Logout_Clicked() {
+        top.location.href = '/loggedout.aspx';
+        return false;
+    }
+    // The reset login password page opens in the shell's pane (its Save and Cancel return to '/').
+    function ResetPassword_Clicked() {
+        document.getElementById('shellPane').src = '/preferences/resetpassword.aspx';
+        return false;
+    }
 </script>
 </telerik:RadCodeBlock>
 </head>

@@ -11,6 +11,13 @@
         var PasswordID = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordID")) %>';
         var PasswordListID = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID")) %>';
         var Title = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("Title")) %>';
+
+        // The access chosen ('View' or 'Modify') is requested for the password on the request access page.
+        function onSelectedIndexChanged(sender) {
+            var access = sender.options[sender.selectedIndex].text.match(/'(View|Modify)'/);
+            if (access) window.open('/passwords/shared/requestaccesspopup.aspx?PasswordListID=' + encodeURIComponent(PasswordListID) + '&PasswordID=' + encodeURIComponent(PasswordID)
+                + '&Title=' + encodeURIComponent(Title) + '&Description=&Permissions=' + access[1].charAt(0), '_blank', 'width=600,height=600');
+        }
     </script>
     </telerik:RadCodeBlock>
 </head>

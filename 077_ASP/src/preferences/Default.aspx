@@ -15,6 +15,10 @@
         function checkPageValid() {
             return (typeof (Page_ClientValidate) != 'function') || Page_ClientValidate();
         }
+        // The report's frequency is chosen only when the report is e-mailed.
+        function showHideReportFrequency() {
+            document.getElementById('<%= ReportFrequency.ClientID %>').style.display = document.getElementById('<%= RadioButtonList3.ClientID %>_0').checked ? 'block' : 'none';
+        }
     </script>
     </telerik:RadCodeBlock>
 </head>

@@ -11,6 +11,13 @@
 <script type="text/javascript">
 function selectAll() { var t = document.getElementById('RandomPasswords'); t.focus(); t.select(); }
 function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
+// A section's validators (AS_..., WP_...) follow its check box (Mono's validation script reads _enabled);
+// the check box's postback then switches the section's fields.
+function ToggleAlphaSpecialValidation(checkBox) { enableValidators('AS_', checkBox.checked); }
+function ToggleWordPhraseValidation(checkBox) { enableValidators('WP_', checkBox.checked); }
+function enableValidators(prefix, enable) {
+    for (var i = 0; i < Page_Validators.length; i++) if (Page_Validators[i].id.indexOf(prefix) == 0) Page_Validators[i]._enabled = enable;
+}
 </script></head>
 <body>
     <form runat="server" id="form1">

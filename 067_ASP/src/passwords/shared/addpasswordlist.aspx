@@ -7,6 +7,25 @@
     <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
     <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title></title>
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+    // The list's own password is typed only for that authentication type (Save keys on the item's text too).
+    function showHideAuthPassword() {
+        var combo = document.getElementById('<%= AuthenticationType.ClientID %>');
+        document.getElementById('<%= AuthPassword.ClientID %>').style.display = (combo.options[combo.selectedIndex].text == 'Use Separate Password') ? 'block' : 'none';
+    }
+
+    function PreventPasswordReuseClicked() {
+        document.getElementById('<%= PreventPasswordReuse.ClientID %>').disabled = !document.getElementById('<%= PreventPasswordReuseCheckBox.ClientID %>').checked;
+    }
+
+    function ResetExpiryDateClicked() {
+        var value = document.getElementById('<%= ExpiryDateResetOption.ClientID %>').checked;
+        document.getElementById('<%= ResetExpiryDate.ClientID %>').disabled = !value;
+        document.getElementById('<%= ResetExpiryDate.ClientID %>').value = value ? '90' : '0';
+    }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

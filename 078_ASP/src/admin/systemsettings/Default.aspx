@@ -8,6 +8,25 @@
     <script type="text/javascript">
         // The Save button calls this before it posts back (it posts with CausesValidation off).
         function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
+        // The fields of the chosen way of hiding passwords (Set Time, Complexity, Length) are shown.
+        function showHidePasswordsOptions() {
+            var fields = { T: '<%= HP_SetTime.ClientID %>', C: '<%= HP_Complexity.ClientID %>', L: '<%= HP_Length.ClientID %>' };
+            var checked = document.querySelector('#<%= HidePasswordsRadioButton.ClientID %> input:checked');
+            for (var k in fields) document.getElementById(fields[k]).style.display = (checked && checked.value == k) ? 'block' : 'none';
+        }
+        function showHideAccountSettings() {
+            document.getElementById('<%= MailboxSettings.ClientID %>').style.display = document.getElementById('<%= UseMailboxtoSend.ClientID %>_0').checked ? 'block' : 'none';
+        }
+        // Save reads these two fields: a changed logo with no file name restores the default logo.
+        function restoreButtonPressed() {
+            document.getElementById('<%= HiddenCustomLogoFileName.ClientID %>').value = '';
+            document.getElementById('<%= CustomLogoChanged.ClientID %>').value = 'True';
+        }
+        // The uploaded file (saved in /images/logos/) becomes the logo on Save.
+        function onFileUploaded(sender, args) {
+            document.getElementById('<%= HiddenCustomLogoFileName.ClientID %>').value = args.get_fileName();
+            document.getElementById('<%= CustomLogoChanged.ClientID %>').value = 'True';
+        }
     </script>
     </telerik:RadCodeBlock>
 </head>
@@ -351,7 +370,11 @@
                 <asp:Image ID="Image3" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="In Chrome and Firefox, a button will be presented to the user to manually clear the clipboard" runat="server" />
                 <asp:TextBox ID="AutoClearClipboard" MaxLength="100" Width="150px" style="margin-top: 7px;" runat="server" />
                 <asp:TextBox ID="PasswordMaskingLength" MaxLength="100" Width="150px" style="margin-top: 7px;" runat="server" />
-                <asp:RadioButtonList ID="HidePasswordsRadioButton" RepeatDirection="Horizontal" onclick="showHidePasswordsOptions();" runat="server" />
+                <asp:RadioButtonList ID="HidePasswordsRadioButton" RepeatDirection="Horizontal" onclick="showHidePasswordsOptions();" runat="server">
+                    <asp:ListItem Value="T" Selected="True" Text="Set Time" />
+                    <asp:ListItem Value="C" Text="Password Complexity" />
+                    <asp:ListItem Value="L" Text="Password Length" />
+                </asp:RadioButtonList>
                 <div ID="HP_SetTime" Visible="True" style="padding-top: 5px; padding-left: 7px;" runat="server">
                     <asp:TextBox ID="AutoHidePasswords" MaxLength="100" Width="150px" style="margin-top: 7px;" runat="server" />
                 </div>
