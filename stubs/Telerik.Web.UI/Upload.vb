@@ -124,9 +124,13 @@ Namespace Telerik.Web.UI
                 writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
                 If AllowedFileExtensions.Length > 0 Then writer.AddAttribute("accept", String.Join(",", AllowedFileExtensions))
                 If Not IsEnabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
+                AddInputAttributes(writer)
                 writer.RenderBeginTag(HtmlTextWriterTag.Input)
                 writer.RenderEndTag()
             Next
+        End Sub
+
+        Protected Overridable Sub AddInputAttributes(writer As HtmlTextWriter)
         End Sub
     End Class
 
@@ -140,6 +144,11 @@ Namespace Telerik.Web.UI
         Public Property OnClientFileUploadRemoved As String = ""
         <PersistenceMode(PersistenceMode.InnerProperty)>
         Public ReadOnly Property Localization As New AsyncUploadStrings()
+
+        ' The file goes up with the next postback: choosing it is its upload for the page's script.
+        Protected Overrides Sub AddInputAttributes(writer As HtmlTextWriter)
+            If OnClientFileUploaded <> "" Then writer.AddAttribute("onchange", "var n = this.value.replace(/^.*[\\\/]/, ''); " & OnClientFileUploaded & "(this, {get_fileName: function () { return n; }});")
+        End Sub
     End Class
 
 End Namespace
