@@ -7,7 +7,11 @@
 <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
 <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        function Cancel_Clicked() { window.close(); }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

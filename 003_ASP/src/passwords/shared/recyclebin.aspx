@@ -7,7 +7,40 @@
     <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
     <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        var PasswordListID = <%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID"), True) %>;
+        function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,height=650'); }
+        // Row menu items that RadMenu1_ItemClick has no branch for open their page; Delete and Restore post back.
+        // Item value: PasswordID¿Title¿PasswordList¿PasswordListID¿LinkID¿Username¿Description
+        function onGridMenuClicked(sender, args) {
+            var text = args.get_item().get_text(), v = args.get_item().get_value().split('¿');
+            if (text.indexOf('View & Compare History of Changes') == 0) OpenAddEditPasswordWindow('viewhistory.aspx?PasswordID=' + v[0] + '&PasswordListID=' + v[3] + '&Permission=Recycle');
+            else if (text == 'View Linked Passwords') OpenAddEditPasswordWindow('linkedpasswords.aspx?LinkID=' + encodeURIComponent(v[4]) + '&Title=' + encodeURIComponent(v[1]));
+            else return;
+            args.set_cancel(true);
+        }
+        function confirmEmptyRecycleBin() { return confirm('Are you sure you want to empty the Recycle Bin?'); }
+        // A masked password is read by GetValueButton's postback, which then calls showHidePassword; a shown one is masked again.
+        function initiateShowHidePassword(id, text) {
+            var v = document.getElementById(id).getAttribute('hiddenValues');
+            if (text != v.split('¿')[3]) { document.getElementById(id).innerHTML = v.split('¿')[3]; return; }
+            document.getElementById('ObjectID').value = id;
+            document.getElementById('PasswordID').value = v.split('¿')[0];
+            document.getElementById('hiddenPasswordField').value = v;
+            __doPostBack('GetValueButton', '');
+        }
+        // The viewing is audited by AddPasswordViewedEvent: a postback into a hidden frame, as the page's ajax request did.
+        function showHidePassword() {
+            document.getElementById(document.getElementById('ObjectID').value).textContent = document.getElementById('TheValue').value;
+            var frame = document.createElement('iframe');
+            frame.name = 'PasswordViewed'; frame.style.display = 'none'; document.body.appendChild(frame);
+            theForm.target = frame.name; __doPostBack('PasswordViewedLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
+        }
+        function OpenGuideWindow() { window.open('viewguide.aspx?PasswordListID=' + PasswordListID, '_blank', 'width=715,height=500'); }
+        function MM_openBrWindow(url) { window.open(url); }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

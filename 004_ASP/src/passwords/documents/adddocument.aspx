@@ -13,6 +13,7 @@
             if (window.opener) { window.opener.location.href = window.opener.location.href; }
             window.close();
         }
+        function Cancel_Clicked() { window.close(); }
     </script>
     </telerik:RadCodeBlock>
 </head>

@@ -12,6 +12,9 @@
             document.getElementById('<%= hiddenDocumentProperties.ClientID %>').value = properties;
             __doPostBack('<%= OpenDocumentButton.UniqueID %>', '');
         }
+        function AddDocument() {
+            window.open('/passwords/documents/adddocument.aspx?PasswordListDocument=True&PasswordListID=<%= HttpUtility.UrlEncode(Request.QueryString("PasswordListID")) %>', '_blank', 'width=600,height=400');
+        }
     </script>
     </telerik:RadCodeBlock>
 </head>
@@ -27,7 +30,7 @@
         <div id="ActionsToolbar" runat="server">
             <div id="ModifyActions" runat="server">
                 <asp:LinkButton ID="ReturnPasswordsButton" runat="server" CssClass="stLink" CausesValidation="false">Return to Passwords</asp:LinkButton>&nbsp;|&nbsp;
-                <asp:LinkButton ID="AddButton" runat="server" CssClass="stLink" CausesValidation="false" OnClientClick="return false;">Add Document</asp:LinkButton>
+                <asp:LinkButton ID="AddButton" runat="server" CssClass="stLink" CausesValidation="false" OnClientClick="AddDocument(); return false;">Add Document</asp:LinkButton>
             </div>
             <div id="GridActions" runat="server">
                 <telerik:RadComboBox ID="GridActionsComboBox" runat="server" AutoPostBack="true" CausesValidation="false" Width="200px">

@@ -16,7 +16,11 @@
     height: 100%; 
 } 
 </style>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        function Cancel_Clicked() { window.close(); }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

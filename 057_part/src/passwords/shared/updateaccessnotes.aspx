@@ -6,7 +6,14 @@
 <head id="Head1" runat="server">
     <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        function Close_Window() {
+            if (window.opener) { window.opener.location.href = window.opener.location.href; }
+            window.close();
+        }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

@@ -7,7 +7,17 @@
 <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
 <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        // Postpone's click still posts back (PostponeButton_Click), which calls Cancel_Clicked() again to close the window.
+        function Cancel_Clicked(sender) { if (!sender) window.close(); }
+        // The first pending request (cs_lib.CheckPendingAccessRequest) opens in the window that opened this one.
+        function ViewRequests_Clicked() {
+            window.opener.location.href = '/passwords/shared/accessrequestprep.aspx?AccessRequestID=<%= HttpUtility.UrlEncode(CStr(Session("AccessRequestID"))) %>';
+            window.close();
+        }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">

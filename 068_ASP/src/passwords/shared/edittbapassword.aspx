@@ -52,6 +52,14 @@
 	                TBA_Expires_At_Time_Enabled.focus();
 	            }
         </script>
+	<script type="text/javascript">
+	            function Cancel_Clicked() { window.close(); }
+	            // After saving: the page that opened this window shows the change.
+	            function CloseAndRebind() {
+	                if (window.opener) { window.opener.location.href = window.opener.location.href; }
+	                window.close();
+	            }
+	</script>
 	</telerik:RadCodeBlock>
 </head>
 <body>

@@ -21,6 +21,55 @@ function Close_Window(refresh) {
     window.close();
 }
 function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,height=650'); }
+var PasswordListID = <%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID"), True) %>;
+function hiddenValues(id) { return document.getElementById(id).getAttribute('hiddenValues').split('¿'); }
+function viewPassword(passwordID, listID) { OpenAddEditPasswordWindow('viewpassword.aspx?PasswordID=' + passwordID + '&PasswordListID=' + listID); }
+function viewHistory(passwordID, listID) { OpenAddEditPasswordWindow('viewhistory.aspx?PasswordID=' + passwordID + '&PasswordListID=' + listID); }
+// Row menu items that RadMenu1_ItemClick has no branch for open their page; the others post back.
+// Item value: PasswordID¿Title¿PasswordList¿PasswordListID¿Favorite¿LinkID¿Permissions¿Username¿Description
+function onGridMenuClicked(sender, args) {
+    var text = args.get_item().get_text(), v = args.get_item().get_value().split('¿');
+    if (text.indexOf('View & Compare History of Changes') == 0) viewHistory(v[0], v[3]);
+    else if (text == 'View Linked Passwords') OpenAddEditPasswordWindow('linkedpasswords.aspx?LinkID=' + encodeURIComponent(v[5]) + '&Title=' + encodeURIComponent(v[1]));
+    else if (text == 'Copy or Email Password Permalink') OpenAddEditPasswordWindow('emailpasswordlink.aspx?PasswordID=' + v[0] + '&Title=' + encodeURIComponent(v[1]) + '&PasswordList=' + encodeURIComponent(v[2]));
+    else return;
+    args.set_cancel(true);
+}
+// Reports: the chosen report's hidden export button posts back.
+function ListAdminActionsComboBoxIndexChanging(sender, args) {
+    var button = { Export: 'ExportButton', ExportHistory: 'ExportHistoryButton', ExportPermissions: 'ExportPermissionsButton', EnumeratedPermissions: 'EnumeratedPermissionsButton', ExportPasswordStrength: 'ExportPasswordStrengthButton', SyncReport: 'ExportSyncReportButton' }[args.get_item().get_value()];
+    if (button) { args.set_cancel(true); document.getElementById(button).click(); }
+}
+function viewIndividualPermissions(id) { location.href = 'viewpasswordpermissions.aspx?PasswordListID=' + PasswordListID + '&PasswordID=' + hiddenValues(id)[0]; }
+function viewPasswordDocuments(id) {
+    var v = hiddenValues(id);
+    location.href = '/passwords/documents/passworddocuments.aspx?PasswordListID=' + PasswordListID + '&PasswordID=' + v[0] + '&Permission=' + v[3];
+}
+// Lists that ask a reason: the password opens on its own page, which asks for the reason first.
+function ProvideAccessReason(id, action) { var v = hiddenValues(id); viewPassword(action == 'Copy' ? v[3] : v[0], PasswordListID); }
+// A masked password is read by GetValueButton's postback, which then calls showHidePassword; a shown one is masked again.
+function initiateShowHidePassword(id, text) {
+    var v = hiddenValues(id);
+    if (text != v[3]) { document.getElementById(id).innerHTML = v[3]; return; }
+    document.getElementById('ObjectID').value = id;
+    document.getElementById('PasswordID').value = v[0];
+    document.getElementById('hiddenPasswordField').value = v.join('¿');
+    __doPostBack('GetValueButton', '');
+}
+// The viewing is audited by AddPasswordViewedEvent: a postback into a hidden frame, as the page's ajax request did.
+function showHidePassword() {
+    document.getElementById(document.getElementById('ObjectID').value).textContent = document.getElementById('TheValue').value;
+    var frame = document.createElement('iframe');
+    frame.name = 'PasswordViewed'; frame.style.display = 'none'; document.body.appendChild(frame);
+    theForm.target = frame.name; __doPostBack('PasswordViewedLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
+}
+function selectAllItems() {
+    var boxes = document.getElementById('PasswordListsListBox').getElementsByTagName('input');
+    for (var i = 0; i < boxes.length; i++) boxes[i].checked = true;
+}
+function OpenGuideWindow() { window.open('viewguide.aspx?PasswordListID=' + PasswordListID, '_blank', 'width=715,height=500'); }
+function MM_openBrWindow(url) { window.open(url); }
+function showHideScreenOptions() { var o = document.getElementById('ScreenOptions').style; o.display = o.display == 'none' ? '' : 'none'; }
 </script>
 </telerik:RadCodeBlock></head><form runat="server" id="form1" Name="form1">    
     <asp:Timer runat="server" ID="Timer1" Interval="10000" Enabled="False" OnTick="Timer1_Tick" />
@@ -37,7 +86,7 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                         <div style="position: absolute; left: 385px; padding-left: 5px; top: 20px !important;">
                           <asp:ImageButton runat="server" ID="ScreenOptionsButton" ImageUrl="~/images/screenoptions.png" ToolTip="Click to show screen options" OnClientClick="showHideScreenOptions(); return false;" onmouseover="screenOptionsMouseOver(); return true;" onmouseout="screenOptionsMouseOut(); return true;" />
                           <asp:ImageButton runat="server" ID="ImageButton1" ImageUrl="~/images/helpbutton.png" ToolTip="Click to show help for this screen" OnClientClick="top.openMyRadWindow('/help/passwords/shared/viewpasswords.aspx', '850', '550'); return false;" style="padding-left: 3px;" />
-                            <telerik:RadCodeBlock runat="server" ID="RadCodeBlock4"></telerik:RadCodeBlock><telerik:RadTabStrip runat="server" ID="RadTabStrip1" Orientation="HorizontalTop" SelectedIndex="0" MultiPageID="RadMultiPage1" Skin="Windows7" Width="680px"><Tabs><telerik:RadTab Text="Password Columns" /><telerik:RadTab Text="Passwords Grid" /><telerik:RadTab Text="Recent Activity Grid" /><telerik:RadTab Text="Pager Style" /><telerik:RadTab Text="Chart Settings" /></Tabs></telerik:RadTabStrip>
+                            <telerik:RadCodeBlock runat="server" ID="RadCodeBlock4"></telerik:RadCodeBlock><div id="ScreenOptions" style="display: none;"><telerik:RadTabStrip runat="server" ID="RadTabStrip1" Orientation="HorizontalTop" SelectedIndex="0" MultiPageID="RadMultiPage1" Skin="Windows7" Width="680px"><Tabs><telerik:RadTab Text="Password Columns" /><telerik:RadTab Text="Passwords Grid" /><telerik:RadTab Text="Recent Activity Grid" /><telerik:RadTab Text="Pager Style" /><telerik:RadTab Text="Chart Settings" /></Tabs></telerik:RadTabStrip>
                         
                                     <telerik:RadMultiPage runat="server" ID="RadMultiPage1" SelectedIndex="0" Width="676px" Height="250px" CssClass="multiPage" BorderStyle="Solid" BorderWidth="2px" BorderColor="#DFE9F5">
 
@@ -69,8 +118,6 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                                                         <br />
                                                         <asp:Image runat="server" ID="Image2" ImageUrl="~/images/nav_slider.png" ImageAlign="Bottom" style="padding-top: 3px;" />
                                                         </div>
-                                                    </div>
-                                                </div>
                                             </telerik:RadPageView>
 
                                         <!-- End of Pager Style Tab -->
@@ -79,7 +126,6 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                                                 <telerik:RadPageView runat="server" ID="ChartSettingsPage"><asp:CheckBox runat="server" ID="CB3_ShowCharts" Text="Visible" /><br /><br />
 				                                        Chart size:&nbsp;&nbsp;Width <asp:TextBox runat="server" ID="ChartWidth" Width="40px" MaxLength="100" Text="300" /> Height <asp:TextBox runat="server" ID="ChartHeight" Width="40px" MaxLength="100" Text="400" />
 				                            
-                                                    </div>
                                                 </telerik:RadPageView>
 
                                             <!-- End of Chart Settings Tab -->
@@ -148,12 +194,12 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                                             
                                         <asp:Image runat="server" ID="Favorite" BorderWidth="0px" Style="vertical-align: middle;" title="Favorite Password" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString = "0", "~/images/spacer.gif", "~/images/favorite.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString = "0", "false", "true") %>' />
                                         
-                                        <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "~/images/spacer.gif", "~/images/document_13x13.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "false", "true") %>' />
+                                        <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}", Eval("PasswordID"), Eval("Title"), Eval("LinkID"), Eval("Permissions")) %>' Style="vertical-align: middle;" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "~/images/spacer.gif", "~/images/document_13x13.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "false", "true") %>' />
                                         <telerik:RadToolTip runat="server" ID="RadToolTip2" TargetControlID="DocumentButton" RelativeTo="Element" Position="BottomCenter" Skin="Windows7" AutoCloseDelay="60000">Click to view documents</telerik:RadToolTip>
                                         
                                         <asp:Image runat="server" ID="LinkedPasswordButton" BorderWidth="0px" AlternateText="This password record is linked to another Password List" Style="vertical-align: middle;" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "LinkID").ToString = "", "~/images/spacer.gif", "~/images/link.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "LinkID").ToString Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "LinkID").ToString = "", "false", "true") %>' />                                            
                                         
-                                        <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "false", "true") %>' />                                            
+                                        <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}", Eval("PasswordID"), Eval("Title")) %>' Style="vertical-align: middle;" ImageUrl='<%# Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png"),System.Globalization.CultureInfo.CurrentCulture) %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "false", "true") %>' />                                            
                                                                                
                                         </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn UniqueName="UserName" DataField="UserName" SortExpression="UserName" HeaderText="User Name" HeaderStyle-HorizontalAlign="Left" ItemStyle-HorizontalAlign="Left" AutoPostBackOnFilter="True"><ItemTemplate>
                                             <div runat="server" id="UsernameWrapper" style="width: 100%;">
@@ -185,13 +231,13 @@ function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,
                                         <asp:Image runat="server" ID="URLFiller" BorderWidth="0px" ImageUrl="~/images/spacer.gif" title="" Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "URL").ToString = "", "True", "False") %>' />
                                         </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn HeaderText="Password" UniqueName="Password" DataField="Password" AllowFiltering="False" AutoPostBackOnFilter="True"><ItemTemplate>
                                             <div runat="server" id="ProvideAccessReasonFalseDiv" style="width: 100%;" Visible='<%# IIf(Session("ProvideAccessReason") = "True", "False", "True") %>'>
-                                                <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
+                                                <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Eval("PasswordID"), Eval("Title").ToString(), "", MaskPassword(CStr(Eval("Password"))), GetPasswordStrengthText2(Eval("Password").ToString()), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
                                                 <div id="d_clip_container">
                                                     <div class="multiple" id="<%# Global.cs_lib.XOREncryption("9119", CStr(Eval("Password"))) %>" commandargument="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "Password", HttpUtility.HtmlEncode(Eval("Title").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString()), Eval("PasswordID"), HttpUtility.HtmlEncode(Eval("Username").ToString())) %>" title="Copy password to clipboard"></div>
                                                 </div>
                                             </div>
                                             <div runat="server" id="ProvideAccessReasonTrueDiv" style="width: 100%;" Visible='<%# IIf(Session("ProvideAccessReason") = "True", "True", "False") %>'>
-                                                <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
+                                                <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", Eval("PasswordID"), HttpUtility.HtmlEncode(Eval("Title").ToString()), "", MaskPassword(CStr(Eval("Password"))), GetPasswordStrengthText2(Eval("Password").ToString()), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
                                                 <div id="d_clip_container">
                                                     <div class="multiple2" id="<%# System.Web.HttpUtility.HtmlEncode(CStr(Eval("PasswordID"))) %>" hiddenValues="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}", "Password", System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString()), Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString())) %>" title="Copy password to clipboard" onclick="ProvideAccessReason(this.id, 'Copy'); return false;"></div>
                                                 </div>

@@ -14,7 +14,48 @@
 	   margin-left: -21px !important;
    }  
 </style>
-<telerik:RadCodeBlock runat="server" ID="RadCodeBlock1"></telerik:RadCodeBlock></head>
+<telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
+<script type="text/javascript">
+function OpenAddEditPasswordWindow(url) { window.open(url, '_blank', 'width=800,height=650'); }
+function hiddenValues(id) { return document.getElementById(id).getAttribute('hiddenValues').split('¿'); }
+// Row menu items that RadMenu1_ItemClick/RadMenu2_ItemClick have no branch for open their page; the others post back.
+// Item value: PasswordID¿Title¿PasswordList¿PasswordListID¿Favorite¿LinkID¿Permissions¿Username¿Description
+function onGridMenuClicked(sender, args) {
+    var text = args.get_item().get_text(), v = args.get_item().get_value().split('¿');
+    if (text.indexOf('View & Compare History of Changes') == 0) OpenAddEditPasswordWindow('viewhistory.aspx?PasswordID=' + v[0] + '&PasswordListID=' + v[3]);
+    else if (text == 'View Linked Passwords') OpenAddEditPasswordWindow('linkedpasswords.aspx?LinkID=' + encodeURIComponent(v[5]) + '&Title=' + encodeURIComponent(v[1]));
+    else if (text == 'Copy or Email Password Permalink') OpenAddEditPasswordWindow('emailpasswordlink.aspx?PasswordID=' + v[0] + '&Title=' + encodeURIComponent(v[1]) + '&PasswordList=' + encodeURIComponent(v[2]));
+    else return;
+    args.set_cancel(true);
+}
+function onGrid2MenuClicked(sender, args) { onGridMenuClicked(sender, args); }
+function viewIndividualPermissions(id) { var v = hiddenValues(id); location.href = 'viewpasswordpermissions.aspx?PasswordListID=' + v[3] + '&PasswordID=' + v[1] + '&NavFrom=PasswordsHome'; }
+function viewPasswordDocuments(id) { var v = hiddenValues(id); location.href = '/passwords/documents/passworddocuments.aspx?PasswordListID=' + v[2] + '&PasswordID=' + v[0] + '&Permission=' + v[5]; }
+// Lists that ask a reason: the password opens on its own page, which asks for the reason first.
+function ProvideAccessReason(id, action) {
+    var v = hiddenValues(id);
+    OpenAddEditPasswordWindow(action == 'Copy' ? 'viewpassword.aspx?PasswordID=' + v[3] + '&PasswordListID=' + v[5] : 'viewpassword.aspx?PasswordID=' + v[0] + '&PasswordListID=' + v[7]);
+}
+// A masked password is read by GetValueButton's postback, which then calls showHidePassword; a shown one is masked again.
+function initiateShowHidePassword(id, text) {
+    var v = hiddenValues(id);
+    if (text != v[3]) { document.getElementById(id).innerHTML = v[3]; return; }
+    document.getElementById('ObjectID').value = id;
+    document.getElementById('PasswordID').value = v[0];
+    document.getElementById('hiddenPasswordField').value = v.join('¿');
+    __doPostBack('GetValueButton', '');
+}
+// The viewing is audited by AddPasswordViewedEvent: a postback into a hidden frame, as the page's ajax request did.
+function showHidePassword() {
+    document.getElementById(document.getElementById('ObjectID').value).textContent = document.getElementById('TheValue').value;
+    var frame = document.createElement('iframe');
+    frame.name = 'PasswordViewed'; frame.style.display = 'none'; document.body.appendChild(frame);
+    theForm.target = frame.name; __doPostBack('PasswordViewedLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
+}
+function MM_openBrWindow(url) { window.open(url); }
+function showHideScreenOptions() { var o = document.getElementById('ScreenOptions').style; o.display = o.display == 'none' ? '' : 'none'; }
+</script>
+</telerik:RadCodeBlock></head>
 <body>
     <form runat="server" id="form1">
     <asp:Timer runat="server" ID="Timer1" Interval="100000" Enabled="False" />
@@ -34,7 +75,7 @@
             <div style="position: absolute; left: 385px; padding-left: 5px; top: 20px !important;">
                 <asp:ImageButton runat="server" ID="ScreenOptionsButton" ImageUrl="~/images/screenoptions.png" ToolTip="Click to show screen options" OnClientClick="showHideScreenOptions(); return false;" onmouseover="screenOptionsMouseOver(); return true;" onmouseout="screenOptionsMouseOut(); return true;" />
                 <asp:ImageButton runat="server" ID="FolderOptionsButton" ImageUrl="~/images/folderoptions.png" ToolTip="Click to edit details for the Password Folder" style="padding-left: 3px;" />
-                <asp:ImageButton runat="server" ID="ImageButton1" ImageUrl="~/images/helpbutton.png" ToolTip="Click to show help for this screen" OnClientClick="top.openMyRadWindow('/help/passwords/shared/default.aspx', '850', '550'); return false;" style="padding-left: 3px;" /><telerik:RadTabStrip runat="server" ID="RadTabStrip1" Orientation="HorizontalTop" SelectedIndex="0" MultiPageID="RadMultiPage1" Skin="Windows7" Width="680px"><Tabs><telerik:RadTab Text="Search Results" /><telerik:RadTab Text="Favorite Passwords" /><telerik:RadTab Text="Number Of Records" /><telerik:RadTab Text="Pager Style" /><telerik:RadTab Text="Statistics" /></Tabs></telerik:RadTabStrip>
+                <asp:ImageButton runat="server" ID="ImageButton1" ImageUrl="~/images/helpbutton.png" ToolTip="Click to show help for this screen" OnClientClick="top.openMyRadWindow('/help/passwords/shared/default.aspx', '850', '550'); return false;" style="padding-left: 3px;" /><div id="ScreenOptions" style="display: none;"><telerik:RadTabStrip runat="server" ID="RadTabStrip1" Orientation="HorizontalTop" SelectedIndex="0" MultiPageID="RadMultiPage1" Skin="Windows7" Width="680px"><Tabs><telerik:RadTab Text="Search Results" /><telerik:RadTab Text="Favorite Passwords" /><telerik:RadTab Text="Number Of Records" /><telerik:RadTab Text="Pager Style" /><telerik:RadTab Text="Statistics" /></Tabs></telerik:RadTabStrip>
                         
                         <telerik:RadMultiPage runat="server" ID="RadMultiPage1" SelectedIndex="0" Width="676px" Height="250px" CssClass="multiPage" BorderStyle="Solid" BorderWidth="2px" BorderColor="#DFE9F5">
 
@@ -65,8 +106,6 @@
                                             <br />
                                             <asp:Image runat="server" ID="Image5" ImageUrl="~/images/nav_slider.png" ImageAlign="Bottom" style="padding-top: 3px;" />
                                             </div>
-                                        </div>
-                                    </div>
                                 </telerik:RadPageView>
 
                             <!-- End of Pager Style Tab -->
@@ -78,19 +117,16 @@
 				                            <br /><br />
                                             Top Passwords Color :  
                                             <telerik:RadComboBox runat="server" ID="TopPasswordsComboBox" Skin="Windows7" AutoPostBack="False" CausesValidation="False" AllowCustomText="True" Width="150px" BackColor="#EB9E74" OnClientSelectedIndexChanged="TopPasswordsComboBoxIndexChanged"><Items><telerik:RadComboBoxItem Text="Blue" Value="162,213,226" BackColor="#A2D5E2" Height="20px" style="padding-top: 5px;" /><telerik:RadComboBoxItem Text="Red" Value="208,108,108" BackColor="#D06C6C" Height="20px" style="padding-top: 5px;" /><telerik:RadComboBoxItem Text="Orange" Value="235,158,116" BackColor="#EB9E74" Height="20px" style="padding-top: 5px;" /><telerik:RadComboBoxItem Text="Green" Value="159,208,160" BackColor="#9FD0A0" Height="20px" style="padding-top: 5px;" /><telerik:RadComboBoxItem Text="Pink" Value="241,156,168" BackColor="#F19CA8" Height="20px" style="padding-top: 5px;" /><telerik:RadComboBoxItem Text="Yellow" Value="249,214,123" BackColor="#F9D67B" Height="20px" style="padding-top: 5px;" /></Items></telerik:RadComboBox>
-                                        </div>
                                     </telerik:RadPageView>
 
                                 <!-- End of Statistics Tab -->
                         
                         </telerik:RadMultiPage>                                        
 			                            
-			            </div>
-                    </div>
                 <div style="text-align: right; margin-right: 23px; padding-top: 3px;">
 		            <asp:LinkButton runat="server" ID="CancelSaveOptionsButton" CssClass="stLink" CausesValidation="True" OnClientClick="showHideScreenOptions(); return true;">Cancel</asp:LinkButton>&nbsp;|&nbsp;
 		            <asp:LinkButton runat="server" ID="SaveOptionsButton" CssClass="stLink" CausesValidation="True" OnClientClick="showHideScreenOptions(); return true;">Save</asp:LinkButton>
-                </div>
+                </div></div></div>
             </div>    
             <br />
 
@@ -118,12 +154,12 @@
                                             
                                 <asp:Image runat="server" ID="Favorite" BorderWidth="0px" Style="vertical-align: middle;" title="Favorite Password" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString() = "0", "~/images/spacer.gif", "~/images/favorite.png") %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString() = "0", "false", "true") %>' />
                                             
-                                <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString() = "0", "~/images/spacer.gif", "~/images/document_13x13.png") %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString() = "0", "false", "true") %>' />
+                                <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Eval("PasswordID"), Eval("Title"), Eval("PasswordListID"), Eval("PasswordList"), Eval("LinkID"), Eval("Permissions")) %>' Style="vertical-align: middle;" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString() = "0", "~/images/spacer.gif", "~/images/document_13x13.png") %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "DocumentCount").ToString() = "0", "false", "true") %>' />
                                 <telerik:RadToolTip runat="server" ID="RadToolTip2" TargetControlID="DocumentButton" RelativeTo="Element" Position="BottomCenter" Skin="Windows7" AutoCloseDelay="60000">Click to view documents</telerik:RadToolTip>
                                             
                                 <asp:Image runat="server" ID="LinkedPasswordButton" BorderWidth="0px" AlternateText="This password record is linked to another Password List" Style="vertical-align: middle;" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "LinkID").ToString() = "", "~/images/spacer.gif", "~/images/link.png") %>' Visible='<%# IIf((DataBinder.Eval(Container.DataItem, "LinkID").ToString() Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "LinkID").ToString() = ""), "false", "true") %>' />                                            
                                         
-                                <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString() = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png") %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString() = "0", "false", "true") %>' />                                            
+                                <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}", Eval("PasswordList"), Eval("PasswordID"), Eval("Title"), Eval("PasswordListID")) %>' Style="vertical-align: middle;" ImageUrl='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString() = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png") %>' Visible='<%# IIf(DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString() = "0", "false", "true") %>' />                                            
                                         
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn UniqueName="UserName" DataField="UserName" SortExpression="UserName" HeaderText="User Name" HeaderStyle-HorizontalAlign="Left" ItemStyle-HorizontalAlign="Left" AutoPostBackOnFilter="True" Visible="False"><ItemTemplate>
                                 <div runat="server" id="UsernameWrapper1" style="width: 100%;">
@@ -155,13 +191,13 @@
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn HeaderText="Password" UniqueName="Password" DataField="Password" AutoPostBackOnFilter="True"><ItemTemplate>
                                 <div style="width: 100%;">
                                     <div runat="server" id="ProvideAccessReasonFalseDiv" style="width: 100%;" Visible='<%# IIf((Eval("ProvideAccessReason") = "True"), "False", "True") %>'>
-                                        <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
+                                        <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", Eval("PasswordID"), Eval("Title").ToString(), "", MaskPassword(Eval("Password").ToString()), Eval("PasswordList").ToString(), Eval("PasswordListID"), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
                                         <div id="d_clip_container">
                                             <div class="multiple" id="<%# Global.cs_lib.XOREncryption("9119", CStr(Eval("Password"))) %>" commandargument="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", "Password", Global.System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString), Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Eval("PasswordList").ToString), Eval("PasswordListID"), GetPasswordStrengthText2(Eval("Password").ToString), Global.System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString)) %>" title="Copy password to clipboard"></div>
                                         </div>
                                     </div>
                                     <div runat="server" id="ProvideAccessReasonTrueDiv" style="width: 100%;" Visible='<%# IIf((Eval("ProvideAccessReason") = "True"), "True", "False") %>'>
-                                        <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType((Eval("Password")), String)) %></asp:LinkButton>
+                                        <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", Eval("PasswordID"), Eval("Title").ToString(), "", MaskPassword(Eval("Password").ToString()), GetPasswordStrengthText2(Eval("Password").ToString()), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString()), HttpUtility.HtmlEncode(Eval("PasswordListID").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType((Eval("Password")), String)) %></asp:LinkButton>
                                         <div id="d_clip_container2">
                                             <div class="multiple2" id="<%# System.Web.HttpUtility.HtmlEncode(CType((Eval("PasswordID")), String)) %>" hiddenValues="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", "Password", System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString), System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString), Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString), System.Web.HttpUtility.HtmlEncode(Eval("PasswordListID").ToString)) %>" title="Copy password to clipboard" onclick="ProvideAccessReason(this.id, 'Copy'); return false;"></div>
                                         </div>
@@ -198,12 +234,12 @@
                                             
                                 <asp:Image runat="server" ID="Favorite" BorderWidth="0px" Style="vertical-align: middle;" title="Favorite Password" ImageUrl='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString = "0", "~/images/spacer.gif", "~/images/favorite.png") %>' Visible='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "FavoritePassword").ToString = "0", "false", "true") %>' />
                                             
-                                <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "~/images/spacer.gif", "~/images/document_13x13.png") %>' Visible='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "false", "true") %>' />
+                                <asp:ImageButton runat="server" ID="DocumentButton" BorderWidth="0px" OnClientClick="viewPasswordDocuments(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", Eval("PasswordID"), Eval("Title"), Eval("PasswordListID"), Eval("PasswordList"), Eval("LinkID"), Eval("Permissions")) %>' Style="vertical-align: middle;" ImageUrl='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "~/images/spacer.gif", "~/images/document_13x13.png") %>' Visible='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "DocumentCount").ToString = "0", "false", "true") %>' />
                                 <telerik:RadToolTip runat="server" ID="RadToolTip2" TargetControlID="DocumentButton" RelativeTo="Element" Position="BottomCenter" Skin="Windows7" AutoCloseDelay="60000">Click to view documents</telerik:RadToolTip>
                                             
                                 <asp:Image runat="server" ID="LinkedPasswordButton" BorderWidth="0px" AlternateText="This password record is linked to another Password List" Style="vertical-align: middle;" ImageUrl='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "LinkID").ToString = "", "~/images/spacer.gif", "~/images/link.png") %>' Visible='<%# Microsoft.VisualBasic.IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "LinkID").ToString Is DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "LinkID").ToString = "", "false", "true") %>' />                                            
                                 
-                                <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" Style="vertical-align: middle;" ImageUrl='<%# IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png") %>' Visible='<%# IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "false", "true") %>' />                                            
+                                <asp:ImageButton runat="server" ID="IndividualPermissionsButton" BorderWidth="0px" AlternateText="Click to view Individual Permissions for the Password" OnClientClick="viewIndividualPermissions(this.id); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}", Eval("PasswordList"), Eval("PasswordID"), Eval("Title"), Eval("PasswordListID")) %>' Style="vertical-align: middle;" ImageUrl='<%# IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "~/images/spacer.gif", "~/images/useraccount_12x12.png") %>' Visible='<%# IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "IndividualPermissions").ToString = "0", "false", "true") %>' />                                            
                                               
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn UniqueName="UserName" DataField="UserName" SortExpression="UserName" HeaderText="User Name" HeaderStyle-HorizontalAlign="Left" ItemStyle-HorizontalAlign="Left" AutoPostBackOnFilter="True" Visible="False"><ItemTemplate>
                                 <div runat="server" id="UsernameWrapper1" style="width: 100%;">
@@ -233,13 +269,13 @@
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn HeaderText="Password" UniqueName="Password2" DataField="Password" AutoPostBackOnFilter="True"><ItemTemplate>
                             <div style="width: 100%;">
                                 <div runat="server" id="ProvideAccessReasonFalseDiv" style="width: 100%;" Visible='<%# IIf(Eval("ProvideAccessReason") = "True", "False", "True") %>'>
-                                    <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType(Eval("Password"),String)) %></asp:LinkButton>
+                                    <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}¿{8}", Eval("PasswordID"), Eval("Title"), "", MaskPassword(Eval("Password").ToString()), Eval("PasswordList").ToString(), Eval("PasswordListID"), GetPasswordStrengthText2(Eval("Password").ToString()), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType(Eval("Password"),String)) %></asp:LinkButton>
                                     <div id="d_clip_container">
                                         <div class="multiple" id="<%# Global.cs_lib.XOREncryption("9119", CType(Eval("Password"),String)) %>" commandargument="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", "Password", System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString()), Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Eval("PasswordList").ToString()), Eval("PasswordListID"), System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString())) %>" title="Copy password to clipboard"></div>
                                     </div>
                                 </div>
                                 <div runat="server" id="ProvideAccessReasonTrueDiv" style="width: 100%;" Visible='<%# IIf(Eval("ProvideAccessReason") = "True", "True", "False") %>'>
-                                    <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType(Eval("Password"),String)) %></asp:LinkButton>
+                                    <asp:LinkButton runat="server" ID="MaskedPasswordButton2" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="ProvideAccessReason(this.id, 'View'); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", Eval("PasswordID"), Eval("Title").ToString(), "", MaskPassword(Eval("Password").ToString()), GetPasswordStrengthText2(Eval("Password").ToString()), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString()), HttpUtility.HtmlEncode(Eval("PasswordListID").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CType(Eval("Password"),String)) %></asp:LinkButton>
                                     <div id="d_clip_container2">
                                         <div class="multiple2" id="<%# System.Web.HttpUtility.HtmlEncode(CType(Eval("PasswordID"),String)) %>" hiddenValues="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}", "Password", System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString()), System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString()), Eval("PasswordID"), System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString()), System.Web.HttpUtility.HtmlEncode(Eval("PasswordListID").ToString())) %>" title="Copy password to clipboard" onclick="ProvideAccessReason(this.id, 'Copy'); return false;"></div>
                                     </div>

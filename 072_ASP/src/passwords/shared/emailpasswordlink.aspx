@@ -15,6 +15,7 @@ function Close_Window(refresh) {
     window.close();
 }
 function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
+function copyToClipboard() { navigator.clipboard.writeText(<%= HttpUtility.JavaScriptStringEncode(Session("SiteURL") & "/pid=" & HttpUtility.UrlEncode(Request.QueryString("PasswordID")), True) %>); }
 </script>
 </telerik:RadCodeBlock></head>
 <body>
