@@ -11,6 +11,11 @@
         var PasswordID = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordID")) %>';
         var PasswordListID = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID")) %>';
         var Title = '<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("Title")) %>';
+        // Request 'View' or 'Modify' access: the request form for this password.
+        function onSelectedIndexChanged(sender, args) {
+            var permissions = { ViewAccess: 'V', ModifyAccess: 'M' }[args.get_item().get_value()];
+            if (permissions) window.open('/passwords/shared/requestaccesspopup.aspx?PasswordListID=' + PasswordListID + '&PasswordID=' + PasswordID + '&Title=' + encodeURIComponent(Title) + '&Description=&Permissions=' + permissions, '_blank', 'width=600,height=550');
+        }
     </script>
     </telerik:RadCodeBlock>
 </head>
