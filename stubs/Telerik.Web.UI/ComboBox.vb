@@ -253,7 +253,12 @@ Namespace Telerik.Web.UI
             For Each k As String In Attributes.Keys
                 writer.AddAttribute(k, Attributes(k))
             Next
-            Dim change As String = RadWebControl.ClientCall(OnClientSelectedIndexChanged)
+            ' The page's OnClientSelectedIndexChanging may cancel a choice: the selection goes back, nothing posts.
+            Dim chosen As String = RadWebControl.ClientItem("s.options[s.selectedIndex].text", "s.options[s.selectedIndex].getAttribute('data-value')")
+            Dim change As String = If(IsTextBox, RadWebControl.ClientCall(OnClientSelectedIndexChanged), "var s=this;")
+            If Not IsTextBox AndAlso OnClientSelectedIndexChanging <> "" Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanging, chosen) & "if(c){s.value='" & SelectedIndex & "';return;}"
+            If Not IsTextBox Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanged, chosen)
+            If change = "var s=this;" Then change = ""
             If AutoPostBack Then change &= PostBackScript("")
             If change <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Onchange, change)
             If IsTextBox Then
@@ -287,6 +292,7 @@ Namespace Telerik.Web.UI
                 Dim item As RadComboBoxItem = _items(i)
                 If Not item.Visible Then Continue For
                 writer.AddAttribute(HtmlTextWriterAttribute.Value, i.ToString())
+                writer.AddAttribute("data-value", item.Value)
                 If i = selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
                 If item.IsSeparator OrElse Not item.Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
                 item.AddItemAttributes(writer)

@@ -40,11 +40,17 @@ Namespace Telerik.Web.UI
             Return Page.ClientScript.GetPostBackEventReference(Me, argument)
         End Function
 
-        ''' <summary>Calls a page script function named in an OnClient... property, if the page has it; as
-        ''' such functions may expect the original's client objects, an error in one is ignored.</summary>
-        Friend Shared Function ClientCall(functionName As String) As String
+        ''' <summary>Calls a page script function named in an OnClient... property, if the page has it, with
+        ''' args.get_item() (the item script given, if any) and args.set_cancel, which leaves c true; as such
+        ''' functions may expect more of the original's client objects, an error in one is ignored.</summary>
+        Friend Shared Function ClientCall(functionName As String, Optional item As String = "null") As String
             If String.IsNullOrEmpty(functionName) Then Return ""
-            Return "if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{});}catch(e){}}"
+            Return "var c=false;if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{get_item:function(){return " & item & ";},set_cancel:function(v){c=v;}});}catch(e){}}"
+        End Function
+
+        ''' <summary>A client item with get_text() and get_value(), from script expressions.</summary>
+        Friend Shared Function ClientItem(text As String, value As String) As String
+            Return "{get_text:function(){return " & text & ";},get_value:function(){return " & value & ";}}"
         End Function
     End Class
 

@@ -158,6 +158,8 @@ Namespace Telerik.Web.UI
             writer.AddStyleAttribute("list-style", "none")
             writer.AddStyleAttribute(HtmlTextWriterStyle.Margin, "0")
             writer.AddStyleAttribute("padding-left", If(path = "", "0", "1em"))
+            ' An opened group lies over what follows it, as a drop-down menu does.
+            If path <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Style, "position:absolute;z-index:100;background:#fff;border:1px solid #999;padding-right:1em;white-space:nowrap")
             writer.RenderBeginTag(HtmlTextWriterTag.Ul)
             For i As Integer = 0 To items.Count - 1
                 Dim item As RadMenuItem = items(i)
@@ -184,6 +186,8 @@ Namespace Telerik.Web.UI
                     writer.WriteEncodedText(item.Text)
                     writer.RenderEndTag()
                 Else
+                    ' The page's OnClientItemClicking may cancel the click (the item's postback or link).
+                    If OnClientItemClicking <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Onclick, RadWebControl.ClientCall(OnClientItemClicking, RadWebControl.ClientItem(System.Web.HttpUtility.JavaScriptStringEncode(item.Text, True), System.Web.HttpUtility.JavaScriptStringEncode(item.Value, True))) & "return !c;")
                     writer.AddAttribute(HtmlTextWriterAttribute.Href, If(item.NavigateUrl <> "", item.Url(item.NavigateUrl), "javascript:" & PostBackScript(itemPath)))
                     writer.RenderBeginTag(HtmlTextWriterTag.A)
                     item.RenderImage(writer)
