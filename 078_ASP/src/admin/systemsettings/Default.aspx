@@ -357,14 +357,41 @@
                 </asp:RadioButtonList>
                 <telerik:RadComboBox ID="AutoListAdminAccess" Skin="Windows7" Width="225px" style="padding-top: 10px;" runat="server">
                     <Items>
+                        <telerik:RadComboBoxItem Text="Do Not Provide Admin Access" ImageUrl="~/images/vote_no.png" Value="0" />
+                        <telerik:RadComboBoxItem Text="All Security Administrators" ImageUrl="~/images/vote_yes.png" Value="1" />
+                        <telerik:RadComboBoxItem IsSeparator="True" />
+                        <telerik:RadComboBoxItem Text="User Accounts" ImageUrl="~/images/group.png" Value="UA" />
+                        <telerik:RadComboBoxItem Text="Security Administrators" ImageUrl="~/images/securityadministrators.png" Value="SA" />
+                        <telerik:RadComboBoxItem Text="Security Groups" ImageUrl="~/images/securitygroups.png" Value="SG" />
+                        <telerik:RadComboBoxItem Text="Password Lists" ImageUrl="~/images/sharedlistreporting.gif" Value="PL" />
+                        <telerik:RadComboBoxItem Text="Reporting" ImageUrl="~/images/report.png" Value="R" />
+                        <telerik:RadComboBoxItem Text="Export All Passwords" ImageUrl="~/images/export.png" Value="EP" />
+                        <telerik:RadComboBoxItem Text="Auditing" ImageUrl="~/images/tree_auditing.png" Value="A" />
+                        <telerik:RadComboBoxItem Text="Email Templates" ImageUrl="~/images/email.png" Value="ET" />
+                        <telerik:RadComboBoxItem Text="Password Strength Policy" ImageUrl="~/images/passwordstrength.png" Value="PS" />
+                        <telerik:RadComboBoxItem Text="Bad Passwords" ImageUrl="~/images/badpasswords.png" Value="BP" />
+                        <telerik:RadComboBoxItem Text="Password Generator" ImageUrl="~/images/passwordgenerator.png" Value="PG" />
+                        <telerik:RadComboBoxItem Text="Active Directory Domains" ImageUrl="~/images/useracceptance.gif" Value="AD" />
+                        <telerik:RadComboBoxItem Text="System Settings" ImageUrl="~/images/systemsettings.png" Value="SS" />
+                        <telerik:RadComboBoxItem Text="Emergency Access" ImageUrl="~/images/tab_accesspermissions.png" Value="EA" />
+                        <telerik:RadComboBoxItem Text="Licensing" ImageUrl="~/images/license.gif" Value="L" />
                     </Items>
                 </telerik:RadComboBox>
             </telerik:RadPageView>
             <telerik:RadPageView ID="PasswordOptionsPage" runat="server">
                 <asp:Image ID="Image7" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="This includes deleting and restoring password records, but excludes the option to unlink them.<br>Deleting an entire Password List will not delete linked Passwords in other Password Lists as well." runat="server" />
-                <asp:RadioButtonList ID="SyncLinkedPasswordDeleteStatus" RepeatDirection="Horizontal" runat="server" />
+                <asp:RadioButtonList ID="SyncLinkedPasswordDeleteStatus" RepeatDirection="Horizontal" runat="server">
+                    <asp:ListItem Value="True" Selected="True" Text="Yes" />
+                    <asp:ListItem Value="False" Text="No" />
+                </asp:RadioButtonList>
                 <telerik:RadComboBox ID="BadPasswordStrengthIndicator" Skin="Windows7" Width="225px" style="padding-top: 10px;" runat="server">
                     <Items>
+                        <telerik:RadComboBoxItem Text="Allow Bad Passwords" Value="5" />
+                        <telerik:RadComboBoxItem Text="Very Poor" Value="0" />
+                        <telerik:RadComboBoxItem Text="Weak" Value="1" />
+                        <telerik:RadComboBoxItem Text="Average" Value="2" />
+                        <telerik:RadComboBoxItem Text="Strong" Value="3" />
+                        <telerik:RadComboBoxItem Text="Excellent" Value="4" />
                     </Items>
                 </telerik:RadComboBox>
                 <asp:Image ID="Image3" ImageUrl="~/images/comment.png" ImageAlign="AbsMiddle" ToolTip="In Chrome and Firefox, a button will be presented to the user to manually clear the clipboard" runat="server" />
