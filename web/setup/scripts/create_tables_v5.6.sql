@@ -22,7 +22,7 @@ CREATE TABLE IF NOT EXISTS [SystemSettings] (
   [AlertExportedPasswords] VARCHAR(10) NOT NULL DEFAULT '1',
   [ShowRecentActivityGridTo] VARCHAR(50) NOT NULL DEFAULT 'True:True:True:True:True', [ModifyPermissions] VARCHAR(50) NOT NULL DEFAULT 'True:True:True',
   [GuestCanCreatePasswords] TINYINT(1) NOT NULL DEFAULT 0, [SyncADEnabledStatus] TINYINT(1) NOT NULL DEFAULT 0, [SyncADDeleteStatus] INT NOT NULL DEFAULT 2,
-  [AllowAuditPurging] TINYINT(1) NOT NULL DEFAULT 0, [SyncLinkedPasswordDeleteStatus] INT NOT NULL DEFAULT 0,
+  [AllowAuditPurging] TINYINT(1) NOT NULL DEFAULT 0, [SyncLinkedPasswordDeleteStatus] TINYINT(1) NOT NULL DEFAULT 0,
   [HACheckForImages] VARCHAR(50) NOT NULL DEFAULT '0', [CodePage] VARCHAR(50) NOT NULL DEFAULT '', [ConflictingAuthentication] TINYINT(1) NOT NULL DEFAULT 0,
   [SendAccessRequestsTo] VARCHAR(10) NOT NULL DEFAULT '0', [PasswordMaskingLength] VARCHAR(10) NOT NULL DEFAULT '0',
   [WindowsSyncUserID] VARCHAR(255) NOT NULL DEFAULT '', [WindowsSyncPassword] VARCHAR(255) NOT NULL DEFAULT '',
