@@ -67,6 +67,8 @@ http {
     client_body_temp_path $RUN/nginx-body;
     fastcgi_temp_path $RUN/nginx-fastcgi;
     server {
+        # ASP.NET answers in UTF-8 and says so, as IIS sends it
+        charset utf-8;
         listen $HOST:$PORT;
         root $OUT/site;
         location / {

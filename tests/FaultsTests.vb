@@ -29,10 +29,10 @@ Public Class FaultsTests
     ' Administration reads any list, also one the administrator has no access to.
     <Fact>
     Public Sub ListOutsideTheAdministratorsAccess_OpensForEditFromAdministration()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description) VALUES ('Unshared', 'No access')")
+        Sql("INSERT INTO PasswordLists (PasswordList, Description) VALUES ('0 Unshared', 'No access')")
         Dim s = FromShell("/admin/passwords/default.aspx")
-        s.PostBack(Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*ViewButton)&#39;,&#39;&#39;\)"">Unshared<").Groups(1).Value)
-        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = 'Unshared'"))
+        s.PostBack(Regex.Match(s.Html, "__doPostBack\(&#39;([^&]*ViewButton)&#39;,&#39;&#39;\)"">0 Unshared<").Groups(1).Value)
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '0 Unshared'"))
         Assert.Equal("/passwords/shared/editpasswordlist.aspx", s.Url.AbsolutePath.ToLower())
     End Sub
 

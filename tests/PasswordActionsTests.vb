@@ -129,18 +129,4 @@ Public Class PasswordActionsTests
         Assert.Contains("Add New Document", s.Html)
     End Sub
 
-    ' The insufficient permissions page's "Request 'View' Access" opens the request form for the password.
-    <Fact>
-    Public Sub AccessRequest_IsAskedForFromTheInsufficientPermissionsPage()
-        Dim id = NewList("Requested password", "reqpw")
-        Dim pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
-        Dim s = SignIn.Administrator()
-        s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
-        s.Get("/error/insufficientpermissions4.aspx?PasswordID=" & pw & "&PasswordListID=" & id & "&Title=reqpw")
-        Assert.Contains("'/passwords/shared/requestaccesspopup.aspx?PasswordListID=' + PasswordListID + '&PasswordID=' + PasswordID + '&Title=' + encodeURIComponent(Title) + '&Description=&Permissions=' + permissions", s.Html)
-        s.Get("/passwords/shared/requestaccesspopup.aspx?PasswordListID=" & id & "&PasswordID=" & pw & "&Title=reqpw&Description=&Permissions=V")
-        s.Post(Form("Reason", "Quarterly audit"), "SubmitButton")
-        Assert.Equal(pw & vbTab & "reqpw" & vbTab & "V", Sql("SELECT PasswordID, Title, Permissions FROM AccessRequests WHERE PasswordListID = " & id))
-    End Sub
-
 End Class

@@ -254,7 +254,8 @@ Namespace Telerik.Web.UI
                 writer.AddAttribute(k, Attributes(k))
             Next
             ' The page's OnClientSelectedIndexChanging may cancel a choice: the selection goes back, nothing posts.
-            Dim chosen As String = RadWebControl.ClientItem("s.options[s.selectedIndex].text", "s.options[s.selectedIndex].getAttribute('data-value')")
+            Dim values As String = "[" & String.Join(",", _items.Select(Function(i) System.Web.HttpUtility.JavaScriptStringEncode(i.Value, True))) & "]"
+            Dim chosen As String = RadWebControl.ClientItem("s.options[s.selectedIndex].text", values & "[s.value]")
             Dim change As String = If(IsTextBox, RadWebControl.ClientCall(OnClientSelectedIndexChanged), "var s=this;")
             If Not IsTextBox AndAlso OnClientSelectedIndexChanging <> "" Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanging, chosen) & "if(c){s.value='" & SelectedIndex & "';return;}"
             If Not IsTextBox Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanged, chosen)
@@ -292,7 +293,6 @@ Namespace Telerik.Web.UI
                 Dim item As RadComboBoxItem = _items(i)
                 If Not item.Visible Then Continue For
                 writer.AddAttribute(HtmlTextWriterAttribute.Value, i.ToString())
-                writer.AddAttribute("data-value", item.Value)
                 If i = selected Then writer.AddAttribute(HtmlTextWriterAttribute.Selected, "selected")
                 If item.IsSeparator OrElse Not item.Enabled Then writer.AddAttribute(HtmlTextWriterAttribute.Disabled, "disabled")
                 item.AddItemAttributes(writer)
