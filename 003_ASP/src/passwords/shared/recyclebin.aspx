@@ -7,6 +7,9 @@
     <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
     <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
     <title></title>
+    <style type="text/css">
+        .multiple { float: left; width: 14px; height: 14px; border: 1px solid #999; cursor: pointer; }
+    </style>
     <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
     <script type="text/javascript">
         var PasswordListID = <%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID"), True) %>;
@@ -37,6 +40,18 @@
             frame.name = 'PasswordViewed'; frame.style.display = 'none'; document.body.appendChild(frame);
             theForm.target = frame.name; __doPostBack('PasswordViewedLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
         }
+        // Copy buttons: the id is the password as cs_lib.XOREncryption("9119", value) writes it (four hex digits a character,
+        // each XOR the key's character). The copy is audited by AddAuditEvent (AddAuditLink's postback), which reads the
+        // button's commandargument after its first field: Title¿Description¿PasswordID¿Username.
+        document.addEventListener('click', function (e) {
+            var div = e.target, value = '';
+            if (div.className != 'multiple') return;
+            for (var i = 0; i < div.id.length; i += 4) value += String.fromCharCode(parseInt(div.id.substr(i, 4), 16) ^ '9119'.charCodeAt(i / 4 % 4));
+            navigator.clipboard.writeText(value).then(function () {
+                document.getElementById('hiddenPasswordField').value = div.getAttribute('commandargument').replace(/^[^¿]*¿/, '');
+                __doPostBack('AddAuditLink', '');
+            });
+        });
         function OpenGuideWindow() { window.open('viewguide.aspx?PasswordListID=' + PasswordListID, '_blank', 'width=715,height=500'); }
         function MM_openBrWindow(url) { window.open(url); }
     </script>

@@ -3,6 +3,10 @@
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
 <title>Passwordstate</title>
+<style type="text/css">
+    div[id^=d_clip_container] { display: inline; }
+    .multiple { display: inline-block; width: 14px; height: 14px; border: 1px solid #999; cursor: pointer; }
+</style>
 <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
 <script type="text/javascript">
 function Close_Window(refresh) {
@@ -10,6 +14,18 @@ function Close_Window(refresh) {
     window.close();
 }
 function BeginPasswordCheckCompliance() { }
+// Copy buttons: the commandargument names the box whose value is copied (Username, Password, GenericFieldNPassword).
+// The copy is audited by AddAuditLink's postback into a hidden frame, as the page's ajax request did, so the form stays as typed.
+document.addEventListener('click', function (e) {
+    var div = e.target;
+    if (div.className != 'multiple') return;
+    navigator.clipboard.writeText(document.getElementById(div.getAttribute('commandargument')).value).then(function () {
+        var frame = document.createElement('iframe');
+        frame.name = 'CopyAudit'; frame.style.display = 'none'; document.body.appendChild(frame);
+        document.getElementById('hiddenPasswordField').value = div.getAttribute('commandargument');
+        theForm.target = frame.name; __doPostBack('AddAuditLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
+    });
+});
 </script>
 </telerik:RadCodeBlock>
 </head>
@@ -23,14 +39,14 @@ function BeginPasswordCheckCompliance() { }
 <telerik:RadMultiPage ID="RadMultiPage1" runat="server" SelectedIndex="0">
 <telerik:RadPageView ID="PasswordDetailsPage" runat="server">
 <div id="PasswordPanel" runat="server"><div id="TitleDiv" runat="server">Title: <asp:TextBox ID="Title_Field" runat="server" Width="300px" /> *<asp:RequiredFieldValidator ID="Title_RequiredFieldValidator" runat="server" ControlToValidate="Title_Field" Display="None" ErrorMessage="Title is a required field" /></div>
-<div id="UserNameDiv" runat="server">User Name: <asp:TextBox ID="Username" runat="server" Width="300px" /><div id="UserName_Required" runat="server" style="display: inline; color: red;">*</div>
+<div id="UserNameDiv" runat="server">User Name: <asp:TextBox ID="Username" runat="server" Width="300px" /><div id="d_clip_container2" runat="server"><div id="CopyClipboard2" runat="server" class="multiple" commandargument="Username"></div></div><div id="UserName_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:RequiredFieldValidator ID="UserName_RequiredFieldValidator" runat="server" ControlToValidate="Username" Display="None" ErrorMessage="User Name is a required field" /></div>
 <div id="DescriptionDiv" runat="server">Description: <asp:TextBox ID="Description" runat="server" Width="300px" /><div id="Description_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:RequiredFieldValidator ID="Description_RequiredFieldValidator" runat="server" ControlToValidate="Description" Display="None" ErrorMessage="Description is a required field" /></div>
 <div id="GenericField1Div" runat="server"><asp:Label ID="GenericField1Label" runat="server" Text="Generic Field 1" />: <div id="GenericField1_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField1TextDiv" runat="server"><asp:TextBox ID="GenericField1" runat="server" Width="300px" /></div>
 <div id="GenericField1FreeTextDiv" runat="server"><asp:TextBox ID="GenericField1FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField1PasswordDiv" runat="server"><asp:TextBox ID="GenericField1Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField1VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField1GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container3" runat="server"><div id="CopyClipboard3" runat="server"></div>
+<div id="GenericField1PasswordDiv" runat="server"><asp:TextBox ID="GenericField1Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField1VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField1GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container3" runat="server"><div id="CopyClipboard3" runat="server" class="multiple" commandargument="GenericField1Password"></div>
 </div>
 </div>
 <div id="GenericField1SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField1Select" runat="server" Width="300px" /></div>
@@ -40,7 +56,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField2Div" runat="server"><asp:Label ID="GenericField2Label" runat="server" Text="Generic Field 2" />: <div id="GenericField2_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField2TextDiv" runat="server"><asp:TextBox ID="GenericField2" runat="server" Width="300px" /></div>
 <div id="GenericField2FreeTextDiv" runat="server"><asp:TextBox ID="GenericField2FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField2PasswordDiv" runat="server"><asp:TextBox ID="GenericField2Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField2VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField2GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container4" runat="server"><div id="CopyClipboard4" runat="server"></div>
+<div id="GenericField2PasswordDiv" runat="server"><asp:TextBox ID="GenericField2Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField2VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField2GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container4" runat="server"><div id="CopyClipboard4" runat="server" class="multiple" commandargument="GenericField2Password"></div>
 </div>
 </div>
 <div id="GenericField2SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField2Select" runat="server" Width="300px" /></div>
@@ -50,7 +66,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField3Div" runat="server"><asp:Label ID="GenericField3Label" runat="server" Text="Generic Field 3" />: <div id="GenericField3_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField3TextDiv" runat="server"><asp:TextBox ID="GenericField3" runat="server" Width="300px" /></div>
 <div id="GenericField3FreeTextDiv" runat="server"><asp:TextBox ID="GenericField3FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField3PasswordDiv" runat="server"><asp:TextBox ID="GenericField3Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField3VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField3GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container5" runat="server"><div id="CopyClipboard5" runat="server"></div>
+<div id="GenericField3PasswordDiv" runat="server"><asp:TextBox ID="GenericField3Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField3VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField3GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container5" runat="server"><div id="CopyClipboard5" runat="server" class="multiple" commandargument="GenericField3Password"></div>
 </div>
 </div>
 <div id="GenericField3SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField3Select" runat="server" Width="300px" /></div>
@@ -60,7 +76,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField4Div" runat="server"><asp:Label ID="GenericField4Label" runat="server" Text="Generic Field 4" />: <div id="GenericField4_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField4TextDiv" runat="server"><asp:TextBox ID="GenericField4" runat="server" Width="300px" /></div>
 <div id="GenericField4FreeTextDiv" runat="server"><asp:TextBox ID="GenericField4FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField4PasswordDiv" runat="server"><asp:TextBox ID="GenericField4Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField4VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField4GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container6" runat="server"><div id="CopyClipboard6" runat="server"></div>
+<div id="GenericField4PasswordDiv" runat="server"><asp:TextBox ID="GenericField4Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField4VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField4GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container6" runat="server"><div id="CopyClipboard6" runat="server" class="multiple" commandargument="GenericField4Password"></div>
 </div>
 </div>
 <div id="GenericField4SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField4Select" runat="server" Width="300px" /></div>
@@ -70,7 +86,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField5Div" runat="server"><asp:Label ID="GenericField5Label" runat="server" Text="Generic Field 5" />: <div id="GenericField5_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField5TextDiv" runat="server"><asp:TextBox ID="GenericField5" runat="server" Width="300px" /></div>
 <div id="GenericField5FreeTextDiv" runat="server"><asp:TextBox ID="GenericField5FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField5PasswordDiv" runat="server"><asp:TextBox ID="GenericField5Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField5VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField5GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container7" runat="server"><div id="CopyClipboard7" runat="server"></div>
+<div id="GenericField5PasswordDiv" runat="server"><asp:TextBox ID="GenericField5Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField5VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField5GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container7" runat="server"><div id="CopyClipboard7" runat="server" class="multiple" commandargument="GenericField5Password"></div>
 </div>
 </div>
 <div id="GenericField5SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField5Select" runat="server" Width="300px" /></div>
@@ -80,7 +96,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField6Div" runat="server"><asp:Label ID="GenericField6Label" runat="server" Text="Generic Field 6" />: <div id="GenericField6_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField6TextDiv" runat="server"><asp:TextBox ID="GenericField6" runat="server" Width="300px" /></div>
 <div id="GenericField6FreeTextDiv" runat="server"><asp:TextBox ID="GenericField6FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField6PasswordDiv" runat="server"><asp:TextBox ID="GenericField6Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField6VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField6GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container8" runat="server"><div id="CopyClipboard8" runat="server"></div>
+<div id="GenericField6PasswordDiv" runat="server"><asp:TextBox ID="GenericField6Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField6VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField6GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container8" runat="server"><div id="CopyClipboard8" runat="server" class="multiple" commandargument="GenericField6Password"></div>
 </div>
 </div>
 <div id="GenericField6SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField6Select" runat="server" Width="300px" /></div>
@@ -90,7 +106,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField7Div" runat="server"><asp:Label ID="GenericField7Label" runat="server" Text="Generic Field 7" />: <div id="GenericField7_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField7TextDiv" runat="server"><asp:TextBox ID="GenericField7" runat="server" Width="300px" /></div>
 <div id="GenericField7FreeTextDiv" runat="server"><asp:TextBox ID="GenericField7FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField7PasswordDiv" runat="server"><asp:TextBox ID="GenericField7Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField7VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField7GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container9" runat="server"><div id="CopyClipboard9" runat="server"></div>
+<div id="GenericField7PasswordDiv" runat="server"><asp:TextBox ID="GenericField7Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField7VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField7GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container9" runat="server"><div id="CopyClipboard9" runat="server" class="multiple" commandargument="GenericField7Password"></div>
 </div>
 </div>
 <div id="GenericField7SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField7Select" runat="server" Width="300px" /></div>
@@ -100,7 +116,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField8Div" runat="server"><asp:Label ID="GenericField8Label" runat="server" Text="Generic Field 8" />: <div id="GenericField8_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField8TextDiv" runat="server"><asp:TextBox ID="GenericField8" runat="server" Width="300px" /></div>
 <div id="GenericField8FreeTextDiv" runat="server"><asp:TextBox ID="GenericField8FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField8PasswordDiv" runat="server"><asp:TextBox ID="GenericField8Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField8VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField8GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container10" runat="server"><div id="CopyClipboard10" runat="server"></div>
+<div id="GenericField8PasswordDiv" runat="server"><asp:TextBox ID="GenericField8Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField8VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField8GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container10" runat="server"><div id="CopyClipboard10" runat="server" class="multiple" commandargument="GenericField8Password"></div>
 </div>
 </div>
 <div id="GenericField8SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField8Select" runat="server" Width="300px" /></div>
@@ -110,7 +126,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField9Div" runat="server"><asp:Label ID="GenericField9Label" runat="server" Text="Generic Field 9" />: <div id="GenericField9_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField9TextDiv" runat="server"><asp:TextBox ID="GenericField9" runat="server" Width="300px" /></div>
 <div id="GenericField9FreeTextDiv" runat="server"><asp:TextBox ID="GenericField9FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField9PasswordDiv" runat="server"><asp:TextBox ID="GenericField9Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField9VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField9GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container11" runat="server"><div id="CopyClipboard11" runat="server"></div>
+<div id="GenericField9PasswordDiv" runat="server"><asp:TextBox ID="GenericField9Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField9VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField9GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container11" runat="server"><div id="CopyClipboard11" runat="server" class="multiple" commandargument="GenericField9Password"></div>
 </div>
 </div>
 <div id="GenericField9SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField9Select" runat="server" Width="300px" /></div>
@@ -120,7 +136,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="GenericField10Div" runat="server"><asp:Label ID="GenericField10Label" runat="server" Text="Generic Field 10" />: <div id="GenericField10_Required" runat="server" style="display: inline; color: red;">*</div>
 <div id="GenericField10TextDiv" runat="server"><asp:TextBox ID="GenericField10" runat="server" Width="300px" /></div>
 <div id="GenericField10FreeTextDiv" runat="server"><asp:TextBox ID="GenericField10FreeText" runat="server" TextMode="MultiLine" Width="300px" /></div>
-<div id="GenericField10PasswordDiv" runat="server"><asp:TextBox ID="GenericField10Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField10VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField10GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container12" runat="server"><div id="CopyClipboard12" runat="server"></div>
+<div id="GenericField10PasswordDiv" runat="server"><asp:TextBox ID="GenericField10Password" runat="server" TextMode="Password" Width="250px" /><asp:ImageButton ID="GenericField10VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GenericField10GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container12" runat="server"><div id="CopyClipboard12" runat="server" class="multiple" commandargument="GenericField10Password"></div>
 </div>
 </div>
 <div id="GenericField10SelectDiv" runat="server"><telerik:RadComboBox ID="GenericField10Select" runat="server" Width="300px" /></div>
@@ -134,7 +150,7 @@ function BeginPasswordCheckCompliance() { }
 <div id="URLDiv" runat="server">URL: <asp:TextBox ID="URL" runat="server" Width="300px" /><div id="URL_Required" runat="server" style="display: inline; color: red;">*</div>
 <asp:RequiredFieldValidator ID="URL_RequiredFieldValidator" runat="server" ControlToValidate="URL" Display="None" ErrorMessage="URL is a required field" /></div>
 <div id="PasswordDiv" runat="server">Password: <asp:TextBox ID="Password" runat="server" TextMode="Password" Width="250px" /><div id="Password_Required" runat="server" style="display: inline; color: red;">*</div>
-<asp:ImageButton ID="VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container" runat="server"><div id="CopyClipboard" runat="server"></div>
+<asp:ImageButton ID="VisibilityButton" runat="server" ImageUrl="~/images/zoomin.png" CausesValidation="False" /><asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generatepassword.png" CausesValidation="False" /><div id="d_clip_container" runat="server"><div id="CopyClipboard" runat="server" class="multiple" commandargument="Password"></div>
 </div>
 <asp:RequiredFieldValidator ID="Password_RequiredFieldValidator" runat="server" ControlToValidate="Password" Display="None" ErrorMessage="Password is a required field" /><asp:PasswordStrength ID="PasswordStrength" runat="server" TargetControlID="Password" /></div>
 <div id="ConfirmPasswordDiv" runat="server">Confirm Password: <asp:TextBox ID="ConfirmPassword" runat="server" TextMode="Password" Width="250px" /><div id="ConfirmPassword_Required" runat="server" style="display: inline; color: red;">*</div>
@@ -178,8 +194,6 @@ function BeginPasswordCheckCompliance() { }
 <telerik:RadCodeBlock ID="RadCodeBlock2" runat="server"></telerik:RadCodeBlock>
 <asp:Label ID="Label7" runat="server" />
 <asp:Label ID="Label9" runat="server" />
-<div id="CopyClipboard2" runat="server"></div>
-<div id="d_clip_container2" runat="server"></div>
 <asp:Label ID="Label10" runat="server" />
 <asp:Label ID="Label14" runat="server" />
 <asp:CheckBox ID="PG_IncludeAlphaSpecial" runat="server" style="display: none;" />

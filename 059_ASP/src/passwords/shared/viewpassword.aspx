@@ -19,6 +19,7 @@
             margin: 0;
             padding: 0;
         } 
+        .multiple { float: left; width: 14px; height: 14px; border: 1px solid #999; cursor: pointer; }
     </style>
     <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
 <script type="text/javascript">
@@ -26,6 +27,16 @@ function Close_Window(refresh) {
     if (refresh && window.opener) { window.opener.location.reload(); }
     window.close();
 }
+// Copy buttons: the commandargument's first field names the value (Username, Password, GenericFieldNPassword), which
+// the hidden Original... box holds. The copy is audited by AddAuditLink's postback with the commandargument.
+document.addEventListener('click', function (e) {
+    var div = e.target;
+    if (div.className != 'multiple') return;
+    navigator.clipboard.writeText(document.getElementById('Original' + div.getAttribute('commandargument').split('¿')[0]).value).then(function () {
+        document.getElementById('hiddenPasswordField').value = div.getAttribute('commandargument');
+        __doPostBack('AddAuditLink', '');
+    });
+});
 </script>
 </telerik:RadCodeBlock></head>
 <body>

@@ -12,6 +12,7 @@
 	   margin-left: -21px !important;
 	   
    } 
+   .multiple, .multiple2 { float: left; width: 14px; height: 14px; border: 1px solid #999; cursor: pointer; }
 
 </style>
 <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
@@ -67,6 +68,17 @@ function selectAllItems() {
     var boxes = document.getElementById('PasswordListsListBox').getElementsByTagName('input');
     for (var i = 0; i < boxes.length; i++) boxes[i].checked = true;
 }
+// Copy buttons: the id is the value as cs_lib.XOREncryption("9119", value) writes it (four hex digits a character, each XOR
+// the key's character). The copy is audited by AddAuditEvent (AddAuditLink's postback) with the button's commandargument.
+document.addEventListener('click', function (e) {
+    var div = e.target, value = '';
+    if (div.className != 'multiple') return;
+    for (var i = 0; i < div.id.length; i += 4) value += String.fromCharCode(parseInt(div.id.substr(i, 4), 16) ^ '9119'.charCodeAt(i / 4 % 4));
+    navigator.clipboard.writeText(value).then(function () {
+        document.getElementById('hiddenPasswordField').value = div.getAttribute('commandargument');
+        __doPostBack('AddAuditLink', '');
+    });
+});
 function OpenGuideWindow() { window.open('viewguide.aspx?PasswordListID=' + PasswordListID, '_blank', 'width=715,height=500'); }
 function MM_openBrWindow(url) { window.open(url); }
 function showHideScreenOptions() { var o = document.getElementById('ScreenOptions').style; o.display = o.display == 'none' ? '' : 'none'; }

@@ -13,6 +13,7 @@
        position: absolute;
 	   margin-left: -21px !important;
    }  
+   .multiple, .multiple2 { float: left; width: 14px; height: 14px; border: 1px solid #999; cursor: pointer; }
 </style>
 <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
 <script type="text/javascript">
@@ -52,6 +53,17 @@ function showHidePassword() {
     frame.name = 'PasswordViewed'; frame.style.display = 'none'; document.body.appendChild(frame);
     theForm.target = frame.name; __doPostBack('PasswordViewedLink', ''); theForm.target = ''; theForm.__EVENTTARGET.value = '';
 }
+// Copy buttons: the id is the value as cs_lib.XOREncryption("9119", value) writes it (four hex digits a character, each XOR
+// the key's character). The copy is audited by AddAuditEvent (AddAuditLink's postback) with the button's commandargument.
+document.addEventListener('click', function (e) {
+    var div = e.target, value = '';
+    if (div.className != 'multiple') return;
+    for (var i = 0; i < div.id.length; i += 4) value += String.fromCharCode(parseInt(div.id.substr(i, 4), 16) ^ '9119'.charCodeAt(i / 4 % 4));
+    navigator.clipboard.writeText(value).then(function () {
+        document.getElementById('hiddenPasswordField').value = div.getAttribute('commandargument');
+        __doPostBack('AddAuditLink', '');
+    });
+});
 function MM_openBrWindow(url) { window.open(url); }
 function showHideScreenOptions() { var o = document.getElementById('ScreenOptions').style; o.display = o.display == 'none' ? '' : 'none'; }
 </script>
@@ -193,7 +205,7 @@ function showHideScreenOptions() { var o = document.getElementById('ScreenOption
                                     <div runat="server" id="ProvideAccessReasonFalseDiv" style="width: 100%;" Visible='<%# IIf((Eval("ProvideAccessReason") = "True"), "False", "True") %>'>
                                         <asp:LinkButton runat="server" ID="MaskedPasswordButton" CssClass="wordwrap" ToolTip="Click to Show or Hide Password" OnClientClick="initiateShowHidePassword(this.id, this.innerHTML); return false;" hiddenValues='<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", Eval("PasswordID"), Eval("Title").ToString(), "", MaskPassword(Eval("Password").ToString()), Eval("PasswordList").ToString(), Eval("PasswordListID"), HttpUtility.HtmlEncode(Eval("Username").ToString()), HttpUtility.HtmlEncode(Eval("Description").ToString())) %>' Style="margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;"><%# MaskPassword(CStr(Eval("Password"))) %></asp:LinkButton>
                                         <div id="d_clip_container">
-                                            <div class="multiple" id="<%# Global.cs_lib.XOREncryption("9119", CStr(Eval("Password"))) %>" commandargument="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}¿{7}", "Password", Global.System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString), Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Eval("PasswordList").ToString), Eval("PasswordListID"), GetPasswordStrengthText2(Eval("Password").ToString), Global.System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString)) %>" title="Copy password to clipboard"></div>
+                                            <div class="multiple" id="<%# Global.cs_lib.XOREncryption("9119", CStr(Eval("Password"))) %>" commandargument="<%# String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", "Password", Global.System.Web.HttpUtility.HtmlEncode(Eval("Title").ToString), Global.System.Web.HttpUtility.HtmlEncode(Eval("Description").ToString), Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Eval("PasswordList").ToString), Eval("PasswordListID"), Global.System.Web.HttpUtility.HtmlEncode(Eval("Username").ToString)) %>" title="Copy password to clipboard"></div>
                                         </div>
                                     </div>
                                     <div runat="server" id="ProvideAccessReasonTrueDiv" style="width: 100%;" Visible='<%# IIf((Eval("ProvideAccessReason") = "True"), "True", "False") %>'>
