@@ -19,6 +19,8 @@
 
 	    function Close_Window() {
 
+            // A window of its own (window.open) closes; inside a RadWindow the parent page closes it.
+            if (window.parent == window) { window.close(); return; }
             window.parent.CloseAndRebind(null, null, null);
 			
         }

@@ -10,6 +10,8 @@
         <script type="text/javascript">
 
          function Close_Window() {
+                // A window of its own (window.open) closes; inside a RadWindow the parent page closes it.
+                if (self.parent == self) { window.close(); return; }
                 self.parent.Close_Window("ViewGuideWindow");
             }
 
