@@ -41,6 +41,7 @@ Public Class ClipboardTests
         Dim id = NewList(title)
         Dim s = SignIn.Administrator()
         s.Get("/passwords/shared/default.aspx?PasswordListID=&screenwidth=1280")
+        s.Post(Form("RadComboBox1", title, "SearchButton.x", "1", "SearchButton.y", "1"))
         ClickCopy(s, title)
         Assert.Contains("(Title = " & title & ", Username = copier).", Sql("SELECT Description FROM Auditing WHERE Activity = 'Password Copied to Clipboard' AND PasswordListID = " & id))
     End Sub
