@@ -12,11 +12,24 @@ Partial Public Class preferences_notifications
     Protected WithEvents CancelButton As Global.System.Web.UI.WebControls.LinkButton
     Protected WithEvents SaveButton As Global.System.Web.UI.WebControls.LinkButton
 
+    ' Whose choices these are, and where Save and Cancel return (Administration's page sets another user's).
+    Protected Overridable ReadOnly Property UserID As String
+        Get
+            Return Session("UserID")
+        End Get
+    End Property
+
+    Protected Overridable ReadOnly Property ReturnUrl As String
+        Get
+            Return "default.aspx?SelectedTab=Email Notifications"
+        End Get
+    End Property
+
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not Page.IsPostBack Then
             QuerySessionStatus(Page.Request.Url.AbsolutePath)
 
-            For Each dr As DataRow In QueryUserEmailNotifications(Session("UserID")).Rows
+            For Each dr As DataRow In QueryUserEmailNotifications(UserID).Rows
                 Dim item As New ListItem(dr("Category").ToString, dr("EmailTemplateID").ToString)
                 item.Selected = CBool(dr("Chosen"))
                 EmailNotifications.Items.Add(item)
@@ -31,12 +44,12 @@ Partial Public Class preferences_notifications
     End Sub
 
     Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
-        UpdateUserEmailNotifications(Session("UserID"), EmailNotifications.Items.Cast(Of ListItem).Where(Function(i) i.Selected).Select(Function(i) i.Value).ToList)
-        Response.Redirect("default.aspx?SelectedTab=Email Notifications")
+        UpdateUserEmailNotifications(UserID, EmailNotifications.Items.Cast(Of ListItem).Where(Function(i) i.Selected).Select(Function(i) i.Value).ToList)
+        Response.Redirect(ReturnUrl)
     End Sub
 
     Protected Sub CancelButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
-        Response.Redirect("default.aspx?SelectedTab=Email Notifications")
+        Response.Redirect(ReturnUrl)
     End Sub
 
 End Class
