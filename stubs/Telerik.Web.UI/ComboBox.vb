@@ -253,13 +253,13 @@ Namespace Telerik.Web.UI
             For Each k As String In Attributes.Keys
                 writer.AddAttribute(k, Attributes(k))
             Next
-            ' The page's OnClientSelectedIndexChanging may cancel a choice: the selection goes back, nothing posts.
-            Dim values As String = "[" & String.Join(",", _items.Select(Function(i) System.Web.HttpUtility.JavaScriptStringEncode(i.Value, True))) & "]"
-            Dim chosen As String = RadWebControl.ClientItem("s.options[s.selectedIndex].text", values & "[s.value]")
-            Dim change As String = If(IsTextBox, RadWebControl.ClientCall(OnClientSelectedIndexChanged), "var s=this;")
-            If Not IsTextBox AndAlso OnClientSelectedIndexChanging <> "" Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanging, chosen) & "if(c){s.value='" & SelectedIndex & "';return;}"
-            If Not IsTextBox Then change &= RadWebControl.ClientCall(OnClientSelectedIndexChanged, chosen)
-            If change = "var s=this;" Then change = ""
+            ' Both client handlers get the chosen item (s: the list); OnClientSelectedIndexChanging may cancel the
+            ' choice: the selection goes back and nothing posts.
+            Dim chosen As String = If(IsTextBox, "null", RadWebControl.ClientItem("s.options[s.selectedIndex].text",
+                "[" & String.Join(",", _items.Select(Function(i) System.Web.HttpUtility.JavaScriptStringEncode(i.Value, True))) & "][s.value]"))
+            Dim change As String = RadWebControl.ClientCall(OnClientSelectedIndexChanged, chosen)
+            If Not IsTextBox AndAlso OnClientSelectedIndexChanging <> "" Then change = RadWebControl.ClientCall(OnClientSelectedIndexChanging, chosen) & "if(c){s.value='" & SelectedIndex & "';return;}" & change
+            If change <> "" AndAlso Not IsTextBox Then change = "var s=this;" & change
             If AutoPostBack Then change &= PostBackScript("")
             If change <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Onchange, change)
             If IsTextBox Then
