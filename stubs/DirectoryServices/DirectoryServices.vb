@@ -81,6 +81,8 @@ Namespace System.DirectoryServices
             Dim conn As New ReaderSafeConnection()
             conn.Connect(host, port)
             Try
+                ' The library binds a name with an empty password anonymously; a domain refuses it as a wrong password.
+                If Username <> "" AndAlso Password = "" Then Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, Nothing)
                 conn.Bind(If(Username, ""), If(Password, ""))
                 If _dn Is Nothing Then _dn = conn.Read("", {"defaultNamingContext"}).getAttribute("defaultNamingContext").StringValue
             Catch
