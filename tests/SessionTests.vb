@@ -56,11 +56,11 @@ Public Class SessionTests
         Assert.Contains("New Version Available (V5.7 Build 5700)", site.Html)
     End Sub
 
-    ' The Google Authenticator code of now for the secret JBSWY3DPEHPK3PXP (RFC 6238).
-    Private Shared Function TotpCode() As String
+    ' The Google Authenticator code of now for the secret JBSWY3DPEHPK3PXP, or the one of these bytes (RFC 6238).
+    Private Shared Function TotpCode(Optional ByVal secret As Byte() = Nothing) As String
         Dim counter As Byte() = BitConverter.GetBytes(CLng(Math.Floor((DateTime.UtcNow - New DateTime(1970, 1, 1)).TotalSeconds / 30)))
         Array.Reverse(counter)
-        Dim hash As Byte() = New HMACSHA1(New Byte() {72, 101, 108, 108, 111, 33, 222, 173, 190, 239}).ComputeHash(counter)
+        Dim hash As Byte() = New HMACSHA1(If(secret, New Byte() {72, 101, 108, 108, 111, 33, 222, 173, 190, 239})).ComputeHash(counter)
         Dim o As Integer = hash(19) And 15
         Return ((((hash(o) And &H7F) << 24) Or (CInt(hash(o + 1)) << 16) Or (CInt(hash(o + 2)) << 8) Or hash(o + 3)) Mod 1000000).ToString("D6")
     End Function
@@ -84,6 +84,43 @@ Public Class SessionTests
         again.Get("/logins/googlead.aspx")
         again.Post(values, "LogonButton2")
         Assert.Contains("cannot use the same validation code more than once", again.Html)
+    End Sub
+
+    ' Logon only checks the session and has the browser click LogonButton2, which posts the boxes as the page left them.
+    <Fact>
+    Public Sub GoogleAuthenticatorSignIn_LogonPostsTheTypedPasswordOnToTheSignIn()
+        Installed.Ensure()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example'); INSERT INTO UserAccounts (UserID, FirstName, Surname, GoogleTFSecretKey) VALUES ('example\\\\alice', 'Alice', 'Smith', 'IFWGSY3FEEAQEAYE')")
+        Dim code As String = TotpCode(New Byte() {65, 108, 105, 99, 101, 33, 1, 2, 3, 4})
+        Dim logon = Function(password As String, typedCode As String) As Site
+                        Dim site As New Site()
+                        site.Get("/")
+                        site.Get("/logins/googlead.aspx")
+                        site.Post(Form("UserID", "example\alice", "Password", password, "GoogleVerificationCode", typedCode), "LogonButton")
+                        Assert.Contains("clickLogonButton2();", site.Html)
+                        site.Post(Nothing, "LogonButton2")
+                        Return site
+                    End Function
+        Assert.Contains("please check AD user name and password", logon("Wrong-Pass1", code).Html)
+        Assert.Contains("Google Verification Code is incorrect", logon("Alice-Pass1", If(code = "123456", "654321", "123456")).Html)
+        Assert.Equal("example\alice", SessionValue(logon("Alice-Pass1", code), "UserID"))
+    End Sub
+
+    <Fact>
+    Public Sub ADListAuthentication_RefusesAnEmptyPasswordAsAWrongOne()
+        Installed.Ensure()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example')")
+        Dim name = "AD Guarded " & Now.Ticks
+        Dim site As Site = SignIn.Administrator()
+        site.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
+        ' the list controls post option positions: 3 is "Use Active Directory Authentication"
+        site.PostBack("SaveButton", "", Form("PasswordList", name, "Description", "d", "AuthenticationType", "3"))
+        site.Get("/passwords/auth/default.aspx?PasswordListID=" & Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & name & "'"))
+        Assert.Equal("/passwords/auth/ad_auth.aspx", site.Url.AbsolutePath)
+        site.Post(Form("UserID", "example\alice", "Password", ""), "LogonButton")
+        Assert.Contains("Status: Incorrect Username or Password", site.Html)
+        site.Post(Form("UserID", "example\alice", "Password", "Alice-Pass1"), "LogonButton")
+        Assert.Equal("/passwords/shared/viewpasswords.aspx", site.Url.AbsolutePath)
     End Sub
 
     <Fact>

@@ -18,7 +18,8 @@
     <img id="Logo" runat="server" src="/images/logos/dialog_logo.png" alt="" />
     <table>
         <tr><td>UserID (domain\user):</td><td><asp:TextBox ID="UserID" runat="server" Width="260px" /></td></tr>
-        <tr><td>Password:</td><td><asp:TextBox ID="Password" runat="server" TextMode="Password" Width="260px" AutoCompleteType="Disabled" /></td></tr>
+        <%-- Logon posts the whole page (an AJAX request in the original): the box is given back as typed for LogonButton2's post --%>
+        <tr><td>Password:</td><td><% If Request.Form(LogonButton.UniqueID) IsNot Nothing Then Password.Attributes("value") = Password.Text %><asp:TextBox ID="Password" runat="server" TextMode="Password" Width="260px" AutoCompleteType="Disabled" /></td></tr>
         <tr><td>Google Authenticator Code:</td><td><asp:TextBox ID="GoogleVerificationCode" runat="server" Width="260px" AutoCompleteType="Disabled" /></td></tr>
     </table>
     <telerik:RadButton ID="LogonButton" runat="server" Skin="Windows7" Text="Logon" />
