@@ -9,6 +9,11 @@ Public Class GlobalApplication
         Application("LastActiveSessionTime") = New List(Of String)
         Application("UpgradeInProgress") = False
     End Sub
+
+    ' Mono's Request.Browser drops the adapters that App_Browsers names, so each request is given the TextBox's here.
+    Sub Application_BeginRequest(ByVal sender As Object, ByVal e As EventArgs)
+        Request.Browser.Adapters(GetType(TextBox)) = GetType(TextBoxAdapter)
+    End Sub
 End Class
 
 Namespace ASP

@@ -50,6 +50,24 @@ Public Class PermissionsTests
     End Sub
 
     <Fact>
+    Public Sub PasswordPermission_AccessNotesSavedTwiceUnchanged_StayAsTyped()
+        Dim id = NewList("Printers")
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Queue', 'lp', 'Qu3ue-Pass')")
+        Dim pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
+        Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions) VALUES (" & pw & ", " & id & ", 'notesuser', 'V')")
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/viewpasswordpermissions.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Dim notes = "/passwords/shared/" & Link(s, "updateaccessnotes.aspx")
+        s.Get(notes)
+        s.PostBack("SaveButton", "", Form("AccessNotes", "Night shift only"))
+        For i = 1 To 2
+            s.Get(notes)
+            s.PostBack("SaveButton")
+        Next
+        Assert.Equal("Night shift only", Sql("SELECT AccessNotes FROM PasswordsACL WHERE PasswordID = " & pw))
+    End Sub
+
+    <Fact>
     Public Sub PasswordPermission_TimeBasedAccess_IsChangedFromItsRow()
         Dim id = NewList("Switches")
         Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Core', 'root', 'C0re-Pass')")

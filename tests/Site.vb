@@ -39,7 +39,8 @@ Public Class Site
             Dim first = Regex.Match(m.Groups(2).Value, "<option[^>]*value=""([^""]*)""", RegexOptions.IgnoreCase)
             If chosen.Count = 0 AndAlso first.Success AndAlso Not m.Value.ToLower().Contains(" multiple") Then add(m.Groups(1).Value, first.Groups(1).Value)
         Next
-        For Each m As Match In Regex.Matches(Html, "<textarea[^>]*name=""([^""]+)""[^>]*>(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        ' a browser drops the one new line that follows <textarea>
+        For Each m As Match In Regex.Matches(Html, "<textarea[^>]*name=""([^""]+)""[^>]*>(?:\r?\n)?(.*?)</textarea>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             add(m.Groups(1).Value, m.Groups(2).Value)
         Next
         If values IsNot Nothing Then
