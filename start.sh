@@ -73,6 +73,8 @@ http {
         root $OUT/site;
         location / {
             include /etc/nginx/fastcgi_params;
+            # the Host header as the browser sent it, port included (Debian's fastcgi_params passes \$host, without the port)
+            fastcgi_param HTTP_HOST \$http_host;
             fastcgi_param PATH_INFO "";
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;
             fastcgi_pass $HOST:$FCGI_PORT;

@@ -138,6 +138,22 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub EmailTemplate_TestMailLinksTheSiteAtTheAddressTheBrowserUsed()
+        Dim mail = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(mail, "start.sh"))
+            mail = Path.GetDirectoryName(mail.TrimEnd("/"c))
+        End While
+        mail = Path.Combine(mail, "out", "mail")
+        Dim before = Directory.GetFiles(mail)
+        Dim s = Admin()
+        s.Get("/admin/emailtemplates/edit.aspx?EmailTemplateID=" & Sql("SELECT EmailTemplateID FROM EmailTemplates WHERE Category = 'Emergency Access - Login Page Accessed'"))
+        s.PostBack("TestButton")
+        Dim sent = Directory.GetFiles(mail).Except(before).Select(Function(f) File.ReadAllText(f)).Single(Function(m) m.Contains("Emergency Access login page opened"))
+        ' the Host header as the browser sent it, port included
+        Assert.Contains("href='" & Site.BaseUrl & "'", sent)
+    End Sub
+
+    <Fact>
     Public Sub AuditLog_FindsTheAdministratorsEvents()
         Dim name = Unique("Searched Group")
         Dim s = Admin()
