@@ -85,6 +85,22 @@ Public Class FaultsTests
         Assert.Contains("function checkPageValid()", s.Html)
     End Sub
 
+    ' The generator's section validators follow its check box through the check box's postback, as the fields do.
+    <Fact>
+    Public Sub Generator_ChecksASectionExactlyWhileItsBoxIsTicked_AfterThePostback()
+        Dim s = SignIn.Administrator()
+        AsBrowser(s)
+        Sql("UPDATE UserAccounts SET PG_IncludeAlphaSpecial = 0, PG_IncludeWordPhrases = 0 WHERE UserID = 'admin'")
+        Try
+            s.Get("/passwords/generate/default.aspx")
+            s.PostBack("IncludeAlphaSpecial", "", Form("IncludeAlphaSpecial", "on"))
+            Assert.DoesNotContain("AS_MinLength_ExpressionsValidator.enabled = ""False""", s.Html)
+            Assert.Contains("WP_NumberWords_RegularExpressionValidator.enabled = ""False""", s.Html)
+        Finally
+            Sql("UPDATE UserAccounts SET PG_IncludeAlphaSpecial = 1 WHERE UserID = 'admin'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FirstAdministrator_ShowsWithHisName_AmongTheSecurityAdministrators()
         Dim s = FromShell("/admin/securityadmins/default.aspx")

@@ -320,6 +320,10 @@ Partial Class passwords_generate_default
   End Sub
 
   Protected Sub IncludeAlphaSpecial_CheckedChanged(sender As Object, e As System.EventArgs) Handles IncludeAlphaSpecial.CheckedChanged
+    AS_MinLength_ExpressionsValidator.Enabled = IncludeAlphaSpecial.Checked
+    AS_MaxLength_ExpressionValidator.Enabled = IncludeAlphaSpecial.Checked
+    AS_MinLength_RequiredFieldValidator.Enabled = IncludeAlphaSpecial.Checked
+    AS_MaxLength_RequiredFieldValidator.Enabled = IncludeAlphaSpecial.Checked
     If IncludeAlphaSpecial.Checked = True Then
       MaxLength.Enabled = True
       MinLength.Enabled = True
@@ -348,6 +352,10 @@ Partial Class passwords_generate_default
   End Sub
 
   Protected Sub IncludeWordPhrases_CheckedChanged(sender As Object, e As System.EventArgs) Handles IncludeWordPhrases.CheckedChanged
+    WP_NumberWords_RegularExpressionValidator.Enabled = IncludeWordPhrases.Checked
+    WP_MaximumWords_RegularExpressionValidator.Enabled = IncludeWordPhrases.Checked
+    WP_NumberWords_RequiredFieldValidator.Enabled = IncludeWordPhrases.Checked
+    WP_MaximumWords_RequiredFieldValidator.Enabled = IncludeWordPhrases.Checked
     If IncludeWordPhrases.Checked = True Then
       NumberOfWords.Enabled = True
       MaxWordLength.Enabled = True

@@ -12,7 +12,7 @@
 function selectAll() { var t = document.getElementById('RandomPasswords'); t.focus(); t.select(); }
 function checkPageValid() { return typeof Page_ClientValidate != 'function' || Page_ClientValidate(); }
 // A section's validators (AS_..., WP_...) follow its check box (Mono's validation script reads _enabled);
-// the check box's postback then switches the section's fields.
+// the check box's postback then switches the section's fields and validators on the server.
 function ToggleAlphaSpecialValidation(checkBox) { enableValidators('AS_', checkBox.checked); }
 function ToggleWordPhraseValidation(checkBox) { enableValidators('WP_', checkBox.checked); }
 function enableValidators(prefix, enable) {
