@@ -101,6 +101,25 @@ Public Class FaultsTests
         End Try
     End Sub
 
+    ' The hide-passwords option shown has its fields checked: on opening (here Length) and by the script that shows an option.
+    <Fact>
+    Public Sub SystemSettings_ChecksTheFieldsOfTheHidePasswordsOptionShown()
+        Installed.Ensure()
+        Sql("UPDATE SystemSettings SET AutoHidePasswords = '', AutoHidePasswordsComplexity = '', AutoHidePasswordsLength = '8:10:12:20:16:30'")
+        Try
+            Dim s = SignIn.Administrator()
+            AsBrowser(s)
+            s.Url = New Uri(New Uri(Site.BaseUrl), "/defaultshell.aspx")
+            s.Get("/admin/systemsettings/Default.aspx")
+            Assert.DoesNotContain("RegularExpressionValidator12.enabled = ""False""", s.Html)
+            Assert.DoesNotContain("RequiredFieldValidator14.enabled = ""False""", s.Html)
+            Assert.Contains("RegularExpressionValidator6.enabled = ""False""", s.Html)
+            Assert.Contains("Page_Validators[i]._enabled = f.style.display == 'block'", s.Html)
+        Finally
+            Sql("UPDATE SystemSettings SET AutoHidePasswordsLength = ''")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FirstAdministrator_ShowsWithHisName_AmongTheSecurityAdministrators()
         Dim s = FromShell("/admin/securityadmins/default.aspx")

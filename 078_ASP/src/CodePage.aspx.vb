@@ -389,6 +389,12 @@ Public Class admin_systemsettings_default
             Me.HideIn3.Text = strComplexityArray(5)
         End If
 
+        ' The validators of the Complexity and Length fields check them while their option is shown (Set Time's check is always on)
+        For Each v As BaseValidator In Me.Validators
+            Dim f As Object = FindControl(v.ControlToValidate).Parent
+            If f Is HP_Complexity OrElse f Is HP_Length Then v.Enabled = (f.Style("Display") = "block")
+        Next
+
         Me.FailedLoginAttemptsAlert.SelectedValue = Session("FailedLoginAttemptsAlert")
         Me.ExcessiveEvents.Text = Session("ExcessiveEvents")
         Me.ExcessiveMinutes.Text = Session("ExcessiveMinutes")

@@ -13,6 +13,8 @@
             var fields = { T: '<%= HP_SetTime.ClientID %>', C: '<%= HP_Complexity.ClientID %>', L: '<%= HP_Length.ClientID %>' };
             var checked = document.querySelector('#<%= HidePasswordsRadioButton.ClientID %> input:checked');
             for (var k in fields) document.getElementById(fields[k]).style.display = (checked && checked.value == k) ? 'block' : 'none';
+            // The validators of the Complexity and Length fields check them while their option is shown (Mono's validation script reads _enabled).
+            for (var i = 0; i < Page_Validators.length; i++) { var f = document.getElementById(Page_Validators[i].controltovalidate).parentNode; if (f.id == fields.C || f.id == fields.L) Page_Validators[i]._enabled = f.style.display == 'block'; }
         }
         function showHideAccountSettings() {
             document.getElementById('<%= MailboxSettings.ClientID %>').style.display = document.getElementById('<%= UseMailboxtoSend.ClientID %>_0').checked ? 'block' : 'none';
