@@ -337,12 +337,12 @@ Partial Public Module cs_lib
         QuerySystemSettings()
     End Sub
 
-    ' Recent activity of one password list, searched in the descriptions. From the Auditing tab
-    ' (AuditingSource "Auditing") the records of the lists and passwords the user may see (or of one
+    ' Recent activity of one password list, or of one of its passwords (SearchString: its PasswordID, "" = all).
+    ' From the Auditing tab (AuditingSource "Auditing") the records of the lists and passwords the user may see (or of one
     ' list); both narrowed to one activity type and to dates ("yyyy-MM-dd", the end date whole) when given.
     Public Function QueryAuditing(ByVal PasswordListID As Integer, ByVal SearchString As String, ByVal ActivityType As String, ByVal BeginDate As String, ByVal EndDate As String, ByVal AuditingSource As String) As DataTable
-        Dim strSQL As String = "SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (Description LIKE ?)"
-        Dim values As New List(Of Object) From {"%" & SearchString & "%"}
+        Dim strSQL As String = "SELECT AuditID, AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (? = '' OR PasswordID = ?)"
+        Dim values As New List(Of Object) From {SearchString, Val(SearchString)}
         If AuditingSource <> "Auditing" Or PasswordListID <> 0 Then strSQL &= " AND (PasswordListID = ?)" : values.Add(PasswordListID)
         If AuditingSource = "Auditing" Then
             strSQL &= " AND (PasswordListID IN (SELECT ACL.PasswordListID FROM [PasswordListsACL] ACL WHERE " & ListsACLForUser & ") OR PasswordID IN (SELECT ACL.PasswordID FROM [PasswordsACL] ACL WHERE " & ListsACLForUser & "))"
