@@ -82,4 +82,16 @@ Public Class AdminPagesTests
         Assert.Contains("Ann Audit (" & id & ")", s.Html)
     End Sub
 
+    <Fact>
+    Public Sub SecurityAdministrator_IsNotFoundToBeAddedAgain()
+        Dim id = Unique("kate")
+        Dim s = SignIn.Administrator()
+        Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password) VALUES ('" & id & "', 'Kate', 'Keys', 'kate@example.test', 'Secret-123'); " &
+            "INSERT INTO SecurityAdministrators (UserID, UserSecurityGroup) VALUES ('" & id & "', 'Kate Keys (" & id & ")')")
+        s.Get("/admin/securityadmins/add.aspx")
+        s.Post(Form("SearchTextBox", id, "SearchButton.x", "1", "SearchButton.y", "1"))
+        Assert.DoesNotContain("Kate Keys (" & id & ")", s.Html)
+        Assert.Contains("No user or security group found", s.Html)
+    End Sub
+
 End Class

@@ -39,17 +39,21 @@ Partial Public Class admin_securityadmins_add
         SearchResultsListBox.Items.Clear()
     End Sub
 
-    ' "*" finds all. Users: value UserID; security groups: value SecurityGroupID.
+    ' "*" finds all. Users: value UserID; security groups: value SecurityGroupID. Those who are security
+    ' administrators already are left out: edit.aspx changes their roles.
     Protected Sub SearchButton_Click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles SearchButton.Click
         SearchResultsListBox.Items.Clear()
         StatusLabel.Text = ""
         Dim strSearch As String = If(SearchTextBox.Text = "*", "", SearchTextBox.Text)
+        Dim admins = QuerySecurityAdmins("", "").Rows.Cast(Of DataRow)
         If SearchForRadioButton.SelectedValue = "User" Then
             For Each dr As DataRow In SearchForUsers(strSearch, False).Rows
+                If admins.Any(Function(a) a("UserID").ToString = dr("UserID").ToString) Then Continue For
                 SearchResultsListBox.Items.Add(New RadListBoxItem(dr("FirstName") & " " & dr("Surname") & " (" & dr("UserID") & ")", dr("UserID").ToString))
             Next
         Else
             For Each dr As DataRow In SearchForSecurityGroups(strSearch, False).Rows
+                If admins.Any(Function(a) a("SecurityGroupID").ToString = dr("SecurityGroupID").ToString) Then Continue For
                 SearchResultsListBox.Items.Add(New RadListBoxItem(dr("SecurityGroupName").ToString, dr("SecurityGroupID").ToString))
             Next
         End If
