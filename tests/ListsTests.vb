@@ -226,6 +226,39 @@ Public Class ListsTests
     End Sub
 
     <Fact>
+    Public Sub ListAccess_IsRequestedFromInsufficientPrivileges()
+        SignIn.CreateFormsUser("outsider", "Secret-123", "Otto", "Outside")
+        Dim s = SignIn.Administrator()
+        Dim id = NewList(s, "Closed")
+        Dim r = SignIn.AsUser("outsider", "Secret-123")
+        r.Get("/passwords/auth/default.aspx?PasswordListID=" & id)
+        Assert.Equal("/error/insufficientpermissions3.aspx", r.Url.AbsolutePath.ToLower())
+        ' where the combo's "Request 'Admin' Access" goes
+        r.Get(Regex.Match(r.Html, "var requestAccessUrl = ""([^""]*)""").Groups(1).Value & "&AccessType=Edit")
+        r.Post(Form("Reason", "Standing in for list " & id), "SubmitButton")
+        Assert.Equal("/passwords/shared/accessrequestsent.aspx", r.Url.AbsolutePath.ToLower())
+        Assert.Equal("0" & vbTab & "A", Sql("SELECT PasswordID, Permissions FROM AccessRequests WHERE UserID = 'outsider' AND PasswordListID = " & id))
+        Dim mail = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory.Substring(0, AppDomain.CurrentDomain.BaseDirectory.IndexOf("/tests/")), "out", "mail")
+        Assert.Contains(IO.Directory.GetFiles(mail).Select(Function(f) IO.File.ReadAllText(f)), Function(m) m.Contains("Standing in for list " & id) AndAlso m.Contains("X-Rcpt-To: admin@example.com"))
+    End Sub
+
+    <Fact>
+    Public Sub RecentActivity_IsFilteredOnThePasswordChosen()
+        Dim s = SignIn.Administrator()
+        Dim id = NewList(s, "Filtered")
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Gateway', 'gw', 'Secret-1'), (" & id & ", 'Printer', 'pr', 'Secret-2')")
+        Dim gateway = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id & " AND Title = 'Gateway'")
+        Dim printer = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id & " AND Title = 'Printer'")
+        ' the printer's record names the gateway's number, the gateway's none
+        Sql("INSERT INTO Auditing (UserID, Activity, Description, PasswordListID, PasswordID) VALUES ('admin', 'Password Viewed', 'gateway opened', " & id & ", " & gateway & "), " &
+            "('admin', 'Password Viewed', 'printer moved from rack " & gateway & "', " & id & ", " & printer & ")")
+        s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
+        MenuClick(s, "Filter Recent Activity on this Record", "Gateway")
+        Assert.Contains("gateway opened", s.Html)
+        Assert.DoesNotContain("printer moved", s.Html)
+    End Sub
+
+    <Fact>
     Public Sub BulkPermissions_GrantOneUserDifferentRightsOnTwoLists()
         SignIn.CreateFormsUser("bulkuser", "Secret-123", "Bo", "Bulk")
         Dim s = SignIn.Administrator()

@@ -260,7 +260,9 @@ Namespace Telerik.Web.UI
             Dim change As String = RadWebControl.ClientCall(OnClientSelectedIndexChanged, chosen)
             If Not IsTextBox AndAlso OnClientSelectedIndexChanging <> "" Then change = RadWebControl.ClientCall(OnClientSelectedIndexChanging, chosen) & "if(c){s.value='" & SelectedIndex & "';return;}" & change
             If change <> "" AndAlso Not IsTextBox Then change = "var s=this;" & change
-            If AutoPostBack Then change &= PostBackScript("")
+            ' A client handler that sends the page elsewhere (window.location) keeps that navigation: the original posts
+            ' back by AJAX, which leaves it be; a full postback would cancel it.
+            If AutoPostBack Then change = If(change = "", "", "var n=false,u=function(){n=true;};window.addEventListener('beforeunload',u);" & change & "window.removeEventListener('beforeunload',u);if(!n)") & PostBackScript("")
             If change <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Onchange, change)
             If IsTextBox Then
                 writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
