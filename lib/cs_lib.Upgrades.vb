@@ -30,6 +30,7 @@ Partial Public Module cs_lib
     ' The web.config entry the upgrade sets: <compilation tempDirectory=... batch="false" debug="false">,
     ' with this machine's temporary folder in place of C:\TEMP.
     Public Sub BuildUpdate_ApplyWebConfigChanges()
+        HoldWebConfigReload()
         Dim strFileName As String = HttpContext.Current.Server.MapPath("~/web.config")
         Dim doc As New XmlDocument
         doc.PreserveWhitespace = True
@@ -39,6 +40,7 @@ Partial Public Module cs_lib
         compilation.SetAttribute("batch", "false")
         compilation.SetAttribute("debug", "false")
         doc.Save(strFileName)
+        ReloadWebConfig()
     End Sub
 
     ' The per-build updates. The setup scripts create the database at build 5606 (insert_data_v5.6.sql),

@@ -1,7 +1,8 @@
 Imports System.Diagnostics
+Imports System.Net
 Imports System.Text.RegularExpressions
 
-' Preferences, the ScramblePad PIN, the help pages and the build upgrade.
+' Preferences, the ScramblePad PIN, the help pages, the build upgrade and the upgrade wizard.
 Public Class PreferencesTests
 
     ' The value of the checked radio button of a list (the last one marked, as a browser shows it).
@@ -72,5 +73,42 @@ Public Class PreferencesTests
         s.PostBack("Timer1")
         Assert.Contains("Upgrade Completed Successfully", s.Html)
         Assert.Equal("5.6" & vbTab & "5606", Sql("SELECT Version, BuildNo FROM SystemSettings"))
+    End Sub
+
+    ' The upgrade wizard's database step: Start Upgrade posts the hidden UpgradeButton, whose handler upgrades
+    ' one build a post and calls NextUpgradeStep() for the next, UpgradeComplete() after the last; the
+    ' progress box's "<compilation …>" line goes back with each post.
+    <Fact>
+    Public Sub UpgradeStep2_StartUpgradeRunsEveryBuildToTheEnd()
+        Dim s = SignIn.Administrator()
+        s.Get("/upgrades/step2.aspx")
+        Assert.Contains("if (UpgradeValid == 'OK') { NextUpgradeStep(); return; }", s.Html)
+        Assert.Contains("function NextUpgradeStep() { __doPostBack('UpgradeButton', ''); }", s.Html)
+        Assert.Contains("function UpgradeComplete()", s.Html)
+        Dim box = "- Setting web.config file <compilation tempDirectory=""C:\TEMP"" batch=""false"" debug=""false""> entry."
+        Try
+            For i = 1 To 60
+                s.PostBack("UpgradeButton", "", Form("UpgradeProgress", box))
+                If Not Regex.IsMatch(s.Html, "CDATA\[\s*NextUpgradeStep\(\);") Then Exit For
+            Next
+            Assert.Matches("CDATA\[\s*UpgradeComplete\(\);", s.Html)
+            Assert.Equal("6.0" & vbTab & "6080", Sql("SELECT Version, BuildNo FROM SystemSettings"))
+        Finally
+            Sql("UPDATE SystemSettings SET Version = '5.6', BuildNo = '5606'")
+        End Try
+    End Sub
+
+    ' The upgrade wizard's first step: Mono's exception text ("<unknown assembly>") that a failed step writes
+    ' in its boxes goes back with the next postback (it was refused by request validation).
+    <Fact>
+    Public Sub UpgradeStep1_PostsBackWithTheErrorTextInItsBoxes()
+        Dim s = SignIn.Administrator()
+        s.Get("/upgrades/step1.aspx")
+        s.PostBack("StopWindowsServiceButton", "", Form("BackupUsername", "EXAMPLE\Administrator", "BackupPassword", "Admin-Pass1"))
+        Dim shown = WebUtility.HtmlDecode(Regex.Match(s.Html, "value=""([^""]*)"" name=""UpgradeValid""").Groups(1).Value)
+        Assert.Contains("<unknown assembly>", shown)
+        ' UpgradeError() has copied it into the progress box
+        s.PostBack("StopWindowsServiceButton", "", Form("UpgradeProgress", shown, "UpgradeValid", shown))
+        Assert.Contains("UpgradeError();", s.Html)
     End Sub
 End Class

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="step2.aspx.vb" Inherits="upgrades_step2" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="step2.aspx.vb" Inherits="upgrades_step2" ValidateRequest="false" %>
 <%@ Register Assembly="Telerik.Web.UI" Namespace="Telerik.Web.UI" TagPrefix="telerik" %>
 
 <!DOCTYPE html>
@@ -70,9 +70,14 @@ html, body, form
             document.getElementById('<%=UpgradeProgress.ClientID%>').innerHTML = UpgradeProgress;
 
             var UpgradeValid = document.getElementById('<%=UpgradeValid.ClientID%>').value;
+            if (UpgradeValid == 'OK') { NextUpgradeStep(); return; }
             UpgradeProgress = UpgradeProgress + '\n- Upgrade error detected - ' + UpgradeValid;
             document.getElementById('UpgradeProgress').innerHTML = UpgradeProgress;
         }
+
+        // UpgradeButton's handler upgrades one build a post, then calls the next step or, after the last, UpgradeComplete.
+        function NextUpgradeStep() { __doPostBack('<%= UpgradeButton.UniqueID %>', ''); }
+        function UpgradeComplete() { document.getElementById('<%=UpgradeProgress.ClientID%>').value += '\n- Upgrade completed successfully.'; }
     </script>
     </telerik:RadCodeBlock>
 </head>

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="step1.aspx.vb" Inherits="upgrades_step1" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="step1.aspx.vb" Inherits="upgrades_step1" ValidateRequest="false" %>
 
 <!DOCTYPE html>
 
