@@ -15,6 +15,12 @@ Partial Public Module cs_lib
         If LCase(AbsolutePath).StartsWith("/logins/") Then Exit Sub
 
         QuerySystemSettings()
+        ' A database of a build older than this program's (5.6, build 5606) is brought to it by the build update first
+        If CInt(Session("BuildNo")) < 5606 Then
+            Session("ProposedVersion") = "5.6"
+            Session("ProposedBuildNo") = "5606"
+            HttpContext.Current.Response.Redirect("/setup/buildupdate.aspx")
+        End If
         Read_HighAvailabilityOption()
         Dim LogonUser As String = LCase(HttpContext.Current.Request.ServerVariables("LOGON_USER"))
         Session("FormsBasedAuthentication") = (LogonUser = "")

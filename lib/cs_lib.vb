@@ -77,8 +77,8 @@ Partial Public Module cs_lib
 
     ' Mono's ASP.NET keeps web.config in memory and, on a change to the file, unloads the application
     ' at once, cutting short the request that made it (the wizard rewrites web.config in the middle of
-    ' its steps). So the setup pages hold that reload, and each change drops the copy in memory.
-    Private Sub HoldWebConfigReload()
+    ' its steps). So the setup and upgrade pages hold that reload, and each change drops the copy in memory.
+    Friend Sub HoldWebConfigReload()
         Dim Factory As Type = GetType(HttpRuntime).Assembly.GetType("System.Web.HttpApplicationFactory")
         Dim DisableWatchers As Reflection.MethodInfo = Factory.GetMethod("DisableWatchers", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
         If DisableWatchers IsNot Nothing Then DisableWatchers.Invoke(Nothing, Nothing)

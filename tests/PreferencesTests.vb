@@ -60,8 +60,6 @@ Public Class PreferencesTests
     End Sub
 
     ' A database of an older build is brought to the build of the code, one recorded build at a time.
-    ' The page's first load rewrites web.config (its write test), and Mono restarts the application
-    ' before that response is sent, so the run starts from the button's postback.
     <Fact>
     Public Sub BuildUpdate_BringsAnOlderDatabaseToBuild5606()
         Installed.Ensure()
@@ -73,6 +71,22 @@ Public Class PreferencesTests
         s.PostBack("Timer1")
         Assert.Contains("Upgrade Completed Successfully", s.Html)
         Assert.Equal("5.6" & vbTab & "5606", Sql("SELECT Version, BuildNo FROM SystemSettings"))
+    End Sub
+
+    ' The program's start sends a session to the build update while the database is of an older build; the
+    ' page shows whole (its write test of web.config holds Mono's reload) with the build it brings it to.
+    <Fact>
+    Public Sub Start_SendsAnOlderDatabaseToTheBuildUpdate()
+        Installed.Ensure()
+        Sql("UPDATE SystemSettings SET Version = '5.5', BuildNo = '5590'")
+        Try
+            Dim s As New Site()
+            s.Get("/")
+            Assert.Equal("/setup/buildupdate.aspx", s.Url.AbsolutePath)
+            Assert.Matches("Version 5.5 \(Build 5590\)[\s\S]*Version 5.6 \(Build 5606\)", s.Html)
+        Finally
+            Sql("UPDATE SystemSettings SET Version = '5.6', BuildNo = '5606'")
+        End Try
     End Sub
 
     ' The upgrade wizard's database step: Start Upgrade posts the hidden UpgradeButton, whose handler upgrades

@@ -392,6 +392,7 @@ Public Class setup_buildupdate
 
             ' Writing web.config back with its own contents proves write access now, before the
             ' upgrade relies on it.
+            cs_lib.HoldWebConfigReload() ' Mono would reload the site on this write, cutting this page short
             WriteTextFile("/web.config", strFileContents)
 
             Exit Sub
