@@ -53,7 +53,7 @@ html, body, form
     <script type="text/javascript">
 
         function StartUpgrade() {           
-            var buildno = $get('<%=UpgradeBuildNo.ClientID%>').innerText;
+            var buildno = $get('<%=UpgradeBuildNo.ClientID%>').value;
 
             var UpgradeProgress = "";
 
