@@ -123,11 +123,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub SystemSettings_TestEmailArrivesAtTheMailServer()
-        Dim mail = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(mail, "start.sh"))
-            mail = Path.GetDirectoryName(mail.TrimEnd("/"c))
-        End While
-        mail = Path.Combine(mail, "out", "mail")
+        Dim mail = MailFolder()
         Dim before = Directory.GetFiles(mail)
         Dim s = Admin()
         Open(s, "/admin/systemsettings/Default.aspx")
@@ -139,11 +135,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub EmailTemplate_TestMailLinksTheSiteAtTheAddressTheBrowserUsed()
-        Dim mail = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(mail, "start.sh"))
-            mail = Path.GetDirectoryName(mail.TrimEnd("/"c))
-        End While
-        mail = Path.Combine(mail, "out", "mail")
+        Dim mail = MailFolder()
         Dim before = Directory.GetFiles(mail)
         Dim s = Admin()
         s.Get("/admin/emailtemplates/edit.aspx?EmailTemplateID=" & Sql("SELECT EmailTemplateID FROM EmailTemplates WHERE Category = 'Emergency Access - Login Page Accessed'"))

@@ -32,7 +32,7 @@ Public Class ClipboardTests
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
         ClickCopy(s, title)
         Assert.Contains("copied the password for '" & title & "'", Sql("SELECT Description FROM Auditing WHERE Activity = 'Password Copied to Clipboard' AND PasswordListID = " & id))
-        Dim mail = Path.Combine(AppDomain.CurrentDomain.BaseDirectory.Substring(0, AppDomain.CurrentDomain.BaseDirectory.IndexOf("/tests/")), "out", "mail")
+        Dim mail = MailFolder()
         Assert.Contains(Directory.GetFiles(mail).Select(Function(f) File.ReadAllText(f)), Function(m) m.Contains(title) AndAlso m.Contains("X-Rcpt-To: admin@example.com"))
     End Sub
 

@@ -20,4 +20,13 @@ Public Module Db
         Return d
     End Function
 
+    ''' <summary>Where the local mail server keeps each message it receives (out/mail of this checkout).</summary>
+    Public Function MailFolder() As String
+        Dim d = New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While Not IO.File.Exists(IO.Path.Combine(d.FullName, "start.sh"))
+            d = d.Parent
+        End While
+        Return IO.Path.Combine(d.FullName, "out", "mail")
+    End Function
+
 End Module

@@ -238,7 +238,7 @@ Public Class ListsTests
         r.Post(Form("Reason", "Standing in for list " & id), "SubmitButton")
         Assert.Equal("/passwords/shared/accessrequestsent.aspx", r.Url.AbsolutePath.ToLower())
         Assert.Equal("0" & vbTab & "A", Sql("SELECT PasswordID, Permissions FROM AccessRequests WHERE UserID = 'outsider' AND PasswordListID = " & id))
-        Dim mail = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory.Substring(0, AppDomain.CurrentDomain.BaseDirectory.IndexOf("/tests/")), "out", "mail")
+        Dim mail = MailFolder()
         Assert.Contains(IO.Directory.GetFiles(mail).Select(Function(f) IO.File.ReadAllText(f)), Function(m) m.Contains("Standing in for list " & id) AndAlso m.Contains("X-Rcpt-To: admin@example.com"))
     End Sub
 

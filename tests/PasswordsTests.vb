@@ -149,7 +149,7 @@ Public Class PasswordsTests
         AddPassword(s, id, "Linked", "L1nk-Me-66")
         Dim pw = PasswordID(id, "Linked")
         Dim recipient = Sql("SELECT CONCAT(FirstName, ' ', Surname, '(', EmailAddress, ')') FROM UserAccounts WHERE EmailAddress <> '' AND Enabled = 1 LIMIT 1")
-        Dim mail = Path.Combine(Root(), "out", "mail")
+        Dim mail = MailFolder()
         Dim before = If(Directory.Exists(mail), Directory.GetFiles(mail).Length, 0)
         s.Get("/passwords/shared/emailpasswordlink.aspx?PasswordID=" & pw & "&Title=Linked&PasswordList=Servers%20H")
         s.PostBack("SendEmailButton", "", Form("UserCombobox", recipient))
@@ -234,12 +234,4 @@ Public Class PasswordsTests
     End Sub
 
     ' The repository's root (where start.sh is), above the test run's folder.
-    Private Shared Function Root() As String
-        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While Not File.Exists(Path.Combine(d.FullName, "start.sh"))
-            d = d.Parent
-        End While
-        Return d.FullName
-    End Function
-
 End Class

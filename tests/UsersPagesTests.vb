@@ -37,7 +37,7 @@ Public Class UsersPagesTests
         s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
         s.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & Sql("SELECT PasswordID FROM Passwords WHERE Title = '" & title & "'"))
         s.Post(Form("VisibilityButton.x", "1", "VisibilityButton.y", "1"))
-        Dim mail = Path.Combine(AppDomain.CurrentDomain.BaseDirectory.Substring(0, AppDomain.CurrentDomain.BaseDirectory.IndexOf("/tests/")), "out", "mail")
+        Dim mail = MailFolder()
         Assert.Contains(Directory.GetFiles(mail).Select(Function(f) File.ReadAllText(f)), Function(m) m.Contains(title) AndAlso m.Contains("X-Rcpt-To: notified@example.test"))
     End Sub
 
