@@ -159,6 +159,21 @@ Public Class PasswordsTests
         Assert.Contains("/pid=" & pw, File.ReadAllText(sent))
     End Sub
 
+    ' The link the mail gives (SiteURL/pid=N) opens the password's page; a session not signed in is sent to sign in.
+    <Fact>
+    Public Sub PasswordLink_OpensThePassword()
+        Dim id = NewList("Servers P")
+        Dim s = OnList(id)
+        AddPassword(s, id, "Permalinked", "P3rma-Link-77")
+        Dim pw = PasswordID(id, "Permalinked")
+        s.Get("/pid=" & pw)
+        Assert.Equal("/passwords/shared/viewpassword.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains(">Permalinked<", s.Html)
+        Dim visitor As New Site()
+        visitor.Get("/pid=" & pw)
+        Assert.Equal("/passwords/auth/forms_auth.aspx", visitor.Url.AbsolutePath.ToLower())
+    End Sub
+
     ' One-time access ends when the password is opened: the grant is removed (and audited).
     <Fact>
     Public Sub OneTimeAccess_IsRemovedOnceThePasswordIsOpened()
