@@ -39,15 +39,12 @@ function GridActionsIndexChanging() {
 //]]>
 function onGridMenuClicked(sender, args) {
     var item = args.get_item();
-    switch (item.get_value()) {
+    switch (item.get_text()) {
         case "Delete":
             // confirm the user wants to remove this member from the security group
             if (confirm("Are you sure you want to remove this user from the local security group?") == true) {
-                //set action parameters for removing the member locally
-                var code = "this.PerformGridMenuCLientClicked_Callback('" + args.get_item().parentItem.get_text() + "');";
-                window.setTimeout(code, 1000);
-                //automatically close grid action options
-                sender.get_contextMenus()[0].hide();
+                //the click posts back and RadMenu1_ItemClick removes the member
+                return;
             }
             break;
     }
