@@ -121,6 +121,7 @@ Public Class passwords_Shared_addpasswordlist
         If Not Page.IsPostBack Then
 
             cs_lib.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+            HiddenSelectedTreeNode.Text = Request.QueryString("PasswordListID")
 
             QueryPasswordStrengthPolicies()
             QueryPasswordGenerators()
