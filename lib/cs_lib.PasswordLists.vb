@@ -311,6 +311,14 @@ Partial Public Module cs_lib
         Return result
     End Function
 
+    ' A folder at the root, its creator with Admin access; the page places it in the tree. Returns its ID.
+    Public Function AddFolder(ByVal Folder As String, ByVal Description As String, ByVal PreventDragDrop As Boolean, ByVal ManualFolderPermissions As Boolean) As Integer
+        Dim PasswordListID As Integer = InsertCoreSql("INSERT INTO [PasswordLists] (PasswordList, Description, Folder, PreventDragDrop, ManualFolderPermissions) VALUES (?, ?, 1, ?, ?)", Folder, Description, PreventDragDrop, ManualFolderPermissions)
+        ExecuteCoreSql("INSERT INTO [PasswordListsACL] (PasswordListID, UserID, Permissions) VALUES (?, ?, 'A')", PasswordListID, SignedInUserID())
+        AddAuditing("Password List Added", "Folder '" & Folder & "' was added.", PasswordListID, 0)
+        Return PasswordListID
+    End Function
+
     Public Sub UpdateFolder(ByVal PasswordListID As Integer, ByVal Folder As String, ByVal Description As String, ByVal PreventDragDrop As Boolean, ByVal ManualFolderPermissions As Boolean)
         ExecuteCoreSql("UPDATE [PasswordLists] SET PasswordList = ?, Description = ?, PreventDragDrop = ?, ManualFolderPermissions = ? WHERE PasswordListID = ?", Folder, Description, PreventDragDrop, ManualFolderPermissions, PasswordListID)
         AddAuditing("Password List Updated", "Folder '" & Folder & "' was updated.", PasswordListID, 0)

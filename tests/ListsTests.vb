@@ -90,7 +90,28 @@ Public Class ListsTests
         Assert.Equal("1" & vbTab & "Port" & vbTab & "1", Sql("SELECT c.GenericField2_Visible, c.GenericField2_Label, g.GenericField2_Visible FROM PasswordListCustomisations c JOIN PasswordListColumns g ON g.PasswordListID = c.PasswordListID WHERE c.PasswordListID = " & id))
     End Sub
 
-    ' No page adds folders (the navigation tree's "Add New Folder" opens a lost page), so the folder is made here.
+    ' Add New Folder and Add New Shared Password List as the navigation tree opens them, with its selected node.
+    <Fact>
+    Public Sub Folder_IsAddedAndAListPlacedInIt()
+        Dim s = SignIn.Administrator()
+        Dim name = "Branches " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        s.Get("/passwords/shared/addfolder.aspx?PasswordListID=0")
+        s.PostBack("SaveButton", "", Form("Folder", name, "Description", "Branch offices"))
+        Dim folder = Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & name & "' AND Folder = 1")
+        ' The folder's page (its script adds the screen width); its Folder Options for the creator, an Admin.
+        Assert.Equal("/passwords/shared/default_getscreenwidth.aspx?PasswordListID=" & folder, s.Url.PathAndQuery)
+        s.Get("/passwords/shared/default.aspx?PasswordListID=" & folder & "&screenwidth=1280")
+        Assert.Contains("FolderOptionsButton", s.Html)
+
+        s.Get("/passwords/shared/addpasswordlist.aspx?PasswordListID=" & folder & "&private=False")
+        s.PostBack("SaveButton", "", Form("PasswordList", name & " Routers", "Description", "Routers"))
+        Assert.Equal(folder, Sql("SELECT ParentListID FROM PasswordLists WHERE PasswordList = '" & name & " Routers'"))
+
+        ' The tree shows the folder with the folder image, the list beneath it.
+        s.Get("/navigation/passwords.aspx")
+        Assert.Matches("folder\.png""[^>]*>\s*" & name & "</\w+><ul[^>]*>\s*<li[^>]*><a[^>]*><img[^>]*>\s*" & name & " Routers<", s.Html)
+    End Sub
+
     <Fact>
     Public Sub Folder_IsEditedAndAListMovedUnderIt()
         Dim s = SignIn.Administrator()
