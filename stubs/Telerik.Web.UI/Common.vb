@@ -41,16 +41,16 @@ Namespace Telerik.Web.UI
         End Function
 
         ''' <summary>Calls a page script function named in an OnClient... property, if the page has it, with
-        ''' args.get_item() (the item script given, if any) and args.set_cancel, which leaves c true; as such
-        ''' functions may expect more of the original's client objects, an error in one is ignored.</summary>
-        Friend Shared Function ClientCall(functionName As String, Optional item As String = "null") As String
+        ''' args.get_item() (or the getter given: the item script given, if any) and args.set_cancel, which leaves c
+        ''' true; as such functions may expect more of the original's client objects, an error in one is ignored.</summary>
+        Friend Shared Function ClientCall(functionName As String, Optional item As String = "null", Optional getter As String = "get_item") As String
             If String.IsNullOrEmpty(functionName) Then Return ""
-            Return "var c=false;if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{get_item:function(){return " & item & ";},set_cancel:function(v){c=v;}});}catch(e){}}"
+            Return "var c=false;if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{" & getter & ":function(){return " & item & ";},set_cancel:function(v){c=v;}});}catch(e){}}"
         End Function
 
-        ''' <summary>A client item with get_text() and get_value(), from script expressions.</summary>
-        Friend Shared Function ClientItem(text As String, value As String) As String
-            Return "{get_text:function(){return " & text & ";},get_value:function(){return " & value & ";}}"
+        ''' <summary>A client item with get_text() and get_value(), from script expressions, and any further members given.</summary>
+        Friend Shared Function ClientItem(text As String, value As String, Optional members As String = "") As String
+            Return "{get_text:function(){return " & text & ";},get_value:function(){return " & value & ";}" & members & "}"
         End Function
     End Class
 

@@ -1,4 +1,5 @@
-' Stand-in for the Telerik control library: RadTreeView as nested lists; clicks, expand/collapse and drops post back.
+' Stand-in for the Telerik control library: RadTreeView as nested lists; a click (after the page's OnClientNodeClicking)
+' selects its node in the browser and posts back where the node does; expand/collapse and drops post back.
 Imports System.Collections.ObjectModel
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
@@ -177,7 +178,7 @@ Namespace Telerik.Web.UI
     <ParseChildren(True), PersistChildren(False)>
     Public Class RadTreeView
         Inherits RadDataBoundControl
-        Implements IPostBackEventHandler, IRadTreeNodeContainer
+        Implements IPostBackEventHandler, IPostBackDataHandler, IRadTreeNodeContainer
 
         Private ReadOnly _nodes As RadTreeNodeCollection
 
@@ -289,6 +290,29 @@ Namespace Telerik.Web.UI
             Return node
         End Function
 
+        Private Shared Function PathOf(node As RadTreeNode) As String
+            Dim index As String = node.Collection.IndexOf(node).ToString()
+            Return If(node.ParentNode Is Nothing, index, PathOf(node.ParentNode) & "_" & index)
+        End Function
+
+        ''' <summary>The node selected in the browser comes back by its path in a hidden field.</summary>
+        Public Function LoadPostData(postDataKey As String, postCollection As Specialized.NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
+            Dim node As RadTreeNode = NodeAt(If(postCollection(postDataKey), ""))
+            If node IsNot Nothing Then node.Selected = True
+            Return False
+        End Function
+
+        Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
+        End Sub
+
+        ''' <summary>A click on a node that does not post back selects it in the browser.</summary>
+        Protected Overrides Sub OnPreRender(e As EventArgs)
+            MyBase.OnPreRender(e)
+            Page.ClientScript.RegisterClientScriptBlock(GetType(RadTreeView), "select",
+                "function radTreeSelect(node,path,field){field=document.getElementById(field);field.value=path;" &
+                "var labels=field.parentNode.querySelectorAll('a,span');for(var i=0;i<labels.length;i++)labels[i].style.fontWeight='';node.style.fontWeight='bold';}", True)
+        End Sub
+
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
             Dim parts As String() = eventArgument.Split(":"c)
             Dim node As RadTreeNode = NodeAt(parts(1))
@@ -316,6 +340,12 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub Render(writer As HtmlTextWriter)
             AddAttributesToRender(writer)
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_SelectedNode")
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, If(SelectedNode Is Nothing, "", PathOf(SelectedNode)))
+            writer.RenderBeginTag(HtmlTextWriterTag.Input)
+            writer.RenderEndTag()
             RenderNodes(writer, _nodes, "")
             writer.RenderEndTag()
         End Sub
@@ -352,8 +382,14 @@ Namespace Telerik.Web.UI
                 If node.NavigateUrl <> "" Then
                     writer.AddAttribute(HtmlTextWriterAttribute.Href, node.Url(node.NavigateUrl))
                     writer.RenderBeginTag(HtmlTextWriterTag.A)
-                ElseIf node.PostBack AndAlso node.Enabled Then
-                    writer.AddAttribute(HtmlTextWriterAttribute.Href, "javascript:" & PostBackScript("c:" & nodePath))
+                ElseIf (node.PostBack OrElse OnClientNodeClicking <> "") AndAlso node.Enabled Then
+                    ' The page's OnClientNodeClicking gets the node (its text, value and attributes) and may cancel the
+                    ' click; otherwise the node is selected, and a node that posts back posts the click.
+                    Dim item As String = RadWebControl.ClientItem(System.Web.HttpUtility.JavaScriptStringEncode(node.Text, True),
+                        System.Web.HttpUtility.JavaScriptStringEncode(node.Value, True), ",get_attributes:function(){return n;}")
+                    writer.AddAttribute(HtmlTextWriterAttribute.Href, "#")
+                    writer.AddAttribute(HtmlTextWriterAttribute.Onclick, If(OnClientNodeClicking = "", "", "var n=this;" & RadWebControl.ClientCall(OnClientNodeClicking, item, "get_node") & "if(c)return false;") &
+                        "radTreeSelect(this,'" & nodePath & "','" & ClientID & "_SelectedNode');" & If(node.PostBack, PostBackScript("c:" & nodePath) & ";", "") & "return false;")
                     writer.RenderBeginTag(HtmlTextWriterTag.A)
                 Else
                     writer.RenderBeginTag(HtmlTextWriterTag.Span)
