@@ -8,7 +8,78 @@
     <link href="~/App_Themes/nav_passwords.css" rel="stylesheet" type="text/css" />
     <title></title>
 <script src="/App_JScript/jquery-1.4.4.min.js" type="text/javascript"></script>
-    <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1"></telerik:RadCodeBlock>
+    <telerik:RadCodeBlock runat="server" ID="RadCodeBlock1">
+<script type="text/javascript">
+
+// The node selected in the tree: the one the page selected, then the one clicked.
+var selectedNodeValue = "<%= HttpUtility.JavaScriptStringEncode(RadTreeView1.SelectedValue) %>";
+
+function onPasswordListNodeClicking(sender, args)
+{
+    var node = args.get_node();
+    selectedNodeValue = node.get_value();
+
+    // Passwords Home and folders: their page, passed the screen width on the way.
+    if (selectedNodeValue == "0")
+        top.expandMe("/passwords/shared/default_getscreenwidth.aspx");
+    else if (node.get_attributes().getAttribute("Folder") == "True")
+        top.expandMe("/passwords/shared/default_getscreenwidth.aspx?PasswordListID=" + selectedNodeValue);
+    else
+        top.expandMe("/passwords/auth/default.aspx?PasswordListID=" + selectedNodeValue);
+}
+
+function searchButtonClicked() {
+    var combo = document.getElementById("<%= RadComboBox1.ClientID %>");
+    var text = combo.value;
+    FindNode(text);
+}
+
+function FindNode(text) {
+        var treeView = document.getElementById("<%= RadTreeView1.ClientID %>");
+        // The nodes' links as shown, each calling onPasswordListNodeClicking when clicked.
+        var nodes = treeView.getElementsByTagName("a");
+        text = text.toLowerCase();
+        if (text == "")
+            return;
+        for (var i = 0; i < nodes.length; i++) {
+            if (nodes[i].onclick && nodes[i].textContent.toLowerCase().indexOf(text) > -1) {
+                nodes[i].click();
+                return;
+            }
+        }
+}
+
+function onSelectedIndexChanged(sender, eventArgs) 
+{
+    var Item = eventArgs.get_item();
+    var selectedValue = Item.get_value();
+
+    if (selectedValue == "NewPasswordList")
+        top.expandMe("/passwords/shared/addpasswordlist.aspx?private=False&PasswordListID=" + selectedNodeValue);
+
+    if (selectedValue == "NewPrivatePasswordList")
+        top.expandMe("/passwords/shared/addpasswordlist.aspx?private=True&PasswordListID=" + selectedNodeValue);
+
+    if (selectedValue == "NewFolder")
+        top.expandMe("/passwords/shared/addfolder.aspx?PasswordListID=" + selectedNodeValue);
+
+    if (selectedValue == "Templates")
+        top.expandMe("/passwords/templates/add.aspx");
+
+    if (selectedValue == "BulkPermissions")
+        top.expandMe("/passwords/shared/bulkpermissions.aspx");
+
+    if (selectedValue == "ToggleVisibility")
+        window.location = "/navigation/passwords.aspx?ToggleVisibility=True";
+}
+
+function showFirstItemImage(sender)
+{
+    var combo = sender;
+    combo.clearSelection();
+}
+</script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
 <form id="form1" runat="server">
