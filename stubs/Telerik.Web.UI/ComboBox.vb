@@ -303,6 +303,10 @@ Namespace Telerik.Web.UI
                 writer.RenderEndTag()
             Next
             writer.RenderEndTag()
+            ' OnClientLoad gets the list, whose clearSelection() shows its first item again.
+            If OnClientLoad <> "" Then
+                writer.Write("<script type=""text/javascript"">(function(){" & RadWebControl.ClientCall(OnClientLoad) & "}).call(function(s){s.clearSelection=function(){s.selectedIndex=0;};return s;}(document.getElementById('" & ClientID & "')));</script>")
+            End If
         End Sub
     End Class
 
