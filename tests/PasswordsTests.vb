@@ -48,6 +48,26 @@ Public Class PasswordsTests
         Assert.Contains("Database", s.Html)
     End Sub
 
+    ' Notes are the editor's HTML, where a typed new line is a markup line break (the pages strip CR/LF from
+    ' it): stored so, shown as a line again on the edit page, and kept as it was when that page saves.
+    <Fact>
+    Public Sub Notes_KeepTheirLineBreaks()
+        Dim id = NewList("Servers N")
+        Dim s = OnList(id)
+        s.Get("/passwords/shared/addpassword.aspx?PasswordListID=" & id)
+        ' the editor's hidden field, as its text area's script fills it in a browser
+        s.PostBack("SaveButton", "", Form("Title_Field", "Rack", "Username", "admin", "Password", "R4ck-Slot-22", "ConfirmPassword", "R4ck-Slot-22",
+                                          "RadEditor1", Uri.EscapeDataString("Rack 4, slot 2" & vbLf & "Call ops before reboot")))
+        Dim pw = PasswordID(id, "Rack")
+        Dim notes = Function() Sql("SELECT Notes FROM Passwords WHERE PasswordID = " & pw)
+        Assert.Equal("Rack 4, slot 2<br />Call ops before reboot", notes())
+        s.Get("/passwords/shared/editpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Assert.Matches("<textarea[^>]*>\s*Rack 4, slot 2\r?\nCall ops before reboot</textarea>", s.Html)
+        s.PostBack("SaveButton", "", Form("Username", "root"))
+        Assert.Contains("Close_Window('True')", s.Html)
+        Assert.Equal("Rack 4, slot 2<br />Call ops before reboot", notes())
+    End Sub
+
     <Fact>
     Public Sub ViewPassword_RevealIsAudited()
         Dim id = NewList("Servers B")

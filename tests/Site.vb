@@ -23,7 +23,7 @@ Public Class Site
     Public Function Post(ByVal values As Dictionary(Of String, String), Optional ByVal button As String = Nothing) As String
         Dim form As New List(Of KeyValuePair(Of String, String))
         Dim add = Sub(name As String, value As String) form.Add(New KeyValuePair(Of String, String)(name, WebUtility.HtmlDecode(value)))
-        For Each m As Match In Regex.Matches(Html, "<input[^>]*>", RegexOptions.IgnoreCase)
+        For Each m As Match In Regex.Matches(Html, "<input(?:[^>""]|""[^""]*"")*>", RegexOptions.IgnoreCase)
             Dim name = Attr(m.Value, "name"), type = Attr(m.Value, "type").ToLower()
             If name = "" OrElse type = "submit" OrElse type = "image" OrElse type = "button" Then Continue For
             If (type = "checkbox" OrElse type = "radio") AndAlso Not m.Value.ToLower().Contains("checked") Then Continue For

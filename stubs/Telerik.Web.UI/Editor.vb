@@ -1,5 +1,6 @@
-' Stand-in for the Telerik control library: RadEditor as a text area (its HTML Content travels URL-encoded in a
-' hidden field so that request validation passes it), or the content itself when only Preview is allowed.
+' Stand-in for the Telerik control library: RadEditor as a text area whose new lines are the line breaks (<br />)
+' of its HTML Content (the text travels URL-encoded in a hidden field so that request validation passes it), or
+' the content itself when only Preview is allowed.
 Imports System.Collections.Specialized
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
@@ -79,7 +80,7 @@ Namespace Telerik.Web.UI
         Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Dim posted As String = postCollection(postDataKey)
             If posted Is Nothing OrElse PreviewOnly OrElse Not IsEnabled Then Return False
-            Content = Uri.UnescapeDataString(posted)
+            Content = Uri.UnescapeDataString(posted).Replace(vbCrLf, vbLf).Replace(vbLf, "<br />")
             Return False
         End Function
 
@@ -91,10 +92,11 @@ Namespace Telerik.Web.UI
                 writer.Write(Content)
                 Return
             End If
+            Dim text As String = Content.Replace("<br />", vbLf)
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_content")
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, Uri.EscapeDataString(Content))
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, Uri.EscapeDataString(text))
             writer.RenderBeginTag(HtmlTextWriterTag.Input)
             writer.RenderEndTag()
             writer.AddStyleAttribute(HtmlTextWriterStyle.Width, "100%")
@@ -104,7 +106,8 @@ Namespace Telerik.Web.UI
             If Not IsEnabled Then writer.AddAttribute(HtmlTextWriterAttribute.ReadOnly, "readonly")
             writer.AddAttribute("oninput", "document.getElementById('" & ClientID & "_content').value=encodeURIComponent(this.value);")
             writer.RenderBeginTag(HtmlTextWriterTag.Textarea)
-            writer.WriteEncodedText(Content)
+            writer.Write(vbLf) ' a browser drops the one new line that follows <textarea>, not the text's own first line
+            writer.WriteEncodedText(text)
             writer.RenderEndTag()
         End Sub
     End Class

@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editpassword.aspx.vb" Inherits="passwords_Shared_editpassword" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeBehind="editpassword.aspx.vb" Inherits="passwords_Shared_editpassword" ValidateRequest="false" %>
 <!DOCTYPE html>
 <html xmlns="http://www.w3.org/1999/xhtml">
 <head id="Head1" runat="server">
