@@ -112,6 +112,21 @@ Public Class PreferencesTests
         End Try
     End Sub
 
+    ' The upgrade wizard's database step: its tab strip's SelectedIndex 1 names no tab or view, and goes back
+    ' with each post; the progress view stays shown after the first (it was hidden).
+    <Fact>
+    Public Sub UpgradeStep2_ProgressStaysShownAfterAPost()
+        Dim s = SignIn.Administrator()
+        s.Get("/upgrades/step2.aspx")
+        Try
+            s.PostBack("UpgradeButton")
+            Assert.Equal("5617", Sql("SELECT BuildNo FROM SystemSettings"))
+            Assert.Matches("id=""UpgradePage""(?![^>]*display:\s*none)", s.Html)
+        Finally
+            Sql("UPDATE SystemSettings SET Version = '5.6', BuildNo = '5606'")
+        End Try
+    End Sub
+
     ' The upgrade wizard's first step: Mono's exception text ("<unknown assembly>") that a failed step writes
     ' in its boxes goes back with the next postback (it was refused by request validation).
     <Fact>

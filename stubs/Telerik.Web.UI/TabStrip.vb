@@ -76,13 +76,14 @@ Namespace Telerik.Web.UI
             _tabs.LoadState(p.Second, Function() New RadTab())
         End Sub
 
-        ''' <summary>The tab selected in the browser comes back in a hidden field; its view is selected too.</summary>
+        ''' <summary>The tab selected in the browser comes back in a hidden field; its view is selected too (an index that names
+        ''' no tab or view leaves the multi-page's own selection).</summary>
         Public Function LoadPostData(postDataKey As String, postCollection As Specialized.NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Dim index As Integer
             If Not Integer.TryParse(postCollection(postDataKey), index) Then Return False
             SelectedIndex = index
             Dim multiPage As RadMultiPage = TryCast(NamingContainer.FindControl(MultiPageID), RadMultiPage)
-            If multiPage IsNot Nothing Then multiPage.SelectedIndex = index
+            If multiPage IsNot Nothing AndAlso index >= 0 AndAlso index < _tabs.Count AndAlso index < multiPage.PageViews.Count Then multiPage.SelectedIndex = index
             Return False
         End Function
 
