@@ -11,6 +11,19 @@ Public Module Db
         Return result
     End Function
 
+    ''' <summary>A new password list, the setup's administrator its list administrator, with the given list settings; its ID.</summary>
+    Public Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
+        Installed.Ensure()
+        Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
+        Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
+        If settings <> "" Then Sql("UPDATE PasswordLists SET " & settings & " WHERE PasswordListID = " & id)
+        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
+        For Each table In {"PasswordListColumnSettings", "PasswordListColumns", "PasswordListCustomisations"}
+            Sql("INSERT INTO " & table & " (PasswordListID) VALUES (" & id & ")")
+        Next
+        Return id
+    End Function
+
     ''' <summary>Form values from name, value pairs.</summary>
     Public Function Form(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
         Dim d As New Dictionary(Of String, String)

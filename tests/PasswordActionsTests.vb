@@ -8,14 +8,7 @@ Public Class PasswordActionsTests
 
     ' A list the administrator administers (with the given list settings) and one password in it; the list's ID.
     Private Shared Function NewList(ByVal name As String, ByVal title As String, Optional ByVal settings As String = "Folder = 0") As String
-        Installed.Ensure()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
-        Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
-        Sql("UPDATE PasswordLists SET " & settings & " WHERE PasswordListID = " & id)
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
-        For Each table In {"PasswordListColumnSettings", "PasswordListColumns", "PasswordListCustomisations"}
-            Sql("INSERT INTO " & table & " (PasswordListID) VALUES (" & id & ")")
-        Next
+        Dim id = Db.NewList(name, settings)
         Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Description, Password) VALUES (" & id & ", '" & title & "', 'root', 'core', 'Sh0w-" & title & "')")
         Return id
     End Function

@@ -6,14 +6,7 @@ Public Class PasswordPagesTests
 
     ' A list with the administrator its list administrator and the given settings; its one password's ID.
     Private Shared Function NewPassword(ByVal name As String, ByRef listID As String, Optional ByVal settings As String = "Folder = 0") As String
-        Installed.Ensure()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
-        listID = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
-        Sql("UPDATE PasswordLists SET " & settings & " WHERE PasswordListID = " & listID)
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & listID & ", '" & Installed.AdminUserID & "', 'A')")
-        For Each table In {"PasswordListColumnSettings", "PasswordListColumns", "PasswordListCustomisations"}
-            Sql("INSERT INTO " & table & " (PasswordListID) VALUES (" & listID & ")")
-        Next
+        listID = NewList(name, settings)
         Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & listID & ", 'Gateway', 'root', 'G4teway-Pass')")
         Return Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & listID)
     End Function

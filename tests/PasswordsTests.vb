@@ -7,19 +7,6 @@ Imports System.Text.RegularExpressions
 ' e-mailed link, handshake approval.
 Public Class PasswordsTests
 
-    ' A new password list, the setup's administrator its list administrator, with the given list settings.
-    Friend Shared Function NewList(ByVal name As String, Optional ByVal settings As String = "") As String
-        Installed.Ensure()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description, TreePath) VALUES ('" & name & "', 'test list', '\\" & name & "')")
-        Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
-        If settings <> "" Then Sql("UPDATE PasswordLists SET " & settings & " WHERE PasswordListID = " & id)
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
-        For Each table In {"PasswordListColumnSettings", "PasswordListColumns", "PasswordListCustomisations"}
-            Sql("INSERT INTO " & table & " (PasswordListID) VALUES (" & id & ")")
-        Next
-        Return id
-    End Function
-
     ' The administrator on the list's grid page, which loads the list's settings the password pages use.
     Private Shared Function OnList(ByVal listID As String) As Site
         Dim s = SignIn.Administrator()

@@ -4,15 +4,6 @@ Imports System.Text.RegularExpressions
 ' The permission pages of a list and of a password, and the row actions they open (access notes, time-based access).
 Public Class PermissionsTests
 
-    ' A list with the administrator its list administrator; its ID.
-    Private Shared Function NewList(ByVal name As String) As String
-        Installed.Ensure()
-        Sql("INSERT INTO PasswordLists (PasswordList, Description) VALUES ('" & name & "', 'test list')")
-        Dim id = Sql("SELECT MAX(PasswordListID) FROM PasswordLists WHERE PasswordList = '" & name & "'")
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", '" & Installed.AdminUserID & "', 'A')")
-        Return id
-    End Function
-
     ' The address of the row link that opens the page.
     Private Shared Function Link(ByVal s As Site, ByVal page As String) As String
         Return WebUtility.HtmlDecode(Regex.Match(s.Html, "href='(" & page & "[^']*)'").Groups(1).Value)

@@ -40,7 +40,7 @@ Public Class StandInsTests
     <Fact>
     Public Sub PasswordsHome_SecondSearchShowsItsOwnResults()
         Dim id = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim listID = PasswordsTests.NewList("Search " & id)
+        Dim listID = NewList("Search " & id)
         Dim s = Admin("/passwords/shared/viewpasswords.aspx?PasswordListID=" & listID)
         PasswordsTests.AddPassword(s, listID, "Alpha" & id, "Tr0ub4dor&3xyz")
         PasswordsTests.AddPassword(s, listID, "Beta" & id, "C0rrect-Horse-9")
