@@ -120,6 +120,12 @@ Public Class ListsTests
         s.Get("/passwords/shared/editfolder.aspx?PasswordListID=" & folder)
         s.PostBack("SaveButton", "", Form("Folder", "Infrastructure"))
         Assert.Equal("Infrastructure", Sql("SELECT PasswordList FROM PasswordLists WHERE PasswordListID = " & folder))
+        ' FolderSaved() opens the folder's page (through the page that adds the screen width), with the new name.
+        Assert.Contains("FolderSaved();", s.Html)
+        Assert.Contains("'default_getscreenwidth.aspx?PasswordListID=" & folder & "'", s.Html)
+        s.Get("/passwords/shared/default_getscreenwidth.aspx?PasswordListID=" & folder)
+        s.Get("/passwords/shared/default.aspx?PasswordListID=" & folder & "&screenwidth=1280")
+        Assert.Contains("Most Active Users and Passwords - Infrastructure", s.Html)
 
         ' Dragged onto the folder in the navigation tree.
         Dim id = NewList(s, "Switches")

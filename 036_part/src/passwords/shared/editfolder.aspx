@@ -6,7 +6,13 @@
 <head id="Head1" runat="server">
     <link href="~/App_Themes/stylesheet.css" rel="stylesheet" type="text/css" />
     <title></title>
-    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server" />
+    <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
+    <script type="text/javascript">
+        function FolderSaved() {
+            document.location.href = 'default_getscreenwidth.aspx?PasswordListID=<%= HttpUtility.JavaScriptStringEncode(Request.QueryString("PasswordListID")) %>';
+        }
+    </script>
+    </telerik:RadCodeBlock>
 </head>
 <body>
     <form id="form1" runat="server">
@@ -35,7 +41,7 @@
             </telerik:RadPageView>
         </telerik:RadMultiPage>
         <div style="margin-top: 3px; text-align: right;">
-            <asp:LinkButton ID="CancelButton" runat="server" CssClass="stLink" CausesValidation="false">Return to Password Folder</asp:LinkButton>&nbsp;|&nbsp;
+            <asp:LinkButton ID="CancelButton" runat="server" CssClass="stLink" CausesValidation="false" OnClientClick="FolderSaved(); return false;">Return to Password Folder</asp:LinkButton>&nbsp;|&nbsp;
             <asp:LinkButton ID="ViewPermissionsButton" runat="server" CssClass="stLink" CausesValidation="false">View Permissions</asp:LinkButton>&nbsp;|&nbsp;
             <span id="CloneFolderSpan" runat="server"><asp:LinkButton ID="CloneButton" runat="server" CssClass="stLink" CausesValidation="false">Clone Folder</asp:LinkButton>&nbsp;|&nbsp;</span>
             <asp:LinkButton ID="DeleteButton" runat="server" CssClass="stLink" CausesValidation="false">Delete</asp:LinkButton>&nbsp;|&nbsp;
