@@ -145,6 +145,22 @@ Public Class AdminTests
         Assert.Contains("href='" & Site.BaseUrl & "'", sent)
     End Sub
 
+    ' An edited body keeps the template's markup; a typed line is the editor's encoded HTML.
+    <Fact>
+    Public Sub EmailTemplate_EditedBodyKeepsItsMarkup()
+        Dim template = " WHERE Category = 'Emergency Access - Failed Login'"
+        Dim body = Function() Sql("SELECT EmailBody FROM EmailTemplates" & template)
+        Dim original = body()
+        Dim s = Admin()
+        s.Get("/admin/emailtemplates/edit.aspx?EmailTemplateID=" & Sql("SELECT EmailTemplateID FROM EmailTemplates" & template))
+        Try
+            s.PostBack("SaveButton", "", Form("RadEditor1", Uri.EscapeDataString(original & vbLf & "Call the duty officer & log it.")))
+            Assert.Equal(original & "<br />Call the duty officer &amp; log it.", body())
+        Finally
+            Sql("UPDATE EmailTemplates SET EmailBody = REPLACE(EmailBody, '<br />Call the duty officer &amp; log it.', '')" & template)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AuditLog_FindsTheAdministratorsEvents()
         Dim name = Unique("Searched Group")

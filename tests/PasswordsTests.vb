@@ -35,24 +35,29 @@ Public Class PasswordsTests
         Assert.Contains("Database", s.Html)
     End Sub
 
-    ' Notes are the editor's HTML, where a typed new line is a markup line break (the pages strip CR/LF from
-    ' it): stored so, shown as a line again on the edit page, and kept as it was when that page saves.
+    ' Notes are the editor's HTML, where typed text is encoded and a typed new line is a markup line break (the
+    ' pages strip CR/LF from it): stored so, shown as typed on the edit page, kept as it was when that page saves,
+    ' and shown as typed by the history page, which shows notes as HTML.
     <Fact>
-    Public Sub Notes_KeepTheirLineBreaks()
+    Public Sub Notes_KeepTheirLineBreaksAndTypedText()
         Dim id = NewList("Servers N")
         Dim s = OnList(id)
         s.Get("/passwords/shared/addpassword.aspx?PasswordListID=" & id)
         ' the editor's hidden field, as its text area's script fills it in a browser
         s.PostBack("SaveButton", "", Form("Title_Field", "Rack", "Username", "admin", "Password", "R4ck-Slot-22", "ConfirmPassword", "R4ck-Slot-22",
-                                          "RadEditor1", Uri.EscapeDataString("Rack 4, slot 2" & vbLf & "Call ops before reboot")))
+                                          "RadEditor1", Uri.EscapeDataString("Rack 4, slot 2" & vbLf & "Call ops & <b>now</b>")))
         Dim pw = PasswordID(id, "Rack")
+        Dim stored = "Rack 4, slot 2<br />Call ops &amp; &lt;b&gt;now&lt;/b&gt;"
         Dim notes = Function() Sql("SELECT Notes FROM Passwords WHERE PasswordID = " & pw)
-        Assert.Equal("Rack 4, slot 2<br />Call ops before reboot", notes())
+        Assert.Equal(stored, notes())
         s.Get("/passwords/shared/editpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
-        Assert.Matches("<textarea[^>]*>\s*Rack 4, slot 2\r?\nCall ops before reboot</textarea>", s.Html)
+        Assert.Matches("<textarea[^>]*>\s*Rack 4, slot 2\r?\nCall ops &amp; &lt;b&gt;now&lt;/b&gt;</textarea>", s.Html)
         s.PostBack("SaveButton", "", Form("Username", "root"))
         Assert.Contains("Close_Window('True')", s.Html)
-        Assert.Equal("Rack 4, slot 2<br />Call ops before reboot", notes())
+        Assert.Equal(stored, notes())
+        s.Get("/passwords/shared/viewhistory.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Assert.Contains(stored, s.Html)
+        Assert.DoesNotContain("<b>now</b>", s.Html)
     End Sub
 
     <Fact>

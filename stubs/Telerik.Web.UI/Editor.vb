@@ -1,7 +1,10 @@
-' Stand-in for the Telerik control library: RadEditor as a text area whose new lines are the line breaks (<br />)
-' of its HTML Content (the text travels URL-encoded in a hidden field so that request validation passes it), or
-' the content itself when only Preview is allowed.
+' Stand-in for the Telerik control library: RadEditor as a text area that shows its HTML Content as text: line
+' breaks (<br />) as new lines, text decoded, the content's other markup as it stands. Typed text is HTML-encoded,
+' and only markup that the content already held stays markup (the text travels URL-encoded in a hidden field so
+' that request validation passes it). When only Preview is allowed, it shows the content itself.
 Imports System.Collections.Specialized
+Imports System.Text.RegularExpressions
+Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
@@ -80,8 +83,15 @@ Namespace Telerik.Web.UI
         Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
             Dim posted As String = postCollection(postDataKey)
             If posted Is Nothing OrElse PreviewOnly OrElse Not IsEnabled Then Return False
-            Content = Uri.UnescapeDataString(posted).Replace(vbCrLf, vbLf).Replace(vbLf, "<br />")
+            Dim text As String = Uri.UnescapeDataString(posted).Replace(vbCrLf, vbLf)
+            If text = Shown() Then Return False ' untouched: the content keeps its bytes
+            Content = Regex.Replace(text, "<[^<>]*>|[^<]+|<", Function(m) If(m.Value.StartsWith("<") AndAlso m.Value.EndsWith(">") AndAlso Content.Contains(m.Value), m.Value,
+                                                                        m.Value.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;"))).Replace(vbLf, "<br />")
             Return False
+        End Function
+
+        Private Function Shown() As String
+            Return Regex.Replace(Content.Replace("<br />", vbLf), "[^<>]+(?=<|$)", Function(m) HttpUtility.HtmlDecode(m.Value))
         End Function
 
         Public Sub RaisePostDataChangedEvent() Implements IPostBackDataHandler.RaisePostDataChangedEvent
@@ -92,7 +102,7 @@ Namespace Telerik.Web.UI
                 writer.Write(Content)
                 Return
             End If
-            Dim text As String = Content.Replace("<br />", vbLf)
+            Dim text As String = Shown()
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
             writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
             writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_content")
