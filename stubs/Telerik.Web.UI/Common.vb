@@ -48,6 +48,16 @@ Namespace Telerik.Web.UI
             Return "var c=false;if(typeof " & functionName & "=='function'){try{" & functionName & "(this,{" & getter & ":function(){return " & item & ";},set_cancel:function(v){c=v;}});}catch(e){}}"
         End Function
 
+        ''' <summary>The hidden field in which a control's value comes back with the form (under the control's UniqueID).</summary>
+        Friend Shared Sub RenderHiddenField(writer As HtmlTextWriter, name As String, id As String, value As String)
+            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
+            writer.AddAttribute(HtmlTextWriterAttribute.Name, name)
+            writer.AddAttribute(HtmlTextWriterAttribute.Id, id)
+            writer.AddAttribute(HtmlTextWriterAttribute.Value, value)
+            writer.RenderBeginTag(HtmlTextWriterTag.Input)
+            writer.RenderEndTag()
+        End Sub
+
         ''' <summary>A client item with get_text() and get_value(), from script expressions, and any further members given.</summary>
         Friend Shared Function ClientItem(text As String, value As String, Optional members As String = "") As String
             Return "{get_text:function(){return " & text & ";},get_value:function(){return " & value & ";}" & members & "}"

@@ -103,12 +103,7 @@ Namespace Telerik.Web.UI
                 Return
             End If
             Dim text As String = Shown()
-            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_content")
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, Uri.EscapeDataString(text))
-            writer.RenderBeginTag(HtmlTextWriterTag.Input)
-            writer.RenderEndTag()
+            RenderHiddenField(writer, UniqueID, ClientID & "_content", Uri.EscapeDataString(text))
             writer.AddStyleAttribute(HtmlTextWriterStyle.Width, "100%")
             writer.AddStyleAttribute(HtmlTextWriterStyle.Height, "100%")
             writer.AddAttribute(HtmlTextWriterAttribute.Rows, "10")

@@ -105,12 +105,7 @@ Namespace Telerik.Web.UI
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "RadTabStrip")
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
             Dim field As String = ClientID & "_SelectedIndex"
-            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Id, field)
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, SelectedIndex.ToString())
-            writer.RenderBeginTag(HtmlTextWriterTag.Input)
-            writer.RenderEndTag()
+            RenderHiddenField(writer, UniqueID, field, SelectedIndex.ToString())
             Dim multiPage As Control = NamingContainer.FindControl(MultiPageID)
             Dim pages As String = If(multiPage Is Nothing, "", multiPage.ClientID)
             Dim vertical As Boolean = Orientation = TabStripOrientation.VerticalLeft OrElse Orientation = TabStripOrientation.VerticalRight

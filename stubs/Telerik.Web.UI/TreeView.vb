@@ -340,12 +340,7 @@ Namespace Telerik.Web.UI
         Protected Overrides Sub Render(writer As HtmlTextWriter)
             AddAttributesToRender(writer)
             writer.RenderBeginTag(HtmlTextWriterTag.Div)
-            writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")
-            writer.AddAttribute(HtmlTextWriterAttribute.Name, UniqueID)
-            writer.AddAttribute(HtmlTextWriterAttribute.Id, ClientID & "_SelectedNode")
-            writer.AddAttribute(HtmlTextWriterAttribute.Value, If(SelectedNode Is Nothing, "", PathOf(SelectedNode)))
-            writer.RenderBeginTag(HtmlTextWriterTag.Input)
-            writer.RenderEndTag()
+            RadWebControl.RenderHiddenField(writer, UniqueID, ClientID & "_SelectedNode", If(SelectedNode Is Nothing, "", PathOf(SelectedNode)))
             RenderNodes(writer, _nodes, "")
             writer.RenderEndTag()
         End Sub

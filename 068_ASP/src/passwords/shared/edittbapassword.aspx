@@ -7,13 +7,6 @@
 	<link rel="stylesheet" type="text/css" href="~/App_Themes/stylesheet.css" />
 <script type="text/javascript" src="/App_JScript/jquery-1.4.4.min.js"></script>
 	<title></title>
-	<script type="text/javascript">
-	    // After saving: the permissions page that opened this window shows the new expiry.
-	    function CloseAndRebind() {
-	        if (window.opener) { window.opener.location.href = window.opener.location.href; }
-	        window.close();
-	    }
-	</script>
 <telerik:RadCodeBlock ID="RadCodeBlock1" runat="server">
 	<script type="text/javascript">
 	            var BrowserHeight = <%= Session("BrowserHeight") %>;
