@@ -8,11 +8,8 @@ Public Class ClipboardTests
 
     ' A list of the administrator's with one password; returns the list's id.
     Private Shared Function NewList(ByVal title As String) As String
-        Installed.Ensure()
-        Sql("INSERT INTO PasswordLists (PasswordList, TreePath) VALUES ('" & title & "', '\\" & title & "')")
-        Dim id = Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & title & "'")
-        Sql("INSERT INTO PasswordListsACL (PasswordListID, UserID, Permissions) VALUES (" & id & ", 'admin', 'A'); " &
-            "INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", '" & title & "', 'copier', 'C0py-Pass')")
+        Dim id = Db.NewList(title)
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", '" & title & "', 'copier', 'C0py-Pass')")
         Return id
     End Function
 

@@ -260,5 +260,4 @@ Public Class PasswordsTests
         Assert.Equal("", Sql("SELECT HandshakeRequestID FROM HandshakeRequests WHERE HandshakeRequestID = " & request))
     End Sub
 
-    ' The repository's root (where start.sh is), above the test run's folder.
 End Class

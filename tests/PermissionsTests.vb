@@ -9,6 +9,17 @@ Public Class PermissionsTests
         Return WebUtility.HtmlDecode(Regex.Match(s.Html, "href='(" & page & "[^']*)'").Groups(1).Value)
     End Function
 
+    ' The administrator on the permissions page of a new list's one password, which the given user may view; its ID in pw.
+    Private Shared Function OnPasswordPermissions(ByVal list As String, ByVal userID As String, ByRef pw As String) As Site
+        Dim id = NewList(list)
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Core', 'root', 'C0re-Pass')")
+        pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
+        Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions) VALUES (" & pw & ", " & id & ", '" & userID & "', 'V')")
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/viewpasswordpermissions.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Return s
+    End Function
+
     <Fact>
     Public Sub ListPermission_IsAddedFromTheListPermissions_ShownByName_AndRemoved()
         Dim id = NewList("Routers")
@@ -42,12 +53,8 @@ Public Class PermissionsTests
 
     <Fact>
     Public Sub PasswordPermission_AccessNotesSavedTwiceUnchanged_StayAsTyped()
-        Dim id = NewList("Printers")
-        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Queue', 'lp', 'Qu3ue-Pass')")
-        Dim pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
-        Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions) VALUES (" & pw & ", " & id & ", 'notesuser', 'V')")
-        Dim s = SignIn.Administrator()
-        s.Get("/passwords/shared/viewpasswordpermissions.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Dim pw As String = Nothing
+        Dim s = OnPasswordPermissions("Printers", "notesuser", pw)
         Dim notes = "/passwords/shared/" & Link(s, "updateaccessnotes.aspx")
         s.Get(notes)
         s.PostBack("SaveButton", "", Form("AccessNotes", "Night shift only"))
@@ -60,12 +67,8 @@ Public Class PermissionsTests
 
     <Fact>
     Public Sub PasswordPermission_TimeBasedAccess_IsChangedFromItsRow()
-        Dim id = NewList("Switches")
-        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & id & ", 'Core', 'root', 'C0re-Pass')")
-        Dim pw = Sql("SELECT PasswordID FROM Passwords WHERE PasswordListID = " & id)
-        Sql("INSERT INTO PasswordsACL (PasswordID, PasswordListID, UserID, Permissions) VALUES (" & pw & ", " & id & ", 'tbauser', 'V')")
-        Dim s = SignIn.Administrator()
-        s.Get("/passwords/shared/viewpasswordpermissions.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Dim pw As String = Nothing
+        Dim s = OnPasswordPermissions("Switches", "tbauser", pw)
         s.Get("/passwords/shared/" & Link(s, "edittbapassword.aspx"))
         s.PostBack("TimeBasedRadioList$1", "", Form("TimeBasedRadioList", "Expires_In"))
         s.PostBack("SaveButton", "", Form("TBA_Expires_In_Days", "2"))
