@@ -187,35 +187,35 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page
 
                 GenericField10Password.TextMode = TextBoxMode.SingleLine;
                 GenericField10VisibilityButton.ImageUrl = "~/images/zoomout.png";
+            }
 
-                // Generation happens only inside the visibility branch, so a hidden-password
-                // session never receives a pre-filled password.
-                if (Operators.ConditionalCompareObjectEqual(Session["AutoGeneratePasswords"], "True", false))
+            // Generation runs whether or not passwords are visible; masked boxes are
+            // pre-filled through the value attribute below.
+            if (Operators.ConditionalCompareObjectEqual(Session["AutoGeneratePasswords"], "True", false))
+            {
+                string returnvalue = "";
+
+                // Generator options are read from the controls on first load, so they carry
+                // their markup defaults. The numeric boxes must parse as integers or the
+                // conversion throws.
+                returnvalue = RandomPassword.Generate(PG_IncludeAlphaSpecial.Checked, PG_IncludeWordPhrases.Checked, Conversions.ToInteger(MinLength.Text), Conversions.ToInteger(MaxLength.Text), LowerCaseChars.Checked, UpperCaseChars.Checked, NumberChars.Checked, IncludeHigherAlphaRatio.Checked, IncludeAmbiguousChars.Checked, IncludeSpecialChars.Checked, SpecialChars.Text, IncludeBrackets.Checked, BracketChars.Text, Conversions.ToInteger(PG_NumberOfWords.Text), Conversions.ToInteger(PG_MaximumWordLength.Text), PG_PrefixAppendWords.Text, PG_SeparateWordsWith.Text);
+
+                if (Password.TextMode == TextBoxMode.SingleLine)
                 {
-                    string returnvalue = "";
-
-                    // Generator options are read from the controls on first load, so they carry
-                    // their markup defaults. The numeric boxes must parse as integers or the
-                    // conversion throws.
-                    returnvalue = RandomPassword.Generate(PG_IncludeAlphaSpecial.Checked, PG_IncludeWordPhrases.Checked, Conversions.ToInteger(MinLength.Text), Conversions.ToInteger(MaxLength.Text), LowerCaseChars.Checked, UpperCaseChars.Checked, NumberChars.Checked, IncludeHigherAlphaRatio.Checked, IncludeAmbiguousChars.Checked, IncludeSpecialChars.Checked, SpecialChars.Text, IncludeBrackets.Checked, BracketChars.Text, Conversions.ToInteger(PG_NumberOfWords.Text), Conversions.ToInteger(PG_MaximumWordLength.Text), PG_PrefixAppendWords.Text, PG_SeparateWordsWith.Text);
-
-                    if (Password.TextMode == TextBoxMode.SingleLine)
-                    {
-                        Password.Text = returnvalue;
-                        ConfirmPassword.Text = returnvalue;
-                        //then set the hidden dom field to this value, so that copy to clipboard works
-                        CopyClipboard.Attributes["PasswordValue"] = returnvalue;
-                    }
-                    else {
-                        // A TextBox in Password mode does not render its Text, so the value
-                        // attribute is the only way to pre-fill the masked boxes.
-                        Password.Attributes.Add("value", returnvalue);
-                        ConfirmPassword.Attributes.Add("value", returnvalue);
-                        CopyClipboard.Attributes["PasswordValue"] = returnvalue;
-                    }
-
-                    ShowInitialPasswordStrength(returnvalue);
+                    Password.Text = returnvalue;
+                    ConfirmPassword.Text = returnvalue;
+                    //then set the hidden dom field to this value, so that copy to clipboard works
+                    CopyClipboard.Attributes["PasswordValue"] = returnvalue;
                 }
+                else {
+                    // A TextBox in Password mode does not render its Text, so the value
+                    // attribute is the only way to pre-fill the masked boxes.
+                    Password.Attributes.Add("value", returnvalue);
+                    ConfirmPassword.Attributes.Add("value", returnvalue);
+                    CopyClipboard.Attributes["PasswordValue"] = returnvalue;
+                }
+
+                ShowInitialPasswordStrength(returnvalue);
             }
         }
         else // is postback. reestablish client dom
