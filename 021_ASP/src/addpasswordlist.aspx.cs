@@ -54,12 +54,16 @@ public partial class passwords_Shared_addpasswordlist : System.Web.UI.Page
         // PasswordStrengthComboBox throws FormatException on blank or non-numeric text, so nothing
         // is saved unless all of them hold whole numbers.
         NewListID = cs_lib.AddPasswordList(PasswordList.Text, Description.Text, ImageComboBox.SelectedValue, RadEditor1.Content, AllowExport.Checked, TimeBasedAccessRequired.Checked, HandshakeApprovalRequired.Checked, PrivatePasswordList.Checked, Convert.ToInt32(PasswordStrengthComboBox.SelectedValue), PasswordGeneratorComboBox.SelectedValue, CodePage.SelectedValue, PasswordLifetime, Convert.ToInt32(AuthenticationType.SelectedValue), AuthenticationPerSession.Checked, Password.Text, PreventExpiryDateModification.Checked, Convert.ToInt32(SetExpiryDate.Text), Convert.ToInt32(ResetExpiryDate.Text), PreventDragDrop.Checked, PreventBadPasswordUse.Checked, ProvideAccessReason.Checked, ShowActiveDirectoryActions.Checked, AutoGenerateExpiredPassword.Checked, AG_Time, Convert.ToInt32(AutoGenerateAddDays.Text), AutoGenerateUnlockAD.Checked, AutoGenerateEmailAlerts_Value,APIKey.Text, API_Settings);
-        // Column settings are skipped when the save returns 0, but the permission copies and tree
-        // updates below still run with that 0.
+        // When the save returns 0 the column settings, permission copies and tree updates below
+        // are all skipped.
         if (NewListID != 0)
         {
             //Save Column Settings
             UpdatePasswordListColumnSettings(Convert.ToString(NewListID));
+        }
+        else
+        {
+            return;
         }
 
         //copy permissions

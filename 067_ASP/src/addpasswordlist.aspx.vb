@@ -454,6 +454,8 @@ Public Class passwords_Shared_addpasswordlist
         If passwordListID <> 0 Then
             ''Update the PasswordListCustomisations table - the form has already been validated so every value will not be null
             cs_lib.UpdatePasswordListCustomisations(passwordListID, RadListBox1.Items(1).Checked, RadListBox2.Items(1).Checked, RadListBox1.Items(2).Checked, RadListBox2.Items(2).Checked, RadListBox1.Items(3).Checked, RadListBox2.Items(3).Checked, RadListBox1.Items(4).Checked, RadListBox2.Items(4).Checked, RadListBox1.Items(5).Checked, RadListBox2.Items(5).Checked, RadListBox1.Items(6).Checked, RadListBox2.Items(6).Checked, RadListBox1.Items(7).Checked, RadListBox2.Items(7).Checked, RadListBox1.Items(8).Checked, RadListBox2.Items(8).Checked, RadListBox1.Items(9).Checked, RadListBox1.Items(10).Checked, RadListBox2.Items(9).Checked, RadListBox1.Items(11).Checked, RadListBox2.Items(10).Checked, GenericField1.Text, GenericField2.Text, GenericField3.Text)
+        Else
+            Exit Sub
         End If
 
         ''need to call some code here if the user asked for default permissions to be copied
