@@ -67,7 +67,7 @@ public partial class passwords_shared_recyclebin : System.Web.UI.Page
         // Get the id of the password to process
         string selectedPasswordId = e.Item.Parent.Parent.Attributes["commandargument"];
         DataRow[] foundRows;
-        if (selectedPasswordId != null) foundRows = ((DataTable)passwordsHashTable["Deleted"]).Select("PasswordID = " + selectedPasswordId);
+        if (selectedPasswordId != null && passwordsHashTable != null) foundRows = ((DataTable)passwordsHashTable["Deleted"]).Select("PasswordID = " + selectedPasswordId);
         else return;
 
         // Process selected password based on menu item selected
