@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.Text.RegularExpressions
 
-' Faults of the stand-ins and the web root found by use (issue 13), each through the page that showed it.
+' Faults of the stand-ins and the web root found by use, each through the page that showed it.
 Public Class StandInsTests
 
     ' The administrator on a page opened from the program's shell, as the pages check.
