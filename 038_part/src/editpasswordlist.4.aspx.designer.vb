@@ -1,4 +1,0 @@
-Partial Public Class passwords_shared_editpasswordlist
-    Inherits System.Web.UI.Page
-    
-End Class

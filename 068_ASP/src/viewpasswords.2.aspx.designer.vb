@@ -1,4 +1,0 @@
-Partial Public Class passwords_Shared_viewpasswords
-    Inherits System.Web.UI.Page
-
-End Class
