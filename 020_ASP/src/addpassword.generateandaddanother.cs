@@ -16,7 +16,6 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page, System.W
     {
         string Generated_Password;
         string script;
-        Generated_Password = "";
         // Each numeric option is parsed with Conversions.ToInteger. Blank or non-numeric text in
         // MinLength, MaxLength, PG_NumberOfWords or PG_MaximumWordLength throws before anything is
         // generated.
@@ -43,7 +42,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page, System.W
         // The same script key "CloseWindow" is used when a save is rejected. Only the first
         // registration under one type and key is emitted per request.
         script = "BeginPasswordCheckCompliance();";
-        ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", script.ToString(), true);
+        ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", script, true);
     }
     
     
@@ -461,7 +460,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page, System.W
                     RadAjaxManager1.Alert("Mandatory Password Strength Compliance of \'" + strengthRequired + "\' has not met. Please use a stronger Password.");
                     string script;
                     script = "BeginPasswordCheckCompliance();";
-                    ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", script.ToString(), true);
+                    ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", script, true);
                 }
                 else
                 {
@@ -515,7 +514,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page, System.W
                     // Refreshes the grid in the frame named shell_frame of the top window, and
                     // passes the confirmation text shown there.
                     Javascript_Text = "top.frames[\'shell_frame\'].refreshPasswordsGrid(\'Password successfully added.\');";
-                    ScriptManager.RegisterStartupScript(this, this.GetType(), "Javascript", Javascript_Text.ToString(), true);
+                    ScriptManager.RegisterStartupScript(this, this.GetType(), "Javascript", Javascript_Text, true);
                 }
             }
         }
@@ -561,7 +560,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page, System.W
             Title_Field.Focus();
             string Javascript_Text;
             Javascript_Text = "top.frames[\'shell_frame\'].refreshPasswordsGrid(\'Password successfully added.\');";
-            ScriptManager.RegisterStartupScript(this, this.GetType(), "Javascript", Javascript_Text.ToString(), true);
+            ScriptManager.RegisterStartupScript(this, this.GetType(), "Javascript", Javascript_Text, true);
         }
         
         // This runs after every path. When no check ran, strength is still 0, so the meter resets

@@ -117,12 +117,12 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page
             // Both keys must exist in session, because calling ToString on a missing value throws.
             if (Session["UserCultureInfo"].ToString() != "")
             {
-                CultureInfo cultureInfo = new CultureInfo((string)Session["UserCultureInfo"].ToString());
+                CultureInfo cultureInfo = new CultureInfo(Session["UserCultureInfo"].ToString());
                 Raddatepicker1.Culture = cultureInfo;
             }
             else
             {
-                CultureInfo cultureInfo = new CultureInfo((string)Session["CultureInfo"].ToString());
+                CultureInfo cultureInfo = new CultureInfo(Session["CultureInfo"].ToString());
                 Raddatepicker1.Culture = cultureInfo;
             }
 
@@ -193,7 +193,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page
             // pre-filled through the value attribute below.
             if (Operators.ConditionalCompareObjectEqual(Session["AutoGeneratePasswords"], "True", false))
             {
-                string returnvalue = "";
+                string returnvalue;
 
                 // Generator options are read from the controls on first load, so they carry
                 // their markup defaults. The numeric boxes must parse as integers or the
@@ -234,7 +234,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page
                 //recalculate password strength
                 if (Conversions.ToBoolean(PasswordVisible.Text))
                 {
-                    ShowInitialPasswordStrength(Password.Text.ToString());
+                    ShowInitialPasswordStrength(Password.Text);
                 }
 
                 // Outside the administration path, the client compliance check is re-run after
@@ -244,7 +244,7 @@ public partial class passwords_shared_addpassword : System.Web.UI.Page
                     string complianceScript = "BeginPasswordCheckCompliance();";
                     // The key name only identifies this startup script, and registering the same
                     // key twice adds it once.
-                    ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", complianceScript.ToString(), true);
+                    ScriptManager.RegisterStartupScript(this, this.GetType(), "CloseWindow", complianceScript, true);
                 }
             }
         }
