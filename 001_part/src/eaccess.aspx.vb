@@ -140,7 +140,7 @@ Public Class logins_eaccess
                 StatusLabel.Text = "Status: Incorrect Password"
                 StatusLabel.ForeColor = System.Drawing.Color.Red
 
-                If System.Web.HttpContext.Current.Session("UserID").ToString = "" Then
+                If Convert.ToString(System.Web.HttpContext.Current.Session("UserID")) = "" Then
                     cs_lib.AddAuditing("Emergency Access Event", "Failed Emergency Access Login attempt by an unknown user account. Use IP Address to track user if required.", 0, 0)
                 Else
                     cs_lib.AddAuditing("Emergency Access Event", "Failed Emergency Access Login attempt by " & System.Web.HttpContext.Current.Session("FirstName") & " " & System.Web.HttpContext.Current.Session("Surname") & " (" & System.Web.HttpContext.Current.Session("UserID") & ").", 0, 0)
