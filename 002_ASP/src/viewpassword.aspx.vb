@@ -131,10 +131,16 @@ Public Class passwords_shared_viewpassword
             Call QueryPasswordListOptions()
             Call QueryPasswordStrengthPolicy(Session("PasswordStrengthPolicyID"))
             ' Redirect with True ends the request here, so none of the audit entries below are
-            ' written until the user comes back with ReasonProvided=True. The Recycle permission
-            ' skips the reason prompt.
-            If Session("ProvideAccessReason") = "True" And Request.QueryString("ReasonProvided") <> "True" And Request.QueryString("Permission") <> "Recycle" Then
-                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?" & Request.QueryString.ToString, True)
+            ' written until the user comes back with ReasonProvided=True from the prompt asked
+            ' for this password.
+            If Session("ProvideAccessReason") = "True" Then
+                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
+                    Session("AccessReasonPasswordID") = Nothing
+                Else
+                    Session("AccessReason") = ""
+                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
+                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?" & Request.QueryString.ToString, True)
+                End If
             End If
 
             If Request.QueryString("viewpassword") = "true" Or Request.QueryString("nav") = "expcalendarview" Then
@@ -496,11 +502,11 @@ Public Class passwords_shared_viewpassword
                 ' pass. They read the labels and visibility set by ApplyFieldCustomisations. The
                 ' first matching field wins, and with no match DomainorHostField keeps its
                 ' previous value.
-                If LCase(GenericField1Label.Text) = "domain or host" And GenericField1Div.Visible = True Then
+                If LCase(GenericField1Label.Text) = "domain or host:&nbsp;" And GenericField1Div.Visible = True Then
                     DomainorHostField.Value = "GenericField1"
-                ElseIf LCase(GenericField2Label.Text) = "domain or host" And GenericField2Div.Visible = True Then
+                ElseIf LCase(GenericField2Label.Text) = "domain or host:&nbsp;" And GenericField2Div.Visible = True Then
                     DomainorHostField.Value = "GenericField2"
-                ElseIf LCase(GenericField3Label.Text) = "domain or host" And GenericField3Div.Visible = True Then
+                ElseIf LCase(GenericField3Label.Text) = "domain or host:&nbsp;" And GenericField3Div.Visible = True Then
                     DomainorHostField.Value = "GenericField3"
                 End If
 
@@ -608,7 +614,7 @@ Public Class passwords_shared_viewpassword
                 ' This is applied after the Password_Visible block, so it decides the final
                 ' visibility of the two strength divs. StrengthStatusDiv, line1 and line2 keep
                 ' what that block set.
-                If dRow("PasswordStrength_Visible") = False Then
+                If dRow("PasswordStrength_Visible") = False OrElse dRow("Password_Visible") = False Then
                     PasswordStrengthDiv.Visible = False
                     PasswordComplianceStrengthDiv.Visible = False
                     PasswordStrengthVisible.Text = CType(False, String)
