@@ -790,7 +790,7 @@ Namespace ASP
         Public Sub __DataBind__control68(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
             Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-            target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString() Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(CStr(Me.Eval("Description")))), System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString() Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -974,8 +974,8 @@ Namespace ASP
         Public Sub __DataBind__control83(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
             Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-            target.SetDataBoundString(0, System.Convert.ToString(Me.Eval("URL"), System.Globalization.CultureInfo.CurrentCulture))
-            target.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString() Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString() = "", "&nbsp;", Me.Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, System.Web.HttpUtility.HtmlEncode(System.Uri.EscapeDataString(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)))))
+            target.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString() Is System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("URL").ToString())), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

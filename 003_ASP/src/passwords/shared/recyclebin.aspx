@@ -133,7 +133,7 @@
                                         <ItemTemplate><%# IIf(Eval("UserName").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("UserName").ToString())) %></ItemTemplate>
                                     </telerik:GridTemplateColumn>
                                     <telerik:GridTemplateColumn DataField="Description" UniqueName="Description" SortExpression="Description" HeaderText="Description" DataType="System.String" AutoPostBackOnFilter="true">
-                                        <ItemTemplate><%# IIf(Eval("Description").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(CStr(Eval("Description")))) %></ItemTemplate>
+                                        <ItemTemplate><%# IIf(Eval("Description").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("Description").ToString())) %></ItemTemplate>
                                     </telerik:GridTemplateColumn>
                                     <telerik:GridTemplateColumn DataField="GenericField1" UniqueName="GenericField1" SortExpression="GenericField1" HeaderText="Field 1" DataType="System.String" AutoPostBackOnFilter="true">
                                         <ItemTemplate><%# IIf(Eval("GenericField1").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField1").ToString())) %></ItemTemplate>
@@ -148,7 +148,7 @@
                                         <ItemTemplate><asp:Image ID="AccountTypeImage" runat="server" BorderWidth="0px" style="vertical-align: text-top;" ImageUrl='<%# IIf(Eval("ImageFileName").ToString() = "", "~/images/spacer.gif", "~/images/LookupImages/" & Eval("ImageFileName").ToString()) %>' title='<%# Eval("AccountType").ToString() %>' /></ItemTemplate>
                                     </telerik:GridTemplateColumn>
                                     <telerik:GridTemplateColumn UniqueName="URLColumn" DataField="URL" SortExpression="URL" HeaderText="URL" AutoPostBackOnFilter="true">
-                                        <ItemTemplate><a href="javascript: MM_openBrWindow('<%# Eval("URL") %>');" onmouseover="status=''; return true;"><%# IIf(Eval("URL").ToString() = "", "&nbsp;", Eval("URL")) %></a></ItemTemplate>
+                                        <ItemTemplate><a href="javascript: MM_openBrWindow('<%# HttpUtility.HtmlEncode(Uri.EscapeDataString(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"))))) %>');" onmouseover="status=''; return true;"><%# IIf(Eval("URL").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("URL").ToString())) %></a></ItemTemplate>
                                     </telerik:GridTemplateColumn>
                                     <telerik:GridTemplateColumn HeaderText="Password" UniqueName="Password" DataField="Password" AllowFiltering="false" AutoPostBackOnFilter="true">
                                         <ItemTemplate>
