@@ -115,6 +115,8 @@ Public Class passwords_shared_recyclebin
             ' Set the CountDown clock to the current time. This is to prevent the page from timing out due to prolonged periods of page activity
             Session("LastActiveSessionTime") = DateTime.Now
 
+            BadPasswordsDataTable = QueryBadPasswords("")
+
         End If
 
     End Sub
@@ -628,7 +630,7 @@ Public Class passwords_shared_recyclebin
 
                     If Not DataItem("ExpiryDate").Text = "&nbsp;" Then
 
-                        If ConvertDate(DataItem("ExpiryDate").Text, Session("UserCultureInfo").ToString) <= DateAdd("m", 1, Now()) Then
+                        If ConvertDate(DataItem("ExpiryDate").Text, Convert.ToString(Session("UserCultureInfo"))) <= DateAdd("m", 1, Now()) Then
                             DataItem("ExpiryDate").ForeColor = Color.Red
                         End If
 
@@ -707,7 +709,7 @@ Public Class passwords_shared_recyclebin
 
             SaveGridFilterState()
             Dim Url As String = "/passwords/shared/editpassword.aspx?passwordid=" & facets(0) & "&passwordlistid=" & Request.QueryString("PasswordListID") & "&Permission=Recycle"
-            strJavaScript = "OpenAddEditPasswordWindow('" & Url & "');"
+            strJavaScript = "OpenAddEditPasswordWindow('" & HttpUtility.JavaScriptStringEncode(Url) & "');"
             ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", strJavaScript.ToString, True)
 
         End If
@@ -980,7 +982,7 @@ Public Class passwords_shared_recyclebin
 
         ' Next line checks if the UserCultureInfo Session variable has been set, and if so, we'll use the UserCultureInfo for the date format. If though the UserCultureInfo Session variable hasn't been set, ie; it's null,
         ' then we'll just use the CultureInfo that is set for the organisation, or has been defaulted to.
-        If Not Session("UserCultureInfo").ToString = "" Then
+        If Not Convert.ToString(Session("UserCultureInfo")) = "" Then
 
             Dim us As DateTimeFormatInfo = New CultureInfo(Session("UserCultureInfo").ToString, False).DateTimeFormat
             col.DataFormatString = "{0:" & us.ShortDatePattern & "}"
