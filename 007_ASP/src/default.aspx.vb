@@ -312,6 +312,9 @@ Partial Class passwords_generate_default
 
   'Save the password generator options
   Protected Sub SaveButton_Click(sender As Object, e As System.EventArgs) Handles SaveButton.Click
+    If Page.IsValid = False Then
+      Exit Sub
+    End If
 
     ' Saves whatever the controls hold, including the fields of a disabled section.
     UpdatePasswordGeneratorOptions(IncludeAlphaSpecial.Checked, IncludeWordPhrases.Checked, MinLength.Text, MaxLength.Text, LowerCaseChars.Checked, UpperCaseChars.Checked, NumberChars.Checked, IncludeHigherAlphaRatio.Checked, IncludeAmbiguousChars.Checked, IncludeSpecialChars.Checked, IncludeBrackets.Checked, SpecialChars.Text, _
