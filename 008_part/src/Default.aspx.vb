@@ -44,7 +44,7 @@ Partial Class admin_sharedpasswords_default
         Dim Text As String = e.item.Text
 
         If Text = "Bulk Permissions for Individual Passwords" Then
-            Response.Redirect("bulkpermissionspasswords.aspx?PasswordListID=" & SplitValue(0) & "&PasswordList=" & SplitValue(1))
+            Response.Redirect("bulkpermissionspasswords.aspx?PasswordListID=" & SplitValue(0) & "&PasswordList=" & Server.UrlEncode(SplitValue(1)))
         ElseIf Text = "Edit Password List Details" Then
             Response.Redirect("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & SplitValue(0))
         End If
@@ -61,7 +61,7 @@ Partial Class admin_sharedpasswords_default
             SplitValue = e.CommandArgument.ToString.Split(Delimiters)
             ' Set before the redirect, because Response.Redirect ends the response here.
             Session("NavigatedFromAdministration") = True
-            Response.Redirect("/passwords/shared/viewpasswords.aspx?passwordlistid=" & SplitValue(0) & "&PasswordList=" & SplitValue(1) & "&NavigatedFrom=Administration")
+            Response.Redirect("/passwords/shared/viewpasswords.aspx?passwordlistid=" & SplitValue(0) & "&PasswordList=" & Server.UrlEncode(SplitValue(1)) & "&NavigatedFrom=Administration")
         End If
 
     End Sub
