@@ -432,7 +432,17 @@ Public Class passwords_shared_bulkpermissions
     ''' </summary>
     Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
+        If SearchResultsListBox.SelectedItem Is Nothing Then
+            StatusLabel.Text = "Status: Select a user or security group before saving"
+            Exit Sub
+        End If
+
         SavePasswordListPermissions()
+
+        '
+        ' reload boxes and hidden baselines from the saved state
+        '
+        SearchResultsListBox_SelectedIndexChanged(SearchResultsListBox, System.EventArgs.Empty)
 
     End Sub
 
