@@ -206,7 +206,7 @@ Namespace ASP
             item.ApplyStyleSheetSkin(Me)
             item.Text = "SQL Server 2012"
             item.Value = "SQL2012"
-            item.Selected = True
+            item.Selected = False
             Return item
         End Function
 

@@ -63,7 +63,7 @@
                     <Items>
                         <telerik:RadComboBoxItem Text="SQL Server 2005" Value="SQL2005" />
                         <telerik:RadComboBoxItem Text="SQL Server 2008" Value="SQL2008" Selected="true" />
-                        <telerik:RadComboBoxItem Text="SQL Server 2012" Value="SQL2012" Selected="true" />
+                        <telerik:RadComboBoxItem Text="SQL Server 2012" Value="SQL2012" />
                         <telerik:RadComboBoxItem Text="SQL Server 2005 Express" Value="SQL2005Express" />
                         <telerik:RadComboBoxItem Text="SQL Server 2008 Express" Value="SQL2008Express" />
                         <telerik:RadComboBoxItem Text="SQL Server 2012 Express" Value="SQL2012Express" />
