@@ -49,7 +49,7 @@ Namespace ASP
                 vbCrLf &
                 "        function showHideAccountSettings() {" & vbCrLf &
                 vbCrLf &
-                "            if ($(""#<%=UseMailboxtoSend.ClientId%> input[type=radio]:checked"").val() == ""True"") " & vbCrLf &
+                "            if ($(""input[type=radio][name$='UseMailboxtoSend']:checked"").val() == ""True"") " & vbCrLf &
                 "            {" & vbCrLf &
                 "                $get(""MailboxSettings"").style.display = 'block';" & vbCrLf &
                 "            }" & vbCrLf &
