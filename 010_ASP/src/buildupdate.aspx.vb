@@ -58,6 +58,7 @@ Public Class setup_buildupdate
         Try
             ' Talk with the database
             Dim oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & connectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using oleDbConnection
             oleDbConnection.Open()
 
             Dim oleDbDataReader As OleDbDataReader
@@ -66,7 +67,9 @@ Public Class setup_buildupdate
 
             Sql = "sp_helpuser 'passwordstate5_user'"
             oleDbCommand = New OleDbCommand(Sql, oleDbConnection)
+            Using oleDbCommand
             oleDbDataReader = oleDbCommand.ExecuteReader()
+            Using oleDbDataReader
             If oleDbDataReader.HasRows Then
                 Do While oleDbDataReader.Read
                     ' sp_helpuser names its second column RoleName or GroupName depending on the
@@ -88,6 +91,9 @@ Public Class setup_buildupdate
             oleDbDataReader.Dispose()
             oleDbCommand.Dispose()
             oleDbConnection.Dispose()
+            End Using
+            End Using
+            End Using
 
             If blnFound = False Then
                 ' Passing False lets the rest of the request finish instead of ending it here.
@@ -153,10 +159,13 @@ Public Class setup_buildupdate
 
         ' Get the current Build NUmber from the SystemSettings table
         oleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & connectionStrings("PasswordstateConnectionString").ConnectionString)
+        Using oleDbConnection
         oleDbConnection.Open()
         strSql = "SELECT Version, BuildNo, InitialisationVector FROM [SystemSettings]"
         oleDbCommand = New OleDbCommand(strSql, oleDbConnection)
+        Using oleDbCommand
         oleDbDataReader = oleDbCommand.ExecuteReader
+        Using oleDbDataReader
         If oleDbDataReader.HasRows Then
             ' Every row read overwrites the session values, so with several SystemSettings rows
             ' the last one wins. With no rows, the session keeps whatever it already held.
@@ -169,6 +178,9 @@ Public Class setup_buildupdate
         oleDbDataReader.Dispose()
         oleDbCommand.Dispose()
         oleDbConnection.Dispose()
+        End Using
+        End Using
+        End Using
 
         Dim strPreviousScriptCalled As String = ""
         Dim intInterval As Integer = 0
