@@ -30,6 +30,10 @@ Partial Class setup_createadminaccount
     Protected Sub NextButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NextButton.Click
 
         'Write the first Admin User details to the datatbase
+        Read_SetupStage()
+        If Session("SetupStage") <> "Create Admin Account" Then
+            Response.Redirect("/setup/setupstage.aspx")
+        End If
         Dim UserID As String = LCase(Request.ServerVariables("LOGON_USER"))
         Setup_AddFirstUser(UserID, FirstName.Text, Surname.Text, EmailAddress.Text)
         ' The stage is written only after the user is added, so an exception there leaves setup at
@@ -96,26 +100,32 @@ Partial Class setup_createadminaccount
             strADLoginNameWithoutDomain = array(1)
             strADID = LCase(strADLoginNameWithoutDomain)
             ' Escaping comes after the domain is split off and before the value goes into the
-            ' filter. For example, "a*b" becomes "a\2ab", so the only wildcards are the ones the
-            ' filter adds.
+            ' filter. For example, "a*b" becomes "a\2ab", so the value adds no wildcards to the
+            ' filter.
             strADID = EscapeLdapFilterValue(strADID)
 
             'AD Query options
-            QueryAdQuest.Filter = "(&(objectCategory=person)(|(SAMAccountName=*" + strADID + "*)(sn=*" + strADID + "*)(givenname=*" + strADID + "*)))"
-            ' The filter matches partial names, so several people can be found. Each match
-            ' overwrites the form fields, and the last result with a login name wins.
-            For Each QueryAdQuestSuccess In QueryAdQuest.FindAll()
-                strAdFullNameDetails = QueryAdQuestSuccess.GetDirectoryEntry().Properties("name").Value
-                strADLoginName = QueryAdQuestSuccess.GetDirectoryEntry().Properties("SAMAccountName").Value
-                strADEmailAddress = QueryAdQuestSuccess.GetDirectoryEntry().Properties("mail").Value
-                ' A missing SAMAccountName comes back as Nothing, which VB treats as equal to "",
-                ' so such entries are skipped.
-                If strADLoginName <> "" Then
-                    FirstName.Text = QueryAdQuestSuccess.GetDirectoryEntry().Properties("givenname").Value
-                    Surname.Text = QueryAdQuestSuccess.GetDirectoryEntry().Properties("sn").Value
-                    EmailAddress.Text = strADEmailAddress
-                End If
-            Next
+            QueryAdQuest.Filter = "(&(objectCategory=person)(SAMAccountName=" + strADID + "))"
+            ' The filter matches the login name exactly, so only the signed-in person is found
+            ' and their details fill the form fields.
+            Using QueryAdResults As DirectoryServices.SearchResultCollection = QueryAdQuest.FindAll()
+                For Each QueryAdQuestSuccess In QueryAdResults
+                    Using QueryAdEntry As DirectoryServices.DirectoryEntry = QueryAdQuestSuccess.GetDirectoryEntry()
+                        strAdFullNameDetails = QueryAdEntry.Properties("name").Value
+                        strADLoginName = QueryAdEntry.Properties("SAMAccountName").Value
+                        strADEmailAddress = QueryAdEntry.Properties("mail").Value
+                        ' A missing SAMAccountName comes back as Nothing, which VB treats as equal to "",
+                        ' so such entries are skipped.
+                        If strADLoginName <> "" Then
+                            FirstName.Text = QueryAdEntry.Properties("givenname").Value
+                            Surname.Text = QueryAdEntry.Properties("sn").Value
+                            EmailAddress.Text = strADEmailAddress
+                        End If
+                    End Using
+                Next
+            End Using
+            QueryAdQuest.Dispose()
+            adsEntry.Dispose()
 
         Catch ex As Exception
             Response.Redirect("/error/aderror.aspx", True)

@@ -47,6 +47,10 @@ Partial Public Class setup_createadminaccountforms
 
     Protected Sub NextButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NextButton.Click
 
+        cs_lib.Read_SetupStage()
+        If Session("SetupStage") <> "Create Admin Account" Then
+            Response.Redirect("/setup/setupstage.aspx")
+        End If
         ' Forms-based sign-in: the first administrator signs in with the UserID and password typed here
         cs_lib.Setup_AddFirstUser(LCase(UserID.Text), FirstName.Text, Surname.Text, EmailAddress.Text, Password.Text)
         cs_lib.Write_SetupStage("Setup Complete")

@@ -340,6 +340,10 @@ Namespace System.DirectoryServices
 
     Public Class SearchResultCollection
         Inherits List(Of SearchResult)
+        Implements IDisposable
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class SearchResult
