@@ -80,6 +80,10 @@ Public Class setup_databasesettings
 
 
     Protected Sub NextButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NextButton.Click
+        cs_lib.Read_SetupStage()
+        If Session("SetupStage") <> "Database Settings" Then
+            Response.Redirect("/setup/setupstage.aspx")
+        End If
         ' Order matters: ModifyScriptFiles fills the account script with the login and generated
         ' password that ApplyDBScripts then runs. An exception from ApplyDBScripts is not caught
         ' here, so the setup stage is not advanced and no redirect happens.
@@ -179,8 +183,9 @@ Public Class setup_databasesettings
             WriteTextFile("/web.config", NewContents)
 
         Catch ex As Exception
-            ' The exception is not rethrown, so NextButton_Click still goes on to ApplyDBScripts.
+            ' The exception is rethrown, so NextButton_Click does not go on to ApplyDBScripts.
             StatusLabel.Text = ex.Message
+            Throw
         End Try
 
     End Sub
@@ -190,10 +195,11 @@ Public Class setup_databasesettings
         Dim FileName As String = Server.MapPath(strFileNameAndPath)
         ' File.CreateText replaces any existing file. The path is mapped from the application
         ' root.
-        Dim WriteTextToFile As StreamWriter = File.CreateText(FileName)
-        WriteTextToFile.Write(strContents)
-        WriteTextToFile.Flush()
-        WriteTextToFile.Close()
+        Using WriteTextToFile As StreamWriter = File.CreateText(FileName)
+            WriteTextToFile.Write(strContents)
+            WriteTextToFile.Flush()
+            WriteTextToFile.Close()
+        End Using
     End Sub
 
 
@@ -255,6 +261,8 @@ Public Class setup_databasesettings
             FileName = Server.MapPath("/setup/scripts/create_testdatabase.sql")
             MyStreamReader = File.OpenText(FileName)
             Dim DBScript As String = MyStreamReader.ReadToEnd
+            MyStreamReader.Close()
+            MyStreamReader.Dispose()
             ' Runs against master with the administrator's credentials. Success is the only path
             ' here that enables Next.
             ExecuteDBScript(DBScript)
@@ -406,13 +414,16 @@ Public Class setup_databasesettings
 
         Dim ASPNETDBConnString As String = BuildOleDbConnectionString(ConnectString, "master")
         Dim oleSQLConnection As New OleDb.OleDbConnection(ASPNETDBConnString)
-        oleSQLConnection.Open()
+        Dim oleDBScript As OleDb.OleDbCommand = Nothing
+        Try
+            oleSQLConnection.Open()
 
-        Dim oleDBScript As New OleDb.OleDbCommand(strSQLScript, oleSQLConnection)
-        oleDBScript.ExecuteNonQuery()
-
-        oleDBScript.Dispose()
-        oleSQLConnection.Dispose()
+            oleDBScript = New OleDb.OleDbCommand(strSQLScript, oleSQLConnection)
+            oleDBScript.ExecuteNonQuery()
+        Finally
+            If oleDBScript IsNot Nothing Then oleDBScript.Dispose()
+            oleSQLConnection.Dispose()
+        End Try
     End Sub
 
 
@@ -422,6 +433,9 @@ Public Class setup_databasesettings
         Dim ConnectString As String
         Dim strRedirectUrl As String = ""
         ConnectString = ""
+        Dim oleSQLConnection As OleDb.OleDbConnection = Nothing
+        Dim oleCmdRegister As OleDb.OleDbCommand = Nothing
+        Dim oleDR As OleDbDataReader = Nothing
 
         ' Now try and connect to the ASPNETDB provider
         Try
@@ -434,7 +448,7 @@ Public Class setup_databasesettings
             ' Connects straight to the application database. Failure to connect means no existing
             ' installation.
             Dim ASPNETDBConnString As String = BuildOleDbConnectionString(ConnectString, "passwordstate5")
-            Dim oleSQLConnection As New OleDb.OleDbConnection(ASPNETDBConnString)
+            oleSQLConnection = New OleDb.OleDbConnection(ASPNETDBConnString)
             oleSQLConnection.Open()
 
             ' Any row in SystemSettings counts as an existing installation. An empty table does
@@ -442,8 +456,8 @@ Public Class setup_databasesettings
             strSQLScript = "SELECT BuildNo FROM [SystemSettings]"
 
             ' Check if a copy of Passwordstate 5.x is already installed here
-            Dim oleCmdRegister As New OleDb.OleDbCommand(strSQLScript, oleSQLConnection)
-            Dim oleDR As OleDbDataReader = oleCmdRegister.ExecuteReader()
+            oleCmdRegister = New OleDb.OleDbCommand(strSQLScript, oleSQLConnection)
+            oleDR = oleCmdRegister.ExecuteReader()
 
             If (oleDR.HasRows = True) Then
                 strRedirectUrl = "/error/dbexists.aspx"
@@ -462,6 +476,10 @@ Public Class setup_databasesettings
                 ' Passing True ends the response at once.
                 HttpContext.Current.Response.Redirect(strRedirectUrl, True)
             End If
+        Finally
+            If oleDR IsNot Nothing Then oleDR.Dispose()
+            If oleCmdRegister IsNot Nothing Then oleCmdRegister.Dispose()
+            If oleSQLConnection IsNot Nothing Then oleSQLConnection.Dispose()
         End Try
     End Sub
 
