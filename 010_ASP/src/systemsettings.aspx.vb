@@ -144,6 +144,19 @@ Public Class setup_systemsettings
 
     Protected Sub NextButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NextButton.Click
 
+        cs_lib.Read_SetupStage()
+        If Session("SetupStage") <> "System Settings" Then
+            Response.Redirect("/setup/setupstage.aspx")
+        End If
+        ' The mailbox account is needed only when mail is sent through a mailbox.
+        If UseMailboxtoSend.SelectedValue <> "True" Then
+            RequiredFieldValidator3.IsValid = True
+            RequiredFieldValidator4.IsValid = True
+        End If
+        If Not Page.IsValid Then
+            Exit Sub
+        End If
+
         ' Fixed starting security values; this page has no controls for them. Two-part values are
         ' joined with a colon, so "00" and "15" become "00:15".
         Dim AccountLockoutThreshold As Integer = 10
@@ -182,9 +195,8 @@ Public Class setup_systemsettings
 
         Dim AuthenticatedUser As String = LCase(System.Web.HttpContext.Current.Request.ServerVariables("LOGON_USER"))
 
-        ' The sign-in mode was stored in session on the first load; a postback does not detect it
-        ' again.
-        If Session("FormsBasedAuthentication") = False Then
+        ' The same test as QueryADDomainNetBIOS: a Windows login means an AD domain, else forms login.
+        If AuthenticatedUser <> "" Then
             cs_lib.Setup_AddNewADDomain(ADDomainNetBIOS.Text, _
                                         ADDomainLDAP.Text, _
                                         True)
