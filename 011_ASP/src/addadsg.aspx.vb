@@ -69,6 +69,7 @@ Partial Class admin_securitygroups_addadsg
                     root = New DirectoryEntry("LDAP://" & strDomainName)
                 End If
 
+                Using root
                 Dim searcher As New DirectorySearcher(root)
                 ' A nonzero PageSize turns on paged searching, so results beyond one server page
                 ' are still returned.
@@ -86,7 +87,8 @@ Partial Class admin_securitygroups_addadsg
                 ' types is escaped and matches only a literal asterisk.
                 searcher.Filter = "(&(objectClass=group)(cn=*" & EscapeLdapFilterValue(strSecurityGroup) & "*))"
 
-                For Each result In searcher.FindAll()
+                Using results As SearchResultCollection = searcher.FindAll()
+                For Each result In results
                     blnGroupFound = True
                     ' The binary objectSID becomes its string form. This string is the list item
                     ' value that Save passes on to GroupPrincipal.FindByIdentity.
@@ -97,12 +99,14 @@ Partial Class admin_securitygroups_addadsg
                     gName.ImageUrl = "~/images/securitygroups_12x12.png"
                     SecurityGroupListBox.Items.Add(gName)
                 Next
+                End Using
 
                 If blnGroupFound = False Then
                     StatusLabel.Text = "Status: Security Group not found"
                 Else
                     StatusLabel.Text = "Status: Records found"
                 End If
+                End Using
             Catch ex As Exception
                 HttpContext.Current.Response.Redirect("/error/aderror.aspx?domainname=" & ADDomainComboBox.SelectedItem.Text & "&netbiosname=" & ADDomainComboBox.SelectedValue)
             End Try
@@ -277,6 +281,7 @@ Partial Class admin_securitygroups_addadsg
             Dim DirectMember As Principal
 
             pc = New PrincipalContext(ContextType.Domain, strDomainName)
+            Using pc
             UserOrGroupPrincipal = GroupPrincipal.FindByIdentity(pc, ObjectSID)
 
             If UserOrGroupPrincipal IsNot Nothing Then
@@ -314,6 +319,7 @@ Partial Class admin_securitygroups_addadsg
                     End If
                 Next
             End If
+            End Using
         Catch ex As Exception
             HttpContext.Current.Response.Redirect("/error/aderror.aspx?domainname=" & Request.QueryString("DomainName"))
         End Try
@@ -462,7 +468,7 @@ Partial Class admin_securitygroups_addadsg
             If ex.Message = "RedirectException" Then
                 HttpContext.Current.Response.Redirect(strURL, True)
             Else
-                HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+                HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), True)
             End If
         End Try
     End Sub
@@ -485,6 +491,7 @@ Partial Class admin_securitygroups_addadsg
                 root = New DirectoryEntry("LDAP://" & strDomainName)
             End If
 
+            Using root
             Dim searcher As New DirectorySearcher(root)
             searcher.PageSize = 1000
             searcher.SearchScope = DirectoryServices.SearchScope.Subtree
@@ -496,7 +503,8 @@ Partial Class admin_securitygroups_addadsg
 
             Dim intVal As Integer
 
-            For Each result In searcher.FindAll()
+            Using results As SearchResultCollection = searcher.FindAll()
+            For Each result In results
                 ' Bit value 2 of userAccountControl is the account-disabled flag. For example, 514
                 ' And 2 = 2 gives disabled, and 512 And 2 = 0 gives enabled.
                 intVal = result.GetDirectoryEntry.Properties("userAccountControl").Value And intDisabled
@@ -507,6 +515,8 @@ Partial Class admin_securitygroups_addadsg
                 End If
                 strStatus = strStatus + 1
             Next
+            End Using
+            End Using
 
             ' No match under the domain root counts as deleted. With several matches, the last one
             ' read decides the status.

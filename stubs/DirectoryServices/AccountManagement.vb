@@ -16,6 +16,7 @@ Namespace System.DirectoryServices.AccountManagement
     End Enum
 
     Public Class PrincipalContext
+        Implements IDisposable
         Private ReadOnly Name As String
         Private ReadOnly _user As String
         Private ReadOnly _password As String
@@ -40,9 +41,14 @@ Namespace System.DirectoryServices.AccountManagement
             If found Is Nothing Then Return Nothing
             Return Principal.Make(Me, found.GetDirectoryEntry().Properties)
         End Function
+
+        ' Each call opens its own connection, so there is nothing held to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class Principal
+        Implements IDisposable
         Public Property Context As PrincipalContext
         Public Property DistinguishedName As String
         Public Property Name As String
@@ -73,6 +79,9 @@ Namespace System.DirectoryServices.AccountManagement
             If p("objectSid").Value IsNot Nothing Then result.Sid = New SecurityIdentifier(DirectCast(p("objectSid").Value, Byte()), 0)
             Return result
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class GroupPrincipal
