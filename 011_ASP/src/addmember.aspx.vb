@@ -33,7 +33,7 @@ Partial Class admin_securitygroups_addmember
     End Sub
 
     Protected Sub CancelButton_Click(sender As Object, e As System.EventArgs) Handles CancelButton.Click
-        Response.Redirect("viewmembers.aspx?securitygroupid=" & Request.QueryString("SecurityGroupID") & "&securitygroupname=" & Request.QueryString("SecurityGroupName") & "&adsecuritygroup=" & Request.QueryString("ADSecurityGroup"))
+        Response.Redirect("viewmembers.aspx?securitygroupid=" & HttpUtility.UrlEncode(Request.QueryString("SecurityGroupID")) & "&securitygroupname=" & HttpUtility.UrlEncode(Request.QueryString("SecurityGroupName")) & "&adsecuritygroup=" & HttpUtility.UrlEncode(Request.QueryString("ADSecurityGroup")))
 
     End Sub
 
@@ -72,9 +72,11 @@ Partial Class admin_securitygroups_addmember
             'CLOSE OUT DATATABLE
             TempTable.Dispose()
 
-            ' The status is only set when nothing was found. Earlier text is otherwise left as is.
+            ' The status is set when nothing was found and cleared when results were listed.
             If RecordsFound = False Then
                 StatusLabel.Text = "Status: No user details found"
+            Else
+                StatusLabel.Text = ""
             End If
         End If
     End Sub
@@ -114,7 +116,7 @@ Partial Class admin_securitygroups_addmember
             Call cs_lib.AddUserToSecurityGroup(CType(Request.QueryString("SecurityGroupID"), Integer), Request.QueryString("SecurityGroupName"), NewMembersListBox.Items(index).Text, NewMembersListBox.Items(index).Value)
         Next
         ' This returns to the member list with the same three group parameters as Cancel.
-        Response.Redirect("viewmembers.aspx?securitygroupid=" & Request.QueryString("SecurityGroupID") & "&securitygroupname=" & Request.QueryString("SecurityGroupName") & "&adsecuritygroup=" & Request.QueryString("ADSecurityGroup"))
+        Response.Redirect("viewmembers.aspx?securitygroupid=" & HttpUtility.UrlEncode(Request.QueryString("SecurityGroupID")) & "&securitygroupname=" & HttpUtility.UrlEncode(Request.QueryString("SecurityGroupName")) & "&adsecuritygroup=" & HttpUtility.UrlEncode(Request.QueryString("ADSecurityGroup")))
 
     End Sub
 
