@@ -110,9 +110,9 @@ Public Class admin_securitygroups_default
                 ' The "True"/"False" text is converted to Boolean for the comparison; any other
                 ' text throws.
                 If strArray(2) = False Then
-                    Response.Redirect("viewmembers.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & strArray(1) & "&adsecuritygroup=" & strArray(2))
+                    Response.Redirect("viewmembers.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & Server.UrlEncode(strArray(1)) & "&adsecuritygroup=" & strArray(2))
                 Else
-                    Response.Redirect("viewadmembers.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & strArray(1) & "&adsecuritygroup=" & strArray(2))
+                    Response.Redirect("viewadmembers.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & Server.UrlEncode(strArray(1)) & "&adsecuritygroup=" & strArray(2))
                 End If
 
 
@@ -121,9 +121,9 @@ Public Class admin_securitygroups_default
 
             Case "Edit Security Group Details"
                 If strArray(2) = False Then
-                    Response.Redirect("editlocalsg.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & strArray(1))
+                    Response.Redirect("editlocalsg.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & Server.UrlEncode(strArray(1)))
                 Else
-                    Response.Redirect("editadsg.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & strArray(1))
+                    Response.Redirect("editadsg.aspx?securitygroupid=" & strArray(0) & "&securitygroupname=" & Server.UrlEncode(strArray(1)))
                 End If
 
             Case "Manual Synchronization"
@@ -235,8 +235,8 @@ Public Class admin_securitygroups_default
     Sub QueryIfUserExistsInADSecurityGroup(ByVal intSecurityGroupID As Integer, ByVal strSecurityGroup As String, ByVal strDomainName As String, ByVal UserID As String, ByVal ObjectSID As String)
 
         Try
-            Dim ctx As New PrincipalContext(ContextType.Domain, strDomainName)
-            Dim grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
+            Using ctx As New PrincipalContext(ContextType.Domain, strDomainName)
+            Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
             Dim adUser As UserPrincipal
             Dim email, firstname, lastname, displayname, memberUserID As String
 
@@ -284,7 +284,12 @@ Public Class admin_securitygroups_default
 
             End If
 
+            End Using
+            End Using
+
         Catch ex As Exception
+            ' A failed lookup counts as found, so the caller keeps the member rather than removing it.
+            Session("UserExistsInADSecurityGroup") = True
             ' Redirect with False does not end the request. The caller carries on with its
             ' remaining steps, and the browser is sent to the error page afterwards.
             HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
@@ -419,8 +424,8 @@ Public Class admin_securitygroups_default
     Sub QuerySecurityGroupMembership(ByVal intSecurityGroupID As Integer, ByVal strSecurityGroup As String, ByVal strDomainName As String, ByVal ObjectSID As String)
 
         Try
-            Dim ctx As New PrincipalContext(ContextType.Domain, strDomainName)
-            Dim grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
+            Using ctx As New PrincipalContext(ContextType.Domain, strDomainName)
+            Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
             Dim adUser As UserPrincipal
             Dim email, firstname, lastname, displayname, userid As String
 
@@ -472,6 +477,9 @@ Public Class admin_securitygroups_default
                 Next ' For Each p As Principal
 
             End If
+
+            End Using
+            End Using
 
         Catch ex As Exception
             HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
@@ -961,11 +969,14 @@ Public Class admin_securitygroups_default
             ' that the other replacements add, so "a*" would become "a\5c2a" instead of "a\2a".
             objectSearcher.Filter = "(&(objectCategory=person)(|(SAMAccountName=" & ADUserName.Replace("\", "\5c").Replace("*", "\2a").Replace("(", "\28").Replace(")", "\29").Replace(ControlChars.NullChar, "\00") & ")))"
             objectSearchResultCollection = objectSearcher.FindAll
+            Using objectSearchResultCollection
             ' If more than one entry matches, the last one's flag decides the result.
             For Each objectSearchResult In objectSearchResultCollection
 
                 ' An absent attribute converts to 0 and reads as enabled.
-                AccountControl = objectSearchResult.GetDirectoryEntry.Properties("userAccountControl").Value
+                Using resultEntry As DirectoryEntry = objectSearchResult.GetDirectoryEntry
+                AccountControl = resultEntry.Properties("userAccountControl").Value
+                End Using
 
                 ' Check if the account disabled flag is set
                 If Convert.ToBoolean(AccountControl And AccountOptions) Then
@@ -979,6 +990,10 @@ Public Class admin_securitygroups_default
                 Counter = Counter + 1
 
             Next
+            End Using
+
+            objectSearcher.Dispose()
+            objectEntry.Dispose()
 
             ' No matching person in the domain is read as a deleted account (2). A domain that
             ' cannot be reached throws instead and returns -1, so it never leads to a delete.
