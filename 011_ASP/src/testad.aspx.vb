@@ -8,6 +8,7 @@ Partial Class admin_securitygroups_testad
     Implements System.Web.SessionState.IRequiresSessionState
 
     Dim DebugCounter As Int32 = 0
+    Dim VisitedGroupSIDs As New System.Collections.Generic.HashSet(Of String)
 
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -19,7 +20,7 @@ Partial Class admin_securitygroups_testad
 
         Else
 
-            Password.Attributes.Add("value", Password.Text)
+            If Password.Text <> "" Then Session("ADPassword") = Password.Text
 
         End If
 
@@ -106,7 +107,8 @@ Partial Class admin_securitygroups_testad
 
                 objSearcher.Filter = "(&(objectClass=group)(cn=*" & GroupName & "*))"
 
-                For Each objSearchResult In objSearcher.FindAll
+                Using objSearchResults As System.DirectoryServices.SearchResultCollection = objSearcher.FindAll
+                For Each objSearchResult In objSearchResults
 
                     Dim groupSID As String
                     Dim certMgr As System.Security.Principal.SecurityIdentifier
@@ -116,12 +118,18 @@ Partial Class admin_securitygroups_testad
 
                     groupSID = certMgr.ToString()
 
-                    objListItem = New RadListBoxItem(objSearchResult.GetDirectoryEntry.Properties("name").Value.ToString, groupSID)
+                    Using objResultEntry As DirectoryServices.DirectoryEntry = objSearchResult.GetDirectoryEntry
+                        objListItem = New RadListBoxItem(objResultEntry.Properties("name").Value.ToString, groupSID)
+                    End Using
                     objListItem.ImageUrl = "~/images/securitygroups_12x12.png"
 
                     SecurityGroupListBox.Items.Add(objListItem)  ' Telerik RadListBox
 
                 Next
+                End Using
+
+                objSearcher.Dispose()
+                objDirectoryEntry.Dispose()
 
                 If blnRecordsFound = False Then
 
@@ -182,7 +190,7 @@ Partial Class admin_securitygroups_testad
             DebugCounter = 0
             DebugLabel.Text = ""
 
-            Session("SecurityGroupName") = SecurityGroupName.Text
+            Session("SecurityGroupName") = SecurityGroupListBox.SelectedItem.Text
             Session("SecurityGroupID") = QueryNewADSecurityGroupID(CStr(Session("SecurityGroupName")), ADDomainComboBox.SelectedValue)
 
             QuerySecurityGroupMembership(CInt(Session("SecurityGroupID")), CStr(Session("SecurityGroupName")), ADDomainComboBox.SelectedValue, SecurityGroupListBox.SelectedValue)
@@ -193,6 +201,8 @@ Partial Class admin_securitygroups_testad
 
 
     Public Sub QuerySecurityGroupMembership(ByVal intSecurityGroupID As Integer, ByVal strSecurityGroup As String, ByVal strDomainName As String, ByVal ObjectSID As String)
+
+        If Not VisitedGroupSIDs.Add(ObjectSID) Then Exit Sub
 
         DebugCounter += 1
         DebugLabel.Text &= "Debug " & DebugCounter.ToString & ": Dim ctx As New PrincipalContext(ContextType.Domain, strDomainName)<br><br>"
@@ -211,7 +221,8 @@ Partial Class admin_securitygroups_testad
                 DebugCounter += 1
                 DebugLabel.Text &= DebugCounter.ToString & ": ctx = New PrincipalContext(ContextType.Domain, strDomainName, ADUsername.Text, Password.Text)<br><br>"
 
-                ctx = New PrincipalContext(ContextType.Domain, strDomainName, ADUsername.Text, Password.Text)
+                ctx.Dispose()
+                ctx = New PrincipalContext(ContextType.Domain, strDomainName, ADUsername.Text, If(Password.Text <> "", Password.Text, CStr(Session("ADPassword"))))
 
             End If
 
@@ -305,6 +316,10 @@ Partial Class admin_securitygroups_testad
 
             DebugCounter += 1
             DebugLabel.Text &= "<strong>" & "Debug " & DebugCounter.ToString & ": Error executing function 'QuerySecurityGroupMembership()'. Error Message = " & ex.Message & ", Stack trace = " & ex.StackTrace & "</strong><br><br>"
+
+        Finally
+
+            ctx.Dispose()
 
         End Try
 
