@@ -23,7 +23,7 @@ Partial Class admin_securitygroups_viewmembers
             End If
 
             ' Sets the label on the page to the correct Security Group Name.
-            SecurityGroupLabel.Text = Request.QueryString("SecurityGroupName").ToString
+            SecurityGroupLabel.Text = Server.HtmlEncode(Request.QueryString("SecurityGroupName").ToString)
 
             ' If the system is operating in DR Mode, disable actions on the Administration Section Page.
             If Session("PassiveNode") = True Then
@@ -39,7 +39,7 @@ Partial Class admin_securitygroups_viewmembers
 
 
     Protected Sub AddMemberButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AddMemberButton.Click
-        Response.Redirect("addmember.aspx?securitygroupid=" & Request.QueryString("SecurityGroupID") & "&securitygroupname=" & Request.QueryString("SecurityGroupName") & "&adsecuritygroup=" & Request.QueryString("ADSecurityGroup"))
+        Response.Redirect("addmember.aspx?securitygroupid=" & Server.UrlEncode(Request.QueryString("SecurityGroupID")) & "&securitygroupname=" & Server.UrlEncode(Request.QueryString("SecurityGroupName")) & "&adsecuritygroup=" & Server.UrlEncode(Request.QueryString("ADSecurityGroup")))
     End Sub
 
 
@@ -72,8 +72,9 @@ Partial Class admin_securitygroups_viewmembers
     Sub SendPasswordResetReminder(ByVal SecurityGroupID As String)
         Dim Sql As String
         Dim strSqlWhere As String
-        Dim m_oErrorCommand As OleDbCommand
-        Dim m_oErrorConnection As OleDbConnection
+        Dim m_oErrorCommand As OleDbCommand = Nothing
+        Dim m_oErrorConnection As OleDbConnection = Nothing
+        Dim dr As OleDbDataReader = Nothing
         Dim intRadGridCurrentPageIndex As Integer
         Dim strAction As String = ""
         Sql = ""
@@ -94,7 +95,7 @@ Partial Class admin_securitygroups_viewmembers
 
             m_oErrorCommand = New OleDbCommand(Sql, m_oErrorConnection)
             m_oErrorCommand.Parameters.AddWithValue("SecurityGroupID", SecurityGroupID)
-            Dim dr As OleDbDataReader = m_oErrorCommand.ExecuteReader()
+            dr = m_oErrorCommand.ExecuteReader()
 
             If dr.HasRows Then
 
@@ -122,6 +123,12 @@ Partial Class admin_securitygroups_viewmembers
                 HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
 
             End If
+
+        Finally
+
+            If dr IsNot Nothing Then dr.Dispose()
+            If m_oErrorCommand IsNot Nothing Then m_oErrorCommand.Dispose()
+            If m_oErrorConnection IsNot Nothing Then m_oErrorConnection.Dispose()
 
         End Try
 
