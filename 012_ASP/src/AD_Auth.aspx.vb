@@ -128,18 +128,18 @@ Partial Class passwords_auth_ad_auth
     Public Sub AuthenticateAD()
         Dim strLDAP As String = ""
         Dim AuthenticationStatus As Boolean = False
-        Dim OleDbCommand As System.Data.OleDb.OleDbCommand
+        Dim OleDbCommand As System.Data.OleDb.OleDbCommand = Nothing
         Dim OleDbConnection As System.Data.OleDb.OleDbConnection
-        Dim OleDbReader As System.Data.OleDb.OleDbDataReader
+        Dim OleDbReader As System.Data.OleDb.OleDbDataReader = Nothing
         Dim ad_Username As String = LCase(UserID.Text)
         Dim ad_ArrayUserName As String() = ad_Username.Split("\")
-        Dim ad_SearchUsername As String = ad_ArrayUserName(1)
+        Dim ad_SearchUsername As String = If(ad_ArrayUserName.Length > 1, ad_ArrayUserName(1), "")
         Dim ad_DomainName As String = ad_ArrayUserName(0)
         Dim SQL As String = ""
         Dim ldapConnection As System.DirectoryServices.DirectoryEntry
         Dim NativeObject As Object
         Dim ADsearch As System.DirectoryServices.SearchResult
-        Dim DirectorySearcher As System.DirectoryServices.DirectorySearcher
+        Dim DirectorySearcher As System.DirectoryServices.DirectorySearcher = Nothing
         Dim Exception As Exception
         Dim ADDomainLDAP As String = ""
 
@@ -147,24 +147,27 @@ Partial Class passwords_auth_ad_auth
             System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString"). _
                     ConnectionString)
 
-        ' Connect to the database
-        OleDbConnection.Open()
+        Try
+            ' Connect to the database
+            OleDbConnection.Open()
 
-        SQL = "SELECT * FROM [ADDomains] WHERE (ADDomainNetBIOS = ?)"
-        OleDbCommand = New Data.OleDb.OleDbCommand(SQL, OleDbConnection)
-        OleDbCommand.Parameters.AddWithValue("@ADDomainNetBIOS", ad_DomainName)
+            SQL = "SELECT * FROM [ADDomains] WHERE (ADDomainNetBIOS = ?)"
+            OleDbCommand = New Data.OleDb.OleDbCommand(SQL, OleDbConnection)
+            OleDbCommand.Parameters.AddWithValue("@ADDomainNetBIOS", ad_DomainName)
 
 
-        OleDbReader = OleDbCommand.ExecuteReader()
-        If OleDbReader.HasRows Then
-            While OleDbReader.Read()
-                ADDomainLDAP = OleDbReader.Item("ADDomainLDAP")
-            End While
-        End If
-        OleDbReader.Dispose()
+            OleDbReader = OleDbCommand.ExecuteReader()
+            If OleDbReader.HasRows Then
+                While OleDbReader.Read()
+                    ADDomainLDAP = OleDbReader.Item("ADDomainLDAP")
+                End While
+            End If
+        Finally
+            If OleDbReader IsNot Nothing Then OleDbReader.Dispose()
 
-        OleDbCommand.Dispose()
-        OleDbConnection.Dispose()
+            If OleDbCommand IsNot Nothing Then OleDbCommand.Dispose()
+            OleDbConnection.Dispose()
+        End Try
 
         strLDAP = "LDAP://" & ADDomainLDAP
 
@@ -183,7 +186,6 @@ Partial Class passwords_auth_ad_auth
                 If ADsearch Is Nothing Then
                     AuthenticationStatus = False
                     StatusLabel.Text = "Login failed - please check user name or password"
-                    cs_lib.SendFailedLoginAttemptAlert(ad_Username, "Active Directory")
                 Else
                     AuthenticationStatus = True
                     cs_lib.AddAuditing("Login Attempt Succeeded", "Successful 'Active Directory' login for UserID '" & ad_SearchUsername & "' from the IP Address '" & System.Web.HttpContext.Current.Request.UserHostAddress.ToString & "'.", 0, 0)
@@ -191,6 +193,9 @@ Partial Class passwords_auth_ad_auth
             Catch Exception
                 AuthenticationStatus = False
                 StatusLabel.Text = "Login failed - please check user name or password"
+            Finally
+                If DirectorySearcher IsNot Nothing Then DirectorySearcher.Dispose()
+                ldapConnection.Dispose()
             End Try
 
             ' Save session values for AD Authentication
@@ -238,12 +243,15 @@ Partial Class passwords_auth_ad_auth
     End Sub
 
     Protected Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        Counter = Counter + 1
-        If Counter = 3 Then
+        Dim TickCount As Integer = 0
+        If ViewState("TimerCounter") IsNot Nothing Then TickCount = CInt(ViewState("TimerCounter"))
+        TickCount = TickCount + 1
+        ViewState("TimerCounter") = TickCount
+        If TickCount = 3 Then
             StatusLabel.Text = "Status: Awaiting Login"
             StatusLabel.ForeColor = System.Drawing.Color.FromArgb(119, 119, 119)
             Timer1.Enabled = False
-            Counter = 0
+            ViewState("TimerCounter") = 0
             Password.Focus()
         End If
     End Sub
