@@ -63,7 +63,7 @@ Public Class passwords_auth_default
                 passwordSessionVariables = passwordSessionVariables & Request.QueryString.ToString()
                 ' PasswordList is added only when absent, so the key is never sent twice, e.g.
                 ' "PasswordListID=7" becomes "PasswordListID=7&PasswordList=Servers".
-                If Request.QueryString("PasswordList") Is Nothing Then passwordSessionVariables = passwordSessionVariables & "&PasswordList=" & dRow.Item("PasswordList").ToString()
+                If Request.QueryString("PasswordList") Is Nothing Then passwordSessionVariables = passwordSessionVariables & "&PasswordList=" & Server.UrlEncode(dRow.Item("PasswordList").ToString())
 
                 Select Case AT
                     ' Type 0 has no sign-in step: ViewPassword picks the edit page, otherwise the
