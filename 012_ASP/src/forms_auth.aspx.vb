@@ -20,8 +20,8 @@ Public Class passwords_auth_forms_auth
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
     ''' <summary>
-    ''' Shared, so one count serves every user and page instance in the application; ticks from any
-    ''' failed sign-in advance it.
+    ''' Shared across the application; the tick count that resets the status message is kept per
+    ''' page in ViewState instead.
     ''' </summary>
     Public Shared Counter As Integer = 0 ' define global counter variable to generate timeout
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -86,14 +86,15 @@ Public Class passwords_auth_forms_auth
     ''' </summary>
     Protected Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' check if the counter is at 3
-        Counter += 1
-        If Counter = 3 Then
+        Dim TickCount As Integer = If(ViewState("TickCount") Is Nothing, 0, CInt(ViewState("TickCount"))) + 1
+        ViewState("TickCount") = TickCount
+        If TickCount = 3 Then
             ' disable timer and reset status label
             StatusLabel.Text = "Status: Awaiting Login"
             StatusLabel.ForeColor = Color.FromArgb(119, 119, 119)
             Timer1.Enabled = False
             ' Back to zero so the next failure again waits three ticks.
-            Counter = 0 ' reset count
+            ViewState("TickCount") = 0 ' reset count
             Password.Focus()
         End If
     End Sub
