@@ -10,7 +10,7 @@ Partial Class passwords_auth_password_auth
 
     ''' <summary>
     ''' Shared, so a single count is kept for the whole application rather than one per user or
-    ''' page; Timer1_Tick sets it back to 0 after it reaches 3.
+    ''' page; Timer1_Tick keeps its own count per page in ViewState instead.
     ''' </summary>
     Public Shared Counter As Integer = 0
 
@@ -92,14 +92,17 @@ Partial Class passwords_auth_password_auth
     End Sub
 
     Protected Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Counter = Counter + 1
+        Dim TickCount As Integer = 0
+        If ViewState("TickCount") IsNot Nothing Then TickCount = CInt(ViewState("TickCount"))
+        TickCount = TickCount + 1
+        ViewState("TickCount") = TickCount
         ' On the third tick the red error status is replaced with the neutral prompt and the timer
         ' stops, so each error stays visible for three timer intervals.
-        If Counter = 3 Then
+        If TickCount = 3 Then
             StatusLabel.Text = "Status: Awaiting Login"
             StatusLabel.ForeColor = Drawing.Color.FromArgb(&H77, &H77, &H77)
             Timer1.Enabled = False
-            Counter = 0
+            ViewState("TickCount") = 0
             ' Puts the cursor back in the password box once the prompt is restored.
             Password.Focus()
         End If
