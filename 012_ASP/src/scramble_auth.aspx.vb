@@ -60,6 +60,7 @@ Partial Public Class passwords_auth_scramble_auth
     Public Shared Counter As Integer = 0
     Public Shared NewPinNo As String = ""
     Public Shared UsedLetters As String = ""
+    Private mUsedLetters As String = ""
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not Page.IsPostBack Then
@@ -131,7 +132,7 @@ Partial Public Class passwords_auth_scramble_auth
     End Sub
 
     Sub GenerateScrambleLetters()
-        UsedLetters = ""
+        mUsedLetters = ""
         Letter0.Text = GenerateUniqueLetter()
         Letter1.Text = GenerateUniqueLetter()
         Letter2.Text = GenerateUniqueLetter()
@@ -150,11 +151,11 @@ Partial Public Class passwords_auth_scramble_auth
         Dim SafetyCount As Integer = 1
         While UniqueFound = False
             NewLetter = RandomPassword.Generate(True, False, 1, 1, False, True, False, False, False, False, "", False, "", 0, 0, "P", "D")
-            If UsedLetters.Contains(NewLetter) Then
+            If mUsedLetters.Contains(NewLetter) Then
                 UniqueFound = False
             Else
                 UniqueFound = True
-                UsedLetters = UsedLetters & NewLetter
+                mUsedLetters = mUsedLetters & NewLetter
             End If
         End While
         Return NewLetter
@@ -165,25 +166,26 @@ Partial Public Class passwords_auth_scramble_auth
         Timer1.Enabled = False
         Timer2.Enabled = False
 
-        NewPinNo = RandomPassword.Generate(True, False, CInt(Session.Item("ScramblePadMinPinLength")), CInt(Session.Item("ScramblePadMinPinLength")), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D")
+        Dim NewPinNo As String = RandomPassword.Generate(True, False, CInt(Session.Item("ScramblePadMinPinLength")), CInt(Session.Item("ScramblePadMinPinLength")), False, False, True, False, False, False, "", False, "", 0, 0, "P", "D")
 
         StatusLabel.ForeColor = Drawing.Color.ForestGreen
         StatusLabel.Text = "Your new Pin number is : " & NewPinNo & " (hiding in 30 seconds)"
         StatusLabel.Visible = True
-        Counter = 0
+        ViewState("Counter") = 0
         cs_lib.UpdateScramblePadPin(NewPinNo, Session.Item("UserID"))
 
         Session.Item("ScramblePadPin") = NewPinNo
-        Counter = 0
+        ViewState("Counter") = 0
         Timer1.Enabled = True
 
     End Sub
 
     Protected Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        Counter = Counter + 1
+        Dim Counter As Integer = CInt(ViewState("Counter")) + 1
+        ViewState("Counter") = Counter
 
         StatusLabel.ForeColor = Drawing.Color.ForestGreen
-        StatusLabel.Text = "Your new Pin number is : " & NewPinNo & " (hiding in " & 30 - Counter & " seconds)"
+        StatusLabel.Text = "Your new Pin number is : " & CStr(Session.Item("ScramblePadPin")) & " (hiding in " & 30 - Counter & " seconds)"
 
         If Counter = 30 Then
             StatusLabel.Text = ""
@@ -194,7 +196,8 @@ Partial Public Class passwords_auth_scramble_auth
     End Sub
 
     Protected Sub Timer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer2.Tick
-        Counter = Counter + 1
+        Dim Counter As Integer = CInt(ViewState("Counter")) + 1
+        ViewState("Counter") = Counter
         If Counter = 5 Then
             StatusLabel.Text = ""
             Timer2.Enabled = False
@@ -289,7 +292,7 @@ Partial Public Class passwords_auth_scramble_auth
         Else
             StatusLabel.Text = "The Pin number you entered was incorrect. Please try again."
             StatusLabel.ForeColor = Drawing.Color.Red
-            Counter = 0
+            ViewState("Counter") = 0
             Timer2.Enabled = True
             Session.Item("PasswordListAuthenticated_" & Request.QueryString("PasswordListID")) = False
             Session.Item("TabAuthenticated") = False
