@@ -15,16 +15,19 @@ Partial Class passwords_shared_accessrequestprep
             Dim sql As String
             Dim redirectString As String = ""
             Dim ex As Exception
+            Dim objConnection As OleDbConnection = Nothing
+            Dim objCommand As OleDbCommand = Nothing
+            Dim objDataReader As OleDbDataReader = Nothing
 
             Try
 
-                Dim objConnection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+                objConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
                 objConnection.Open()
 
                 sql = "SELECT * FROM [AccessRequests] WHERE AccessRequestID = ?"
-                Dim objCommand = New OleDbCommand(sql, objConnection)
+                objCommand = New OleDbCommand(sql, objConnection)
                 objCommand.Parameters.AddWithValue("@AccessRequestID", Request.QueryString("AccessRequestID"))
-                Dim objDataReader = objCommand.ExecuteReader()
+                objDataReader = objCommand.ExecuteReader()
 
                 If objDataReader.HasRows Then
 
@@ -34,7 +37,7 @@ Partial Class passwords_shared_accessrequestprep
                         Session("Permissions") = objDataReader("Permissions")
                         Session("Requesting_UserID") = objDataReader("UserID")
                         Session("Requesting_Username") = objDataReader("Username")
-                        Response.Redirect("addpermissions.aspx?AccessRequestID=" & Request.QueryString("AccessRequestID") & "&NavFromEmail=" & Request.QueryString("NavFromEmail") & "&PasswordListID=" & objDataReader("PasswordListID") & "&PasswordList=" & objDataReader("PasswordList") & "&PasswordID=" & objDataReader("PasswordID") & "&Title=" & objDataReader("Title"), False)
+                        Response.Redirect("addpermissions.aspx?AccessRequestID=" & Server.UrlEncode(Request.QueryString("AccessRequestID")) & "&NavFromEmail=" & Server.UrlEncode(Request.QueryString("NavFromEmail")) & "&PasswordListID=" & Server.UrlEncode(objDataReader("PasswordListID").ToString()) & "&PasswordList=" & Server.UrlEncode(objDataReader("PasswordList").ToString()) & "&PasswordID=" & Server.UrlEncode(objDataReader("PasswordID").ToString()) & "&Title=" & Server.UrlEncode(objDataReader("Title").ToString()), False)
 
                     End While
 
@@ -45,10 +48,6 @@ Partial Class passwords_shared_accessrequestprep
 
                 End If
 
-                objDataReader.Dispose()
-                objCommand.Dispose()
-                objConnection.Dispose()
-
             Catch ex
 
                 If ex.Message = "RedirectException" Then
@@ -56,6 +55,12 @@ Partial Class passwords_shared_accessrequestprep
                 Else
                     HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" + HttpContext.Current.Server.UrlEncode(ex.Message) + "&stacktrace=" + HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
                 End If
+
+            Finally
+
+                If objDataReader IsNot Nothing Then objDataReader.Dispose()
+                If objCommand IsNot Nothing Then objCommand.Dispose()
+                If objConnection IsNot Nothing Then objConnection.Dispose()
 
             End Try
 
