@@ -89,6 +89,11 @@ Partial Class admin_auditing_comparetamper
                 PasswordID2.Text = HttpUtility.HtmlEncode(drMyDataRow.Item("PasswordID").ToString())
 
                 'Highlight any HTML data fields where the before and after Audit Data has changed
+                If Not IsDate(AuditDate1.Text) OrElse CDate(AuditDate1.Text) <> CDate(drMyDataRow.Item("AuditDate")) Then
+                    HighlightField(AuditDate1)
+                    HighlightField(AuditDate2)
+                    ShowDifferenceImage(AuditDateImage)
+                End If
                 If UserID1.Text <> UserID2.Text Then
                     HighlightField(UserID1)
                     HighlightField(UserID2)
