@@ -4,6 +4,8 @@ Imports System.IO
 Partial Class setup_databasesettings
     Inherits System.Web.UI.Page
 
+    Private blnScriptFilesFailed As Boolean = False
+
     Protected Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
         If Not Page.IsPostBack Then
             Read_SetupStage()
@@ -42,6 +44,9 @@ Partial Class setup_databasesettings
 
         DebugLog.Text = DebugLog.Text + "Starting execution of ModifyScriptFiles()..." + vbCr
         ModifyScriptFiles()
+        If blnScriptFilesFailed Then
+            Exit Sub
+        End If
         DebugLog.Text = DebugLog.Text + "Finished execution of ModifyScriptFiles()..." + vbCr
 
         ' Apply all scripts to the database server in one go
@@ -140,6 +145,7 @@ Partial Class setup_databasesettings
 
             WriteTextFile("/web.config", strOutputText)
         Catch ex As Exception
+            blnScriptFilesFailed = True
             StatusLabel.Text = ex.Message
 
             DebugLog.Text = DebugLog.Text + ex.Message
@@ -152,12 +158,14 @@ Partial Class setup_databasesettings
         Try
             Dim filePath As String = Server.MapPath(strFileNameAndPath)
 
-            Dim writer As System.IO.StreamWriter = System.IO.File.CreateText(filePath)
-            writer.Write(strContents)
-            writer.Flush()
-            writer.Close()
+            Using writer As System.IO.StreamWriter = System.IO.File.CreateText(filePath)
+                writer.Write(strContents)
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
             DebugLog.Text = DebugLog.Text + ex.Message
+            Throw
         End Try
     End Sub
 
@@ -381,14 +389,18 @@ Partial Class setup_databasesettings
 
         Dim svrConnectionString As New OleDbConnection(BuildConnectionString(strDBServerName, "master"))
 
-        Dim command As OleDbCommand
+        Dim command As OleDbCommand = Nothing
 
-        svrConnectionString.Open()
-        command = New OleDbCommand(strSQLScript, svrConnectionString)
-        command.ExecuteNonQuery()
-
-        command.Dispose()
-        svrConnectionString.Dispose()
+        Try
+            svrConnectionString.Open()
+            command = New OleDbCommand(strSQLScript, svrConnectionString)
+            command.ExecuteNonQuery()
+        Finally
+            If command IsNot Nothing Then
+                command.Dispose()
+            End If
+            svrConnectionString.Dispose()
+        End Try
     End Sub
 
     Public Sub CheckIfDBExists()
@@ -403,23 +415,28 @@ Partial Class setup_databasesettings
                 DBServerName = DatabaseServerName.Text
             End If
 
-            Dim svrConnectionString As New OleDbConnection(BuildConnectionString(DBServerName, "passwordstate"))
-            svrConnectionString.Open()
+            Using svrConnectionString As New OleDbConnection(BuildConnectionString(DBServerName, "passwordstate"))
+                svrConnectionString.Open()
 
-            cmdText = "SELECT BuildNo FROM [SystemSettings]"
+                cmdText = "SELECT BuildNo FROM [SystemSettings]"
 
-            Dim command As New OleDbCommand(cmdText, svrConnectionString)
-            Dim dbReader = command.ExecuteReader
+                Dim command As New OleDbCommand(cmdText, svrConnectionString)
+                Dim dbReader = command.ExecuteReader
 
-            If dbReader.HasRows Then
-                strRedirectPage = "/error/dbexists.aspx"
+                If dbReader.HasRows Then
+                    strRedirectPage = "/error/dbexists.aspx"
 
-                Throw New ApplicationException("RedirectException")
-            End If
+                    dbReader.Dispose()
+                    command.Dispose()
+                    svrConnectionString.Dispose()
 
-            dbReader.Dispose()
-            command.Dispose()
-            svrConnectionString.Dispose()
+                    Throw New ApplicationException("RedirectException")
+                End If
+
+                dbReader.Dispose()
+                command.Dispose()
+                svrConnectionString.Dispose()
+            End Using
         Catch ex As Exception
             If ex.Message = "RedirectException" Then
                 System.Web.HttpContext.Current.Response.Redirect(strRedirectPage, True)
