@@ -316,7 +316,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim listImage As WebControls.Image = DirectCast(sender, WebControls.Image)
         container = CType(listImage.BindingContainer, GridItem)
         listImage.ImageUrl = Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "PL_ImageFileName").ToString() <> "", "~/images/lookupimages/" & Me.Eval("PL_ImageFileName").ToString(), "~/images/bullet_key.png"), CultureInfo.CurrentCulture)
-        listImage.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(CStr(Me.Eval("TreePath")), CStr(Me.Eval("PasswordList"))), CultureInfo.CurrentCulture)
+        listImage.ToolTip = Convert.ToString("Tree Path = " & ReturnFullTreePath(Me.Eval("TreePath").ToString, Me.Eval("PasswordList").ToString), CultureInfo.CurrentCulture)
     End Sub
 
     <DebuggerNonUserCode()>

@@ -285,9 +285,9 @@ Partial Class passwords_shared_default_aspx
         ' A DBNull or empty PL_ImageFileName falls back to the key bullet image. IIf evaluates
         ' both branches, so the lookup-image path is built even when it goes unused.
         target.ImageUrl = System.Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "PL_ImageFileName").ToString() <> "", "~/images/lookupimages/" & Me.Eval("PL_ImageFileName").ToString(), "~/images/bullet_key.png"), System.Globalization.CultureInfo.CurrentCulture)
-        ' The tooltip is rebuilt for each row from TreePath and PasswordList. CStr needs both
-        ' values to be convertible to strings.
-        target.ToolTip = System.Convert.ToString("Tree Path = " & ReturnFullTreePath(CStr(Me.Eval("TreePath")), CStr(Me.Eval("PasswordList"))), System.Globalization.CultureInfo.CurrentCulture)
+        ' The tooltip is rebuilt for each row from TreePath and PasswordList. A database null
+        ' in either becomes an empty string.
+        target.ToolTip = System.Convert.ToString("Tree Path = " & ReturnFullTreePath(Me.Eval("TreePath").ToString, Me.Eval("PasswordList").ToString), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

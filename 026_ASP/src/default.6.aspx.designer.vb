@@ -383,7 +383,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
 
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(IIf(DataBinder.Eval(Container.DataItem, "TreePath").ToString Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "TreePath").ToString = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(CStr(Me.Eval("TreePath")), CStr(Me.Eval("PasswordList"))))), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(If(DataBinder.Eval(Container.DataItem, "TreePath").ToString Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "TreePath").ToString = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(Me.Eval("TreePath").ToString, Me.Eval("PasswordList").ToString))), System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 
