@@ -13,7 +13,7 @@ Partial Public Class passwords_shared_default_aspx
         __w.Write(vbCrLf & "        <script type=""text/javascript"">" & vbCrLf & vbCrLf & "            var UserID = '")
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/passwords/shared/default.aspx", 100949, 40, False})
-        __w.Write(Session("UserID").Replace("\", "¿"))
+        __w.Write(HttpUtility.JavaScriptStringEncode(CStr(Session("UserID").Replace("\", "¿"))))
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/passwords/shared/default.aspx", 100989, 38, True})
         __w.Write("';" & vbCrLf & "            var PasswordListID = '")
