@@ -467,7 +467,7 @@ Partial Class preferences_default
             End If
         End If
 
-        If HttpContext.Current.Session("FormsBasedAuthentication") = True Then
+        If HttpContext.Current.Session("FormsBasedAuthentication") = True AndAlso Not (AuthenticationOption.SelectedValue = 4 Or AuthenticationOption.SelectedValue = 7) Then
             Message = ""
             ReturnValue = True
         End If
@@ -562,7 +562,7 @@ Partial Class preferences_default
             Next
         Else
             ' add first set of stars
-            For iMiddleIndex = 0 To Session("PasswordMaskingLength") - 1
+            For iMiddleIndex = 0 To Session("PasswordMaskingLength") - 2
                 MaskedPassword = MaskedPassword & "*"
             Next
         End If
