@@ -174,7 +174,7 @@ Partial Class emergency_Default
                 StatusLabel.Text = "Status: Incorrect Password"
                 StatusLabel.ForeColor = Drawing.Color.Red
 
-                If HttpContext.Current.Session("UserID").ToString = "" Then
+                If HttpContext.Current.Session("UserID") Is Nothing OrElse HttpContext.Current.Session("UserID").ToString = "" Then
                     cs_lib.AddAuditing("Emergency Access Event", "Failed Emergency Access Login attempt by an unknown user account. Use IP Address to track user if required.", 0, 0)
                 Else
                     cs_lib.AddAuditing("Emergency Access Event", "Failed Emergency Access Login attempt by " & HttpContext.Current.Session("FirstName") & " " & HttpContext.Current.Session("Surname") & " (" & HttpContext.Current.Session("UserID") & ").", 0, 0)
