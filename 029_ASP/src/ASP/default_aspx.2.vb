@@ -66,7 +66,7 @@ Namespace ASP
             Me.WriteUTF8ResourceString(__w, 1878, 611, False)
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5684, 41, False})
-            __w.Write(Session("UserID").Replace("\", "¿"))
+            __w.Write(System.Web.HttpUtility.JavaScriptStringEncode(Session("UserID").Replace("\", "¿")))
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 5725, 1628, True})
             Me.WriteUTF8ResourceString(__w, 2489, 1629, False)

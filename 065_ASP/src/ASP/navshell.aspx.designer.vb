@@ -415,7 +415,7 @@ Namespace ASP
             Me.WriteUTF8ResourceString(__w, 37855, 876, True)
             __w.Write(RadSplitter1.ClientID)
             Me.WriteUTF8ResourceString(__w, 38731, 791, False)
-            __w.Write(Session("UserID").Replace("\", "¿"))
+            __w.Write(HttpUtility.JavaScriptStringEncode(Session("UserID").Replace("\", "¿")))
             Me.WriteUTF8ResourceString(__w, 39522, 480, False)
             __w.Write(HttpUtility.JavaScriptStringEncode(Request.QueryString.ToString()))
             Me.WriteUTF8ResourceString(__w, 40002, 299, True)
