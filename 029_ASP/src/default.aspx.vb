@@ -278,13 +278,19 @@ Partial Public Class _default
                 objRequest.Proxy = objProxy
             End If
 
-            objXMLReader = New XmlTextReader(objRequest.GetResponse().GetResponseStream())
-            ' Clearing the resolver stops the reader from fetching DTDs or external entities that
-            ' the downloaded document refers to.
-            objXMLReader.XmlResolver = Nothing
+            Using objResponse As WebResponse = objRequest.GetResponse()
+                objXMLReader = New XmlTextReader(objResponse.GetResponseStream())
+                ' Clearing the resolver stops the reader from fetching DTDs or external entities that
+                ' the downloaded document refers to.
+                objXMLReader.XmlResolver = Nothing
 
-            objXMLDoc = New XmlDocument
-            objXMLDoc.Load(objXMLReader)
+                objXMLDoc = New XmlDocument
+                Try
+                    objXMLDoc.Load(objXMLReader)
+                Finally
+                    objXMLReader.Close()
+                End Try
+            End Using
 
             'Grab some XML values
             objXMLResponse = objXMLDoc.DocumentElement
@@ -317,11 +323,14 @@ Partial Public Class _default
                 objCommand.Parameters.AddWithValue("NewBuildNo", NewBuildNo)
                 objCommand.Parameters.AddWithValue("LastUpdateCheck", Now)
 
-                objConnection.Open()
-                count = objCommand.ExecuteNonQuery()
-                objConnection.Close()
-                objCommand.Dispose()
-                objConnection.Dispose()
+                Try
+                    objConnection.Open()
+                    count = objCommand.ExecuteNonQuery()
+                    objConnection.Close()
+                Finally
+                    objCommand.Dispose()
+                    objConnection.Dispose()
+                End Try
 
                 'Update the Session variable for use bwithin this Session
                 Session("NewVersionNo") = NewVersionNo
