@@ -28,7 +28,7 @@ Partial Class passwords_documents_editdocument
 
         Dim conn As OleDbConnection
         Dim cmd As OleDbCommand
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
         Dim sql As String = ""
         Dim intPasswordListID As Integer = 0
         Dim strPasswordList As String = ""
@@ -36,6 +36,7 @@ Partial Class passwords_documents_editdocument
         conn = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         cmd = New OleDbCommand(strPasswordList, conn)
 
+        Try
         conn.Open()
 
         sql = "SELECT DocumentName, DocumentDescription "
@@ -65,9 +66,11 @@ Partial Class passwords_documents_editdocument
         End If
 
 
-        dr.Dispose()
-        cmd.Dispose()
-        conn.Dispose()
+        Finally
+            If dr IsNot Nothing Then dr.Dispose()
+            cmd.Dispose()
+            conn.Dispose()
+        End Try
 
     End Sub
 
@@ -92,11 +95,12 @@ Partial Class passwords_documents_editdocument
         If LinkID.Text.ToString <> "" Then
             Dim conn As OleDbConnection
             Dim cmd As OleDbCommand
-            Dim dr2 As OleDbDataReader
+            Dim dr2 As OleDbDataReader = Nothing
 
             conn = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             cmd = New OleDbCommand(strPasswordList, conn)
 
+            Try
             conn.Open()
 
             sql = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
@@ -119,9 +123,11 @@ Partial Class passwords_documents_editdocument
 
             End If
 
-            dr2.Dispose()
-            cmd.Dispose()
-            conn.Dispose()
+            Finally
+                If dr2 IsNot Nothing Then dr2.Dispose()
+                cmd.Dispose()
+                conn.Dispose()
+            End Try
 
         Else
 
