@@ -385,6 +385,9 @@ Partial Class passwords_Shared_editpassword
                     myConnection = New OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
                     myCommand = New OleDbCommand(SqlQuery, myConnection)
 
+                    Dim dr As OleDbDataReader = Nothing
+                    Try
+
                     myConnection.Open()
 
                     SqlQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
@@ -398,7 +401,7 @@ Partial Class passwords_Shared_editpassword
                     ' given here is not used for matching.
                     myCommand.Parameters.AddWithValue("LinkID", LinkID.Text)
 
-                    Dim dr As OleDbDataReader = myCommand.ExecuteReader()
+                    dr = myCommand.ExecuteReader()
 
                     If dr.HasRows Then
                         While dr.Read()
@@ -426,9 +429,11 @@ Partial Class passwords_Shared_editpassword
 
                     End If
 
-                    dr.Dispose()
+                    Finally
+                    If dr IsNot Nothing Then dr.Dispose()
                     myCommand.Dispose()
                     myConnection.Dispose()
+                    End Try
 
                 Else
 
