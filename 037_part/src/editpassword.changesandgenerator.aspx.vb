@@ -345,7 +345,7 @@ Partial Class passwords_Shared_editpassword
                 End If
 
             End If
-            cs_lib.NotifySubscribers("Password Viewed", Request.QueryString("PasswordListID"), Session("PasswordList"), Request.QueryString("Password"), Title_Field.Text, AuditLogReason)
+            cs_lib.NotifySubscribers("Password Viewed", Request.QueryString("PasswordListID"), Session("PasswordList"), Request.QueryString("PasswordID"), Title_Field.Text, AuditLogReason)
             cs_lib.AddAuditing("Password Viewed", AuditLogDescription, Request.QueryString("PasswordListID"), Request.QueryString("PasswordID"))
             Password.Focus()
         End If
