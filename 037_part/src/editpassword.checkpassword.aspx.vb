@@ -277,7 +277,9 @@ Partial Class passwords_Shared_editpassword
     ''' the button image and a ShowVerifyStatus call. Nothing is returned.
     ''' </summary>
     Sub AuthenticateAccount(ByVal DomainOrLocal As String, ByVal DomainorHost As String)
-        Dim de As DirectoryEntry
+        Dim de As DirectoryEntry = Nothing
+        Dim dsch As DirectorySearcher = Nothing
+        Dim changedEntry As DirectoryEntry = Nothing
         Dim connectionPrefix As String = ""
         Dim bindPath As String = ""
         Dim strError As String = ""
@@ -295,7 +297,7 @@ Partial Class passwords_Shared_editpassword
             de = New DirectoryEntry(bindPath & DomainorHost, httpString, Password.Text, AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
-                Dim dsch As New DirectorySearcher(de)
+                dsch = New DirectorySearcher(de)
                 dsch.Filter = "(SAMAccountName=" & EscapeLdapFilterValue(Username.Text) & ")"
                 dsch.PropertiesToLoad.Add("cn")
                 ' DirectoryEntry binds lazily, so this search is where the supplied username and
@@ -313,7 +315,6 @@ Partial Class passwords_Shared_editpassword
                 dsch = Nothing
             Else
                 Dim children As DirectoryEntries = de.Children
-                Dim changedEntry As DirectoryEntry
 
                 ' The local lookup uses the username as typed, while the bind credential is
                 ' lowercased. If the lookup raises, the Catch reports the account as not
@@ -338,6 +339,9 @@ Partial Class passwords_Shared_editpassword
             de = Nothing
         Catch ex As Exception
             isValidated = False
+            If changedEntry IsNot Nothing Then changedEntry.Dispose()
+            If dsch IsNot Nothing Then dsch.Dispose()
+            If de IsNot Nothing Then de.Dispose()
         End Try
 
         ' Both outcomes register their script under the same key "ShowMessage". The False message
@@ -365,7 +369,9 @@ Partial Class passwords_Shared_editpassword
     ''' in step when changing the validation logic.
     ''' </summary>
     Function ValidatePasswordsInSync(ByVal DomainOrLocal As String, ByVal DomainorHost As String, ByVal Username As String, ByVal Password As String) As Boolean
-        Dim de As DirectoryEntry
+        Dim de As DirectoryEntry = Nothing
+        Dim dsch As DirectorySearcher = Nothing
+        Dim changedEntry As DirectoryEntry = Nothing
         Dim bindPath As String = ""
         Dim strError As String = ""
         Dim isValidated As Boolean = False
@@ -382,7 +388,7 @@ Partial Class passwords_Shared_editpassword
             de = New DirectoryEntry(bindPath & DomainorHost, httpString, Password, AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
-                Dim dsch As New DirectorySearcher(de)
+                dsch = New DirectorySearcher(de)
                 dsch.Filter = "(SAMAccountName=" & EscapeLdapFilterValue(Username) & ")"
                 dsch.PropertiesToLoad.Add("cn")
                 ' As in AuthenticateAccount, the search forces the bind with the given
@@ -399,7 +405,6 @@ Partial Class passwords_Shared_editpassword
                 dsch = Nothing
             Else
                 Dim children As DirectoryEntries = de.Children
-                Dim changedEntry As DirectoryEntry
 
                 changedEntry = children.Find(UserName2)
                 If changedEntry.Username <> "" Then
@@ -420,6 +425,9 @@ Partial Class passwords_Shared_editpassword
             de = Nothing
         Catch ex As Exception
             isValidated = False
+            If changedEntry IsNot Nothing Then changedEntry.Dispose()
+            If dsch IsNot Nothing Then dsch.Dispose()
+            If de IsNot Nothing Then de.Dispose()
         End Try
 
         Return isValidated
