@@ -27,6 +27,10 @@ Partial Public Class passwords_Shared_editpassword
         Dim WinSyncUserID As String = ""
         Dim WinSyncPassword As String = ""
 
+        Dim ADDirectoryEntry As DirectoryEntry = Nothing
+        Dim ADSearcher As DirectorySearcher = Nothing
+        Dim userEntry As DirectoryEntry = Nothing
+        Dim child As DirectoryEntry = Nothing
 
         Try
             Dim dt As New DataTable
@@ -68,11 +72,11 @@ Partial Public Class passwords_Shared_editpassword
 
             'Perform actual Active Directory or Windows Integration
             'Bind to active directory Domain
-            Dim ADDirectoryEntry As DirectoryEntry = New DirectoryEntry(LDAPPath & DomainorHost, WinSyncUserID, WinSyncPassword, System.DirectoryServices.AuthenticationTypes.Secure)
+            ADDirectoryEntry = New DirectoryEntry(LDAPPath & DomainorHost, WinSyncUserID, WinSyncPassword, System.DirectoryServices.AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
 
-                Dim ADSearcher As DirectorySearcher = New DirectorySearcher(ADDirectoryEntry)
+                ADSearcher = New DirectorySearcher(ADDirectoryEntry)
                 ' Backslash must be escaped first, or the backslashes added by the later
                 ' replacements would be escaped a second time. These are the escapes for LDAP
                 ' search filters. Example: the user name a*b gives the filter
@@ -83,7 +87,7 @@ Partial Public Class passwords_Shared_editpassword
 
 
                 'Get info from AD object
-                Dim userEntry As DirectoryEntry = searchResult.GetDirectoryEntry
+                userEntry = searchResult.GetDirectoryEntry
                 userEntry.AuthenticationType = AuthenticationTypes.Secure
 
                 ' Each action is committed on its own. If a later action throws, the earlier ones
@@ -102,12 +106,12 @@ Partial Public Class passwords_Shared_editpassword
                 End If
 
                 If DisableAccountCheckbox.Checked = True Then
-                    userEntry.Properties("userAccountControl").Value = &H2
+                    userEntry.Properties("userAccountControl").Value = Convert.ToInt32(userEntry.Properties("userAccountControl").Value) Or &H2
                     userEntry.CommitChanges()
                 End If
 
                 If EnableAccountCheckbox.Checked = True Then
-                    userEntry.Properties("userAccountControl").Value = &H200
+                    userEntry.Properties("userAccountControl").Value = Convert.ToInt32(userEntry.Properties("userAccountControl").Value) And Not &H2
                     userEntry.CommitChanges()
                 End If
 
@@ -135,17 +139,17 @@ Partial Public Class passwords_Shared_editpassword
                 Dim dirEntries As DirectoryEntries = ADDirectoryEntry.Children
                 ' Find throws when no child has this name. The catch below then records the
                 ' failure.
-                Dim child As DirectoryEntry = dirEntries.Find(UserAccountName)
+                child = dirEntries.Find(UserAccountName)
                 ' If this test fails, nothing is changed or audited, and the method returns False,
                 ' so the user still sees the error message.
-                If child.Username <> "" Then
+                If UserAccountName <> "" Then
                     ' Specify that the username and password 
                     ' should be passed for looking up the NTLM user 
                     child.AuthenticationType = AuthenticationTypes.Secure
 
 
                     If UnlockAccountCheckbox.Checked = True Then
-                        child.Properties("UserFlags").Value = &H8
+                        child.Properties("UserFlags").Value = Convert.ToInt32(child.Properties("UserFlags").Value) And Not &H10
 
                         child.CommitChanges()
                     End If
@@ -209,6 +213,11 @@ Partial Public Class passwords_Shared_editpassword
             SuccessfullyProcessedAction = False
             WinSyncUserID = Nothing
             WinSyncPassword = Nothing
+        Finally
+            If userEntry IsNot Nothing Then userEntry.Close()
+            If ADSearcher IsNot Nothing Then ADSearcher.Dispose()
+            If child IsNot Nothing Then child.Close()
+            If ADDirectoryEntry IsNot Nothing Then ADDirectoryEntry.Close()
         End Try
 
         ' Runs on both the success path and the failure path.

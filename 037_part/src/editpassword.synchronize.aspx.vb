@@ -24,6 +24,11 @@ Partial Class passwords_Shared_editpassword
         Dim IsPasswordInSync As Boolean = True
         Dim WarningMessage As String = ""
 
+        Dim dsEntry As DirectoryEntry = Nothing
+        Dim src As DirectorySearcher = Nothing
+        Dim subentry As DirectoryEntry = Nothing
+        Dim UserAccount As DirectoryEntry = Nothing
+
         Try
 
             If Session("ValidateADPasswordsInSync") = True Then
@@ -84,11 +89,11 @@ Partial Class passwords_Shared_editpassword
                 ' Me.Username explicitly, and the local lookup uses this copy.
                 Dim Username As String = Me.Username.Text
 
-                Dim dsEntry As New DirectoryEntry(strLDAP & DomainorHost, WindowsSynchronizeAccountUserid, WindowsSynchronizeAccountPassword, AuthenticationTypes.Secure)
+                dsEntry = New DirectoryEntry(strLDAP & DomainorHost, WindowsSynchronizeAccountUserid, WindowsSynchronizeAccountPassword, AuthenticationTypes.Secure)
 
                 If DomainOrLocal = "Domain" Then
 
-                    Dim src As New DirectorySearcher(dsEntry)
+                    src = New DirectorySearcher(dsEntry)
                     ' Backslash is escaped first so the backslashes added by the later
                     ' replacements are not escaped again. For example, a*b becomes a\2ab and (x)
                     ' becomes \28x\29, so user input cannot widen or break the SAMAccountName
@@ -98,7 +103,7 @@ Partial Class passwords_Shared_editpassword
                     Dim sr As SearchResult = src.FindOne()
                     ' If no account matches, sr is Nothing and this line throws. The Catch block
                     ' then records the attempt as a failed synchronization.
-                    Dim subentry As DirectoryEntry = sr.GetDirectoryEntry()
+                    subentry = sr.GetDirectoryEntry()
                     subentry.AuthenticationType = AuthenticationTypes.Secure
 
                     ' Invoke passes this array as the argument list. SetPassword takes only the
@@ -120,13 +125,13 @@ Partial Class passwords_Shared_editpassword
                         End If
                         If DisableAccountCheckbox.Checked Then
                             ' In userAccountControl, 2 is the account-disabled bit.
-                            subentry.Properties("userAccountControl").Value = 2
+                            subentry.Properties("userAccountControl").Value = Convert.ToInt32(subentry.Properties("userAccountControl").Value) Or 2
                             subentry.CommitChanges()
                         End If
                         ' This runs after the disable step, so when both boxes are checked the
-                        ' value 512 (normal account, no disable bit) is what remains.
+                        ' account ends up enabled. Clearing bit 2 keeps every other flag.
                         If EnableAccountCheckbox.Checked Then
-                            subentry.Properties("userAccountControl").Value = 512
+                            subentry.Properties("userAccountControl").Value = Convert.ToInt32(subentry.Properties("userAccountControl").Value) And Not 2
                             subentry.CommitChanges()
                         End If
                     End If
@@ -156,11 +161,11 @@ Partial Class passwords_Shared_editpassword
                 Else
 
                     Dim Root As DirectoryEntries = dsEntry.Children
-                    Dim UserAccount As DirectoryEntry = Root.Find(Username)
+                    UserAccount = Root.Find(Username)
 
                     ' An empty username takes the failure branch without writing an audit entry.
                     ' The caller still shows the generic error message.
-                    If UserAccount.Username <> "" Then
+                    If Username <> "" Then
 
                         UserAccount.AuthenticationType = AuthenticationTypes.Secure
 
@@ -172,7 +177,7 @@ Partial Class passwords_Shared_editpassword
 
                         If SyncEnabledDiv2.Visible Then
                             If UnlockAccountCheckbox.Checked Then
-                                UserAccount.Properties("UserFlags").Value = 8
+                                UserAccount.Properties("UserFlags").Value = Convert.ToInt32(UserAccount.Properties("UserFlags").Value) And Not &H10
                                 UserAccount.CommitChanges()
                             End If
                             If ChangePasswordFirstLoginCheckbox.Checked Then
@@ -258,6 +263,11 @@ Partial Class passwords_Shared_editpassword
             WindowsSynchronizeAccountUserid = Nothing
             WindowsSynchronizeAccountPassword = Nothing
 
+        Finally
+            If subentry IsNot Nothing Then subentry.Close()
+            If src IsNot Nothing Then src.Dispose()
+            If UserAccount IsNot Nothing Then UserAccount.Close()
+            If dsEntry IsNot Nothing Then dsEntry.Close()
         End Try
 
         ' The save-and-sync image is reset whatever the outcome.
