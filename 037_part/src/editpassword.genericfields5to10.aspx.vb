@@ -479,8 +479,8 @@ Partial Class passwords_Shared_editpassword
                 ' If the query returns several rows, each one overwrites the previous values and
                 ' the last row wins.
                 For Each DataRow As DataRow In PasswordGeneratorOptions.Rows
-                    PG_IncludeAlphaSpecial = DataRow("PG_IncludeAlphaSpecial")
-                    PG_IncludeWordPhrases = DataRow("PG_IncludeWordPhrases")
+                    PG_IncludeAlphaSpecial = DataRow("PG_IncludeAlphaSpecial").ToString
+                    PG_IncludeWordPhrases = DataRow("PG_IncludeWordPhrases").ToString
                     ' ToString turns a database null into an empty string.
                     PG_MinLength = DataRow("PG_MinLength").ToString
                     PG_MaxLength = DataRow("PG_MaxLength").ToString
