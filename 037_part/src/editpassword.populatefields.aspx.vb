@@ -368,7 +368,7 @@ Partial Class passwords_Shared_editpassword
 
                 Next
             End If
-        Catch ex As Exception
+        Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException
             ' Handle the Error
             HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
         Finally
