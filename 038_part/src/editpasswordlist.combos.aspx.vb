@@ -29,7 +29,7 @@ Partial Class passwords_shared_editpasswordlist
             ' selection above. This sub never sets Enabled back to True, so a list that is not
             ' linked keeps whatever state its controls already had.
             For Each myRow In myTable.Rows
-                LinkedTemplate.InnerHtml = myRow.Item("PasswordList").ToString
+                LinkedTemplate.InnerHtml = Server.HtmlEncode(myRow.Item("PasswordList").ToString)
                 ' CopyTemplate can only show the linked template as chosen if
                 ' Populate_PasswordListTemplates_Combo has already filled it, so that call must
                 ' come first. If more than one row comes back, the name and template of the last
