@@ -534,11 +534,14 @@ Sub UpdatePasswordListColumnSettings()
         Dim rows_affected As Integer = 0
         Dim objConn As New OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         Dim objCmd As New System.Data.OleDb.OleDbCommand(SQL_update_string, objConn)
-        objConn.Open()
-        rows_affected = objCmd.ExecuteNonQuery()
-        objConn.Close()
-        objCmd.Dispose()
-        objConn.Dispose()
+        Try
+            objConn.Open()
+            rows_affected = objCmd.ExecuteNonQuery()
+        Finally
+            objConn.Close()
+            objCmd.Dispose()
+            objConn.Dispose()
+        End Try
     End If
 End Sub
 
