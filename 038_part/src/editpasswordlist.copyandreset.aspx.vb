@@ -17,7 +17,7 @@ Partial Public Class passwords_shared_editpasswordlist
         Dim filsSource() As System.IO.FileInfo = dirSource.GetFiles("*.*")
         Dim filCurrent As System.IO.FileInfo
         For Each filCurrent In filsSource
-            If fileExtensions.IndexOf(filCurrent.Extension) >= 0 Then
+            If fileExtensions.IndexOf(filCurrent.Extension.ToLowerInvariant()) >= 0 Then
                 Dim ComboBoxImageItem As New RadComboBoxItem()
                 ComboBoxImageItem.Text = filCurrent.Name
                 ComboBoxImageItem.Value = filCurrent.Name
@@ -108,7 +108,22 @@ Partial Public Class passwords_shared_editpasswordlist
         ExpiryDateResetOption.Checked = False
         ResetExpiryDate.Text = 0
         ResetExpiryDate.Enabled = False
+        SetExpiryDateOption.Checked = False
+        SetExpiryDate.Text = 0
+        SetExpiryDate.Enabled = False
+        PasswordStrengthComboBox.SelectedValue = "1"
+        AuthenticationType.SelectedValue = "0"
+        AuthPassword.Style.Item("Display") = "none"
+        Password.Attributes.Remove("value")
+        AuthenticationPerSession.Enabled = False
         AuthenticationPerSession.Checked = False
+        AutoGenerateExpiredPassword.Checked = False
+        AG_HourRadComboBox.SelectedValue = "00"
+        AG_MinuteRadComboBox.SelectedValue = "00"
+        AutoGenerateAddDays.Text = "90"
+        AutoGenerateUnlockAD.Checked = False
+        AutoGenerateEmailAlerts.Items(0).Selected = False
+        AutoGenerateEmailAlerts.Items(1).Selected = False
     End Sub
 
     Sub ResetColumnSettings()

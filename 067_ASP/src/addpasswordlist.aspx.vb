@@ -525,11 +525,11 @@ Public Class passwords_Shared_addpasswordlist
         Dim count As Integer = 1
         Dim ImageFileMatch As Boolean = False
 
-        ' The extension test is an exact, case-sensitive string match, so files ending in ".PNG"
-        ' or ".jpeg" are left out.
+        ' The extension is lower-cased before the exact string match, so ".PNG" files are listed
+        ' and files ending in ".jpeg" are left out.
         For Each file In files
             ''only add certain images to the combobox
-            If strImageFileTypes.IndexOf(file.Extension) >= 0 Then
+            If strImageFileTypes.IndexOf(file.Extension.ToLowerInvariant()) >= 0 Then
                 newItem = New RadComboBoxItem()
                 newItem.Text = file.Name
                 newItem.Value = file.Name
@@ -915,6 +915,10 @@ Public Class passwords_Shared_addpasswordlist
         ResetExpiryDate.Text = 0
         ResetExpiryDate.Enabled = False
 
+        PasswordStrengthComboBox.SelectedValue = "1"
+        AuthenticationType.SelectedValue = "0"
+        AuthPassword.Style.Item("Display") = "none"
+        AuthenticationPerSession.Enabled = False
         AuthenticationPerSession.Checked = False
 
     End Sub

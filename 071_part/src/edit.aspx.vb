@@ -347,7 +347,7 @@ Partial Public Class admin_templates_edit
 
 
     Protected Sub PopulateImageComboBox(strImageFileName As String)
-        ' IndexOf matches exactly, so a file ending in ".JPG" is not listed.
+        ' The extension is lower-cased before IndexOf, so a file ending in ".JPG" is listed too.
         Dim lstExtensions As New List(Of String)()
         lstExtensions.Add(".jpg")
         lstExtensions.Add(".png")
@@ -360,7 +360,7 @@ Partial Public Class admin_templates_edit
         Dim counter As Integer = 1
         Dim match As Boolean = False
         For Each fInfo As FileInfo In fileInfoList
-            If lstExtensions.IndexOf(fInfo.Extension) >= 0 Then
+            If lstExtensions.IndexOf(fInfo.Extension.ToLowerInvariant()) >= 0 Then
                 Dim newItem As RadComboBoxItem = New RadComboBoxItem()
                 newItem.Text = fInfo.Name
                 newItem.Value = fInfo.Name
