@@ -73,7 +73,7 @@ Partial Class passwords_shared_editpasswordlist
 
     Protected Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         ' Leaves without saving and returns to the list view, asking it to refresh its tree.
-        Response.Redirect("viewpasswords.aspx?RefreshTree=True&passwordlistid=" & Request.QueryString("PasswordListID") & "&passwordlist=" & Session("PasswordList"))
+        Response.Redirect("viewpasswords.aspx?RefreshTree=True&passwordlistid=" & Server.UrlEncode(Request.QueryString("PasswordListID")) & "&passwordlist=" & Server.UrlEncode(CStr(Session("PasswordList"))))
     End Sub
 
     ''' <summary>

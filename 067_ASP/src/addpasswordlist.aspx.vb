@@ -494,7 +494,7 @@ Public Class passwords_Shared_addpasswordlist
                 ' below passes the new list's ID instead.
                 Response.Redirect("addpasswordlist.aspx?RefreshTree=True&passwordlistid=" + HiddenSelectedTreeNode.Text + "&private=" + Request.QueryString("private") + "&NavFrom=")
             Else
-                Response.Redirect("viewpasswords.aspx?RefreshTree=True&passwordlistid=" & passwordListID & "&passwordlist=" & Session("PasswordList") & "&NavFrom=")
+                Response.Redirect("viewpasswords.aspx?RefreshTree=True&passwordlistid=" & passwordListID & "&passwordlist=" & Server.UrlEncode(CStr(Session("PasswordList"))) & "&NavFrom=")
             End If
 
         Else
