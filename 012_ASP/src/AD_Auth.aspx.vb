@@ -175,6 +175,7 @@ Partial Class passwords_auth_ad_auth
             ldapConnection = New System.DirectoryServices.DirectoryEntry(strLDAP, ad_Username, Password.Text)
 
             Try
+                If Password.Text = "" Then Throw New ArgumentException("Password is empty.")
                 NativeObject = ldapConnection.NativeObject
 
                 DirectorySearcher = New System.DirectoryServices.DirectorySearcher(ldapConnection)

@@ -78,6 +78,12 @@ Partial Class logins_googlead
         Dim ADDomain As String = ""
         Dim ADLoginName As String = LCase(UserID.Text)
         Dim ADSplit As String() = ADLoginName.Split("\")
+        If ADSplit.Length < 2 Then
+            Session("Authenticated") = ""
+            Session("HomePage_Records") = Nothing
+            StatusLabel.Text = "Login failed - please check AD user name and password"
+            Exit Sub
+        End If
         Dim ADLoginOnlyNoDomain As String = ADSplit(1)
         ADDomain = ADSplit(0)
 
@@ -85,10 +91,11 @@ Partial Class logins_googlead
 
         Dim GoogleAuthenticationResult As String
         Dim connection As OleDbConnection
-        Dim command As OleDbCommand
-        Dim reader As OleDbDataReader
+        Dim command As OleDbCommand = Nothing
+        Dim reader As OleDbDataReader = Nothing
 
         connection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+        Try
         connection.Open()
 
         ' OLE DB matches "?" placeholders by position, so the parameter name below is ignored and
@@ -105,9 +112,11 @@ Partial Class logins_googlead
             End While
         End If
 
-        reader.Dispose()
-        command.Dispose()
+        Finally
+        If reader IsNot Nothing Then reader.Dispose()
+        If command IsNot Nothing Then command.Dispose()
         connection.Dispose()
+        End Try
 
         SearchString = "LDAP://" & ADDomainProvider
 
@@ -115,12 +124,14 @@ Partial Class logins_googlead
         If ADDomainProvider <> "" Then
 
             Dim DirEntry As DirectoryEntry = New DirectoryEntry(SearchString, ADLoginName, Password.Text)
+            Dim srch As DirectorySearcher = Nothing
 
             Try
+                If Password.Text = "" Then Throw New ArgumentException("Password is empty.")
                 ' Reading NativeObject forces a bind with the given credentials, so a wrong
                 ' password throws here and goes to the Catch block.
                 Dim dirObject As Object = DirEntry.NativeObject
-                Dim srch As DirectorySearcher = New DirectorySearcher(DirEntry)
+                srch = New DirectorySearcher(DirEntry)
                 srch.Filter = "(SAMAccountName=" & EscapeLdapFilterValue(ADLoginOnlyNoDomain) & ")"
                 srch.PropertiesToLoad.Add("cn")
 
@@ -131,7 +142,6 @@ Partial Class logins_googlead
                     Session("HomePage_Records") = Nothing
                     ADAuthenticated = False
                     ADLoginDescription = "Login failed - please check AD user name and password"
-                    cs_lib.SendFailedLoginAttemptAlert(ADLoginName, "Manual AD and Google Authenticator")
                 Else
                     ADAuthenticated = True
                 End If
@@ -141,6 +151,9 @@ Partial Class logins_googlead
                 Session("HomePage_Records") = Nothing
                 ADAuthenticated = False
                 ADLoginDescription = "Login failed - please check AD user name and password"
+            Finally
+                If srch IsNot Nothing Then srch.Dispose()
+                DirEntry.Dispose()
             End Try
 
             If ADAuthenticated = True Then
