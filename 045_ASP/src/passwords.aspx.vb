@@ -231,6 +231,10 @@ Public Class navigation_passwords
         Dim destNode As RadTreeNode = e.DestDragNode
         Dim dropPosition As RadTreeViewDropPosition = e.DropPosition
 
+        If destNode Is Nothing Then
+            Exit Sub
+        End If
+
         If Not sourceNode.Parent.ID.ToString = "RadTreeView1" Then
             ParentNodeValueBeforeDrag.Text = sourceNode.ParentNode.Value
         End If
@@ -239,7 +243,13 @@ Public Class navigation_passwords
         ' to prevent a password list from becoming "orphaned".
         If sourceNode.TreeView.SelectedNodes.Count <= 1 AndAlso Not sourceNode.IsAncestorOf(destNode) Then
             sourceNode.Owner.Nodes.Remove(sourceNode)
-            destNode.Nodes.Add(sourceNode)
+            If dropPosition = RadTreeViewDropPosition.Above AndAlso destNode.ParentNode IsNot Nothing Then
+                destNode.InsertBefore(sourceNode)
+            ElseIf dropPosition = RadTreeViewDropPosition.Below AndAlso destNode.ParentNode IsNot Nothing Then
+                destNode.InsertAfter(sourceNode)
+            Else
+                destNode.Nodes.Add(sourceNode)
+            End If
         End If
 
         sourceNode.TreeView.UnselectAllNodes()
