@@ -10,8 +10,8 @@ Partial Public Class passwords_shared_requestaccesspopup
 
             QuerySessionStatus(Page.Request.Url.AbsolutePath)
 
-            ' Stored in session because SubmitButton_Click reads the list name from there, not
-            ' from the query string.
+            ' Stored in session as well; SubmitButton_Click looks the list name up again from the
+            ' list ID in the query string.
             Session("PasswordList") = ReturnPasswordListName(Request.QueryString("PasswordListID"))
             PasswordList.Text = Server.HtmlEncode(CStr(Session("PasswordList")))
 
@@ -56,7 +56,7 @@ Partial Public Class passwords_shared_requestaccesspopup
         Dim Description As String
 
         PasswordListID = Request.QueryString("PasswordListID")
-        PasswordList = Session("PasswordList")
+        PasswordList = ReturnPasswordListName(PasswordListID)
         Description = Request.QueryString("Description")
         PasswordID = Request.QueryString("PasswordID")
         PasswordTitle = Request.QueryString("Title")
