@@ -33,10 +33,12 @@ Partial Public Class sessionstatus
                 If CInt(diffTime.TotalSeconds) >= Session.Timeout * 60 Then
                     'Session has ended
                     OpenSessionEndedWindow()
+                    Exit Sub
                 End If
             Else
                 ' A missing timestamp is treated as an expired session.
                 OpenSessionEndedWindow()
+                Exit Sub
             End If
 
             If Session("PassiveNode") = False Then
@@ -44,7 +46,7 @@ Partial Public Class sessionstatus
                 'get email queue status
                 '
                 If Session("UserIsAdministrator") = True Then
-                    ' This still runs on a tick that has just reported the session ended.
+                    ' This runs only on a tick that has not reported the session ended.
                     n = cs_lib.QueryQueuedEmails()
                     '
                     ' count of active sessions
