@@ -35,6 +35,8 @@ Partial Class admin_backups_settings
             ByVal lpszPassword As String, ByVal dwLogonType As Integer, _
             ByVal dwLogonProvider As Integer, ByRef phToken As IntPtr) As Integer
 
+    Declare Function CloseHandle Lib "kernel32.dll" (ByVal handle As IntPtr) As Boolean
+
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Page.IsPostBack = False Then
             'This function needs to be at the start of every page - used for Audit Logging this page was accessed
@@ -127,18 +129,18 @@ Partial Class admin_backups_settings
         Dim DestinationFilePath As String = BackupFilePath.Text & "\temp.txt"
         Dim Domain As String
         Dim Username As String
-
-        Dim sAcct As String() = BackupUsername.Text.Split("\")
-
-        Domain = sAcct(0)
-        Username = sAcct(1)
+        Dim token As IntPtr
+        token = IntPtr.Zero
+        Dim impersonatedUser As Security.Principal.WindowsImpersonationContext = Nothing
 
         Try
+            Dim sAcct As String() = BackupUsername.Text.Split("\")
+
+            Domain = sAcct(0)
+            Username = sAcct(1)
+
             Dim returnValue As Integer
-            Dim token As IntPtr
-            token = IntPtr.Zero
             Dim newId As Security.Principal.WindowsIdentity = Nothing
-            Dim impersonatedUser As Security.Principal.WindowsImpersonationContext = Nothing
 
             Using File.Create(SourceFilePath)
             End Using
@@ -163,9 +165,6 @@ Partial Class admin_backups_settings
                 System.IO.File.Delete(SourceFilePath)
             End If
 
-            If impersonatedUser IsNot Nothing Then
-                impersonatedUser.Undo()
-            End If
         Catch ex As Exception
             PermissionsStatus.Text = "Error"
 
@@ -180,6 +179,14 @@ Partial Class admin_backups_settings
                 RadAjaxManager1.Alert("Test Failed - it appears the account you've specified does not have write access to the Backup Path. Please check permissions and try again.")
             Else
                 RadAjaxManager1.Alert("Test Failed - please check if the Backup Path, Username and Password are correct, and that the account you specified has permissions to write to this directory.")
+            End If
+        Finally
+            If impersonatedUser IsNot Nothing Then
+                impersonatedUser.Undo()
+            End If
+
+            If token <> IntPtr.Zero Then
+                CloseHandle(token)
             End If
         End Try
     End Sub
@@ -200,16 +207,18 @@ Partial Class admin_backups_settings
         FileBackupSQL = FileBackupSQL & "BACKUP DATABASE @DatabaseName TO DISK = ? WITH FORMAT"
 
         Try
-            Dim cn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            cn.Open()
+            Using cn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+                cn.Open()
 
-            Dim cmd As New OleDb.OleDbCommand(FileBackupSQL, cn)
-            cmd.Parameters.Add("@BackupFile", OleDb.OleDbType.VarWChar, 4000).Value = BackupCommand
-            cmd.ExecuteNonQuery()
+                Using cmd As New OleDb.OleDbCommand(FileBackupSQL, cn)
+                    cmd.Parameters.Add("@BackupFile", OleDb.OleDbType.VarWChar, 4000).Value = BackupCommand
+                    cmd.ExecuteNonQuery()
 
-            cn.Close()
-            cmd.Dispose()
-            cn.Dispose()
+                    cn.Close()
+                    cmd.Dispose()
+                    cn.Dispose()
+                End Using
+            End Using
 
             Dim sAcct As String() = BackupUsername.Text.Split("\")
 
@@ -223,14 +232,17 @@ Partial Class admin_backups_settings
             returnValue = LogonUser(Username, Domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, token)
             If returnValue <> 0 Then
                 newId = New Security.Principal.WindowsIdentity(token)
+                CloseHandle(token)
                 impersonatedUser = newId.Impersonate()
 
-                ' Need to delete this temp file as it will be locked by SQL
-                If System.IO.File.Exists(BackupCommand) Then
-                    System.IO.File.Delete(BackupCommand)
-                End If
-
-                impersonatedUser.Undo()
+                Try
+                    ' Need to delete this temp file as it will be locked by SQL
+                    If System.IO.File.Exists(BackupCommand) Then
+                        System.IO.File.Delete(BackupCommand)
+                    End If
+                Finally
+                    impersonatedUser.Undo()
+                End Try
             End If
         Catch ex As Exception
             PermissionsStatus.Text = "Error"
@@ -263,6 +275,7 @@ Partial Class admin_backups_settings
 
             If returnValue <> 0 Then
                 newId = New System.Security.Principal.WindowsIdentity(token)
+                CloseHandle(token)
                 impersonatedUser = newId.Impersonate()
 
                 StopWindowService(sServiceName)
@@ -289,7 +302,7 @@ Partial Class admin_backups_settings
     End Sub
 
     Private Sub StartWindowService(ByVal nameOfService As String)
-        Dim sc1 As New ServiceProcess.ServiceController(nameOfService)
+        Using sc1 As New ServiceProcess.ServiceController(nameOfService)
 
         If sc1 IsNot Nothing Then
             Try
@@ -303,10 +316,11 @@ Partial Class admin_backups_settings
                 Throw
             End Try
         End If
+        End Using
     End Sub
 
     Private Sub StopWindowService(ByVal nameOfService As String)
-        Dim sc1 As New ServiceProcess.ServiceController(nameOfService)
+        Using sc1 As New ServiceProcess.ServiceController(nameOfService)
 
         If sc1 IsNot Nothing Then
             Try
@@ -319,5 +333,6 @@ Partial Class admin_backups_settings
                 Throw
             End Try
         End If
+        End Using
     End Sub
 End Class
