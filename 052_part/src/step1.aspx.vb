@@ -24,6 +24,10 @@ Partial Class upgrades_step1
     ByRef phToken As IntPtr) As Int32
     End Function
 
+    <DllImport("kernel32.dll", SetLastError:=True)> _
+    Private Shared Function CloseHandle(ByVal handle As IntPtr) As Boolean
+    End Function
+
     'Security functions
     'http://support.microsoft.com/kb/306158
     Public Const LOGON32_LOGON_INTERACTIVE = 2
@@ -74,7 +78,7 @@ Partial Class upgrades_step1
                 BackupsToKeep.Text = dr("BackupsToKeep").ToString
                 BackupFilePath.Text = dr("BackupFilePath").ToString
                 BackupUsername.Text = dr("BackupUsername").ToString
-                BackupPassword.Text = dr("BackupPassword").ToString
+                Session("BackupPassword") = dr("BackupPassword").ToString
 
                 ' Check to see if backup path or username or password is blank. If it is, disable the upgrade button as an admin has to specify these first.
                 If dr("BackupFilePath").ToString = "" Or dr("BackupUsername").ToString = "" Or dr("BackupPassword").ToString = "" Then
@@ -152,10 +156,11 @@ Partial Class upgrades_step1
             Dim domain As String = domainAndUser(0)
             Dim uname As String = domainAndUser(1)
 
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
                 ZipFile.CreateFromDirectory(folder, archive)
@@ -191,7 +196,7 @@ Partial Class upgrades_step1
     Protected Sub BackupDBButton_Click(sender As Object, e As EventArgs) Handles BackupDBButton.Click
         Dim rowsAffected As Integer = 0
         Dim backupLocation As String = BackupFilePath.Text & "\" & BackupFileName.Text & ".bak"
-        Dim cmd As OleDbCommand
+        Dim cmd As OleDbCommand = Nothing
         Dim sqlCommand As String = ""
 
         sqlCommand = "DECLARE @DatabaseName nvarchar(400) "
@@ -216,27 +221,35 @@ Partial Class upgrades_step1
                 Dim domain As String = domainAndUser(0)
                 Dim uname As String = domainAndUser(1)
 
-                returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+                returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
                 If returnValue <> 0 Then
                     impersonatedUser = New WindowsIdentity(tokenHandle)
+                    CloseHandle(tokenHandle)
                     impersonationContext = impersonatedUser.Impersonate
                     'End of add
 
                     Dim conn As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
-                    conn.Open()
-                    cmd = New System.Data.OleDb.OleDbCommand(sqlCommand, conn)
-                    cmd.ExecuteNonQuery()
-                    conn.Close()
-
-                    cmd.Dispose()
-                    conn.Dispose()
+                    Try
+                        conn.Open()
+                        cmd = New System.Data.OleDb.OleDbCommand(sqlCommand, conn)
+                        cmd.ExecuteNonQuery()
+                        conn.Close()
+                    Finally
+                        If Not cmd Is Nothing Then
+                            cmd.Dispose()
+                        End If
+                        conn.Dispose()
+                        impersonationContext.Undo()
+                        impersonatedUser.Dispose()
+                    End Try
                 Else
                     RecordFailedBackup("File copy failed - please check if the Backup Path, Username and Password are correct, and that the account you specified has permissions to write to this directory.")
                 End If
 
 
+                If returnValue <> 0 Then
                 Using conn2 As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
                     Dim myCommand As OleDbCommand = New OleDbCommand(sqlCommand, conn2)
@@ -256,6 +269,7 @@ Partial Class upgrades_step1
                     rowsAffected = myCommand.ExecuteNonQuery()
                     conn2.Close()
                 End Using
+                End If
 
             End If
 
@@ -360,10 +374,11 @@ Partial Class upgrades_step1
                 dtBackupStatus.Rows.Add(drv("BackupStatusID"), drv("DBBackupName"), drv("WebBackupName"))
             Next
 
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
 
@@ -436,10 +451,11 @@ Partial Class upgrades_step1
             Dim impersonationContext As WindowsImpersonationContext = Nothing
             Dim serviceToStop As String = "Passwordstate Service"
 
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NETWORK, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NETWORK, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate()
                 'End of add
 
@@ -501,10 +517,11 @@ Partial Class upgrades_step1
         cs_lib.UpdateUpgradeLogFile("Downloading of file passwordstate_upgrade.zip started.")
 
         Try
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
 
@@ -604,10 +621,11 @@ Partial Class upgrades_step1
         cs_lib.UpdateUpgradeLogFile("Extracting of files in file passwordstate_upgrade.zip started.")
 
         Try
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
 
@@ -635,6 +653,9 @@ Partial Class upgrades_step1
             End If
 
         Catch ex As Exception
+            If Not impersonationContext Is Nothing Then
+                impersonationContext.Undo()
+            End If
             UpgradeValid.Text = ex.Message.ToString & " - Method = ExtractBuildButton_Click"
             cs_lib.UpdateUpgradeLogFile("The following error occurred during preparing for an upgrade - " & UpgradeValid.Text)
 
@@ -709,10 +730,11 @@ Partial Class upgrades_step1
 
 
         Try
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
 
@@ -764,10 +786,11 @@ Partial Class upgrades_step1
 
             If System.IO.Directory.Exists(FolderPath) Then
 
-                returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+                returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
                 If returnValue <> 0 Then
                     impersonatedUser = New WindowsIdentity(tokenHandle)
+                    CloseHandle(tokenHandle)
                     impersonationContext = impersonatedUser.Impersonate
                     'End of add
 
@@ -826,10 +849,11 @@ Partial Class upgrades_step1
 
         Try
 
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate
                 'End of add
 
@@ -878,10 +902,11 @@ Partial Class upgrades_step1
             Dim impersonationContext As WindowsImpersonationContext = Nothing
             Dim serviceToStop As String = "Passwordstate Service"
 
-            returnValue = LogonUser(uname, domain, BackupPassword.Text, LOGON32_LOGON_NETWORK, LOGON32_PROVIDER_DEFAULT, tokenHandle)
+            returnValue = LogonUser(uname, domain, CStr(Session("BackupPassword")), LOGON32_LOGON_NETWORK, LOGON32_PROVIDER_DEFAULT, tokenHandle)
 
             If returnValue <> 0 Then
                 impersonatedUser = New WindowsIdentity(tokenHandle)
+                CloseHandle(tokenHandle)
                 impersonationContext = impersonatedUser.Impersonate()
                 'End of add
 
