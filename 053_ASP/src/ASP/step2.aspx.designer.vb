@@ -143,7 +143,7 @@ Namespace ASP
                 "        function StartUpgrade() {           " & vbCrLf &
                 "            var buildno = $get('")
             __w.Write(UpgradeBuildNo.ClientID)
-            __w.Write("').innerText;" & vbCrLf &
+            __w.Write("').value;" & vbCrLf &
                 vbCrLf &
                 "            var UpgradeProgress = """";" & vbCrLf &
                 vbCrLf &
@@ -166,7 +166,7 @@ Namespace ASP
                 "            var UpgradeValid = document.getElementById('")
             __w.Write(UpgradeValid.ClientID)
             __w.Write("').value;" & vbCrLf &
-                "            UpgradeProgress = UpgradeProgress + '\n- Upgrade error detected - ' + UpgradeValid;" & vbCrLf &
+                "            if (UpgradeValid != 'OK') UpgradeProgress = UpgradeProgress + '\n- Upgrade error detected - ' + UpgradeValid;" & vbCrLf &
                 "            document.getElementById('UpgradeProgress').innerHTML = UpgradeProgress;" & vbCrLf &
                 "        }" & vbCrLf &
                 "    </script>" & vbCrLf &
