@@ -125,7 +125,9 @@ Partial Class admin_backups_settings
         ' then check to make sure it exists.
         ' We'll also write as well to the local path so we know we can write something to it
 
-        Dim SourceFilePath As String = Server.MapPath("~") & "upload\temp.txt"
+        Dim SourceFilePath As String = Server.MapPath("~")
+        If Not SourceFilePath.EndsWith("\") Then SourceFilePath &= "\"
+        SourceFilePath &= "upload\temp.txt"
         Dim DestinationFilePath As String = BackupFilePath.Text & "\temp.txt"
         Dim Domain As String
         Dim Username As String

@@ -20,6 +20,8 @@ Partial Public Class admin_backups_default
             ByVal lpszPassword As String, ByVal dwLogonType As Integer, _
             ByVal dwLogonProvider As Integer, ByRef phToken As IntPtr) As Integer
 
+    Declare Function CloseHandle Lib "kernel32.dll" (ByVal handle As IntPtr) As Boolean
+
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Page.IsPostBack = False Then
             cs_lib.QuerySessionStatus(Page.Request.Url.AbsolutePath)
@@ -48,15 +50,17 @@ Partial Public Class admin_backups_default
         Dim BackupFileName As String = "Passwordstate" & Now.ToString("yyyyMMddHHmmss")
         Dim PerformedBy As String = " manual backup performed by " & Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ")"
         Dim impersonationContext As WindowsImpersonationContext = Nothing
+        Dim tokenHandle As New IntPtr(0)
+        Dim identity As WindowsIdentity = Nothing
 
         Try
             Dim domainAndUser() As String = dr("BackupUsername").ToString.Split(CType("\", Char))
-            Dim tokenHandle As New IntPtr(0)
 
             If LogonUser(domainAndUser(1), domainAndUser(0), dr("BackupPassword").ToString, LOGON32_LOGON_NEW_CREDENTIALS, LOGON32_PROVIDER_DEFAULT, tokenHandle) = 0 Then
                 Throw New Exception("File copy failed - please check if the Backup Path, Username and Password are correct, and that the account you specified has permissions to write to this directory.")
             End If
-            impersonationContext = New WindowsIdentity(tokenHandle).Impersonate()
+            identity = New WindowsIdentity(tokenHandle)
+            impersonationContext = identity.Impersonate()
 
             ZipFile.CreateFromDirectory(Server.MapPath("~"), BackupPath & "\" & BackupFileName & ".zip")
 
@@ -84,6 +88,8 @@ Partial Public Class admin_backups_default
             RadAjaxManager1.Alert("Backup failed with the following error - " & ex.Message)
         Finally
             If impersonationContext IsNot Nothing Then impersonationContext.Undo()
+            If identity IsNot Nothing Then identity.Dispose()
+            If tokenHandle <> IntPtr.Zero Then CloseHandle(tokenHandle)
         End Try
 
         RadGrid1.Rebind()

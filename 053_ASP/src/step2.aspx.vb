@@ -32,6 +32,10 @@ Partial Public Class upgrades_step2
     <DllImport("advapi32.DLL", EntryPoint:="LogonUser", SetLastError:=True)>
     Public Shared Function LogonUser(lpszUsername As String, lpszDomain As String, lpszPassword As String, dwLogonType As Integer, dwLogonProvider As Integer, ByRef phToken As IntPtr) As Integer
     End Function
+
+    <DllImport("kernel32.dll", SetLastError:=True)>
+    Private Shared Function CloseHandle(hObject As IntPtr) As Boolean
+    End Function
     ' End New Code for Impersonating ntAuthenticationProcessing
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -67,7 +71,7 @@ Partial Public Class upgrades_step2
       
             ' OLE DB needs a provider, so SQLOLEDB is prepended to the same connection string the
             ' licence check uses.
-            Dim conn As New System.Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using conn As New System.Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             conn.Open()
 						
 						dim conStringBuilder as new System.Data.SqlClient.SqlConnectionStringBuilder
@@ -81,10 +85,10 @@ Partial Public Class upgrades_step2
 						Dim UserID As String = conStringBuilder.UserID
 		
 						Dim selectUserRolesQuery As String = "sp_helpuser"
-            Dim selectUserRolesCmd As New System.Data.OleDb.OleDbCommand(selectUserRolesQuery, conn)
+            Using selectUserRolesCmd As New System.Data.OleDb.OleDbCommand(selectUserRolesQuery, conn)
             selectUserRolesCmd.CommandType = CommandType.StoredProcedure
             selectUserRolesCmd.Parameters.AddWithValue("@name_in_db", UserID)
-            dim reader As System.Data.OleDb.OleDbDataReader = selectUserRolesCmd.ExecuteReader()
+            Using reader As System.Data.OleDb.OleDbDataReader = selectUserRolesCmd.ExecuteReader()
             If reader.HasRows Then
                 While reader.Read
                     ' The name of the second column decides whether the role is read from RoleName
@@ -106,6 +110,9 @@ Partial Public Class upgrades_step2
             reader.Dispose()
             selectUserRolesCmd.Dispose()
             conn.Dispose()
+            End Using
+            End Using
+            End Using
 
             If isDbOwnerForPasswordState = False Then
                 ' The False argument lets the request continue, so Page_Load still runs the
@@ -551,9 +558,12 @@ Partial Public Class upgrades_step2
             Dim strOriginalString As String = Server.MapPath(strFileNameAndPath)
 
             sw = File.CreateText(strOriginalString)
-            sw.Write(strContents)
-            sw.Flush()
-            sw.Close()
+            Try
+                sw.Write(strContents)
+                sw.Flush()
+            Finally
+                sw.Close()
+            End Try
 
         Catch ex As Exception     'If exception occurs
             ' we now need to check network permissions for the Application Pool Identity
@@ -607,6 +617,7 @@ Partial Public Class upgrades_step2
                 impersonatedUser = newId.Impersonate()
 
                 Dim strTargetPath As String = Server.MapPath("~")
+                If Not strTargetPath.EndsWith("\") Then strTargetPath &= "\"
 
                 If File.Exists(strTargetPath & "App_Themes\stylesheet.css") Then
                     File.Delete(strTargetPath & "App_Themes\stylesheet.css")
@@ -617,10 +628,13 @@ Partial Public Class upgrades_step2
                 End If
             End If
 
-            impersonatedUser.Undo()
 
         Catch ex As Exception
             ' do nothing
+        Finally
+            If impersonatedUser IsNot Nothing Then impersonatedUser.Undo()
+            If newId IsNot Nothing Then newId.Dispose()
+            If pToken <> IntPtr.Zero Then CloseHandle(pToken)
         End Try
         
     End Sub
