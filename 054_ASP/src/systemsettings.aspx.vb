@@ -112,6 +112,15 @@ Public Class setup_systemsettings
             Response.Redirect("/setup/setupstage.aspx")
         End If
 
+        ' The mailbox account is needed only when mail is sent through a mailbox.
+        If UseMailboxtoSend.SelectedValue <> "True" Then
+            RequiredFieldValidator3.IsValid = True
+            RequiredFieldValidator4.IsValid = True
+        End If
+        If Not Page.IsValid Then
+            Exit Sub
+        End If
+
         Dim MessageTracingLife As Integer = 10
         ' Hour and minute parts are joined with ":" when saved, giving "00:15" here and "00:30"
         ' for deletion.
@@ -138,8 +147,8 @@ Public Class setup_systemsettings
 
         'Configures the system to the domain
         Dim windowsid As String = LCase(HttpContext.Current.Request.ServerVariables("LOGON_USER"))
-        ' The flag is set by QueryADDomainNetBIOS on the first load, not on this postback.
-        If Session("FormsBasedAuthentication") = False Then
+        ' The same test as QueryADDomainNetBIOS: a Windows login means an AD domain, else forms login.
+        If Not windowsid = "" Then
             cs_lib.Setup_AddNewADDomain(ADDomainNetBIOS.Text, ADDomainLDAP.Text, True)
             ' The stage is written before the redirect because Response.Redirect ends the request,
             ' so nothing after it runs.
