@@ -670,7 +670,7 @@ Namespace ASP
         Public Sub __DataBind__control48(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
             Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-            target.SetDataBoundString(0, System.Convert.ToString(Eval("IPAddress").ToString(), System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Eval("IPAddress").ToString()), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -710,7 +710,7 @@ Namespace ASP
         Public Sub __DataBind__control52(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.DataBoundLiteralControl = CType(sender, System.Web.UI.DataBoundLiteralControl)
             Dim Container As Telerik.Web.UI.GridItem = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-            target.SetDataBoundString(0, System.Convert.ToString(Eval("Activity").ToString(), System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(Eval("Activity").ToString()), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
