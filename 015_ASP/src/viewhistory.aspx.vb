@@ -117,8 +117,14 @@ Public Class passwords_Shared_viewhistory
 
             QueryPasswordListOptions()
 
-            If Session("ProvideAccessReason") = "True" And Request.QueryString("ReasonProvided") <> "True" And Request.QueryString("Permission") <> "Recycle" Then
-                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewHistory&" & Request.QueryString.ToString(), True)
+            If Session("ProvideAccessReason") = "True" Then
+                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
+                    Session("AccessReasonPasswordID") = Nothing
+                Else
+                    Session("AccessReason") = ""
+                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
+                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewHistory&" & Request.QueryString.ToString(), True)
+                End If
             End If
 
             PopulateFields("")

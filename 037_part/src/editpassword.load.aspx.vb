@@ -47,11 +47,17 @@ Partial Class passwords_Shared_editpassword
             PopulateHiddenPasswordGeneratorFields()
 
             ' This redirect happens before any audit entry is written, so no open or view is
-            ' recorded until the user returns with ReasonProvided=True. Recycle Bin opens are
-            ' never asked for a reason. The full query string is forwarded so the page can reload
-            ' with the same record.
-            If Session("ProvideAccessReason") = "True" And Request.QueryString("ReasonProvided") <> "True" And Request.QueryString("Permission") <> "Recycle" Then
-                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=EditPassword&" & Request.QueryString.ToString, True)
+            ' recorded until the user returns with ReasonProvided=True, which is honoured once for
+            ' the password it was asked for. The full query string is forwarded so the page can
+            ' reload with the same record.
+            If Session("ProvideAccessReason") = "True" Then
+                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
+                    Session("AccessReasonPasswordID") = Nothing
+                Else
+                    Session("AccessReason") = ""
+                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
+                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=EditPassword&" & Request.QueryString.ToString, True)
+                End If
             End If
 
             If Request.QueryString.Item("viewpassword") = "true" Or Request.QueryString.Item("nav") = "expcalendarview" Then
