@@ -49,7 +49,7 @@ Partial Public Class passwords_shared_viewpassword
                 Description.Text = HttpUtility.HtmlEncode(MyRow("Description").ToString)
                 QueryAccountTypes(MyRow("AccountTypeID").ToString)
                 URL.Text = HttpUtility.HtmlEncode(MyRow("URL").ToString)
-                Password.Attributes.Add("value", HttpUtility.HtmlEncode(MyRow("Password").ToString))
+                Password.Attributes.Add("value", MyRow("Password").ToString)
                 RadEditor1.Content = HttpUtility.HtmlEncode(MyRow("Notes").ToString)
                 AllowExport.Checked = CType(MyRow("AllowExport"), Boolean)
                 ' The unencoded password is kept in this attribute for the client-side copy to
