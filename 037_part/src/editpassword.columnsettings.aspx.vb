@@ -224,9 +224,8 @@ Partial Class passwords_Shared_editpassword
                     ConfirmPassword_RequiredFieldValidator.Enabled = Password_Settings(1)
 
                     ' Hides the strength and status rows when the password itself is hidden. The
-                    ' strength block below runs afterwards and sets PasswordStrengthDiv and
-                    ' PasswordComplianceStrengthDiv again from its own flag. So with the strength
-                    ' flag on, only StrengthStatusDiv, line1 and line2 stay hidden here.
+                    ' strength block below runs afterwards and keeps PasswordStrengthDiv and
+                    ' PasswordComplianceStrengthDiv off too whenever the password is hidden.
                     If Password_Settings(0) = False Then
                         PasswordStrengthDiv.Visible = False
                         PasswordComplianceStrengthDiv.Visible = False
@@ -240,7 +239,7 @@ Partial Class passwords_Shared_editpassword
                     ' Comparing the stored text with False converts it to Boolean, so it must be
                     ' text such as "True" or "False". PasswordStrengthVisible gets the Boolean as
                     ' text, "True" or "False".
-                    If PasswordStrength_Settings(0) = False Then
+                    If PasswordStrength_Settings(0) = False OrElse Password_Settings(0) = False Then
                         PasswordStrengthDiv.Visible = False
                         PasswordComplianceStrengthDiv.Visible = False
                         PasswordStrengthVisible.Text = False

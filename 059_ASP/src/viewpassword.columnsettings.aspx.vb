@@ -155,10 +155,9 @@ Partial Class passwords_shared_viewpassword
                     line2.Visible = False
 
                 End If
-                ' This check runs after the password check, so a true strength setting turns the
-                ' strength and compliance divs back on even when the password field is hidden.
-                ' Only the status div and the two lines stay off in that case.
-                If PasswordStrengthSetting(0) = False Then
+                ' This check runs after the password check, so the strength and compliance divs
+                ' stay off whenever the password field is hidden.
+                If PasswordStrengthSetting(0) = False OrElse PasswordSetting(0) = False Then
                     'password strength field is not visible
                     PasswordStrengthDiv.Visible = False
                     PasswordComplianceStrengthDiv.Visible = False
@@ -513,7 +512,7 @@ Partial Class passwords_shared_viewpassword
             End If
 
             'Start notification process
-            NotifySubscribers("Password Viewed", Request.QueryString("PasswordListID"), Session("PasswordList"), Request.QueryString("Password"), Title_Field.Text, notificationaudit)
+            NotifySubscribers("Password Viewed", Request.QueryString("PasswordListID"), Session("PasswordList"), Request.QueryString("PasswordID"), Title_Field.Text, notificationaudit)
             'Finished notification process
 
             AddAuditing("Password Viewed", myaudit, Request.QueryString("PasswordListID"), Request.QueryString("PasswordID"))

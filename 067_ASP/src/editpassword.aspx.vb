@@ -760,8 +760,8 @@ Partial Class passwords_Shared_editpassword
                 End If
 
                 ' This runs after the Password_Visible block and sets PasswordStrengthDiv and
-                ' PasswordComplianceStrengthDiv again, so it decides their final visibility.
-                If dr.Item("PasswordStrength_Visible") = False Then
+                ' PasswordComplianceStrengthDiv again, keeping them off whenever the password is hidden.
+                If dr.Item("PasswordStrength_Visible") = False OrElse dr.Item("Password_Visible") = False Then
                     PasswordStrengthDiv.Visible = False
                     PasswordComplianceStrengthDiv.Visible = False
                     PasswordStrengthVisible.Text = False
