@@ -85,6 +85,7 @@ Partial Public Class admin_users_default
 
                 ' Send the User a Password Reset Reminder
                 SendPasswordResetReminder(UserIDsplit(0))
+                If Response.IsRequestBeingRedirected Then Exit Sub
 
                 ' Delete the User Account
                 DeleteUserAccount(UserIDsplit(0), UserIDsplit(1), UserIDsplit(2))
@@ -104,7 +105,7 @@ Partial Public Class admin_users_default
 
         Try
 
-            Dim conn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using conn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             Dim comm As New OleDb.OleDbCommand(strSQL, conn)
             Dim dr As OleDb.OleDbDataReader
 
@@ -132,15 +133,16 @@ Partial Public Class admin_users_default
             comm.Parameters.AddWithValue("UserID", UserID)
 
             dr = comm.ExecuteReader()
+            Using dr
             If dr.HasRows = True Then
                 Do While dr.Read()
                     RecommendPasswordReset(CStr(dr.Item("PasswordListID")), "", CStr(dr.Item("PasswordList")), "")
                 Loop
             End If
-            dr.Dispose()
+            End Using
 
             comm.Dispose()
-            conn.Dispose()
+            End Using
 
 
         Catch err As Exception
