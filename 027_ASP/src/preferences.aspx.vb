@@ -453,7 +453,7 @@ Partial Class preferences_default
             End If
             If ScramblePadPin.Text.Length < Session("ScramblePadMinPinLength") Then
                 ReturnValue = False
-                Message = "Please ensure the ScramblePad Pin Number is of the required length.\n"
+                Message = Message & "Please ensure the ScramblePad Pin Number is of the required length.\n"
             End If
         Else
             If ScramblePadPin.Text <> "" Then

@@ -162,6 +162,8 @@ Public Class admin_users_edit
                 SaveButton.Attributes("OnClick") = "return false;"
                 SaveButton.CssClass = "LinkButton_Disabled"
                 GeneratePinButton.Visible = False
+                GenerateTabsPasswordButton.Visible = False
+                GenerateSeparatePasswordButton.Visible = False
             End If
 
         End If
@@ -501,7 +503,7 @@ Public Class admin_users_edit
 
             If System.Web.HttpContext.Current.Session("FormsBasedAuthentication") = True Then
                 'Enable Forms-Based Authentication.....
-                UpdateUserAccountForms(LCase(Request.QueryString("UserID")), FirstName.Text, Surname.Text, EmailAddress.Text, PostedFormsPassword(), LocaleComboBox.SelectedValue, NotifyExpiringPasswordsRadio.SelectedValue, ExpiringPasswordsFrequencyCombo.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, boolForceTabsPassword, ReceiveDailyAuditReport.SelectedValue, DefaultPasswordListTemplate.SelectedValue, strTabSecurity, TabsAuthenticationType.SelectedValue, TabsPassword.Text, EnableSearchStickiness.SelectedValue, SecondaryAuthentication.SelectedValue)
+                UpdateUserAccountForms(LCase(Request.QueryString("UserID")), FirstName.Text, Surname.Text, EmailAddress.Text, PostedFormsPassword(), LocaleComboBox.SelectedValue, NotifyExpiringPasswordsRadio.SelectedValue, ExpiringPasswordsFrequencyCombo.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, boolForceTabsPassword, ReceiveDailyAuditReport.SelectedValue, DefaultPasswordListTemplate.SelectedValue, strTabSecurity, TabsAuthenticationType.SelectedValue, Session("User_TabsPassword"), EnableSearchStickiness.SelectedValue, SecondaryAuthentication.SelectedValue)
             Else
                 UpdateUserAccount(LCase(Request.QueryString("UserID")), FirstName.Text, Surname.Text, EmailAddress.Text, LocaleComboBox.SelectedValue, NotifyExpiringPasswordsRadio.SelectedValue, ExpiringPasswordsFrequencyCombo.SelectedValue, PasswordVisibilityRadio.Items(0).Selected, AutoGeneratePasswordsRadio.Items(0).Selected, ShowActionsToolbar.SelectedValue, boolForceTabsPassword, ReceiveDailyAuditReport.SelectedValue, DefaultPasswordListTemplate.SelectedValue, strTabSecurity, TabsAuthenticationType.SelectedValue, Session("User_TabsPassword"), EnableSearchStickiness.SelectedValue, SecondaryAuthentication.SelectedValue, Session("User_SeparatePassword"))
             End If
@@ -532,7 +534,7 @@ Public Class admin_users_edit
 
     Protected Sub NotificationsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NotificationsButton.Click
 
-      Response.Redirect("notifications.aspx?UserID=" & Request.QueryString("UserID") & "&Username=" & FirstName.Text & " " & Surname.Text)
+      Response.Redirect("notifications.aspx?UserID=" & Server.UrlEncode(Request.QueryString("UserID")) & "&Username=" & Server.UrlEncode(FirstName.Text & " " & Surname.Text))
 
     End Sub
 
@@ -651,12 +653,12 @@ Public Class admin_users_edit
 
             If IsNumeric(Session("User_ScramblePadPin")) <> True Then
                 boolSubmit = False
-                strMessage = "Please enter a valid number for the ScramblePad Pin Number." & "\n"
+                strMessage = strMessage & "Please enter a valid number for the ScramblePad Pin Number." & "\n"
             End If
 
             If Session("User_ScramblePadPin").Length < Session("ScramblePadMinPinLength") Then
                 boolSubmit = False
-                strMessage = "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
+                strMessage = strMessage & "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
             End If
         Else
             ' Scramble Pad Pin optional
@@ -664,10 +666,10 @@ Public Class admin_users_edit
                 ' Validate Scramble Pad Pin - for instances where Scramble Pad value is inserted
                 If IsNumeric(Session("User_ScramblePadPin")) <> True Then
                     boolSubmit = False
-                    strMessage = "Please either clear the ScramblePad Pin Number, or enter a valid number." & "\n"
-                ElseIf ScramblePadPin.Text.Length < Session("ScramblePadMinPinLength") Then
+                    strMessage = strMessage & "Please either clear the ScramblePad Pin Number, or enter a valid number." & "\n"
+                ElseIf Session("User_ScramblePadPin").Length < Session("ScramblePadMinPinLength") Then
                     boolSubmit = False
-                    strMessage = "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
+                    strMessage = strMessage & "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
                 End If
             End If
         End If
@@ -677,12 +679,12 @@ Public Class admin_users_edit
 
             If IsNumeric(Session("User_ScramblePadPin")) <> True Then
                 boolSubmit = False
-                strMessage = "Please enter a valid number for the ScramblePad Pin Number." & "\n"
+                strMessage = strMessage & "Please enter a valid number for the ScramblePad Pin Number." & "\n"
             End If
 
             If Session("User_ScramblePadPin").Length < Session("ScramblePadMinPinLength") Then
                 boolSubmit = False
-                strMessage = "Please ensure the ScramblePad Pin Number is of the required length." & "\nYou can set the Pin Number on the 'Authentication Options' tab."
+                strMessage = strMessage & "Please ensure the ScramblePad Pin Number is of the required length." & "\nYou can set the Pin Number on the 'Authentication Options' tab."
             End If
         End If
 

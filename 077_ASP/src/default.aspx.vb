@@ -490,7 +490,7 @@ Partial Class preferences_default
                 blnIsValid = False : strMessage = "Please enter a valid number for the ScramblePad Pin Number." & "\n"
             End If
             If ScramblePadPin.Text.Length < Session("ScramblePadMinPinLength") Then
-                blnIsValid = False : strMessage = "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
+                blnIsValid = False : strMessage = strMessage & "Please ensure the ScramblePad Pin Number is of the required length." & "\n"
             End If
 
         Else
@@ -511,11 +511,11 @@ Partial Class preferences_default
         If (CDbl(TabsAuthenticationType.SelectedValue) = 3) Then
             ' pin is mandatory, check that pin is numeric and greater than the min length
             If IsNumeric(ScramblePadPin.Text) = False Then
-                blnIsValid = False : strMessage = "Please enter a valid number for the ScramblePad Pin Number." & "\n"
+                blnIsValid = False : strMessage = strMessage & "Please enter a valid number for the ScramblePad Pin Number." & "\n"
             End If
 
             If ScramblePadPin.Text.Length < Session("ScramblePadMinPinLength") Then
-                blnIsValid = False : strMessage = "Please ensure the ScramblePad Pin Number is of the required length." & "\nYou can set the Pin Number on the 'Authentication Options' tab."
+                blnIsValid = False : strMessage = strMessage & "Please ensure the ScramblePad Pin Number is of the required length." & "\nYou can set the Pin Number on the 'Authentication Options' tab."
             End If
 
         End If
