@@ -301,9 +301,8 @@ Namespace ASP
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 56583, 100, False})
             ' Evaluated on every render from the current session. A missing value concatenates as
             ' an empty string, so a session without these keys shows " ()". With Firstname "A",
-            ' Surname "B" and UserID "c" the output is "A B (c)". This goes to Response, not to
-            ' __w.
-            Response.Write(Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ")")
+            ' Surname "B" and UserID "c" the output is "A B (c)". This goes through __w.
+            __w.Write(Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ")")
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             parameterContainer.Controls(10).RenderControl(__w)
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate6/Default.aspx", 57067, 50, True})

@@ -631,8 +631,8 @@ Namespace ASP
             ' The header text for the current user follows this slice, written as first name,
             ' surname and user ID in parentheses.
             Me.WriteUTF8ResourceString(__w, 17278, 1192, True)
-            ' This goes through Response.Write, not the HtmlTextWriter passed in as __w.
-            Response.Write(Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ")")
+            ' This goes through the HtmlTextWriter passed in as __w.
+            __w.Write(Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ")")
             parameterContainer.Controls(9).RenderControl(__w)
             __w.Write(vbCrLf & "            ")
             parameterContainer.Controls(10).RenderControl(__w)
