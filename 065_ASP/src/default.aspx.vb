@@ -234,28 +234,31 @@ Public Class _default
             If proxyServer <> "" Then
                 updateRequest.Proxy = proxy
             End If
-            Dim reader As XmlTextReader = New XmlTextReader(updateRequest.GetResponse().GetResponseStream())
-            ' The downloaded document's DTD is skipped, and with no resolver, nothing outside the
-            ' response is fetched while parsing.
-            reader.DtdProcessing = DtdProcessing.Ignore
-            reader.XmlResolver = Nothing
+            Using updateResponse As WebResponse = updateRequest.GetResponse()
+                Using reader As XmlTextReader = New XmlTextReader(updateResponse.GetResponseStream())
+                    ' The downloaded document's DTD is skipped, and with no resolver, nothing outside the
+                    ' response is fetched while parsing.
+                    reader.DtdProcessing = DtdProcessing.Ignore
+                    reader.XmlResolver = Nothing
 
-            ' Create an XML document from the XML file, and find the Build Number
-            Dim xmlDoc As New XmlDocument()
-            xmlDoc.Load(reader)
-            Dim root As XmlElement = xmlDoc.DocumentElement()
+                    ' Create an XML document from the XML file, and find the Build Number
+                    Dim xmlDoc As New XmlDocument()
+                    xmlDoc.Load(reader)
+                    Dim root As XmlElement = xmlDoc.DocumentElement()
 
-            Dim VersionNodes As XmlNodeList = root.SelectNodes("descendant::VersionNo")
-            Dim BuildNodes As XmlNodeList = root.SelectNodes("descendant::BuildNo")
+                    Dim VersionNodes As XmlNodeList = root.SelectNodes("descendant::VersionNo")
+                    Dim BuildNodes As XmlNodeList = root.SelectNodes("descendant::BuildNo")
 
-            ' Only the first VersionNo and the first BuildNo found anywhere below the root are
-            ' used.
-            If BuildNodes.Count > 0 Then
-                newVersionNumber = VersionNodes.Item(0).InnerXml
-                sNewBuildNo = BuildNodes.Item(0).InnerXml
-            End If
+                    ' Only the first VersionNo and the first BuildNo found anywhere below the root are
+                    ' used.
+                    If BuildNodes.Count > 0 Then
+                        newVersionNumber = VersionNodes.Item(0).InnerXml
+                        sNewBuildNo = BuildNodes.Item(0).InnerXml
+                    End If
 
-            xmlDoc = Nothing
+                    xmlDoc = Nothing
+                End Using
+            End Using
 
             ' The database and session are updated only when a build number was found. Otherwise
             ' LastUpdateCheck keeps its old value, so the next first load fetches again.
@@ -278,17 +281,19 @@ Public Class _default
                 objOleDBCommand.Parameters.AddWithValue("NewBuildNo", sNewBuildNo) 'New Build No
                 objOleDBCommand.Parameters.AddWithValue("LastUpdateCheck", Now) 'Last time we checked
 
-                'Open connection to the database
-                objOleDBConnection.Open()
+                Try
+                    'Open connection to the database
+                    objOleDBConnection.Open()
 
-                'Execute Query
-                _recsAffected = objOleDBCommand.ExecuteNonQuery()
+                    'Execute Query
+                    _recsAffected = objOleDBCommand.ExecuteNonQuery()
 
-                'Close connection
-                objOleDBConnection.Close()
-
-                objOleDBCommand.Dispose()
-                objOleDBConnection.Dispose()
+                    'Close connection
+                    objOleDBConnection.Close()
+                Finally
+                    objOleDBCommand.Dispose()
+                    objOleDBConnection.Dispose()
+                End Try
 
                 Session("NewVersionNo") = newVersionNumber
                 Session("NewBuildNo") = sNewBuildNo
