@@ -85,9 +85,11 @@ Partial Public Class loggedoutpopup
                 If Not LastActiveSessionTimeRemoveAll Is Nothing Then
                     Application.Lock()
 
-                    ' Removes every entry whose text contains the user ID anywhere, not only exact
-                    ' matches.
-                    LastActiveSessionTimeRemoveAll.RemoveAll(Function(x) x.Contains(Session("UserID")))
+                    ' Removes every entry whose text contains the user ID anywhere, unless it also
+                    ' contains a longer ID of another active user.
+                    Dim LoggedOutID As String = Session("UserID")
+                    Dim Active_Users As List(Of String) = Application("ActiveUsers")
+                    LastActiveSessionTimeRemoveAll.RemoveAll(Function(x As String) x.Contains(LoggedOutID) AndAlso (Active_Users Is Nothing OrElse Not Active_Users.Exists(Function(u As String) u IsNot Nothing AndAlso u <> LoggedOutID AndAlso u.Contains(LoggedOutID) AndAlso x.Contains(u))))
 
                     Application.UnLock()
                 End If

@@ -72,9 +72,10 @@ Public Class loggedoutpopup
 
                     Application.Lock()
 
-                    ' Entries are matched by substring, so any entry whose text contains the
-                    ' UserID is removed.
-                    LastActiveSessionTime.RemoveAll(Function(x As String) x.Contains(Session("UserID")))
+                    ' Entries are matched by substring, so an entry whose text contains the
+                    ' UserID is removed unless it also contains a longer ID of another active user.
+                    Dim LoggedOutID As String = Session("UserID")
+                    LastActiveSessionTime.RemoveAll(Function(x As String) x.Contains(LoggedOutID) AndAlso (Active_Users Is Nothing OrElse Not Active_Users.Exists(Function(u As String) u IsNot Nothing AndAlso u <> LoggedOutID AndAlso u.Contains(LoggedOutID) AndAlso x.Contains(u))))
 
                     Application.UnLock()
 
