@@ -98,7 +98,7 @@ Partial Class viewuap
         ' An empty system-wide result sends the user to the not-found page instead of showing a
         ' blank policy.
         If SystemWideUAPResultTable.Rows.Count = 0 Then
-            Response.Redirect("/error/recordnotfound.aspx")
+            Response.Redirect("/error/recordnotfound.aspx", False)
         Else
             For Each row As DataRow In SystemWideUAPResultTable.Rows
                 UserAcceptancePolicy.Text = row("UserAcceptancePolicy").ToString
