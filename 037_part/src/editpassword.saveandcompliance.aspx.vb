@@ -118,6 +118,10 @@ Partial Class passwords_Shared_editpassword
     End Sub
 
     Protected Sub StartSaveAndSync_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartSaveAndSync.Click
+        If SaveAndSyncButton.Enabled = False Then
+            SaveAndSyncImage.ImageUrl = "~/images/spacer.gif"
+            Exit Sub
+        End If
         If Session("PreventBadPasswordUse") = True And Session("BadPasswordStrengthIndicator") <> 5 Then
             'Check for bad passwords first
             Dim FoundBadPassword As String = CheckForBadPasswords(Password.Text, BadPasswordsDataTable)

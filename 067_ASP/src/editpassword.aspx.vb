@@ -21,8 +21,8 @@ Partial Class passwords_Shared_editpassword
     Inherits System.Web.UI.Page
 
     ''' <summary>
-    ''' Each request gets a new, empty table. It holds rows only in a request that has called
-    ''' QueryBadPasswords, which on this page is the first load and the ImageComboBox postback.
+    ''' Each request gets a new, empty table. It holds rows only in a request that loads the bad
+    ''' passwords, which on this page is the first load, the ImageComboBox postback and the save checks.
     ''' </summary>
     Private BadPasswordsDataTable As New DataTable
 
@@ -930,6 +930,7 @@ Partial Class passwords_Shared_editpassword
         If Session("PreventBadPasswordUse") = True And Not Session("BadPasswordStrengthIndicator") = 5 Then
             'Checking for Bad Passwords
             Dim badpassword As String
+            BadPasswordsDataTable = cs_lib.QueryBadPasswords(New String() {""})
             badpassword = cs_lib.CheckForBadPasswords(Password.Text, BadPasswordsDataTable)
             If badpassword <> "" Then
                 RadAjaxManager1.Alert("A 'Bad Password' has been detected, and settings for this Password List are preventing you from saving the record. Please specify a different password.")
@@ -944,10 +945,16 @@ Partial Class passwords_Shared_editpassword
 
     Protected Sub StartSaveAndSync_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartSaveAndSync.Click
 
+        If SaveAndSyncButton.Enabled = False Then
+            SaveAndSyncImage.ImageUrl = "~/images/spacer.gif"
+            Exit Sub
+        End If
+
         'Checking for Bad Passwords
         If Session("PreventBadPasswordUse") = True And Not Session("BadPasswordStrengthIndicator") = 5 Then
 
             Dim badpassword As String
+            BadPasswordsDataTable = cs_lib.QueryBadPasswords(New String() {""})
             badpassword = cs_lib.CheckForBadPasswords(Password.Text, BadPasswordsDataTable)
 
             If badpassword <> "" Then
@@ -1150,8 +1157,9 @@ Partial Class passwords_Shared_editpassword
                     ' not carry its own Provider.
                     Dim conn As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
                     Dim cmd As OleDbCommand = New OleDbCommand(strQuery, conn)
-                    Dim dr As OleDbDataReader
+                    Dim dr As OleDbDataReader = Nothing
 
+                    Try
                     conn.Open()
                     strQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
                     strQuery = strQuery & "FROM [Passwords] "
@@ -1175,9 +1183,11 @@ Partial Class passwords_Shared_editpassword
                             End If
                         End While
                     End If
-                    dr.Dispose()
-                    cmd.Dispose()
-                    conn.Dispose()
+                    Finally
+                        If dr IsNot Nothing Then dr.Dispose()
+                        cmd.Dispose()
+                        conn.Dispose()
+                    End Try
 
                 Else
                     If Not ImageComboBox.SelectedValue = "-" And Not ImageComboBox.SelectedValue = "" Then  'Update to new AccountTypeID, if a new AccountTypeID is selected.
@@ -1418,9 +1428,10 @@ Partial Class passwords_Shared_editpassword
         Else
             Dim dr As DataRow
 
+            BadPasswords.Text = ""
             For Each dr In BadPasswordsDataTable.Rows
                 ' Each entry, the last included, is followed by "¿", so "abc" and "def" give
-                ' "abc¿def¿". The text is appended to, not replaced. An empty result leaves it
+                ' "abc¿def¿". The text is rebuilt from the rows. An empty result leaves it
                 ' unchanged.
                 BadPasswords.Text += dr.Item("BadPassword") + "¿"
             Next
@@ -1463,6 +1474,9 @@ Partial Class passwords_Shared_editpassword
         Dim PrincipalContextSource As String = ""
         Dim PrincipalContextIdentity As String = ""
         Dim PrincipalContextUsername As String = ""
+        Dim entry As DirectoryEntry = Nothing
+        Dim searcher As DirectorySearcher = Nothing
+        Dim user As Global.System.DirectoryServices.DirectoryEntry = Nothing
         IsAccountValid = False
 
         Try
@@ -1476,10 +1490,10 @@ Partial Class passwords_Shared_editpassword
 
             ' DirectoryEntry binds lazily. The user's credentials are tried only when FindOne or
             ' Children forces the bind, and a failed bind throws into the Catch.
-            Dim entry As DirectoryEntry = New DirectoryEntry(PrincipalContextSource & DomainorHost, PrincipalContextIdentity, Password.Text, AuthenticationTypes.Secure)
+            entry = New DirectoryEntry(PrincipalContextSource & DomainorHost, PrincipalContextIdentity, Password.Text, AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
-                Dim searcher As New DirectorySearcher(entry)
+                searcher = New DirectorySearcher(entry)
                 searcher.Filter = "(SAMAccountName=" & EscapeLdapFilterValue(Username.Text) & ")"
                 Dim res As Global.System.DirectoryServices.SearchResult
                 searcher.PropertiesToLoad.Add("cn")
@@ -1494,7 +1508,6 @@ Partial Class passwords_Shared_editpassword
                 searcher = Nothing
             Else
                 Dim isEntityThere As Global.System.DirectoryServices.DirectoryEntries = entry.Children()
-                Dim user As Global.System.DirectoryServices.DirectoryEntry
                 ' Find raises an exception when no child has that name, and the Catch then reports
                 ' the check as failed.
                 user = isEntityThere.Find(PrincipalContextUsername)
@@ -1515,6 +1528,10 @@ Partial Class passwords_Shared_editpassword
             ' Every failure gives the same message, so a missing account, a wrong password and an
             ' unreachable host cannot be told apart.
             IsAccountValid = False
+        Finally
+            If user IsNot Nothing Then user.Close()
+            If searcher IsNot Nothing Then searcher.Dispose()
+            If entry IsNot Nothing Then entry.Close()
         End Try
 
         If IsAccountValid = True Then
@@ -1541,6 +1558,10 @@ Partial Class passwords_Shared_editpassword
         Dim IsAccountValid As Boolean = False
         Dim WindowsSyncUsername As String = ""
         Dim WindowsSyncPassword As String = ""
+        Dim entry As DirectoryEntry = Nothing
+        Dim searcher As DirectorySearcher = Nothing
+        Dim yo As DirectoryEntry = Nothing
+        Dim user As Global.System.DirectoryServices.DirectoryEntry = Nothing
 
         Try
             Dim dt As DataTable
@@ -1566,13 +1587,12 @@ Partial Class passwords_Shared_editpassword
 
             ' This binds with the stored sync account, not the user's own credentials as
             ' AuthenticateAccount does.
-            Dim entry As DirectoryEntry = New DirectoryEntry(PrincipalContextSource & DomainorHost, WindowsSyncUsername, WindowsSyncPassword, AuthenticationTypes.Secure)
+            entry = New DirectoryEntry(PrincipalContextSource & DomainorHost, WindowsSyncUsername, WindowsSyncPassword, AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
-                Dim searcher As New DirectorySearcher(entry)
+                searcher = New DirectorySearcher(entry)
                 searcher.Filter = "(SAMAccountName=" & EscapeLdapFilterValue(Username.Text) & ")"
                 Dim res As Global.System.DirectoryServices.SearchResult
-                Dim yo As DirectoryEntry
                 searcher.PropertiesToLoad.Add("cn")
                 res = searcher.FindOne
                 ' When no account matches, res is Nothing, so this line throws. The Catch then
@@ -1595,9 +1615,8 @@ Partial Class passwords_Shared_editpassword
                 searcher = Nothing
             Else
                 Dim isEntityThere As Global.System.DirectoryServices.DirectoryEntries = entry.Children
-                Dim user As Global.System.DirectoryServices.DirectoryEntry
                 user = isEntityThere.Find(PrincipalContextUsername)
-                If Not user.Username = "" Then
+                If Not PrincipalContextUsername = "" Then
                     user.AuthenticationType = AuthenticationTypes.Secure
                     Dim passParms(0) As Object
                     passParms(0) = Password.Text
@@ -1628,6 +1647,11 @@ Partial Class passwords_Shared_editpassword
             Dim strError As String
             strError = ex.Message
             RadAjaxManager1.Alert(strError)
+        Finally
+            If yo IsNot Nothing Then yo.Close()
+            If user IsNot Nothing Then user.Close()
+            If searcher IsNot Nothing Then searcher.Dispose()
+            If entry IsNot Nothing Then entry.Dispose()
         End Try
 
         ' Resets SaveAndSyncImage whether sync succeeded or failed.
