@@ -547,7 +547,7 @@ Partial Class passwords_Shared_addpermissions
                 Me.Validator_TBA_Expires_In_Days.Enabled = False
                 Me.Validator_TBA_Expires_In_Hours.Enabled = False
                 Me.Validator_TBA_Expires_In_Minutes.Enabled = False
-                strDateTime = CType(Me.TBA_Expires_At_Date.SelectedDate & " " & Hour(Me.TBA_Expires_At_Time.SelectedDate) & ":" & Minute(Me.TBA_Expires_At_Time.SelectedDate) & ":00", Date)
+                strDateTime = CType(Me.TBA_Expires_At_Date.SelectedDate & " " & Hour(Me.TBA_Expires_At_Time.SelectedDate.GetValueOrDefault()) & ":" & Minute(Me.TBA_Expires_At_Time.SelectedDate.GetValueOrDefault()) & ":00", Date)
         End Select
 
         ' The three adds run in order: days, then hours, then minutes, each added to the result of
@@ -732,7 +732,7 @@ Partial Class passwords_Shared_addpermissions
                 ' The date comes from the date picker and the hour and minute from the time
                 ' picker, with seconds fixed at zero. The combined string is parsed back as a Date
                 ' under the current culture.
-                strDateTime = CType(Me.TBA_Expires_At_Date.SelectedDate & " " & Hour(Me.TBA_Expires_At_Time.SelectedDate) & ":" & Minute(Me.TBA_Expires_At_Time.SelectedDate) & ":00", Date)
+                strDateTime = CType(Me.TBA_Expires_At_Date.SelectedDate & " " & Hour(Me.TBA_Expires_At_Time.SelectedDate.GetValueOrDefault()) & ":" & Minute(Me.TBA_Expires_At_Time.SelectedDate.GetValueOrDefault()) & ":00", Date)
         End Select
 
         Select Case strCountdownTimerRadioListOption

@@ -111,9 +111,9 @@ Partial Public Class passwords_Shared_edittbapassword
                 Dim AccessExpiresAtArray(5) As String
                 AccessExpiresAtArray(0) = TBA_Expires_At_Date.SelectedDate
                 AccessExpiresAtArray(1) = " "
-                AccessExpiresAtArray(2) = Hour(TBA_Expires_At_Time.SelectedDate)
+                AccessExpiresAtArray(2) = Hour(TBA_Expires_At_Time.SelectedDate.GetValueOrDefault())
                 AccessExpiresAtArray(3) = ":"
-                AccessExpiresAtArray(4) = Minute(TBA_Expires_At_Time.SelectedDate)
+                AccessExpiresAtArray(4) = Minute(TBA_Expires_At_Time.SelectedDate.GetValueOrDefault())
                 AccessExpiresAtArray(5) = ":00"
 
                 AccessExpiresAt = CType(String.Concat(AccessExpiresAtArray), Date)
