@@ -203,7 +203,7 @@ Partial Class passwords_Shared_viewpasswords
 
         If e.Item.Text.Contains("View Documents") Then
 
-            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & values(3) & "&passwordid=" & values(0) & "&title=" & values(1) & "&PasswordList=" & values(2) & "&LinkID=" & values(5) & "&Permission=" & values(6))
+            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & values(3) & "&passwordid=" & values(0) & "&title=" & HttpUtility.UrlEncode(values(1)) & "&PasswordList=" & HttpUtility.UrlEncode(values(2)) & "&LinkID=" & HttpUtility.UrlEncode(values(5)) & "&Permission=" & values(6))
 
         End If
 
@@ -222,8 +222,9 @@ Partial Class passwords_Shared_viewpasswords
                     Dim connection As New System.Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
                     Dim sl_command As New System.Data.OleDb.OleDbCommand(sl_PasswordListName, connection)
 
-                    Dim sl_reader As System.Data.OleDb.OleDbDataReader
+                    Dim sl_reader As System.Data.OleDb.OleDbDataReader = Nothing
 
+                    Try
                     connection.Open()
 
                     'next the passwordlist of which password belongs 
@@ -248,9 +249,11 @@ Partial Class passwords_Shared_viewpasswords
 
                     End If
 
-                    sl_reader.Dispose()
+                    Finally
+                    If sl_reader IsNot Nothing Then sl_reader.Dispose()
                     sl_command.Dispose()
                     connection.Dispose()
+                    End Try
 
                     'If linked passwords are not supported, just delete the individual password
                 Else

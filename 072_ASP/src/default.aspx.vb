@@ -318,10 +318,10 @@ Partial Class passwords_shared_default
 
         If (e.Item.Text.Contains("View Individual Password Permissions")) Then
             Session("Title") = Result(1)
-            Response.Redirect("viewpasswordpermissions.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&NavFrom=PasswordsHome&PasswordList=" & Result(2) & "&ScreenWidth=" & Request.QueryString("ScreenWidth"))
+            Response.Redirect("viewpasswordpermissions.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&NavFrom=PasswordsHome&PasswordList=" & HttpUtility.UrlEncode(Result(2)) & "&ScreenWidth=" & Request.QueryString("ScreenWidth"))
         End If
         If (e.Item.Text.Contains("View Documents")) Then
-            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&title=" & Result(1) & "&PasswordList=" & Result(2) & "&LinkID=" & Result(5) & "&Permission=" & Result(6))
+            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&title=" & HttpUtility.UrlEncode(Result(1)) & "&PasswordList=" & HttpUtility.UrlEncode(Result(2)) & "&LinkID=" & HttpUtility.UrlEncode(Result(5)) & "&Permission=" & Result(6))
         End If
 
         Select Case e.Item.Text
@@ -438,7 +438,7 @@ Partial Class passwords_shared_default
             Response.Redirect("viewpasswordpermissions.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&NavFrom=PasswordsHome")
         End If
         If (e.Item.Text.Contains("View Documents")) Then
-            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&title=" & Result(1) & "&PasswordList=" & Result(2) & "&LinkID=" & Result(5) & "&Permission=" & Result(6))
+            Response.Redirect("/passwords/documents/passworddocuments.aspx?passwordlistid=" & Result(3) & "&passwordid=" & Result(0) & "&title=" & HttpUtility.UrlEncode(Result(1)) & "&PasswordList=" & HttpUtility.UrlEncode(Result(2)) & "&LinkID=" & HttpUtility.UrlEncode(Result(5)) & "&Permission=" & Result(6))
         End If
 
         Select Case e.Item.Text
