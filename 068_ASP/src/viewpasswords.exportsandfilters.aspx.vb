@@ -220,11 +220,11 @@ Partial Class passwords_Shared_viewpasswords
     End Sub
 
     Protected Sub CreateSharedPasswordsStrengthChart(ByVal dataTable As DataTable)
-        Dim veryPoorPercentage As Integer = 0
-        Dim averagePercentage As Integer = 0
-        Dim excellentPercentage As Integer = 0
-        Dim poorPercentage As Integer = 0
-        Dim strongPercentage As Integer = 0
+        Dim veryPoorPercentage As Double = 0
+        Dim averagePercentage As Double = 0
+        Dim excellentPercentage As Double = 0
+        Dim poorPercentage As Double = 0
+        Dim strongPercentage As Double = 0
         Dim veryPoorCount As Integer = 0
         Dim averageCount As Integer = 0
         Dim excellentCount As Integer = 0
