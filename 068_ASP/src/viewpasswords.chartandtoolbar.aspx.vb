@@ -35,7 +35,7 @@ Partial Class passwords_Shared_viewpasswords
             For Each TheRecord As DataRow In rc.Rows
 
                 Dim item As New ChartSeriesItem()
-                item.Appearance.FillStyle.MainColor = colors(Math.Max(System.Threading.Interlocked.Increment(i), i - 1))
+                item.Appearance.FillStyle.MainColor = colors((System.Threading.Interlocked.Increment(i) - 1) Mod colors.Length)
 
                 item.Name = TheRecord("FirstName")
 
@@ -327,6 +327,8 @@ Partial Class passwords_Shared_viewpasswords
         Dim LDAP_Username As String = ""
         Dim FinalResult As Boolean = False
         Dim LDap_Domain As String = ""
+        Dim Entry As System.DirectoryServices.DirectoryEntry = Nothing
+        Dim Search As System.DirectoryServices.DirectorySearcher = Nothing
 
         'Set the ldap path to the correct authentication source
         Try
@@ -340,11 +342,10 @@ Partial Class passwords_Shared_viewpasswords
             LDAP_Username = LCase(DomainorHost & "\" & Username)
 
             Dim myStrUsername As String = Username
-            Dim Entry As New System.DirectoryServices.DirectoryEntry(LDap_Path & DomainorHost, LDAP_Username, Password, System.DirectoryServices.AuthenticationTypes.Secure)
+            Entry = New System.DirectoryServices.DirectoryEntry(LDap_Path & DomainorHost, LDAP_Username, Password, System.DirectoryServices.AuthenticationTypes.Secure)
 
             If DomainOrLocal = "Domain" Then
                 'Bind to the native AdsObject to force authentication.
-                Dim Search As System.DirectoryServices.DirectorySearcher
                 Dim Results As System.DirectoryServices.SearchResult
 
                 'escape the characters that have a meaning in an LDAP filter
@@ -389,6 +390,9 @@ Partial Class passwords_Shared_viewpasswords
 
         Catch ex As Exception
             FinalResult = False
+        Finally
+            If Search IsNot Nothing Then Search.Dispose()
+            If Entry IsNot Nothing Then Entry.Close()
         End Try
 
 
