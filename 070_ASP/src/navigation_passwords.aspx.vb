@@ -218,6 +218,10 @@ Partial Class navigation_passwords
         Dim dropPosition As RadTreeViewDropPosition = e.DropPosition
         Dim sourceParentID As String = ""
 
+        If destNode Is Nothing Then
+            Exit Sub
+        End If
+
         'If the Parent Node is not the root site node, remember its ID before updating the relationship
         If sourceNode.Parent.ID.ToString <> "RadTreeView1" Then
             sourceParentID = sourceNode.ParentNode.Value
@@ -227,14 +231,22 @@ Partial Class navigation_passwords
             If Not sourceNode.IsAncestorOf(destNode) Then
 
                 sourceNode.Owner.Nodes.Remove(sourceNode)
-                destNode.Nodes.Add(sourceNode)
+                Select Case dropPosition
+                    Case RadTreeViewDropPosition.Above
+                        destNode.InsertBefore(sourceNode)
+                    Case RadTreeViewDropPosition.Below
+                        destNode.InsertAfter(sourceNode)
+                    Case Else
+                        destNode.Nodes.Add(sourceNode)
+                End Select
 
             End If
         End If
         sourceNode.TreeView.UnselectAllNodes()
         If (Session("PassiveNode") = False) Then
-            ' ParentNode now refers to the drop target, so the new parent is saved.
-            UpdateTreeViewState(sourceNode.Value, sourceNode.ParentNode.Value, sourceNode.Expanded)
+            ' ParentNode now refers to the new parent (the target, or the target's parent for a
+            ' drop above or below), so the new parent is saved; top level is saved as 0.
+            UpdateTreeViewState(sourceNode.Value, If(sourceNode.ParentNode Is Nothing, "0", sourceNode.ParentNode.Value), sourceNode.Expanded)
             If sourceParentID <> "" Then
                 'The source node is changing its parent, and we need to treat it like both a source and destination conceptually.
                 SynchronizeFolderAccess(sourceParentID)

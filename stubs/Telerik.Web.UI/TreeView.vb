@@ -101,6 +101,15 @@ Namespace Telerik.Web.UI
             End Get
         End Property
 
+        ''' <summary>Puts node into this node's parent collection, just before or after this node.</summary>
+        Public Sub InsertBefore(node As RadTreeNode)
+            Owner.Nodes.Insert(Owner.Nodes.IndexOf(Me), node)
+        End Sub
+
+        Public Sub InsertAfter(node As RadTreeNode)
+            Owner.Nodes.Insert(Owner.Nodes.IndexOf(Me) + 1, node)
+        End Sub
+
         Public Function IsAncestorOf(node As RadTreeNode) As Boolean
             Dim p As RadTreeNode = node.ParentNode
             While p IsNot Nothing
