@@ -254,15 +254,13 @@ Public Class passwords_Shared_addpasswordlist
         'add a default value for Users Profile Options
         newItem = New RadComboBoxItem()
         ' The "0" item is added before the generators so it sits first, and it stands for the
-        ' user's own generator options. The page still redirects when no generators are returned.
+        ' user's own generator options, so it is offered even when no generators are returned.
         newItem.Text = "User's Personal Options"
         newItem.Value = "0"
         newItem.ToolTip = "Allow the user to use their own Password Generator options for this Password List"
         PasswordGeneratorComboBox.Items.Add(newItem)
 
-        If psGeneratortable.Rows.Count = 0 Then
-            Response.Redirect("/error/recordnotfound.aspx")
-        Else
+        If psGeneratortable.Rows.Count > 0 Then
             For Each pg As DataRow In psGeneratortable.Rows
                 newItem = New RadComboBoxItem()
                 newItem.Text = pg("GeneratorName").ToString()

@@ -191,10 +191,6 @@ Partial Public Class admin_templates_edit
         newItem.ToolTip = "Allow the user to use their own Password Generator options for this Password List"
         PasswordGeneratorComboBox.Items.Add(newItem)
 
-        If dt.Rows.Count = 0 Then
-            Response.Redirect("/error/recordnotfound.aspx")
-        End If
-
         For Each dr As DataRow In dt.Rows
 
             newItem = New RadComboBoxItem()
