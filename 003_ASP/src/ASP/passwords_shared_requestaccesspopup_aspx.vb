@@ -137,11 +137,11 @@ Namespace ASP
                 __w.Write(vbCrLf & "                            To request access to the Password <strong>'")
                 __w.Write(System.Web.HttpUtility.HtmlEncode(Request.QueryString("Title")))
                 __w.Write("' (")
-                __w.Write(Session("PasswordList"))
+                __w.Write(System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))))
                 __w.Write(")</strong> with the details below, please specify a reason why and click on the 'Submit' button." & vbCrLf & "                        ")
             Else
                 __w.Write(vbCrLf & "                            To request access to the Password List <strong>'")
-                __w.Write(Session("PasswordList"))
+                __w.Write(System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))))
                 __w.Write("'</strong> with the details below, please specify a reason why and click on the 'Submit' button." & vbCrLf & "                        ")
             End If
         End Sub

@@ -457,7 +457,7 @@ Partial Public Class passwords_shared_default_aspx
             __w.Write("" & ChrW(13) & ChrW(10) & "                    &nbsp;&nbsp;Favorite Passwords - ")
             ' The list name comes from session state, not from the query string, so it reflects
             ' whatever list was last stored there.
-            __w.Write(Session("PasswordList"))
+            __w.Write(System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))))
             __w.Write("" & ChrW(13) & ChrW(10) & "                    ")
         End If
     End Sub

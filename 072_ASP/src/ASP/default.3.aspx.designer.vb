@@ -306,7 +306,7 @@ Namespace ASP
 
                 __w.Write("" & ControlChars.CrLf & "                    &nbsp;&nbsp;Search Results - ")
 
-                __w.Write(Session("PasswordList"))
+                __w.Write(System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))))
 
                 __w.Write("" & ControlChars.CrLf & "                    ")
 

@@ -149,7 +149,7 @@ function showHideScreenOptions() { var o = document.getElementById('ScreenOption
                     
                     &nbsp;&nbsp;Search Results - All Password Lists
                     
-                    &nbsp;&nbsp;Search Results - <%= Session("PasswordList") %>
+                    &nbsp;&nbsp;Search Results - <%= System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))) %>
                     </telerik:RadCodeBlock>
                  </div>
 
@@ -229,7 +229,7 @@ function showHideScreenOptions() { var o = document.getElementById('ScreenOption
                     
                     &nbsp;&nbsp;Favorite Passwords - All Password Lists
                     
-                    &nbsp;&nbsp;Favorite Passwords - <%= Session("PasswordList") %>
+                    &nbsp;&nbsp;Favorite Passwords - <%= System.Web.HttpUtility.HtmlEncode(System.Convert.ToString(Session("PasswordList"))) %>
                     </telerik:RadCodeBlock>
                 </div>
 
