@@ -372,7 +372,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim target As System.Web.UI.DataBoundLiteralControl
         target = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(IIf((DataBinder.Eval(Container.DataItem, "Description").ToString() Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "Description").ToString() = ""), "&nbsp;", Web.HttpUtility.HtmlEncode(CStr(Me.Eval("Description")))), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(IIf((DataBinder.Eval(Container.DataItem, "Description").ToString() Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "Description").ToString() = ""), "&nbsp;", Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString())), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -184,7 +184,7 @@ function showHideScreenOptions() { var o = document.getElementById('ScreenOption
                                 </div>
                                 </div>
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn DataField="Description" UniqueName="Description" SortExpression="Description" HeaderText="Description" DataType="System.String" AutoPostBackOnFilter="True"><ItemTemplate>
-                                <%# IIf((DataBinder.Eval(Container.DataItem, "Description").ToString() Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "Description").ToString() = ""), "&nbsp;", Web.HttpUtility.HtmlEncode(CStr(Eval("Description")))) %>
+                                <%# IIf((DataBinder.Eval(Container.DataItem, "Description").ToString() Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "Description").ToString() = ""), "&nbsp;", Web.HttpUtility.HtmlEncode(Eval("Description").ToString())) %>
                                 </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn DataField="GenericField1" UniqueName="GenericField1" SortExpression="GenericField1" HeaderText="Generic Field 1" DataType="System.String" AutoPostBackOnFilter="True" Visible="False"><ItemTemplate>
                                 <%# IIf((Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField1").ToString = ""), "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Eval("GenericField1").ToString)) %>
                             </ItemTemplate></telerik:GridTemplateColumn><telerik:GridTemplateColumn DataField="GenericField2" UniqueName="GenericField2" SortExpression="GenericField2" HeaderText="Generic Field 2" DataType="System.String" AutoPostBackOnFilter="True" Visible="False"><ItemTemplate>
