@@ -291,7 +291,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Global.Telerik.Web.UI.GridItem)
 
-        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString Is Global.System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(CStr(Me.Eval("Description")))), Global.System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, Global.System.Convert.ToString(IIf(System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString Is Global.System.DBNull.Value Or System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString)), Global.System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 
