@@ -14,7 +14,7 @@ Namespace ASP
             Dim container As GridItem
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(target.BindingContainer, GridItem)
-            target.SetDataBoundString(0, Convert.ToString(Me.Eval("URL"), CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, HttpUtility.HtmlAttributeEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Me.Eval("URL"), CultureInfo.CurrentCulture)).Replace("%", "%25")))
             target.SetDataBoundString(1, Convert.ToString(IIf(DataBinder.Eval(container.DataItem, "URL").ToString() Is DBNull.Value Or DataBinder.Eval(container.DataItem, "URL").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Me.Eval("URL"))), CultureInfo.CurrentCulture))
         End Sub
 

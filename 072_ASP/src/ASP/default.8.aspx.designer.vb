@@ -12,7 +12,7 @@ Namespace ASP
             Dim target As Global.System.Web.UI.DataBoundLiteralControl
             target = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
             Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-            target.SetDataBoundString(0, Global.System.Convert.ToString(Me.Eval("URL"), Global.System.Globalization.CultureInfo.CurrentCulture))
+            target.SetDataBoundString(0, Global.System.Web.HttpUtility.HtmlAttributeEncode(Global.System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Me.Eval("URL"), Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")))
             target.SetDataBoundString(1, Global.System.Convert.ToString(IIf(DataBinder.Eval(Container.DataItem,"URL").ToString = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
         End Sub
         
