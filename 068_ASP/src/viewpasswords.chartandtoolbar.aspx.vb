@@ -40,9 +40,9 @@ Partial Class passwords_Shared_viewpasswords
                 item.Name = TheRecord("FirstName")
 
                 If TheRecord("ActivityCount") = 1 Then
-                    item.ActiveRegion.Tooltip = TheRecord("ActivityCount") & " audit event by " & TheRecord("FirstName") & " " & TheRecord("Surname")
+                    item.ActiveRegion.Tooltip = TheRecord("ActivityCount") & " audit event by " & HttpUtility.HtmlEncode(TheRecord("FirstName").ToString()) & " " & HttpUtility.HtmlEncode(TheRecord("Surname").ToString())
                 Else
-                    item.ActiveRegion.Tooltip = TheRecord("ActivityCount") & " audit events by " & TheRecord("FirstName") & " " & TheRecord("Surname")
+                    item.ActiveRegion.Tooltip = TheRecord("ActivityCount") & " audit events by " & HttpUtility.HtmlEncode(TheRecord("FirstName").ToString()) & " " & HttpUtility.HtmlEncode(TheRecord("Surname").ToString())
                 End If
 
                 item.YValue = TheRecord("ActivityCount")

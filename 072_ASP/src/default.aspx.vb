@@ -1015,7 +1015,7 @@ Partial Class passwords_shared_default
             If dvTopUsers.Count > 0 Then
                 For Each drv As DataRowView In dvTopUsers
                     TopUsersItem.YValue = drv("ActivityCount")
-                    TopUsersItem.ActiveRegion.Tooltip = strAuditDate & "<br>" & drv("ActivityCount") & " audit events by " & drv("FirstName") & " " & drv("Surname")
+                    TopUsersItem.ActiveRegion.Tooltip = strAuditDate & "<br>" & drv("ActivityCount") & " audit events by " & HttpUtility.HtmlEncode(drv("FirstName").ToString()) & " " & HttpUtility.HtmlEncode(drv("Surname").ToString())
                 Next
             End If
 
@@ -1025,7 +1025,7 @@ Partial Class passwords_shared_default
             If dvTopPasswords.Count > 0 Then
                 For Each drv As DataRowView In dvTopPasswords
                     TopPasswordsItem.YValue = drv("ActivityCount")
-                    TopPasswordsItem.ActiveRegion.Tooltip = strAuditDate & "<br>" & drv("ActivityCount") & " audit events for Password '" & drv("Title") & "' (" & drv("PasswordList") & ")"
+                    TopPasswordsItem.ActiveRegion.Tooltip = strAuditDate & "<br>" & drv("ActivityCount") & " audit events for Password '" & HttpUtility.HtmlEncode(drv("Title").ToString()) & "' (" & HttpUtility.HtmlEncode(drv("PasswordList").ToString()) & ")"
                 Next
             End If
 
@@ -1034,8 +1034,8 @@ Partial Class passwords_shared_default
 
         Next
 
-        RadChart1.Series.Add(TopUsersSeries)
-        RadChart1.Series.Add(TopPasswordsSeries)
+        If Not RadChart1.Series.Contains(TopUsersSeries) Then RadChart1.Series.Add(TopUsersSeries)
+        If Not RadChart1.Series.Contains(TopPasswordsSeries) Then RadChart1.Series.Add(TopPasswordsSeries)
         RadChart1.DataBind()
 
         dtTopUsers.Dispose()

@@ -328,7 +328,7 @@ Namespace Telerik.Web.UI
                     Dim item As ChartSeriesItem = If(r < shown(c).Items.Count, shown(c).Items(r), Nothing)
                     writer.RenderBeginTag(HtmlTextWriterTag.Td)
                     If item IsNot Nothing Then
-                        If item.ActiveRegion.Tooltip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, item.ActiveRegion.Tooltip.Replace("<br>", " "))
+                        If item.ActiveRegion.Tooltip <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Title, System.Web.HttpUtility.HtmlDecode(item.ActiveRegion.Tooltip.Replace("<br>", " ")))
                         writer.AddStyleAttribute(HtmlTextWriterStyle.Display, "inline-block")
                         writer.AddStyleAttribute(HtmlTextWriterStyle.Height, "10px")
                         writer.AddStyleAttribute(HtmlTextWriterStyle.Width, CInt(100 * item.YValue / max) & "px")
