@@ -67,10 +67,11 @@ Partial Public Class passwords_shared_emailpasswordlink
 
     Sub SendEmail()
         Dim NewURL As String = ""
+        Dim mail As MailMessage = Nothing
+        Dim smtpserver As SmtpClient = Nothing
 
         Try
-            Dim mail As MailMessage
-            Dim smtpserver As New SmtpClient
+            smtpserver = New SmtpClient
 
             smtpserver.Host = HttpContext.Current.Session("MailServer")
             ' The session value is converted to an integer here. A non-numeric value throws and
@@ -108,6 +109,9 @@ Partial Public Class passwords_shared_emailpasswordlink
                HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
             End If
 
+        Finally
+            If mail IsNot Nothing Then mail.Dispose()
+            If smtpserver IsNot Nothing Then smtpserver.Dispose()
         End Try
     End Sub
 
