@@ -41,6 +41,7 @@ Public Class passwords_shared_importcsv
     Protected WithEvents GenericField2_Label As System.Web.UI.WebControls.TextBox
     Protected WithEvents GenericField3_Label As System.Web.UI.WebControls.TextBox
     Protected WithEvents form1 As System.Web.UI.HtmlControls.HtmlForm
+    Private renamedFiles As New System.Collections.Generic.Dictionary(Of String, String)
 
 #Region " Page_Load "
 
@@ -281,7 +282,7 @@ Public Class passwords_shared_importcsv
 
                 For Each file As Telerik.Web.UI.UploadedFile In RadUpload1.UploadedFiles
                     csvFileDir = Server.MapPath("~/Upload")
-                    csvFileName = file.GetName
+                    If renamedFiles.ContainsKey(file.GetName) Then csvFileName = renamedFiles(file.GetName) Else csvFileName = file.GetName
                 Next
 
                 cs_lib.AddPasswordViaCSV(Request.QueryString("PasswordListID"), Session("PasswordList"), csvFileName, NotifyUsers.SelectedValue, False)
@@ -316,7 +317,7 @@ Public Class passwords_shared_importcsv
 
                 For Each file As Telerik.Web.UI.UploadedFile In RadUpload1.UploadedFiles
                     csvFileDir = Server.MapPath("~/Upload")
-                    csvFileName = file.GetName
+                    If renamedFiles.ContainsKey(file.GetName) Then csvFileName = renamedFiles(file.GetName) Else csvFileName = file.GetName
                 Next
 
                 cs_lib.AddPasswordViaCSV(Request.QueryString("PasswordListID"), Session("PasswordList"), csvFileName, NotifyUsers.SelectedValue, True)
@@ -340,6 +341,7 @@ Public Class passwords_shared_importcsv
             targetPath = Path.Combine(targetDirectory, uploadedFile.GetNameWithoutExtension() + tryAgain.ToString() + uploadedFile.GetExtension())
         End While
         uploadedFile.SaveAs(targetPath)
+        renamedFiles(uploadedFile.GetName()) = Path.GetFileName(targetPath)
     End Sub
 
 #End Region
