@@ -112,7 +112,7 @@ Partial Class passwords_auth_ad_auth
             ' User does not have access to the Password List and we have a problem
         Else
             For Each DataRow In dtPasswordLists.Rows
-                TitleLabel.Text = DataRow("PasswordList").ToString & " - Authentication"
+                TitleLabel.Text = HttpUtility.HtmlEncode(DataRow("PasswordList").ToString) & " - Authentication"
 
                 If DataRow("ImageFileName").ToString <> "" Then
                     TitleImage.ImageUrl = "~/images/lookupimages/" & DataRow("ImageFileName").ToString

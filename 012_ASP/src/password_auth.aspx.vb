@@ -78,7 +78,7 @@ Partial Class passwords_auth_password_auth
             '=== There are rows, so populate the labels with the relevant information. ===
             For Each dr In PasswordListTable.Rows
                 ' If more than one row comes back, the last row's values are the ones that remain.
-                TitleLabel.Text = dr("PasswordList").ToString() & " - Authentication"
+                TitleLabel.Text = HttpUtility.HtmlEncode(dr("PasswordList").ToString()) & " - Authentication"
 
                 '=== Get the users preference for the Password List icons. ===
                 If dr("ImageFileName").ToString() <> "" Then

@@ -119,7 +119,7 @@ Partial Public Class passwords_auth_scramble_auth
             'No results found
         Else
             For Each mDataRow In mDataTable.Rows
-                TitleLabel.Text = mDataRow("PasswordList").ToString() & " - Authentication"
+                TitleLabel.Text = HttpUtility.HtmlEncode(mDataRow("PasswordList").ToString()) & " - Authentication"
                 If mDataRow("ImageFileName").ToString <> "" Then
                     TitleImage.ImageUrl = "~/images/lookupimages/" & mDataRow("ImageFileName").ToString
                 Else

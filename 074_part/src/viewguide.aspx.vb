@@ -18,7 +18,7 @@ Partial Class passwords_shared_viewguide
             Response.Redirect("/error/recordnotfound.aspx")
         Else
             For Each dr In dt.Rows
-                TitleLabel.Text = dr("PasswordList").ToString() & " Guide"
+                TitleLabel.Text = Server.HtmlEncode(dr("PasswordList").ToString()) & " Guide"
                 If dr("Guide").ToString() <> "" Then
                     GuideLabel.Text = dr("Guide").ToString()
                 Else
