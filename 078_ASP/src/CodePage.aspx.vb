@@ -496,8 +496,10 @@ Public Class admin_systemsettings_default
 
         ' Setting the Pin Length to be 4 if it is blank
         If Me.ScramblePadMinPinLength.Text <> "" Then
-            ScramblePadMinPinLength = Me.ScramblePadMinPinLength.Text
-            Me.ScramblePadMinPinLength.Text = CInt(Me.ScramblePadMinPinLength.Text)
+            If IsNumeric(Me.ScramblePadMinPinLength.Text) Then
+                ScramblePadMinPinLength = Me.ScramblePadMinPinLength.Text
+                Me.ScramblePadMinPinLength.Text = CInt(Me.ScramblePadMinPinLength.Text)
+            End If
         Else
             ScramblePadMinPinLength = 4
             Me.ScramblePadMinPinLength.Text = 4
@@ -566,7 +568,7 @@ Public Class admin_systemsettings_default
                 Me.PasswordstateLogo.Attributes("src") = "/images/logos/" & Me.HiddenCustomLogoFileName.Text
 
                 ' As we're using an admin on the views and passwords page, reload the top frame and logo
-                Dim sJS As String = "top.updatePasswordstateLogo('" & Me.HiddenCustomLogoFileName.Text & "');"
+                Dim sJS As String = "top.updatePasswordstateLogo('" & HttpUtility.JavaScriptStringEncode(Me.HiddenCustomLogoFileName.Text) & "');"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "UpdateLogo", sJS.ToString(), True)
             Else
                 Me.PasswordstateLogo.Attributes("src") = "/images/logos/passwordstate_logo.png"
@@ -663,13 +665,15 @@ Public Class admin_systemsettings_default
         Dim strReferringPage As String = ""
         Dim strSenderAddress As String = ""
         Dim strRecipientAddress As String = ""
+        Dim SMTPClient As SmtpClient = Nothing
+        Dim email As MailMessage = Nothing
 
         Try
 
             strSenderAddress = MB_SMTPAddress.Text
             strRecipientAddress = Session("EmailAddress")
 
-            Dim SMTPClient As New SmtpClient
+            SMTPClient = New SmtpClient
             SMTPClient.Host = EmailServer.Text
             SMTPClient.Port = PortNumber.Text
 
@@ -683,7 +687,7 @@ Public Class admin_systemsettings_default
             End If
             SMTPClient.DeliveryMethod = SmtpDeliveryMethod.Network
 
-            Dim email As New MailMessage
+            email = New MailMessage
             email.To.Clear()
 
             email.IsBodyHtml = True
@@ -710,6 +714,9 @@ Public Class admin_systemsettings_default
             Else
                 System.Web.HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & System.Web.HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & System.Web.HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
             End If
+        Finally
+            If email IsNot Nothing Then email.Dispose()
+            If SMTPClient IsNot Nothing Then SMTPClient.Dispose()
         End Try
 
     End Sub
