@@ -70,9 +70,10 @@ Partial Public Class admin_emailtemplates_edit
 
     Public Shared Sub SendEmail(ByVal strSubject As String, ByVal strFromAddress As String, ByVal strToAddress As String, ByVal strBody As String)
         Dim strLocation As String = ""
+        Dim objStmpClient As System.Net.Mail.SmtpClient = Nothing
+        Dim newEmail As System.Net.Mail.MailMessage = Nothing
         Try
-            Dim objStmpClient As New System.Net.Mail.SmtpClient()
-            Dim newEmail As System.Net.Mail.MailMessage
+            objStmpClient = New System.Net.Mail.SmtpClient()
 
             objStmpClient.Host = System.Web.HttpContext.Current.Session("MailServer")
             objStmpClient.Port = System.Web.HttpContext.Current.Session("MailServerPort")
@@ -100,6 +101,9 @@ Partial Public Class admin_emailtemplates_edit
             Else
                 System.Web.HttpContext.Current.Response.Redirect("/error/customerror.aspx" & "?ErrorCode=" & System.Web.HttpContext.Current.Server.UrlEncode(exp.Message) & "&stacktrace=" & System.Web.HttpContext.Current.Server.UrlEncode(exp.StackTrace), False)
             End If
+        Finally
+            If newEmail IsNot Nothing Then newEmail.Dispose()
+            If objStmpClient IsNot Nothing Then objStmpClient.Dispose()
         End Try
     End Sub
 
@@ -108,6 +112,7 @@ Partial Public Class admin_emailtemplates_edit
     End Sub
 
     Protected Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        QuerySessionStatus(Page.Request.Url.AbsolutePath)
         ' The length counts the full HTML markup, tags included, not just the visible text.
         If RadEditor1.Content.Length > 8000 Then
             Response.Redirect("/error/fieldlengtherror.aspx?fieldname=Email Body&length=8000")
