@@ -61,4 +61,14 @@ Public Class AdminJobsTests
         Assert.Contains("Administer Bulk Permissions", s.Html)
     End Sub
 
+    ' A backup account typed without its domain: the permission test reports a failed test instead of failing the page.
+    <Fact>
+    Public Sub Backups_TestPermissionsWithAnAccountWithoutItsDomain_ReportsTheTestFailed()
+        Dim s = Open("/admin/backups/default.aspx")
+        s.PostBack("SettingsButton")
+        s.PostBack("TestPermissionsButton", "", Form("BackupFilePath", "\\backup\share", "BackupUsername", "backupuser", "BackupPassword", "Admin-Pass1"))
+        Assert.Equal("/admin/backups/settings.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains("Test Failed - please check if the Backup Path, Username and Password are correct", s.Html)
+    End Sub
+
 End Class

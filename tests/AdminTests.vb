@@ -223,4 +223,38 @@ Public Class AdminTests
         Assert.Equal(before + 1, CInt(Sql(printed)))
     End Sub
 
+    <Fact>
+    Public Sub FormsUser_EditedByTheAdministrator_KeepsHisTabsPassword()
+        Dim s = Admin()
+        Dim id = Unique("tabs")
+        Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password, TabsAuthenticationType, TabsPassword) VALUES ('" & id & "', 'Tina', 'Tabs', 'tina@example.com', 'Secret-123', 1, 'Tabs-Secret-9')")
+        s.Get("/admin/users/edit.aspx?UserID=" & id)
+        s.PostBack("SaveButton", "", Form("FirstName", "Tanya"))
+        Assert.Equal("Tanya" & vbTab & "Tabs-Secret-9", Sql("SELECT FirstName, TabsPassword FROM UserAccounts WHERE UserID = '" & id & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub SystemSettings_PinLengthThatIsNotANumber_IsRefusedWithAWarning()
+        Dim s = Admin()
+        Open(s, "/admin/systemsettings/Default.aspx")
+        s.PostBack("SaveButton", "", Form("ScramblePadMinPinLength", "four"))
+        Assert.Equal("/admin/systemsettings/default.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Contains("Please enter a valid number for the ScramblePad Pin Length", s.Html)
+        Assert.Equal("4", Sql("SELECT ScramblePadMinPinLength FROM SystemSettings"))
+    End Sub
+
+    <Fact>
+    Public Sub CompareTamper_MarksTheAuditDateOnlyWhenItWasChanged()
+        Dim s = Admin()
+        s.Get("/admin/emergencyaccess/print.aspx")
+        Dim id = Sql("SELECT MAX(AuditID) FROM Auditing WHERE Activity = 'Emergency Access Event'")
+        Dim dateMarked = Function() Regex.IsMatch(s.Html, "id=""AuditDateImage""[^>]*compare_different\.png")
+        Sql("UPDATE Auditing SET Description = 'nothing happened' WHERE AuditID = " & id)
+        s.Get("/admin/auditing/comparetamper.aspx?AuditID=" & id)
+        Assert.False(dateMarked())
+        Sql("UPDATE Auditing SET AuditDate = AuditDate - INTERVAL 1 DAY WHERE AuditID = " & id)
+        s.Get("/admin/auditing/comparetamper.aspx?AuditID=" & id)
+        Assert.True(dateMarked())
+    End Sub
+
 End Class

@@ -330,4 +330,48 @@ Public Class ListsTests
         Assert.Equal("/error/recordnotfound.aspx", s.Url.AbsolutePath.ToLower())
     End Sub
 
+    ' A second upload of the same file name is saved under a numbered name; the import reads that new file.
+    <Fact>
+    Public Sub CsvImport_OfAFileNamedAsAnEarlierOne_ImportsTheNewFile()
+        Dim s = SignIn.Administrator()
+        Dim id = NewList(s, "Reimported")
+        For Each title In {"first", "second"}
+            s.Get("/passwords/shared/importcsv.aspx?PasswordListID=" & id)
+            PostFile(s, "RadUpload1", "same-" & id & ".csv", "Title,Password" & vbCrLf & title & ",Secret-1" & vbCrLf, "ImportPasswordsButton")
+        Next
+        Assert.Equal("first,second", Sql("SELECT GROUP_CONCAT(Title ORDER BY Title) FROM Passwords WHERE PasswordListID = " & id))
+    End Sub
+
+    <Fact>
+    Public Sub BulkPermissions_ARevokeSavedRightAfterTheGrantIsWritten()
+        SignIn.CreateFormsUser("bulkagain", "Secret-123", "Bea", "Again")
+        Dim s = SignIn.Administrator()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim list = NewList(s, "BulkC" & tag)
+        s.Get("/passwords/shared/bulkpermissions.aspx")
+        s.Post(Form("SearchTextBox", "bulkagain", "SearchButton.x", "1", "SearchButton.y", "1"))
+        s.PostBack("SearchResultsListBox", "", Form("SearchResultsListBox", "0"))
+        s.Post(Form("AvailablePasswordLists", OptionValue(s, "AvailablePasswordLists", "BulkC" & tag)), "GrantViewButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("V", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & list & " AND UserID = 'bulkagain'"))
+
+        ' Still on the same page, the user not chosen again: moved back out of the view box and saved.
+        s.Post(Form("ViewPasswordsAccessListBox", OptionValue(s, "ViewPasswordsAccessListBox", "BulkC" & tag)), "RevokeViewButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE PasswordListID = " & list & " AND UserID = 'bulkagain'"))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordList_CopiedSettingsSetBackToNone_AreNotSaved()
+        Dim s = SignIn.Administrator()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim source = NewList(s, "Source" & tag), id = NewList(s, "Target" & tag)
+        Sql("UPDATE PasswordLists SET SetExpiryDate = 30 WHERE PasswordListID = " & source)
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
+        s.PostBack("CopyPasswordList", "", Form("CopyPasswordList", OptionValue(s, "CopyPasswordList", "Source" & tag)))
+        s.PostBack("CopyPasswordList", "", Form("CopyPasswordList", OptionValue(s, "CopyPasswordList", "- Copy Settings from Password List -")))
+        s.PostBack("SaveButton")
+        Assert.Equal("0", Sql("SELECT SetExpiryDate FROM PasswordLists WHERE PasswordListID = " & id))
+    End Sub
+
 End Class

@@ -90,4 +90,19 @@ Public Class PasswordPagesTests
         Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Document Deleted' AND PasswordID = " & pw))
     End Sub
 
+    ' The address the reason page leads back to carries ReasonProvided=True; opened again, it asks again.
+    <Fact>
+    Public Sub AccessReason_IsAskedAgain_WhenThePasswordIsOpenedAgain()
+        Dim id = ""
+        Dim pw = NewPassword("Reasoned again", id, "ProvideAccessReason = 1")
+        Dim s = SignIn.Administrator()
+        s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
+        s.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        s.PostBack("ContinueButton", "", Form("Reason", "Change ticket 43"))
+        Assert.Equal("/passwords/shared/viewpassword.aspx", s.Url.AbsolutePath.ToLower())
+        s.Get(s.Url.PathAndQuery)
+        Assert.Equal("/passwords/shared/provideaccessreason2.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Password Screen Opened' AND PasswordID = " & pw))
+    End Sub
+
 End Class

@@ -281,4 +281,27 @@ Public Class PasswordsTests
         Assert.Equal("", Sql("SELECT HandshakeRequestID FROM HandshakeRequests WHERE HandshakeRequestID = " & request))
     End Sub
 
+    <Fact>
+    Public Sub ViewPassword_HoldsAPasswordWithAnAmpersandAsTyped()
+        Dim id = NewList("Servers Q")
+        Dim s = OnList(id)
+        AddPassword(s, id, "Shop", "F1sh&Ch1ps-77")
+        s.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & PasswordID(id, "Shop"))
+        Dim value = Regex.Match(s.Html, "<span id=""Password""[^>]*\svalue=""([^""]*)""").Groups(1).Value
+        Assert.Equal("F1sh&Ch1ps-77", WebUtility.HtmlDecode(value))
+    End Sub
+
+    ' An edit link carrying another list's ID (the password has moved) is not found, and no opening is audited.
+    <Fact>
+    Public Sub EditLink_WithAnotherListsID_EndsOnRecordNotFound()
+        Dim id = NewList("Servers M")
+        Dim other = NewList("Servers M2")
+        Sql("INSERT INTO Passwords (PasswordListID, Title, UserName, Password) VALUES (" & other & ", 'Moved', 'root', 'M0ved-Pass-1')")
+        Dim pw = PasswordID(other, "Moved")
+        Dim s = OnList(id)
+        s.Get("/passwords/shared/editpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
+        Assert.Equal("/error/recordnotfound.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Password Screen Opened' AND PasswordID = " & pw))
+    End Sub
+
 End Class

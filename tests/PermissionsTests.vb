@@ -76,4 +76,14 @@ Public Class PermissionsTests
         Assert.Equal("2", Sql("SELECT ROUND(TIMESTAMPDIFF(HOUR, NOW(), AccessExpiresAt) / 24) FROM PasswordsACL WHERE PasswordID = " & pw))
     End Sub
 
+    <Fact>
+    Public Sub PasswordPermission_TimeBasedAccessAtADateWithoutATime_IsSaved()
+        Dim pw As String = Nothing
+        Dim s = OnPasswordPermissions("Hubs", "tbadayuser", pw)
+        s.Get("/passwords/shared/" & Link(s, "edittbapassword.aspx"))
+        s.PostBack("SaveButton", "", Form("TimeBasedRadioList", "Expires_At", "TBA_Expires_At_Date", "2031-03-15", "TBA_Expires_At_Time", ""))
+        Assert.Contains("CloseAndRebind();", s.Html)
+        Assert.Equal("2031-03-15 00:00", Sql("SELECT DATE_FORMAT(AccessExpiresAt, '%Y-%m-%d %H:%i') FROM PasswordsACL WHERE PasswordID = " & pw))
+    End Sub
+
 End Class

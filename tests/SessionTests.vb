@@ -161,4 +161,46 @@ Public Class SessionTests
         Assert.Equal("True", SessionValue(SignIn.Administrator(), "UAPAccepted"))
     End Sub
 
+    <Fact>
+    Public Sub ADListAuthentication_AUserNameWithoutItsDomainIsRefused()
+        Installed.Ensure()
+        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example')")
+        Dim name = "AD Plain Name " & Now.Ticks
+        Dim site As Site = SignIn.Administrator()
+        site.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
+        ' the list controls post option positions: 3 is "Use Active Directory Authentication"
+        site.PostBack("SaveButton", "", Form("PasswordList", name, "Description", "d", "AuthenticationType", "3"))
+        site.Get("/passwords/auth/default.aspx?PasswordListID=" & Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & name & "'"))
+        site.Post(Form("UserID", "alice", "Password", "Alice-Pass1"), "LogonButton")
+        Assert.Equal("/passwords/auth/ad_auth.aspx", site.Url.AbsolutePath)
+        Assert.Contains("Login failed - error querying Active Directory", site.Html)
+    End Sub
+
+    <Fact>
+    Public Sub GoogleAuthenticatorSignIn_AUserNameWithoutItsDomainIsRefused()
+        Installed.Ensure()
+        Dim site As New Site()
+        site.Get("/")
+        site.Get("/logins/googlead.aspx")
+        site.Post(Form("UserID", "bob", "Password", "Bob-Pass1", "GoogleVerificationCode", "123456"), "LogonButton2")
+        Assert.Contains("Login failed - please check AD user name and password", site.Html)
+        Assert.Equal("", SessionValue(site, "UserID"))
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyAccess_WrongPasswordAfterTheSessionEnded_IsAuditedAsAnUnknownUser()
+        Installed.Ensure()
+        Dim unknown = "SELECT COUNT(*) FROM Auditing WHERE Description LIKE 'Failed Emergency Access Login attempt by an unknown user account.%'"
+        For Each page In {"/logins/eaccess.aspx", "/emergency/Default.aspx"}
+            Dim opened As New Site()
+            opened.Get(page)
+            ' the same page posted back by a browser whose session has ended: no session cookie
+            Dim ended As New Site() With {.Url = opened.Url, .Html = opened.Html}
+            Dim before = CInt(Sql(unknown))
+            ended.Post(New Dictionary(Of String, String) From {{"Password", "wrong"}}, "LogonButton")
+            Assert.Contains("Status: Incorrect Password", ended.Html)
+            Assert.Equal(before + 1, CInt(Sql(unknown)))
+        Next
+    End Sub
+
 End Class
