@@ -59,40 +59,40 @@ Public Class setup_buildupdate
             ' Talk with the database
             Dim oleDbConnection As New OleDbConnection("Provider=SQLOLEDB;" & connectionStrings("PasswordstateConnectionString").ConnectionString)
             Using oleDbConnection
-            oleDbConnection.Open()
+                oleDbConnection.Open()
 
-            Dim oleDbDataReader As OleDbDataReader
-            Dim Sql As String
-            Dim oleDbCommand As OleDbCommand
+                Dim oleDbDataReader As OleDbDataReader
+                Dim Sql As String
+                Dim oleDbCommand As OleDbCommand
 
-            Sql = "sp_helpuser 'passwordstate5_user'"
-            oleDbCommand = New OleDbCommand(Sql, oleDbConnection)
-            Using oleDbCommand
-            oleDbDataReader = oleDbCommand.ExecuteReader()
-            Using oleDbDataReader
-            If oleDbDataReader.HasRows Then
-                Do While oleDbDataReader.Read
-                    ' sp_helpuser names its second column RoleName or GroupName depending on the
-                    ' server, so the role is read from whichever name is present; only db_owner
-                    ' passes.
-                    If oleDbDataReader.GetName(1) = "RoleName" Then
-                        If oleDbDataReader("RoleName") = "db_owner" Then
-                            blnFound = True
+                Sql = "sp_helpuser 'passwordstate5_user'"
+                oleDbCommand = New OleDbCommand(Sql, oleDbConnection)
+                Using oleDbCommand
+                    oleDbDataReader = oleDbCommand.ExecuteReader()
+                    Using oleDbDataReader
+                        If oleDbDataReader.HasRows Then
+                            Do While oleDbDataReader.Read
+                                ' sp_helpuser names its second column RoleName or GroupName depending on the
+                                ' server, so the role is read from whichever name is present; only db_owner
+                                ' passes.
+                                If oleDbDataReader.GetName(1) = "RoleName" Then
+                                    If oleDbDataReader("RoleName") = "db_owner" Then
+                                        blnFound = True
+                                    End If
+                                Else
+                                    ' old, and probably can be removed after this upgrade
+                                    If oleDbDataReader("GroupName") = "db_owner" Then
+                                        blnFound = True
+                                    End If
+                                End If
+                            Loop
                         End If
-                    Else
-                        ' old, and probably can be removed after this upgrade
-                        If oleDbDataReader("GroupName") = "db_owner" Then
-                            blnFound = True
-                        End If
-                    End If
-                Loop
-            End If
 
-            oleDbDataReader.Dispose()
-            oleDbCommand.Dispose()
-            oleDbConnection.Dispose()
-            End Using
-            End Using
+                        oleDbDataReader.Dispose()
+                        oleDbCommand.Dispose()
+                        oleDbConnection.Dispose()
+                    End Using
+                End Using
             End Using
 
             If blnFound = False Then
@@ -160,26 +160,26 @@ Public Class setup_buildupdate
         ' Get the current Build NUmber from the SystemSettings table
         oleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & connectionStrings("PasswordstateConnectionString").ConnectionString)
         Using oleDbConnection
-        oleDbConnection.Open()
-        strSql = "SELECT Version, BuildNo, InitialisationVector FROM [SystemSettings]"
-        oleDbCommand = New OleDbCommand(strSql, oleDbConnection)
-        Using oleDbCommand
-        oleDbDataReader = oleDbCommand.ExecuteReader
-        Using oleDbDataReader
-        If oleDbDataReader.HasRows Then
-            ' Every row read overwrites the session values, so with several SystemSettings rows
-            ' the last one wins. With no rows, the session keeps whatever it already held.
-            Do While oleDbDataReader.Read
-                Context.Session("Version") = oleDbDataReader("Version")
-                Context.Session("BuildNo") = oleDbDataReader("BuildNo")
-                Context.Session("InitialisationVector") = oleDbDataReader("InitialisationVector")
-            Loop
-        End If
-        oleDbDataReader.Dispose()
-        oleDbCommand.Dispose()
-        oleDbConnection.Dispose()
-        End Using
-        End Using
+            oleDbConnection.Open()
+            strSql = "SELECT Version, BuildNo, InitialisationVector FROM [SystemSettings]"
+            oleDbCommand = New OleDbCommand(strSql, oleDbConnection)
+            Using oleDbCommand
+                oleDbDataReader = oleDbCommand.ExecuteReader
+                Using oleDbDataReader
+                    If oleDbDataReader.HasRows Then
+                        ' Every row read overwrites the session values, so with several SystemSettings rows
+                        ' the last one wins. With no rows, the session keeps whatever it already held.
+                        Do While oleDbDataReader.Read
+                            Context.Session("Version") = oleDbDataReader("Version")
+                            Context.Session("BuildNo") = oleDbDataReader("BuildNo")
+                            Context.Session("InitialisationVector") = oleDbDataReader("InitialisationVector")
+                        Loop
+                    End If
+                    oleDbDataReader.Dispose()
+                    oleDbCommand.Dispose()
+                    oleDbConnection.Dispose()
+                End Using
+            End Using
         End Using
 
         Dim strPreviousScriptCalled As String = ""

@@ -70,42 +70,42 @@ Partial Class admin_securitygroups_addadsg
                 End If
 
                 Using root
-                Dim searcher As New DirectorySearcher(root)
-                ' A nonzero PageSize turns on paged searching, so results beyond one server page
-                ' are still returned.
-                searcher.PageSize = 1000
-                searcher.SearchScope = DirectoryServices.SearchScope.Subtree
+                    Dim searcher As New DirectorySearcher(root)
+                    ' A nonzero PageSize turns on paged searching, so results beyond one server page
+                    ' are still returned.
+                    searcher.PageSize = 1000
+                    searcher.SearchScope = DirectoryServices.SearchScope.Subtree
 
-                Dim timeout As TimeSpan = searcher.ServerTimeLimit
-                searcher.ServerTimeLimit = timeout
+                    Dim timeout As TimeSpan = searcher.ServerTimeLimit
+                    searcher.ServerTimeLimit = timeout
 
-                Dim result As SearchResult
-                strSecurityGroup = LCase(SecurityGroupName.Text)
+                    Dim result As SearchResult
+                    strSecurityGroup = LCase(SecurityGroupName.Text)
 
-                ' The escaped term sits between wildcards, so this is a substring match on cn. For
-                ' example, "sales" gives (&(objectClass=group)(cn=*sales*)). An asterisk the user
-                ' types is escaped and matches only a literal asterisk.
-                searcher.Filter = "(&(objectClass=group)(cn=*" & EscapeLdapFilterValue(strSecurityGroup) & "*))"
+                    ' The escaped term sits between wildcards, so this is a substring match on cn. For
+                    ' example, "sales" gives (&(objectClass=group)(cn=*sales*)). An asterisk the user
+                    ' types is escaped and matches only a literal asterisk.
+                    searcher.Filter = "(&(objectClass=group)(cn=*" & EscapeLdapFilterValue(strSecurityGroup) & "*))"
 
-                Using results As SearchResultCollection = searcher.FindAll()
-                For Each result In results
-                    blnGroupFound = True
-                    ' The binary objectSID becomes its string form. This string is the list item
-                    ' value that Save passes on to GroupPrincipal.FindByIdentity.
-                    Dim sid As New System.Security.Principal.SecurityIdentifier(CType(result.Properties("objectSID")(0), Byte()), 0)
-                    Dim strSID As String = sid.ToString
+                    Using results As SearchResultCollection = searcher.FindAll()
+                        For Each result In results
+                            blnGroupFound = True
+                            ' The binary objectSID becomes its string form. This string is the list item
+                            ' value that Save passes on to GroupPrincipal.FindByIdentity.
+                            Dim sid As New System.Security.Principal.SecurityIdentifier(CType(result.Properties("objectSID")(0), Byte()), 0)
+                            Dim strSID As String = sid.ToString
 
-                    Dim gName As New RadListBoxItem(result.GetDirectoryEntry.Properties("name").Value.ToString, strSID)
-                    gName.ImageUrl = "~/images/securitygroups_12x12.png"
-                    SecurityGroupListBox.Items.Add(gName)
-                Next
-                End Using
+                            Dim gName As New RadListBoxItem(result.GetDirectoryEntry.Properties("name").Value.ToString, strSID)
+                            gName.ImageUrl = "~/images/securitygroups_12x12.png"
+                            SecurityGroupListBox.Items.Add(gName)
+                        Next
+                    End Using
 
-                If blnGroupFound = False Then
-                    StatusLabel.Text = "Status: Security Group not found"
-                Else
-                    StatusLabel.Text = "Status: Records found"
-                End If
+                    If blnGroupFound = False Then
+                        StatusLabel.Text = "Status: Security Group not found"
+                    Else
+                        StatusLabel.Text = "Status: Records found"
+                    End If
                 End Using
             Catch ex As Exception
                 HttpContext.Current.Response.Redirect("/error/aderror.aspx?domainname=" & ADDomainComboBox.SelectedItem.Text & "&netbiosname=" & ADDomainComboBox.SelectedValue)
@@ -282,43 +282,43 @@ Partial Class admin_securitygroups_addadsg
 
             pc = New PrincipalContext(ContextType.Domain, strDomainName)
             Using pc
-            UserOrGroupPrincipal = GroupPrincipal.FindByIdentity(pc, ObjectSID)
+                UserOrGroupPrincipal = GroupPrincipal.FindByIdentity(pc, ObjectSID)
 
-            If UserOrGroupPrincipal IsNot Nothing Then
-                For Each DirectMember In UserOrGroupPrincipal.GetMembers()
-                    If DirectMember.StructuralObjectClass <> "group" Then
-                        If DirectMember.UserPrincipalName <> "" Then
-                            Dim up As UserPrincipal = UserPrincipal.FindByIdentity(DirectMember.Context, IdentityType.DistinguishedName, DirectMember.DistinguishedName)
-                            If up IsNot Nothing Then
-                                strDisplayName = up.DisplayName
-                                strFirstName = up.GivenName
-                                strSurname = up.Surname
-                                strEmail = up.EmailAddress
-                                strNTAccount = LCase(GetUsersNetBIOSDomain(DirectMember.DistinguishedName) & "\" & up.SamAccountName)
+                If UserOrGroupPrincipal IsNot Nothing Then
+                    For Each DirectMember In UserOrGroupPrincipal.GetMembers()
+                        If DirectMember.StructuralObjectClass <> "group" Then
+                            If DirectMember.UserPrincipalName <> "" Then
+                                Dim up As UserPrincipal = UserPrincipal.FindByIdentity(DirectMember.Context, IdentityType.DistinguishedName, DirectMember.DistinguishedName)
+                                If up IsNot Nothing Then
+                                    strDisplayName = up.DisplayName
+                                    strFirstName = up.GivenName
+                                    strSurname = up.Surname
+                                    strEmail = up.EmailAddress
+                                    strNTAccount = LCase(GetUsersNetBIOSDomain(DirectMember.DistinguishedName) & "\" & up.SamAccountName)
 
-                                ' Existing users are only linked to the group. Missing users are
-                                ' created and then linked only when ADSyncAutoAddUsers is on,
-                                ' otherwise they are skipped.
-                                If QueryIfUserExists(strNTAccount) = True Then
-                                    ' Link the users to the newly added Security Group
-                                    AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), strDisplayName, strNTAccount)
-                                Else
-                                    If Session("ADSyncAutoAddUsers") = True Then
-                                        AddNewUserViaManualADSync(strNTAccount, strFirstName, strSurname, strEmail)
+                                    ' Existing users are only linked to the group. Missing users are
+                                    ' created and then linked only when ADSyncAutoAddUsers is on,
+                                    ' otherwise they are skipped.
+                                    If QueryIfUserExists(strNTAccount) = True Then
+                                        ' Link the users to the newly added Security Group
                                         AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), strDisplayName, strNTAccount)
+                                    Else
+                                        If Session("ADSyncAutoAddUsers") = True Then
+                                            AddNewUserViaManualADSync(strNTAccount, strFirstName, strSurname, strEmail)
+                                            AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), strDisplayName, strNTAccount)
+                                        End If
                                     End If
                                 End If
                             End If
+                        Else
+                            ' Nested groups are resolved with the NetBIOS name of their own domain,
+                            ' taken from their DN. Their members are linked to the same top-level
+                            ' intSecurityGroupID.
+                            strDomainName = GetUsersNetBIOSDomain(DirectMember.DistinguishedName)
+                            QuerySecurityGroupMembership(intSecurityGroupID, DirectMember.Name, strDomainName, DirectMember.Sid.Value)
                         End If
-                    Else
-                        ' Nested groups are resolved with the NetBIOS name of their own domain,
-                        ' taken from their DN. Their members are linked to the same top-level
-                        ' intSecurityGroupID.
-                        strDomainName = GetUsersNetBIOSDomain(DirectMember.DistinguishedName)
-                        QuerySecurityGroupMembership(intSecurityGroupID, DirectMember.Name, strDomainName, DirectMember.Sid.Value)
-                    End If
-                Next
-            End If
+                    Next
+                End If
             End Using
         Catch ex As Exception
             HttpContext.Current.Response.Redirect("/error/aderror.aspx?domainname=" & Request.QueryString("DomainName"))
@@ -492,30 +492,30 @@ Partial Class admin_securitygroups_addadsg
             End If
 
             Using root
-            Dim searcher As New DirectorySearcher(root)
-            searcher.PageSize = 1000
-            searcher.SearchScope = DirectoryServices.SearchScope.Subtree
+                Dim searcher As New DirectorySearcher(root)
+                searcher.PageSize = 1000
+                searcher.SearchScope = DirectoryServices.SearchScope.Subtree
 
-            Dim timeout As TimeSpan = searcher.ServerTimeLimit
-            searcher.ServerTimeLimit = timeout
+                Dim timeout As TimeSpan = searcher.ServerTimeLimit
+                searcher.ServerTimeLimit = timeout
 
-            searcher.Filter = "(&(objectCategory=person)(|(SAMAccountName=" & EscapeLdapFilterValue(strUserName) & ")))"
+                searcher.Filter = "(&(objectCategory=person)(|(SAMAccountName=" & EscapeLdapFilterValue(strUserName) & ")))"
 
-            Dim intVal As Integer
+                Dim intVal As Integer
 
-            Using results As SearchResultCollection = searcher.FindAll()
-            For Each result In results
-                ' Bit value 2 of userAccountControl is the account-disabled flag. For example, 514
-                ' And 2 = 2 gives disabled, and 512 And 2 = 0 gives enabled.
-                intVal = result.GetDirectoryEntry.Properties("userAccountControl").Value And intDisabled
-                If intVal > 0 Then
-                    intReturn = 1       ' AD account is disabled
-                Else
-                    intReturn = 0       ' AD Account is enableed
-                End If
-                strStatus = strStatus + 1
-            Next
-            End Using
+                Using results As SearchResultCollection = searcher.FindAll()
+                    For Each result In results
+                        ' Bit value 2 of userAccountControl is the account-disabled flag. For example, 514
+                        ' And 2 = 2 gives disabled, and 512 And 2 = 0 gives enabled.
+                        intVal = result.GetDirectoryEntry.Properties("userAccountControl").Value And intDisabled
+                        If intVal > 0 Then
+                            intReturn = 1       ' AD account is disabled
+                        Else
+                            intReturn = 0       ' AD Account is enableed
+                        End If
+                        strStatus = strStatus + 1
+                    Next
+                End Using
             End Using
 
             ' No match under the domain root counts as deleted. With several matches, the last one

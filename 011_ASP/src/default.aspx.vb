@@ -236,55 +236,55 @@ Public Class admin_securitygroups_default
 
         Try
             Using ctx As New PrincipalContext(ContextType.Domain, strDomainName)
-            Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
-            Dim adUser As UserPrincipal
-            Dim email, firstname, lastname, displayname, memberUserID As String
+                Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
+                    Dim adUser As UserPrincipal
+                    Dim email, firstname, lastname, displayname, memberUserID As String
 
-            If grp Is Nothing = False Then
+                    If grp Is Nothing = False Then
 
-                For Each p As Principal In grp.GetMembers
+                        For Each p As Principal In grp.GetMembers
 
-                    ' If this is a group, recursively iterate into it
-                    If p.StructuralObjectClass = "group" Then
+                            ' If this is a group, recursively iterate into it
+                            If p.StructuralObjectClass = "group" Then
 
-                        ' Overwriting the ByVal parameter only changes the domain passed down to
-                        ' the nested call. ctx for this group already exists, and later members
-                        ' use their own p.Context.
-                        strDomainName = GetUsersNetBIOSDomain(p.DistinguishedName)
+                                ' Overwriting the ByVal parameter only changes the domain passed down to
+                                ' the nested call. ctx for this group already exists, and later members
+                                ' use their own p.Context.
+                                strDomainName = GetUsersNetBIOSDomain(p.DistinguishedName)
 
-                        QueryIfUserExistsInADSecurityGroup(intSecurityGroupID, p.Name, strDomainName, UserID, p.Sid.Value)
-                    Else
+                                QueryIfUserExistsInADSecurityGroup(intSecurityGroupID, p.Name, strDomainName, UserID, p.Sid.Value)
+                            Else
 
-                        ' else deal with the principal that is a member, if it is a user
-                        If p.UserPrincipalName <> "" Then
+                                ' else deal with the principal that is a member, if it is a user
+                                If p.UserPrincipalName <> "" Then
 
-                            adUser = System.DirectoryServices.AccountManagement.UserPrincipal.FindByIdentity(p.Context, IdentityType.DistinguishedName, p.DistinguishedName)
-                            If adUser Is Nothing = False Then
+                                    adUser = System.DirectoryServices.AccountManagement.UserPrincipal.FindByIdentity(p.Context, IdentityType.DistinguishedName, p.DistinguishedName)
+                                    If adUser Is Nothing = False Then
 
-                                displayname = adUser.DisplayName
-                                firstname = adUser.GivenName
-                                lastname = adUser.Surname
-                                email = adUser.EmailAddress
-                                ' Built the same way as in the counting and adding passes: the
-                                ' lower-cased NetBIOS name of the member's own domain plus
-                                ' sAMAccountName, e.g. "corp\jsmith". The stored UserID must be in
-                                ' this form to match.
-                                memberUserID = LCase(GetUsersNetBIOSDomain(p.DistinguishedName) & "\" & adUser.SamAccountName)
+                                        displayname = adUser.DisplayName
+                                        firstname = adUser.GivenName
+                                        lastname = adUser.Surname
+                                        email = adUser.EmailAddress
+                                        ' Built the same way as in the counting and adding passes: the
+                                        ' lower-cased NetBIOS name of the member's own domain plus
+                                        ' sAMAccountName, e.g. "corp\jsmith". The stored UserID must be in
+                                        ' this form to match.
+                                        memberUserID = LCase(GetUsersNetBIOSDomain(p.DistinguishedName) & "\" & adUser.SamAccountName)
 
-                                If memberUserID = UserID Then
-                                    ' We have a match with the user, therefore set the SessionUserExistsInADSecurityGroup variable to true.  This is checked by the routine that called this function. 
-                                    Session("UserExistsInADSecurityGroup") = True
+                                        If memberUserID = UserID Then
+                                            ' We have a match with the user, therefore set the SessionUserExistsInADSecurityGroup variable to true.  This is checked by the routine that called this function. 
+                                            Session("UserExistsInADSecurityGroup") = True
+                                        End If
+                                    End If
                                 End If
+
                             End If
-                        End If
+
+                        Next ' For Each p As Principal
 
                     End If
 
-                Next ' For Each p As Principal
-
-            End If
-
-            End Using
+                End Using
             End Using
 
         Catch ex As Exception
@@ -425,60 +425,60 @@ Public Class admin_securitygroups_default
 
         Try
             Using ctx As New PrincipalContext(ContextType.Domain, strDomainName)
-            Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
-            Dim adUser As UserPrincipal
-            Dim email, firstname, lastname, displayname, userid As String
+                Using grp As GroupPrincipal = GroupPrincipal.FindByIdentity(ctx, ObjectSID)
+                    Dim adUser As UserPrincipal
+                    Dim email, firstname, lastname, displayname, userid As String
 
-            If grp Is Nothing = False Then
+                    If grp Is Nothing = False Then
 
-                ' Check to ensure that the name of the Security Group was not renamed
-                CheckIfSecurityGroupRenameRequired(strSecurityGroup, strDomainName, ObjectSID)
+                        ' Check to ensure that the name of the Security Group was not renamed
+                        CheckIfSecurityGroupRenameRequired(strSecurityGroup, strDomainName, ObjectSID)
 
-                For Each p As Principal In grp.GetMembers
+                        For Each p As Principal In grp.GetMembers
 
-                    ' If this is a group, recursively iterate into it
-                    If p.StructuralObjectClass = "group" Then
+                            ' If this is a group, recursively iterate into it
+                            If p.StructuralObjectClass = "group" Then
 
-                        strDomainName = GetUsersNetBIOSDomain(p.DistinguishedName)
+                                strDomainName = GetUsersNetBIOSDomain(p.DistinguishedName)
 
-                        QuerySecurityGroupMembership(intSecurityGroupID, p.Name, strDomainName, p.Sid.Value)
-                    Else
+                                QuerySecurityGroupMembership(intSecurityGroupID, p.Name, strDomainName, p.Sid.Value)
+                            Else
 
-                        ' else deal with the principal that is a member, if it is a user
-                        If p.UserPrincipalName <> "" Then
+                                ' else deal with the principal that is a member, if it is a user
+                                If p.UserPrincipalName <> "" Then
 
-                            adUser = System.DirectoryServices.AccountManagement.UserPrincipal.FindByIdentity(p.Context, IdentityType.DistinguishedName, p.DistinguishedName)
-                            If adUser Is Nothing = False Then
+                                    adUser = System.DirectoryServices.AccountManagement.UserPrincipal.FindByIdentity(p.Context, IdentityType.DistinguishedName, p.DistinguishedName)
+                                    If adUser Is Nothing = False Then
 
-                                displayname = adUser.DisplayName
-                                firstname = adUser.GivenName
-                                lastname = adUser.Surname
-                                email = adUser.EmailAddress
-                                userid = LCase(GetUsersNetBIOSDomain(p.DistinguishedName) & "\" & adUser.SamAccountName)
+                                        displayname = adUser.DisplayName
+                                        firstname = adUser.GivenName
+                                        lastname = adUser.Surname
+                                        email = adUser.EmailAddress
+                                        userid = LCase(GetUsersNetBIOSDomain(p.DistinguishedName) & "\" & adUser.SamAccountName)
 
-                                If QueryIfUserExists(userid) Then
-                                    ' We may have already added this user.  Before adding the user to the Security Group, check if they exist in the Security Group first.
-                                    If QueryIfUserExistsInSecurityGroupsMembership(intSecurityGroupID, userid) = False Then
-                                        AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), displayname, userid)
+                                        If QueryIfUserExists(userid) Then
+                                            ' We may have already added this user.  Before adding the user to the Security Group, check if they exist in the Security Group first.
+                                            If QueryIfUserExistsInSecurityGroupsMembership(intSecurityGroupID, userid) = False Then
+                                                AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), displayname, userid)
+                                            End If
+                                        Else
+                                            ' A newly created account has no membership yet, so no
+                                            ' membership check is needed before adding it.
+                                            AddNewUserViaManualADSync(userid, firstname, lastname, email)
+                                            AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), displayname, userid)
+                                        End If
+
+
                                     End If
-                                Else
-                                    ' A newly created account has no membership yet, so no
-                                    ' membership check is needed before adding it.
-                                    AddNewUserViaManualADSync(userid, firstname, lastname, email)
-                                    AddUserToSecurityGroup(intSecurityGroupID, Session("SecurityGroupName"), displayname, userid)
                                 End If
 
-
                             End If
-                        End If
+
+                        Next ' For Each p As Principal
 
                     End If
 
-                Next ' For Each p As Principal
-
-            End If
-
-            End Using
+                End Using
             End Using
 
         Catch ex As Exception
@@ -970,26 +970,26 @@ Public Class admin_securitygroups_default
             objectSearcher.Filter = "(&(objectCategory=person)(|(SAMAccountName=" & ADUserName.Replace("\", "\5c").Replace("*", "\2a").Replace("(", "\28").Replace(")", "\29").Replace(ControlChars.NullChar, "\00") & ")))"
             objectSearchResultCollection = objectSearcher.FindAll
             Using objectSearchResultCollection
-            ' If more than one entry matches, the last one's flag decides the result.
-            For Each objectSearchResult In objectSearchResultCollection
+                ' If more than one entry matches, the last one's flag decides the result.
+                For Each objectSearchResult In objectSearchResultCollection
 
-                ' An absent attribute converts to 0 and reads as enabled.
-                Using resultEntry As DirectoryEntry = objectSearchResult.GetDirectoryEntry
-                AccountControl = resultEntry.Properties("userAccountControl").Value
-                End Using
+                    ' An absent attribute converts to 0 and reads as enabled.
+                    Using resultEntry As DirectoryEntry = objectSearchResult.GetDirectoryEntry
+                        AccountControl = resultEntry.Properties("userAccountControl").Value
+                    End Using
 
-                ' Check if the account disabled flag is set
-                If Convert.ToBoolean(AccountControl And AccountOptions) Then
-                    ' Disabled account
-                    ADAccountStatus = 1
-                Else
-                    ' Enabled account
-                    ADAccountStatus = 0
-                End If
+                    ' Check if the account disabled flag is set
+                    If Convert.ToBoolean(AccountControl And AccountOptions) Then
+                        ' Disabled account
+                        ADAccountStatus = 1
+                    Else
+                        ' Enabled account
+                        ADAccountStatus = 0
+                    End If
 
-                Counter = Counter + 1
+                    Counter = Counter + 1
 
-            Next
+                Next
             End Using
 
             objectSearcher.Dispose()

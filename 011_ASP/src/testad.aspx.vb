@@ -108,24 +108,24 @@ Partial Class admin_securitygroups_testad
                 objSearcher.Filter = "(&(objectClass=group)(cn=*" & GroupName & "*))"
 
                 Using objSearchResults As System.DirectoryServices.SearchResultCollection = objSearcher.FindAll
-                For Each objSearchResult In objSearchResults
+                    For Each objSearchResult In objSearchResults
 
-                    Dim groupSID As String
-                    Dim certMgr As System.Security.Principal.SecurityIdentifier
+                        Dim groupSID As String
+                        Dim certMgr As System.Security.Principal.SecurityIdentifier
 
-                    blnRecordsFound = True
-                    certMgr = New System.Security.Principal.SecurityIdentifier(CType(objSearchResult.Properties("objectSID")(0), Byte()), 0)
+                        blnRecordsFound = True
+                        certMgr = New System.Security.Principal.SecurityIdentifier(CType(objSearchResult.Properties("objectSID")(0), Byte()), 0)
 
-                    groupSID = certMgr.ToString()
+                        groupSID = certMgr.ToString()
 
-                    Using objResultEntry As DirectoryServices.DirectoryEntry = objSearchResult.GetDirectoryEntry
-                        objListItem = New RadListBoxItem(objResultEntry.Properties("name").Value.ToString, groupSID)
-                    End Using
-                    objListItem.ImageUrl = "~/images/securitygroups_12x12.png"
+                        Using objResultEntry As DirectoryServices.DirectoryEntry = objSearchResult.GetDirectoryEntry
+                            objListItem = New RadListBoxItem(objResultEntry.Properties("name").Value.ToString, groupSID)
+                        End Using
+                        objListItem.ImageUrl = "~/images/securitygroups_12x12.png"
 
-                    SecurityGroupListBox.Items.Add(objListItem)  ' Telerik RadListBox
+                        SecurityGroupListBox.Items.Add(objListItem)  ' Telerik RadListBox
 
-                Next
+                    Next
                 End Using
 
                 objSearcher.Dispose()

@@ -37,33 +37,33 @@ Partial Class passwords_documents_editdocument
         cmd = New OleDbCommand(strPasswordList, conn)
 
         Try
-        conn.Open()
+            conn.Open()
 
-        sql = "SELECT DocumentName, DocumentDescription "
+            sql = "SELECT DocumentName, DocumentDescription "
 
-        If Request.QueryString("PasswordListDocument") Then
-            sql = sql + "FROM [PasswordListDocuments] "
-        Else
-            sql = sql + "FROM [PasswordDocuments] "
-        End If
+            If Request.QueryString("PasswordListDocument") Then
+                sql = sql + "FROM [PasswordListDocuments] "
+            Else
+                sql = sql + "FROM [PasswordDocuments] "
+            End If
 
-        sql = sql + "WHERE (DocumentID = ?)"
+            sql = sql + "WHERE (DocumentID = ?)"
 
-        cmd = New OleDbCommand(sql, conn)
-        cmd.Parameters.AddWithValue("DocumentID", Request.QueryString("DocumentID"))
+            cmd = New OleDbCommand(sql, conn)
+            cmd.Parameters.AddWithValue("DocumentID", Request.QueryString("DocumentID"))
 
-        dr = cmd.ExecuteReader()
+            dr = cmd.ExecuteReader()
 
 
-        If dr.HasRows Then
-            While dr.Read
+            If dr.HasRows Then
+                While dr.Read
 
-                DocumentName.Text = dr("DocumentName").ToString
-                Description.Text = dr("DocumentDescription").ToString
+                    DocumentName.Text = dr("DocumentName").ToString
+                    Description.Text = dr("DocumentDescription").ToString
 
-            End While
+                End While
 
-        End If
+            End If
 
 
         Finally
@@ -101,27 +101,27 @@ Partial Class passwords_documents_editdocument
             cmd = New OleDbCommand(strPasswordList, conn)
 
             Try
-            conn.Open()
+                conn.Open()
 
-            sql = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
-            sql = sql + "FROM [Passwords] "
-            sql = sql + "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
-            sql = sql + "WHERE (Passwords.LinkID = ?)"
+                sql = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
+                sql = sql + "FROM [Passwords] "
+                sql = sql + "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
+                sql = sql + "WHERE (Passwords.LinkID = ?)"
 
-            cmd = New OleDbCommand(sql, conn)
-            cmd.Parameters.AddWithValue("LinkID", LinkID.Text.ToString)
+                cmd = New OleDbCommand(sql, conn)
+                cmd.Parameters.AddWithValue("LinkID", LinkID.Text.ToString)
 
-            dr2 = cmd.ExecuteReader()
+                dr2 = cmd.ExecuteReader()
 
-            If dr2.HasRows Then
+                If dr2.HasRows Then
 
-                While dr2.Read
+                    While dr2.Read
 
-                    cs_lib.SavePasswordDocumentProperties(dr2("PasswordID"), dr2("PasswordListID"), dr2("Title"), dr2("PasswordList"), Description.Text, DocumentName.Text, Request.QueryString("DocumentName"))
+                        cs_lib.SavePasswordDocumentProperties(dr2("PasswordID"), dr2("PasswordListID"), dr2("Title"), dr2("PasswordList"), Description.Text, DocumentName.Text, Request.QueryString("DocumentName"))
 
-                End While
+                    End While
 
-            End If
+                End If
 
             Finally
                 If dr2 IsNot Nothing Then dr2.Dispose()

@@ -388,51 +388,51 @@ Partial Class passwords_Shared_editpassword
                     Dim dr As OleDbDataReader = Nothing
                     Try
 
-                    myConnection.Open()
+                        myConnection.Open()
 
-                    SqlQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
-                    SqlQuery &= "FROM [Passwords] "
-                    SqlQuery &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
-                    SqlQuery &= "WHERE (Passwords.LinkID = ?)"
+                        SqlQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
+                        SqlQuery &= "FROM [Passwords] "
+                        SqlQuery &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
+                        SqlQuery &= "WHERE (Passwords.LinkID = ?)"
 
-                    myCommand = New OleDbCommand(SqlQuery, myConnection)
+                        myCommand = New OleDbCommand(SqlQuery, myConnection)
 
-                    ' OLE DB parameters are bound by position to the ? placeholders. The name
-                    ' given here is not used for matching.
-                    myCommand.Parameters.AddWithValue("LinkID", LinkID.Text)
+                        ' OLE DB parameters are bound by position to the ? placeholders. The name
+                        ' given here is not used for matching.
+                        myCommand.Parameters.AddWithValue("LinkID", LinkID.Text)
 
-                    dr = myCommand.ExecuteReader()
+                        dr = myCommand.ExecuteReader()
 
-                    If dr.HasRows Then
-                        While dr.Read()
+                        If dr.HasRows Then
+                            While dr.Read()
 
-                            ' Rows are still read when nothing changed, but no update is written
-                            ' for them.
-                            If FieldsHaveBeenChanged() = True Then
+                                ' Rows are still read when nothing changed, but no update is written
+                                ' for them.
+                                If FieldsHaveBeenChanged() = True Then
 
-                                ' A "-" or blank image selection is stored as 0.
-                                If ImageComboBox.SelectedValue <> "-" And ImageComboBox.SelectedValue <> "" Then
+                                    ' A "-" or blank image selection is stored as 0.
+                                    If ImageComboBox.SelectedValue <> "-" And ImageComboBox.SelectedValue <> "" Then
 
-                                    ' Editor content is cut to its first 8000 characters. Shorter
-                                    ' content passes through unchanged.
-                                    cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1Value, GenericField2Value, GenericField3Value, GenericField4Value, GenericField5Value, GenericField6Value, GenericField7Value, GenericField8Value, GenericField9Value, GenericField10Value, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
+                                        ' Editor content is cut to its first 8000 characters. Shorter
+                                        ' content passes through unchanged.
+                                        cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1Value, GenericField2Value, GenericField3Value, GenericField4Value, GenericField5Value, GenericField6Value, GenericField7Value, GenericField8Value, GenericField9Value, GenericField10Value, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
 
-                                Else
+                                    Else
 
-                                    cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1Value, GenericField2Value, GenericField3Value, GenericField4Value, GenericField5Value, GenericField6Value, GenericField7Value, GenericField8Value, GenericField9Value, GenericField10Value, 0, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
+                                        cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1Value, GenericField2Value, GenericField3Value, GenericField4Value, GenericField5Value, GenericField6Value, GenericField7Value, GenericField8Value, GenericField9Value, GenericField10Value, 0, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
+
+                                    End If
 
                                 End If
 
-                            End If
+                            End While
 
-                        End While
-
-                    End If
+                        End If
 
                     Finally
-                    If dr IsNot Nothing Then dr.Dispose()
-                    myCommand.Dispose()
-                    myConnection.Dispose()
+                        If dr IsNot Nothing Then dr.Dispose()
+                        myCommand.Dispose()
+                        myConnection.Dispose()
                     End Try
 
                 Else

@@ -96,26 +96,26 @@ Partial Class logins_googlead
 
         connection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         Try
-        connection.Open()
+            connection.Open()
 
-        ' OLE DB matches "?" placeholders by position, so the parameter name below is ignored and
-        ' only the order counts.
-        SQLQueryDomain = "SELECT * FROM [ADDomains] WHERE (ADDomainNetBIOS = ?)"
-        command = New OleDbCommand(SQLQueryDomain, connection)
-        command.Parameters.AddWithValue("@ADDomainNetBIOS", ADDomain)
-        reader = command.ExecuteReader()
+            ' OLE DB matches "?" placeholders by position, so the parameter name below is ignored and
+            ' only the order counts.
+            SQLQueryDomain = "SELECT * FROM [ADDomains] WHERE (ADDomainNetBIOS = ?)"
+            command = New OleDbCommand(SQLQueryDomain, connection)
+            command.Parameters.AddWithValue("@ADDomainNetBIOS", ADDomain)
+            reader = command.ExecuteReader()
 
-        If reader.HasRows Then
-            While reader.Read
-                ' If several rows share the NetBIOS name, the last row read wins.
-                ADDomainProvider = reader("ADDomainLDAP")
-            End While
-        End If
+            If reader.HasRows Then
+                While reader.Read
+                    ' If several rows share the NetBIOS name, the last row read wins.
+                    ADDomainProvider = reader("ADDomainLDAP")
+                End While
+            End If
 
         Finally
-        If reader IsNot Nothing Then reader.Dispose()
-        If command IsNot Nothing Then command.Dispose()
-        connection.Dispose()
+            If reader IsNot Nothing Then reader.Dispose()
+            If command IsNot Nothing Then command.Dispose()
+            connection.Dispose()
         End Try
 
         SearchString = "LDAP://" & ADDomainProvider

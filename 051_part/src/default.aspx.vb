@@ -306,35 +306,35 @@ Partial Class admin_backups_settings
     Private Sub StartWindowService(ByVal nameOfService As String)
         Using sc1 As New ServiceProcess.ServiceController(nameOfService)
 
-        If sc1 IsNot Nothing Then
-            Try
-                If sc1.Status <> ServiceProcess.ServiceControllerStatus.Running AndAlso _
-                   sc1.Status <> ServiceProcess.ServiceControllerStatus.StartPending Then
+            If sc1 IsNot Nothing Then
+                Try
+                    If sc1.Status <> ServiceProcess.ServiceControllerStatus.Running AndAlso _
+                       sc1.Status <> ServiceProcess.ServiceControllerStatus.StartPending Then
 
-                    sc1.Start()
-                End If
+                        sc1.Start()
+                    End If
 
-            Catch ex As Exception
-                Throw
-            End Try
-        End If
+                Catch ex As Exception
+                    Throw
+                End Try
+            End If
         End Using
     End Sub
 
     Private Sub StopWindowService(ByVal nameOfService As String)
         Using sc1 As New ServiceProcess.ServiceController(nameOfService)
 
-        If sc1 IsNot Nothing Then
-            Try
-                If sc1.Status = ServiceProcess.ServiceControllerStatus.Running AndAlso sc1.CanStop = True Then
-                    sc1.Stop()
-                    sc1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(10.0))
-                End If
+            If sc1 IsNot Nothing Then
+                Try
+                    If sc1.Status = ServiceProcess.ServiceControllerStatus.Running AndAlso sc1.CanStop = True Then
+                        sc1.Stop()
+                        sc1.WaitForStatus(ServiceProcess.ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(10.0))
+                    End If
 
-            Catch ex As Exception
-                Throw
-            End Try
-        End If
+                Catch ex As Exception
+                    Throw
+                End Try
+            End If
         End Using
     End Sub
 End Class

@@ -250,25 +250,25 @@ Partial Class upgrades_step1
 
 
                 If returnValue <> 0 Then
-                Using conn2 As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+                    Using conn2 As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
-                    Dim myCommand As OleDbCommand = New OleDbCommand(sqlCommand, conn2)
+                        Dim myCommand As OleDbCommand = New OleDbCommand(sqlCommand, conn2)
 
-                    'Update the BackupStatus Table.
-                    sqlCommand = "INSERT INTO [BackupStatus] (BackupDate, DBBackupName, WebBackupName, BackupDetail, BackupStatus) "
-                    sqlCommand += "VALUES (?, ?, ?, ?, ?)"
+                        'Update the BackupStatus Table.
+                        sqlCommand = "INSERT INTO [BackupStatus] (BackupDate, DBBackupName, WebBackupName, BackupDetail, BackupStatus) "
+                        sqlCommand += "VALUES (?, ?, ?, ?, ?)"
 
-                    myCommand = New OleDbCommand(sqlCommand, conn2)
-                    myCommand.Parameters.AddWithValue("BackupDate", Now())
-                    myCommand.Parameters.AddWithValue("DBBackupName", BackupFileName.Text & ".bak")
-                    myCommand.Parameters.AddWithValue("WebBackupName", BackupFileName.Text & ".zip")
-                    myCommand.Parameters.AddWithValue("BackupDetail", "Successful manual backup performed by " & Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ") to path " & BackupFilePath.Text & ".")
-                    myCommand.Parameters.AddWithValue("BackupStatus", True)
+                        myCommand = New OleDbCommand(sqlCommand, conn2)
+                        myCommand.Parameters.AddWithValue("BackupDate", Now())
+                        myCommand.Parameters.AddWithValue("DBBackupName", BackupFileName.Text & ".bak")
+                        myCommand.Parameters.AddWithValue("WebBackupName", BackupFileName.Text & ".zip")
+                        myCommand.Parameters.AddWithValue("BackupDetail", "Successful manual backup performed by " & Session("Firstname") & " " & Session("Surname") & " (" & Session("UserID") & ") to path " & BackupFilePath.Text & ".")
+                        myCommand.Parameters.AddWithValue("BackupStatus", True)
 
-                    conn2.Open()
-                    rowsAffected = myCommand.ExecuteNonQuery()
-                    conn2.Close()
-                End Using
+                        conn2.Open()
+                        rowsAffected = myCommand.ExecuteNonQuery()
+                        conn2.Close()
+                    End Using
                 End If
 
             End If

@@ -72,46 +72,46 @@ Partial Public Class upgrades_step2
             ' OLE DB needs a provider, so SQLOLEDB is prepended to the same connection string the
             ' licence check uses.
             Using conn As New System.Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            conn.Open()
+                conn.Open()
 						
-						dim conStringBuilder as new System.Data.SqlClient.SqlConnectionStringBuilder
-						' The builder reads the login name from that string; sp_helpuser is asked
-						' about that user, and any row with db_owner passes.
-						conStringBuilder.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString
+                dim conStringBuilder as new System.Data.SqlClient.SqlConnectionStringBuilder
+                ' The builder reads the login name from that string; sp_helpuser is asked
+                ' about that user, and any row with db_owner passes.
+                conStringBuilder.ConnectionString = System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString
 
-						Dim Datasource As String = conStringBuilder.DataSource
-            Dim InitialCatalog As String = conStringBuilder.InitialCatalog
+                Dim Datasource As String = conStringBuilder.DataSource
+                Dim InitialCatalog As String = conStringBuilder.InitialCatalog
 						
-						Dim UserID As String = conStringBuilder.UserID
+                Dim UserID As String = conStringBuilder.UserID
 		
-						Dim selectUserRolesQuery As String = "sp_helpuser"
-            Using selectUserRolesCmd As New System.Data.OleDb.OleDbCommand(selectUserRolesQuery, conn)
-            selectUserRolesCmd.CommandType = CommandType.StoredProcedure
-            selectUserRolesCmd.Parameters.AddWithValue("@name_in_db", UserID)
-            Using reader As System.Data.OleDb.OleDbDataReader = selectUserRolesCmd.ExecuteReader()
-            If reader.HasRows Then
-                While reader.Read
-                    ' The name of the second column decides whether the role is read from RoleName
-                    ' or GroupName.
-                    If reader.GetName(1) = "RoleName" Then
+                Dim selectUserRolesQuery As String = "sp_helpuser"
+                Using selectUserRolesCmd As New System.Data.OleDb.OleDbCommand(selectUserRolesQuery, conn)
+                    selectUserRolesCmd.CommandType = CommandType.StoredProcedure
+                    selectUserRolesCmd.Parameters.AddWithValue("@name_in_db", UserID)
+                    Using reader As System.Data.OleDb.OleDbDataReader = selectUserRolesCmd.ExecuteReader()
+                        If reader.HasRows Then
+                            While reader.Read
+                                ' The name of the second column decides whether the role is read from RoleName
+                                ' or GroupName.
+                                If reader.GetName(1) = "RoleName" Then
 
-                        ' We are checking user role on SQL Server 2012
-                        If reader("RoleName") = "db_owner" Then
-                            isDbOwnerForPasswordState = True
+                                    ' We are checking user role on SQL Server 2012
+                                    If reader("RoleName") = "db_owner" Then
+                                        isDbOwnerForPasswordState = True
+                                    End If
+                                Else
+                                    ' We are checking user role on SQL Server 2005 or 2008
+                                    If reader("GroupName") = "db_owner" Then
+                                        isDbOwnerForPasswordState = True
+                                    End If
+                                End If
+                            End While
                         End If
-                    Else
-                        ' We are checking user role on SQL Server 2005 or 2008
-                        If reader("GroupName") = "db_owner" Then
-                            isDbOwnerForPasswordState = True
-                        End If
-                    End If
-                End While
-            End If
-            reader.Dispose()
-            selectUserRolesCmd.Dispose()
-            conn.Dispose()
-            End Using
-            End Using
+                        reader.Dispose()
+                        selectUserRolesCmd.Dispose()
+                        conn.Dispose()
+                    End Using
+                End Using
             End Using
 
             If isDbOwnerForPasswordState = False Then

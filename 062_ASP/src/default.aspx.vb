@@ -106,42 +106,42 @@ Partial Public Class admin_users_default
         Try
 
             Using conn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim comm As New OleDb.OleDbCommand(strSQL, conn)
-            Dim dr As OleDb.OleDbDataReader
+                Dim comm As New OleDb.OleDbCommand(strSQL, conn)
+                Dim dr As OleDb.OleDbDataReader
 
-            conn.Open()
+                conn.Open()
 
-            strSQL = "SELECT PasswordListsACL.PasswordListID, PasswordLists.PasswordList "
-            strSQL &= "FROM [SecurityGroupsMembership] "
-            strSQL &= "INNER JOIN [PasswordListsACL] ON SecurityGroupsMembership.SecurityGroupID = PasswordListsACL.SecurityGroupID "
-            strSQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID "
-            ' Folder = 0 limits the reminders to password lists, so folders are skipped.
-            strSQL &= "WHERE (SecurityGroupsMembership.UserID = ?) AND (PasswordLists.Folder = 0) "
-            ' UNION drops duplicate rows, so a list granted both through a security group and
-            ' directly yields one reminder, not two.
-            strSQL &= "UNION "
-            strSQL &= "SELECT PasswordListsACL.PasswordListID, PasswordLists.PasswordList "
-            strSQL &= "FROM [UserAccounts] "
-            strSQL &= "INNER JOIN [PasswordListsACL] ON UserAccounts.UserID = PasswordListsACL.UserID "
-            strSQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID "
-            strSQL &= "WHERE (UserAccounts.UserID = ?) AND (PasswordLists.Folder = 0)"
+                strSQL = "SELECT PasswordListsACL.PasswordListID, PasswordLists.PasswordList "
+                strSQL &= "FROM [SecurityGroupsMembership] "
+                strSQL &= "INNER JOIN [PasswordListsACL] ON SecurityGroupsMembership.SecurityGroupID = PasswordListsACL.SecurityGroupID "
+                strSQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID "
+                ' Folder = 0 limits the reminders to password lists, so folders are skipped.
+                strSQL &= "WHERE (SecurityGroupsMembership.UserID = ?) AND (PasswordLists.Folder = 0) "
+                ' UNION drops duplicate rows, so a list granted both through a security group and
+                ' directly yields one reminder, not two.
+                strSQL &= "UNION "
+                strSQL &= "SELECT PasswordListsACL.PasswordListID, PasswordLists.PasswordList "
+                strSQL &= "FROM [UserAccounts] "
+                strSQL &= "INNER JOIN [PasswordListsACL] ON UserAccounts.UserID = PasswordListsACL.UserID "
+                strSQL &= "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID "
+                strSQL &= "WHERE (UserAccounts.UserID = ?) AND (PasswordLists.Folder = 0)"
 
-            comm = New OleDb.OleDbCommand(strSQL, conn)
-            ' OLE DB parameters are positional and their names are ignored, so the value is added
-            ' once for each "?" in the UNION, in order.
-            comm.Parameters.AddWithValue("UserID", UserID)
-            comm.Parameters.AddWithValue("UserID", UserID)
+                comm = New OleDb.OleDbCommand(strSQL, conn)
+                ' OLE DB parameters are positional and their names are ignored, so the value is added
+                ' once for each "?" in the UNION, in order.
+                comm.Parameters.AddWithValue("UserID", UserID)
+                comm.Parameters.AddWithValue("UserID", UserID)
 
-            dr = comm.ExecuteReader()
-            Using dr
-            If dr.HasRows = True Then
-                Do While dr.Read()
-                    RecommendPasswordReset(CStr(dr.Item("PasswordListID")), "", CStr(dr.Item("PasswordList")), "")
-                Loop
-            End If
-            End Using
+                dr = comm.ExecuteReader()
+                Using dr
+                    If dr.HasRows = True Then
+                        Do While dr.Read()
+                            RecommendPasswordReset(CStr(dr.Item("PasswordListID")), "", CStr(dr.Item("PasswordList")), "")
+                        Loop
+                    End If
+                End Using
 
-            comm.Dispose()
+                comm.Dispose()
             End Using
 
 

@@ -1160,29 +1160,29 @@ Partial Class passwords_Shared_editpassword
                     Dim dr As OleDbDataReader = Nothing
 
                     Try
-                    conn.Open()
-                    strQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
-                    strQuery = strQuery & "FROM [Passwords] "
-                    strQuery = strQuery & "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
-                    ' OleDb parameters are positional. The "?" takes the first added parameter,
-                    ' and the name given to AddWithValue is not used for matching.
-                    strQuery = strQuery & "WHERE (Passwords.LinkID = ?)"
-                    cmd = New OleDbCommand(strQuery, conn)
-                    cmd.Parameters.AddWithValue("LinkID", LinkID.Text)
-                    dr = cmd.ExecuteReader()
+                        conn.Open()
+                        strQuery = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID "
+                        strQuery = strQuery & "FROM [Passwords] "
+                        strQuery = strQuery & "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
+                        ' OleDb parameters are positional. The "?" takes the first added parameter,
+                        ' and the name given to AddWithValue is not used for matching.
+                        strQuery = strQuery & "WHERE (Passwords.LinkID = ?)"
+                        cmd = New OleDbCommand(strQuery, conn)
+                        cmd.Parameters.AddWithValue("LinkID", LinkID.Text)
+                        dr = cmd.ExecuteReader()
 
-                    If dr.HasRows Then
-                        While dr.Read
-                            If Not ImageComboBox.SelectedValue = "-" And Not ImageComboBox.SelectedValue = "" Then  'Update to new AccountTypeID, if a new AccountTypeID is selected.
-                                ' Notes are cut to their first 8000 characters, so 9000 characters
-                                ' of content are stored as 8000. "-" or an empty selection stores
-                                ' account type 0.
-                                cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1.Text, GenericField2.Text, GenericField3.Text, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
-                            Else
-                                cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1.Text, GenericField2.Text, GenericField3.Text, 0, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
-                            End If
-                        End While
-                    End If
+                        If dr.HasRows Then
+                            While dr.Read
+                                If Not ImageComboBox.SelectedValue = "-" And Not ImageComboBox.SelectedValue = "" Then  'Update to new AccountTypeID, if a new AccountTypeID is selected.
+                                    ' Notes are cut to their first 8000 characters, so 9000 characters
+                                    ' of content are stored as 8000. "-" or an empty selection stores
+                                    ' account type 0.
+                                    cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1.Text, GenericField2.Text, GenericField3.Text, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
+                                Else
+                                    cs_lib.UpdatePassword(dr("PasswordID"), Title_Field.Text, Username.Text, Description.Text, GenericField1.Text, GenericField2.Text, GenericField3.Text, 0, Left(RadEditor1.Content, 8000), URL.Text, Password.Text, Raddatepicker1.DbSelectedDate, AllowExport.Checked, dr("PasswordList"), dr("PasswordListID"), True)
+                                End If
+                            End While
+                        End If
                     Finally
                         If dr IsNot Nothing Then dr.Dispose()
                         cmd.Dispose()

@@ -225,34 +225,34 @@ Partial Class passwords_Shared_viewpasswords
                     Dim sl_reader As System.Data.OleDb.OleDbDataReader = Nothing
 
                     Try
-                    connection.Open()
+                        connection.Open()
 
-                    'next the passwordlist of which password belongs 
-                    sl_PasswordListName = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID, Passwords.Username, Passwords.Description "
-                    sl_PasswordListName = sl_PasswordListName & "FROM [Passwords] "
-                    sl_PasswordListName = sl_PasswordListName & "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
-                    sl_PasswordListName = sl_PasswordListName & "WHERE (Passwords.LinkID = ?)"
+                        'next the passwordlist of which password belongs 
+                        sl_PasswordListName = "SELECT Passwords.PasswordID, Passwords.Title, PasswordLists.PasswordList, Passwords.PasswordListID, Passwords.Username, Passwords.Description "
+                        sl_PasswordListName = sl_PasswordListName & "FROM [Passwords] "
+                        sl_PasswordListName = sl_PasswordListName & "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID "
+                        sl_PasswordListName = sl_PasswordListName & "WHERE (Passwords.LinkID = ?)"
 
-                    sl_command = New System.Data.OleDb.OleDbCommand(sl_PasswordListName, connection)
+                        sl_command = New System.Data.OleDb.OleDbCommand(sl_PasswordListName, connection)
 
-                    sl_command.Parameters.AddWithValue("LinkID", values(5).ToString)
+                        sl_command.Parameters.AddWithValue("LinkID", values(5).ToString)
 
-                    sl_reader = sl_command.ExecuteReader()
+                        sl_reader = sl_command.ExecuteReader()
 
-                    If sl_reader.HasRows Then
+                        If sl_reader.HasRows Then
 
-                        While sl_reader.Read
+                            While sl_reader.Read
 
-                            cs_lib.MovePasswordRecycleBin(CType(sl_reader("PasswordID"), Integer), CType(sl_reader("Title"), String), CType(sl_reader("PasswordList"), String), CType(sl_reader("PasswordListID"), Integer), CType(sl_reader("Username"), String), CType(sl_reader("Description"), String))
+                                cs_lib.MovePasswordRecycleBin(CType(sl_reader("PasswordID"), Integer), CType(sl_reader("Title"), String), CType(sl_reader("PasswordList"), String), CType(sl_reader("PasswordListID"), Integer), CType(sl_reader("Username"), String), CType(sl_reader("Description"), String))
 
-                        End While
+                            End While
 
-                    End If
+                        End If
 
                     Finally
-                    If sl_reader IsNot Nothing Then sl_reader.Dispose()
-                    sl_command.Dispose()
-                    connection.Dispose()
+                        If sl_reader IsNot Nothing Then sl_reader.Dispose()
+                        sl_command.Dispose()
+                        connection.Dispose()
                     End Try
 
                     'If linked passwords are not supported, just delete the individual password
