@@ -87,10 +87,6 @@ Public Class setup_buildupdate
                                 End If
                             Loop
                         End If
-
-                        oleDbDataReader.Dispose()
-                        oleDbCommand.Dispose()
-                        oleDbConnection.Dispose()
                     End Using
                 End Using
             End Using
@@ -175,9 +171,6 @@ Public Class setup_buildupdate
                             Context.Session("InitialisationVector") = oleDbDataReader("InitialisationVector")
                         Loop
                     End If
-                    oleDbDataReader.Dispose()
-                    oleDbCommand.Dispose()
-                    oleDbConnection.Dispose()
                 End Using
             End Using
         End Using

@@ -198,7 +198,6 @@ Public Class setup_databasesettings
         Using WriteTextToFile As StreamWriter = File.CreateText(FileName)
             WriteTextToFile.Write(strContents)
             WriteTextToFile.Flush()
-            WriteTextToFile.Close()
         End Using
     End Sub
 

@@ -108,10 +108,6 @@ Partial Class admin_securitygroups_viewmembers
 
             End If
 
-            dr.Dispose()
-            m_oErrorCommand.Dispose()
-            m_oErrorConnection.Dispose()
-
         Catch ex As Exception
 
             If ex.Message = "RedirectException" Then

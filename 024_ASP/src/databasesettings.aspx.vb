@@ -161,7 +161,6 @@ Partial Class setup_databasesettings
             Using writer As System.IO.StreamWriter = System.IO.File.CreateText(filePath)
                 writer.Write(strContents)
                 writer.Flush()
-                writer.Close()
             End Using
         Catch ex As Exception
             DebugLog.Text = DebugLog.Text + ex.Message
@@ -428,14 +427,12 @@ Partial Class setup_databasesettings
 
                     dbReader.Dispose()
                     command.Dispose()
-                    svrConnectionString.Dispose()
 
                     Throw New ApplicationException("RedirectException")
                 End If
 
                 dbReader.Dispose()
                 command.Dispose()
-                svrConnectionString.Dispose()
             End Using
         Catch ex As Exception
             If ex.Message = "RedirectException" Then

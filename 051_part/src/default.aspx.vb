@@ -215,10 +215,6 @@ Partial Class admin_backups_settings
                 Using cmd As New OleDb.OleDbCommand(FileBackupSQL, cn)
                     cmd.Parameters.Add("@BackupFile", OleDb.OleDbType.VarWChar, 4000).Value = BackupCommand
                     cmd.ExecuteNonQuery()
-
-                    cn.Close()
-                    cmd.Dispose()
-                    cn.Dispose()
                 End Using
             End Using
 

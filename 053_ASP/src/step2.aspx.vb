@@ -107,9 +107,6 @@ Partial Public Class upgrades_step2
                                 End If
                             End While
                         End If
-                        reader.Dispose()
-                        selectUserRolesCmd.Dispose()
-                        conn.Dispose()
                     End Using
                 End Using
             End Using
