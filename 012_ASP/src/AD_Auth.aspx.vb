@@ -4,7 +4,6 @@ Imports Telerik.Web.UI
 
 Partial Class passwords_auth_ad_auth
     Inherits System.Web.UI.Page
-    Public Shared Counter As Integer = 0
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 

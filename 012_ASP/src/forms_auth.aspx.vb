@@ -19,11 +19,6 @@ Public Class passwords_auth_forms_auth
     Protected WithEvents ScreenOptions As Global.System.Web.UI.HtmlControls.HtmlGenericControl
     Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
 
-    ''' <summary>
-    ''' Shared across the application; the tick count that resets the status message is kept per
-    ''' page in ViewState instead.
-    ''' </summary>
-    Public Shared Counter As Integer = 0 ' define global counter variable to generate timeout
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not Page.IsPostBack Then
             QuerySessionStatus(Page.Request.Url.AbsolutePath)

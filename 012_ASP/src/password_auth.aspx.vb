@@ -8,12 +8,6 @@ Imports Telerik.Web.UI
 Partial Class passwords_auth_password_auth
     Inherits System.Web.UI.Page
 
-    ''' <summary>
-    ''' Shared, so a single count is kept for the whole application rather than one per user or
-    ''' page; Timer1_Tick keeps its own count per page in ViewState instead.
-    ''' </summary>
-    Public Shared Counter As Integer = 0
-
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Page.IsPostBack = False Then
 

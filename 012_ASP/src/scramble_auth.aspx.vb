@@ -57,9 +57,6 @@ Partial Public Class passwords_auth_scramble_auth
         End Get
     End Property
 
-    Public Shared Counter As Integer = 0
-    Public Shared NewPinNo As String = ""
-    Public Shared UsedLetters As String = ""
     Private mUsedLetters As String = ""
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
