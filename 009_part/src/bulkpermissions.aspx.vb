@@ -737,18 +737,18 @@ Public Class passwords_shared_bulkpermissions
                 Select Case SearchResultsListBox.SelectedItem.Attributes("MemberType")
 
                     Case "User Account"
-                        ' The result of GrantListAccess is checked, but both branches are empty. A
-                        ' failed grant shows no message, and the loop continues with the next
-                        ' list.
+                        ' The result of GrantListAccess is checked, but both branches are empty. True
+                        ' means the access already existed and nothing was added, False that it was
+                        ' just granted; either way the loop continues with the next list.
                         If cs_lib.GrantListAccess("User Account", SearchResultsListBox.SelectedValue, _
                                ViewPasswordsAccessListBox.Items(i).Value, ViewPasswordsAccessListBox.Items(i).Text, _
                                "", "V", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
 
                         End If      ' If cs_lib.GrantListAccess() = True Then
@@ -758,11 +758,11 @@ Public Class passwords_shared_bulkpermissions
                                ViewPasswordsAccessListBox.Items(i).Value, ViewPasswordsAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "V", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -771,12 +771,12 @@ Public Class passwords_shared_bulkpermissions
                                ViewPasswordsAccessListBox.Items(i).Value, ViewPasswordsAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "V", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
 
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -827,12 +827,12 @@ Public Class passwords_shared_bulkpermissions
                                ModifyPasswordsAccessListBox.Items(i).Value, ModifyPasswordsAccessListBox.Items(i).Text, _
                                "", "M", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
 
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -841,12 +841,12 @@ Public Class passwords_shared_bulkpermissions
                                ModifyPasswordsAccessListBox.Items(i).Value, ModifyPasswordsAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "M", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
 
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -855,11 +855,11 @@ Public Class passwords_shared_bulkpermissions
                                ModifyPasswordsAccessListBox.Items(i).Value, ModifyPasswordsAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "M", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -911,11 +911,11 @@ Public Class passwords_shared_bulkpermissions
                                ListAdminAccessListBox.Items(i).Value, ListAdminAccessListBox.Items(i).Text, _
                                "", "A", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -924,11 +924,11 @@ Public Class passwords_shared_bulkpermissions
                                ListAdminAccessListBox.Items(i).Value, ListAdminAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "A", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 
@@ -937,11 +937,11 @@ Public Class passwords_shared_bulkpermissions
                                ListAdminAccessListBox.Items(i).Value, ListAdminAccessListBox.Items(i).Text, _
                                SearchResultsListBox.SelectedItem.Text, "A", strPreviousPasswordsACLID, AccessNotes.Text) = True Then
                             '
-                            ' success
+                            ' access already existed, nothing added
                             '
                         Else
                             '
-                            ' error
+                            ' access granted
                             '
                         End If      ' If cs_lib.GrantListAccess() = True Then
 

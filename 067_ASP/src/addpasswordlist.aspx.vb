@@ -387,28 +387,28 @@ Public Class passwords_Shared_addpasswordlist
     Public Sub ApplyPasswordListCustomisations()
 
         ''New Password List Field Customisations
-        RadListBox1.Items(0).Checked = True 'username
-        RadListBox1.Items(1).Checked = True 'description
-        RadListBox1.Items(2).Checked = True 'generic field1
-        RadListBox1.Items(3).Checked = False 'generic field2
-        RadListBox1.Items(4).Checked = False 'generic field3
-        RadListBox1.Items(5).Checked = False 'account type
-        RadListBox1.Items(6).Checked = False 'url
-        RadListBox1.Items(7).Checked = False 'passsword
-        RadListBox1.Items(8).Checked = True 'passsword strength
-        RadListBox1.Items(9).Checked = True 'expiry date
-        RadListBox1.Items(10).Checked = True 'notes
-        RadListBox1.Items(11).Checked = True 'guide
+        RadListBox1.Items(0).Checked = True 'title
+        RadListBox1.Items(1).Checked = True 'username
+        RadListBox1.Items(2).Checked = True 'description
+        RadListBox1.Items(3).Checked = False 'generic field1
+        RadListBox1.Items(4).Checked = False 'generic field2
+        RadListBox1.Items(5).Checked = False 'generic field3
+        RadListBox1.Items(6).Checked = False 'account type
+        RadListBox1.Items(7).Checked = False 'url
+        RadListBox1.Items(8).Checked = True 'password
+        RadListBox1.Items(9).Checked = True 'password strength
+        RadListBox1.Items(10).Checked = True 'expiry date
+        RadListBox1.Items(11).Checked = True 'notes
 
-        RadListBox2.Items(0).Checked = True 'username
-        RadListBox2.Items(1).Checked = False 'description
-        RadListBox2.Items(2).Checked = False 'generic field1
-        RadListBox2.Items(3).Checked = False 'generic field2
-        RadListBox2.Items(4).Checked = False 'generic field3
-        RadListBox2.Items(5).Checked = False 'account type
-        RadListBox2.Items(6).Checked = False 'url
-        RadListBox2.Items(7).Checked = False 'passsword
-        RadListBox2.Items(8).Checked = True 'passsword strength
+        RadListBox2.Items(0).Checked = True 'title
+        RadListBox2.Items(1).Checked = False 'username
+        RadListBox2.Items(2).Checked = False 'description
+        RadListBox2.Items(3).Checked = False 'generic field1
+        RadListBox2.Items(4).Checked = False 'generic field2
+        RadListBox2.Items(5).Checked = False 'generic field3
+        RadListBox2.Items(6).Checked = False 'account type
+        RadListBox2.Items(7).Checked = False 'url
+        RadListBox2.Items(8).Checked = True 'password
         RadListBox2.Items(9).Checked = False 'expiry date
         RadListBox2.Items(10).Checked = False 'notes
 
