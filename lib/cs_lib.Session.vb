@@ -46,6 +46,21 @@ Partial Public Module cs_lib
         End If
     End Sub
 
+    ' For a list that asks a reason for access: True once the reason page has sent the user back
+    ' (ReasonProvided=True) with a reason given for this very password; that answer is used up. Otherwise
+    ' an earlier reason is cleared and this password noted, and the caller sends the user to the reason page.
+    Public Function AccessReasonProvided() As Boolean
+        Dim Session As SessionState.HttpSessionState = HttpContext.Current.Session
+        Dim QueryString As NameValueCollection = HttpContext.Current.Request.QueryString
+        If QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = QueryString("PasswordID") Then
+            Session("AccessReasonPasswordID") = Nothing
+            Return True
+        End If
+        Session("AccessReason") = ""
+        Session("AccessReasonPasswordID") = QueryString("PasswordID")
+        Return False
+    End Function
+
     Private Sub AddActiveUser(ByVal UserID As String)
         Dim ActiveUsers As List(Of String) = HttpContext.Current.Application("ActiveUsers")
         HttpContext.Current.Application.Lock()

@@ -133,14 +133,8 @@ Public Class passwords_shared_viewpassword
             ' Redirect with True ends the request here, so none of the audit entries below are
             ' written until the user comes back with ReasonProvided=True from the prompt asked
             ' for this password.
-            If Session("ProvideAccessReason") = "True" Then
-                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
-                    Session("AccessReasonPasswordID") = Nothing
-                Else
-                    Session("AccessReason") = ""
-                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
-                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?" & Request.QueryString.ToString, True)
-                End If
+            If Session("ProvideAccessReason") = "True" AndAlso Not cs_lib.AccessReasonProvided() Then
+                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?" & Request.QueryString.ToString, True)
             End If
 
             If Request.QueryString("viewpassword") = "true" Or Request.QueryString("nav") = "expcalendarview" Then

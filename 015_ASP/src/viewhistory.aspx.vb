@@ -117,14 +117,8 @@ Public Class passwords_Shared_viewhistory
 
             QueryPasswordListOptions()
 
-            If Session("ProvideAccessReason") = "True" Then
-                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
-                    Session("AccessReasonPasswordID") = Nothing
-                Else
-                    Session("AccessReason") = ""
-                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
-                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewHistory&" & Request.QueryString.ToString(), True)
-                End If
+            If Session("ProvideAccessReason") = "True" AndAlso Not cs_lib.AccessReasonProvided() Then
+                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewHistory&" & Request.QueryString.ToString(), True)
             End If
 
             PopulateFields("")

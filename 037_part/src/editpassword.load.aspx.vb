@@ -50,14 +50,8 @@ Partial Class passwords_Shared_editpassword
             ' recorded until the user returns with ReasonProvided=True, which is honoured once for
             ' the password it was asked for. The full query string is forwarded so the page can
             ' reload with the same record.
-            If Session("ProvideAccessReason") = "True" Then
-                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
-                    Session("AccessReasonPasswordID") = Nothing
-                Else
-                    Session("AccessReason") = ""
-                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
-                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=EditPassword&" & Request.QueryString.ToString, True)
-                End If
+            If Session("ProvideAccessReason") = "True" AndAlso Not cs_lib.AccessReasonProvided() Then
+                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=EditPassword&" & Request.QueryString.ToString, True)
             End If
 
             If Request.QueryString.Item("viewpassword") = "true" Or Request.QueryString.Item("nav") = "expcalendarview" Then

@@ -29,17 +29,11 @@ Partial Public Class passwords_shared_viewpassword
             ' Every request on a list that requires reasons is prompted. The ReasonProvided flag in
             ' the query string stops the reason page from sending the user straight back here again,
             ' and it is only honoured once per prompt for the password it was asked for.
-            If Session("ProvideAccessReason") = "True" Then
-                If Request.QueryString("ReasonProvided") = "True" And Session("AccessReason") <> "" And Session("AccessReasonPasswordID") = Request.QueryString("PasswordID") Then
-                    Session("AccessReasonPasswordID") = Nothing
-                Else
-                    Session("AccessReason") = ""
-                    Session("AccessReasonPasswordID") = Request.QueryString("PasswordID")
-                    ' The redirect ends the response, so no field is filled, shown or audited until a
-                    ' reason has been given. The whole query string is passed on so the list and
-                    ' password IDs survive the round trip.
-                    Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewPassword&" & Request.QueryString.ToString, True)
-                End If
+            If Session("ProvideAccessReason") = "True" AndAlso Not cs_lib.AccessReasonProvided() Then
+                ' The redirect ends the response, so no field is filled, shown or audited until a
+                ' reason has been given. The whole query string is passed on so the list and
+                ' password IDs survive the round trip.
+                Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=ViewPassword&" & Request.QueryString.ToString, True)
             End If
 
             If Request.QueryString("viewpassword") = "true" Or Request.QueryString("nav") = "expcalendarview" Then
