@@ -118,12 +118,7 @@ Partial Public Class passwords_shared_editpasswordlist
         AuthenticationPerSession.Enabled = False
         AuthenticationPerSession.Checked = False
         AutoGenerateExpiredPassword.Checked = False
-        AG_HourRadComboBox.SelectedValue = "00"
-        AG_MinuteRadComboBox.SelectedValue = "00"
-        AutoGenerateAddDays.Text = "90"
-        AutoGenerateUnlockAD.Checked = False
-        AutoGenerateEmailAlerts.Items(0).Selected = False
-        AutoGenerateEmailAlerts.Items(1).Selected = False
+        AutoGenerateExpiredPassword_CheckedChanged(AutoGenerateExpiredPassword, EventArgs.Empty)
     End Sub
 
     Sub ResetColumnSettings()
