@@ -244,12 +244,7 @@ Partial Class upgrades_step1
                         impersonationContext.Undo()
                         impersonatedUser.Dispose()
                     End Try
-                Else
-                    RecordFailedBackup("File copy failed - please check if the Backup Path, Username and Password are correct, and that the account you specified has permissions to write to this directory.")
-                End If
 
-
-                If returnValue <> 0 Then
                     Using conn2 As OleDbConnection = New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
                         Dim myCommand As OleDbCommand = New OleDbCommand(sqlCommand, conn2)
@@ -269,6 +264,8 @@ Partial Class upgrades_step1
                         rowsAffected = myCommand.ExecuteNonQuery()
                         conn2.Close()
                     End Using
+                Else
+                    RecordFailedBackup("File copy failed - please check if the Backup Path, Username and Password are correct, and that the account you specified has permissions to write to this directory.")
                 End If
 
             End If
