@@ -300,6 +300,11 @@ Public Class ListsTests
         Assert.Equal("V", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & first & " AND UserID = 'bulkuser'"))
         Assert.Equal("A", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & second & " AND UserID = 'bulkuser'"))
 
+        ' Still on the same page, the user not chosen again: moved back out of the admin box and saved.
+        s.Post(Form("ListAdminAccessListBox", OptionValue(s, "ListAdminAccessListBox", "BulkB" & tag)), "RevokeListAdminButton")
+        s.PostBack("SaveButton")
+        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE PasswordListID = " & second & " AND UserID = 'bulkuser'"))
+
         ' Opened again and moved back out of the view box, the list loses the access on save. (The page moves an
         ' item by adding it to the other box, which takes it out of the first one as the Telerik boxes do.)
         s.Get("/passwords/shared/bulkpermissions.aspx")
@@ -342,24 +347,6 @@ Public Class ListsTests
         Assert.Equal("first,second", Sql("SELECT GROUP_CONCAT(Title ORDER BY Title) FROM Passwords WHERE PasswordListID = " & id))
     End Sub
 
-    <Fact>
-    Public Sub BulkPermissions_ARevokeSavedRightAfterTheGrantIsWritten()
-        SignIn.CreateFormsUser("bulkagain", "Secret-123", "Bea", "Again")
-        Dim s = SignIn.Administrator()
-        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim list = NewList(s, "BulkC" & tag)
-        s.Get("/passwords/shared/bulkpermissions.aspx")
-        s.Post(Form("SearchTextBox", "bulkagain", "SearchButton.x", "1", "SearchButton.y", "1"))
-        s.PostBack("SearchResultsListBox", "", Form("SearchResultsListBox", "0"))
-        s.Post(Form("AvailablePasswordLists", OptionValue(s, "AvailablePasswordLists", "BulkC" & tag)), "GrantViewButton")
-        s.PostBack("SaveButton")
-        Assert.Equal("V", Sql("SELECT Permissions FROM PasswordListsACL WHERE PasswordListID = " & list & " AND UserID = 'bulkagain'"))
-
-        ' Still on the same page, the user not chosen again: moved back out of the view box and saved.
-        s.Post(Form("ViewPasswordsAccessListBox", OptionValue(s, "ViewPasswordsAccessListBox", "BulkC" & tag)), "RevokeViewButton")
-        s.PostBack("SaveButton")
-        Assert.Equal("0", Sql("SELECT COUNT(*) FROM PasswordListsACL WHERE PasswordListID = " & list & " AND UserID = 'bulkagain'"))
-    End Sub
 
     <Fact>
     Public Sub PasswordList_CopiedSettingsSetBackToNone_AreNotSaved()

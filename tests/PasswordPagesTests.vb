@@ -18,7 +18,7 @@ Public Class PasswordPagesTests
     End Function
 
     <Fact>
-    Public Sub AccessReason_IsAskedBeforeThePasswordOpens_AndAudited()
+    Public Sub AccessReason_IsAskedBeforeThePasswordOpens_AndAudited_AndAskedAgainOnReopening()
         Dim id = ""
         Dim pw = NewPassword("Reasoned", id, "ProvideAccessReason = 1")
         Dim s = SignIn.Administrator()
@@ -31,6 +31,10 @@ Public Class PasswordPagesTests
         Assert.Equal("/passwords/shared/viewpassword.aspx", s.Url.AbsolutePath.ToLower())
         Assert.Contains("Gateway", s.Html)
         Assert.NotEqual("0", Sql("SELECT COUNT(*) FROM Auditing WHERE PasswordID = " & pw & " AND Description LIKE '%Reason: Change ticket 42.'"))
+        ' The address the reason page led back to (ReasonProvided=True), opened again, asks again.
+        s.Get(s.Url.PathAndQuery)
+        Assert.Equal("/passwords/shared/provideaccessreason2.aspx", s.Url.AbsolutePath.ToLower())
+        Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Password Screen Opened' AND PasswordID = " & pw))
     End Sub
 
     <Fact>
@@ -90,19 +94,5 @@ Public Class PasswordPagesTests
         Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Document Deleted' AND PasswordID = " & pw))
     End Sub
 
-    ' The address the reason page leads back to carries ReasonProvided=True; opened again, it asks again.
-    <Fact>
-    Public Sub AccessReason_IsAskedAgain_WhenThePasswordIsOpenedAgain()
-        Dim id = ""
-        Dim pw = NewPassword("Reasoned again", id, "ProvideAccessReason = 1")
-        Dim s = SignIn.Administrator()
-        s.Get("/passwords/shared/viewpasswords.aspx?PasswordListID=" & id)
-        s.Get("/passwords/shared/viewpassword.aspx?PasswordListID=" & id & "&PasswordID=" & pw)
-        s.PostBack("ContinueButton", "", Form("Reason", "Change ticket 43"))
-        Assert.Equal("/passwords/shared/viewpassword.aspx", s.Url.AbsolutePath.ToLower())
-        s.Get(s.Url.PathAndQuery)
-        Assert.Equal("/passwords/shared/provideaccessreason2.aspx", s.Url.AbsolutePath.ToLower())
-        Assert.Equal("1", Sql("SELECT COUNT(*) FROM Auditing WHERE Activity = 'Password Screen Opened' AND PasswordID = " & pw))
-    End Sub
 
 End Class

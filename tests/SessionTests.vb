@@ -107,7 +107,7 @@ Public Class SessionTests
     End Sub
 
     <Fact>
-    Public Sub ADListAuthentication_RefusesAnEmptyPasswordAsAWrongOne()
+    Public Sub ADListAuthentication_RefusesANameWithoutItsDomainAndAnEmptyPassword()
         Installed.Ensure()
         Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example')")
         Dim name = "AD Guarded " & Now.Ticks
@@ -117,6 +117,8 @@ Public Class SessionTests
         site.PostBack("SaveButton", "", Form("PasswordList", name, "Description", "d", "AuthenticationType", "3"))
         site.Get("/passwords/auth/default.aspx?PasswordListID=" & Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & name & "'"))
         Assert.Equal("/passwords/auth/ad_auth.aspx", site.Url.AbsolutePath)
+        site.Post(Form("UserID", "alice", "Password", "Alice-Pass1"), "LogonButton")
+        Assert.Contains("Login failed - error querying Active Directory", site.Html)
         site.Post(Form("UserID", "example\alice", "Password", ""), "LogonButton")
         Assert.Contains("Status: Incorrect Username or Password", site.Html)
         site.Post(Form("UserID", "example\alice", "Password", "Alice-Pass1"), "LogonButton")
@@ -161,20 +163,6 @@ Public Class SessionTests
         Assert.Equal("True", SessionValue(SignIn.Administrator(), "UAPAccepted"))
     End Sub
 
-    <Fact>
-    Public Sub ADListAuthentication_AUserNameWithoutItsDomainIsRefused()
-        Installed.Ensure()
-        Sql("INSERT INTO ADDomains (ADDomainNetBIOS, ADDomainLDAP, DefaultDomain) SELECT 'example', 'DC=example,DC=test', 1 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ADDomains WHERE ADDomainNetBIOS = 'example')")
-        Dim name = "AD Plain Name " & Now.Ticks
-        Dim site As Site = SignIn.Administrator()
-        site.Get("/passwords/shared/addpasswordlist.aspx?private=False&NavFrom=")
-        ' the list controls post option positions: 3 is "Use Active Directory Authentication"
-        site.PostBack("SaveButton", "", Form("PasswordList", name, "Description", "d", "AuthenticationType", "3"))
-        site.Get("/passwords/auth/default.aspx?PasswordListID=" & Sql("SELECT PasswordListID FROM PasswordLists WHERE PasswordList = '" & name & "'"))
-        site.Post(Form("UserID", "alice", "Password", "Alice-Pass1"), "LogonButton")
-        Assert.Equal("/passwords/auth/ad_auth.aspx", site.Url.AbsolutePath)
-        Assert.Contains("Login failed - error querying Active Directory", site.Html)
-    End Sub
 
     <Fact>
     Public Sub GoogleAuthenticatorSignIn_AUserNameWithoutItsDomainIsRefused()
