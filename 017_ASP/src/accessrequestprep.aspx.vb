@@ -53,7 +53,7 @@ Partial Class passwords_shared_accessrequestprep
                 If ex.Message = "RedirectException" Then
                     HttpContext.Current.Response.Redirect(redirectString, True)
                 Else
-                    HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" + HttpContext.Current.Server.UrlEncode(ex.Message) + "&stacktrace=" + HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+                    HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
                 End If
 
             Finally

@@ -278,7 +278,7 @@ Partial Class passwords_Shared_editpassword
 
             ' With endResponse False the request is not ended here. The function still returns
             ' whatever HasChanged held when the error occurred.
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
 
         End Try
 

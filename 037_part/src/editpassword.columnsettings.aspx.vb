@@ -1269,9 +1269,9 @@ Partial Class passwords_Shared_editpassword
 
         Catch ex As Exception
             ' A redirect with endResponse False does not end the request. Control returns here,
-            ' the Finally runs, and the page goes on through its lifecycle. Message and stack
-            ' trace are URL-encoded to fit in the query string.
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+            ' the Finally runs, and the page goes on through its lifecycle. The error page gets no
+            ' message or stack trace, which would show internals in the address.
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
 
         Finally
             dtPasswordListColumnSettings.Dispose()

@@ -112,7 +112,7 @@ Partial Class passwords_Shared_editpassword
                 SyncEnabledImage1.Visible = False
             End If
         Catch ex As Exception
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
         Finally
             dtGetAccountTypes.Dispose()
         End Try

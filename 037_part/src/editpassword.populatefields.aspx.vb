@@ -370,7 +370,7 @@ Partial Class passwords_Shared_editpassword
             End If
         Catch ex As Exception When Not TypeOf ex Is System.Threading.ThreadAbortException
             ' Handle the Error
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
         Finally
             ' The table is disposed on every path, including the redirects and the error path.
             dt.Dispose()

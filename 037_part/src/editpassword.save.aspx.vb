@@ -512,8 +512,8 @@ Partial Class passwords_Shared_editpassword
 
         Catch ex As Exception
             ' Redirect with False avoids a ThreadAbortException from inside the Catch. The message
-            ' and stack trace are URL-encoded so they survive as query values.
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(ex.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(ex.StackTrace), False)
+            ' and stack trace stay out of the address.
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
         End Try
 
     End Sub

@@ -589,7 +589,7 @@ Partial Class passwords_Shared_editpassword
             End If
 
         Catch errExc As Exception
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(errExc.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(errExc.StackTrace), False)
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
         Finally
             dt.Dispose()
         End Try
@@ -1217,7 +1217,7 @@ Partial Class passwords_Shared_editpassword
             End If
 
         Catch errExc As Exception
-            HttpContext.Current.Response.Redirect("/error/customerror.aspx?ErrorCode=" & HttpContext.Current.Server.UrlEncode(errExc.Message) & "&stacktrace=" & HttpContext.Current.Server.UrlEncode(errExc.StackTrace), False)
+            HttpContext.Current.Response.Redirect("/error/customerror.aspx", False)
         End Try
 
     End Sub
