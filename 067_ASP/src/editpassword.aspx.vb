@@ -56,10 +56,10 @@ Partial Class passwords_Shared_editpassword
             PopulateHiddenPasswordGeneratorFields()
 
             ' This runs after QueryPasswordListOptions, which sets ProvideAccessReason, and before
-            ' any audit entry is written. The page continues only when the query string carries
-            ' ReasonProvided=True or Permission=Recycle. Otherwise the whole current query string
-            ' is passed on to the reason page.
-            If Session.Item("ProvideAccessReason") = "True" And Not Request.QueryString.Item("ReasonProvided") = "True" And Not Request.QueryString.Item("Permission") = "Recycle" Then
+            ' any audit entry is written. The page continues only when the reason page has taken a
+            ' reason for this password (cs_lib.AccessReasonProvided). Otherwise the whole current
+            ' query string is passed on to the reason page.
+            If Session.Item("ProvideAccessReason") = "True" AndAlso Not cs_lib.AccessReasonProvided() Then
                 Response.Redirect("/passwords/shared/provideaccessreason2.aspx?NavBackTo=EditPassword&" & Request.QueryString.ToString, True)
             End If
 
