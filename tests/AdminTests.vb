@@ -192,6 +192,16 @@ Public Class AdminTests
         Sql("DELETE FROM Auditing WHERE AuditID = " & id)
         s.Get("/admin/auditing/tamperdetection.aspx")
         Assert.Contains("issue_deleted.png", s.Html)
+        ' The same button posted by a signed-in user who is no administrator clears nothing.
+        Dim id2 = Unique("tamper")
+        Sql("INSERT INTO UserAccounts (UserID, FirstName, Surname, EmailAddress, Password) VALUES ('" & id2 & "', 'Tom', 'Tamper', 'tom@example.test', 'Secret-123')")
+        Dim user = SignIn.AsUser(id2, "Secret-123")
+        user.Url = s.Url
+        user.Html = s.Html
+        user.PostBack("IgnoreAllDeletesButton")
+        Assert.Equal("/error/nonsecurityadmin.aspx", user.Url.AbsolutePath.ToLower())
+        s.Get("/admin/auditing/tamperdetection.aspx")
+        Assert.Contains("issue_deleted.png", s.Html)
         s.PostBack("IgnoreAllDeletesButton")
         Assert.DoesNotContain("issue_deleted.png", s.Html)
     End Sub
@@ -202,6 +212,28 @@ Public Class AdminTests
         s.Get("/admin/emergencyaccess/print.aspx")
         s.Get("/admin/auditing/tamperdetection.aspx")
         Assert.DoesNotContain("viewed the Emergency Access Password.", s.Html)
+    End Sub
+
+    <Fact>
+    Public Sub AdministrationHome_ShowsTheStatistics_AndAnEndedSessionsPostbackAsksForASignIn()
+        Dim s = Admin()
+        Open(s, "/admin/default.aspx")
+        Assert.Contains(Sql("SELECT COUNT(*) FROM UserAccounts"), s.Html)
+        Dim ended As New Site() With {.Url = s.Url, .Html = s.Html}
+        ended.PostBack("MainPanel")
+        Assert.Equal("/passwords/auth/forms_auth.aspx", ended.Url.AbsolutePath.ToLower())
+    End Sub
+
+    <Fact>
+    Public Sub Reports_ExportTheUserAccounts_NotForAnEndedSession()
+        Dim s = Admin()
+        Open(s, "/admin/reporting/default.aspx")
+        Dim page = s.Html
+        s.PostBack("RunReportButton", "", Form("RadioButtonList1", "User Accounts"))
+        Assert.Contains(Installed.AdminUserID, s.Html)
+        Dim ended As New Site() With {.Url = s.Url, .Html = page}
+        ended.PostBack("RunReportButton", "", Form("RadioButtonList1", "User Accounts"))
+        Assert.Equal("/passwords/auth/forms_auth.aspx", ended.Url.AbsolutePath.ToLower())
     End Sub
 
     <Fact>

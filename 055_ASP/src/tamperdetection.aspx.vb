@@ -26,17 +26,14 @@ Partial Class admin_auditing_tamperdetection
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        ' Session and permission checks run only on the first request, not on postbacks.
-        If Not Page.IsPostBack Then
+        ' Session and permission checks run on every request, postbacks included.
 
-            ' Do session Check first
-            cs_lib.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+        ' Do session Check first
+        cs_lib.QuerySessionStatus(Page.Request.Url.AbsolutePath)
 
-            ' Check permissions for specific page
-            If Not cs_lib.QueryIfSecurityAdmin(CStr(HttpContext.Current.Session("UserID")), "Auditing") = True And HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then
-                Response.Redirect("/error/nonsecurityadmin.aspx")
-            End If
-
+        ' Check permissions for specific page
+        If Not cs_lib.QueryIfSecurityAdmin(CStr(HttpContext.Current.Session("UserID")), "Auditing") = True And HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then
+            Response.Redirect("/error/nonsecurityadmin.aspx")
         End If
 
     End Sub

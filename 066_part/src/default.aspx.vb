@@ -17,10 +17,10 @@ Partial Class admin_default
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
 
-        'Quick security check to check user is logged in
+        'Quick security check to check user is logged in, postbacks from MainPanel included
+        QuerySessionStatus(Me.Page.Request.Url.AbsolutePath)
         If Not Me.Page.IsPostBack Then
-            ' These checks run only on the first request; postbacks from MainPanel skip them.
-            QuerySessionStatus(Me.Page.Request.Url.AbsolutePath)
+            ' The referrer check runs only on the first request: a postback comes from this page.
             PopulateFields()
 
             ValidateReferringPage("/defaultshell.aspx")

@@ -29,12 +29,11 @@ Public Class admin_reporting_default
     End Property
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The access and referrer checks run only on the first request. The report button's
-        ' postback does not repeat them.
+        ' The access check runs on every request, the report button's postback included. The
+        ' referrer check runs only on the first: a postback comes from this page.
+        'can the user access this resource?
+        QuerySessionStatus(Page.Request.Url.AbsolutePath)
         If Not Page.IsPostBack Then
-            'can the user access this resource?
-            QuerySessionStatus(Page.Request.Url.AbsolutePath)
-
             ' /defaultshell.aspx is the only referring page listed.
             ValidateReferringPage(New String() {"/defaultshell.aspx"})
 
