@@ -82,6 +82,16 @@ Public Class AdminPagesTests
         Assert.Contains("Ann Audit (" & id & ")", s.Html)
     End Sub
 
+    ' The administrator's own record can't be saved, whatever user the address names.
+    <Fact>
+    Public Sub SecurityAdministrator_OwnRecordIsLocked()
+        Dim s = SignIn.Administrator()
+        Dim own = Sql("SELECT SecurityAdminID FROM SecurityAdministrators WHERE UserID = '" & Installed.AdminUserID & "'")
+        s.Get("/admin/securityadmins/edit.aspx?SecurityAdminID=" & own & "&UserSGType=User&UserID=someone")
+        Assert.Contains("OwnRecordLabel", s.Html)
+        Assert.Contains("LinkButton_Disabled", s.Html)
+    End Sub
+
     <Fact>
     Public Sub SecurityAdministrator_IsNotFoundToBeAddedAgain()
         Dim id = Unique("kate")

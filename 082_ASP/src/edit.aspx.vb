@@ -20,7 +20,8 @@ Partial Class admin_securityadmins_edit
 
             End If
 
-            If Session("UserID") = Request.QueryString("UserID") Then
+            ' The record's own user, not the address, tells an administrator's own record
+            If Session("UserID") = QuerySecurityAdmins(Request.QueryString("SecurityAdminID"), "").Rows(0)("UserID").ToString Then
 
                 OwnRecordLabel.Visible = True
                 SaveButton.Enabled = False
