@@ -29,6 +29,10 @@ Public Class AdminJobsTests
         Assert.StartsWith("0" & vbTab & "Failed manual backup performed by", Sql("SELECT BackupStatus, BackupDetail FROM BackupStatus ORDER BY BackupStatusID DESC LIMIT 1"))
         Assert.Contains("Backup failed with the following error", s.Html)
         Assert.Contains("Failed manual backup performed by", s.Html)
+        ' The saved password is not written back into the settings page.
+        s.PostBack("SettingsButton")
+        Assert.Contains("BackupUsername", s.Html)
+        Assert.DoesNotContain("Admin-Pass1", s.Html)
     End Sub
 
     <Fact>

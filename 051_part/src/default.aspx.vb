@@ -82,7 +82,7 @@ Partial Class admin_backups_settings
                 BackupFilePath.Text = dr("BackupFilePath").ToString
                 BackupUsername.Text = dr("BackupUsername").ToString
 
-                BackupPassword.Attributes.Add("value", dr("BackupPassword").ToString)
+                ' A password box writes no value into the page, so the stored password is typed again to save or test
                 BackupPassword.Text = dr("BackupPassword")
 
                 EnableSchedule.Checked = dr("EnableSchedule")
