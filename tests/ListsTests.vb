@@ -348,6 +348,23 @@ Public Class ListsTests
     End Sub
 
 
+    ' A separate password, copied or loaded, is kept when saved and never written into the page.
+    <Fact>
+    Public Sub PasswordList_CopiedSeparatePassword_IsSavedUnseen()
+        Dim s = SignIn.Administrator()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim source = NewList(s, "Guarded" & tag), id = NewList(s, "Copy" & tag)
+        Sql("UPDATE PasswordLists SET AuthenticationType = 1, AuthenticationPassword = 'List-Pass" & tag & "' WHERE PasswordListID = " & source)
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
+        s.PostBack("CopyPasswordList", "", Form("CopyPasswordList", OptionValue(s, "CopyPasswordList", "Guarded" & tag)))
+        Assert.DoesNotContain("List-Pass" & tag, s.Html)
+        s.PostBack("SaveButton")
+        s.Get("/passwords/shared/editpasswordlist.aspx?PasswordListID=" & id)
+        Assert.DoesNotContain("List-Pass" & tag, s.Html)
+        s.PostBack("SaveButton", "", Form("Description", "kept"))
+        Assert.Equal("1" & vbTab & "List-Pass" & tag, Sql("SELECT AuthenticationType, AuthenticationPassword FROM PasswordLists WHERE PasswordListID = " & id))
+    End Sub
+
     <Fact>
     Public Sub PasswordList_CopiedSettingsSetBackToNone_AreNotSaved()
         Dim s = SignIn.Administrator()

@@ -118,9 +118,9 @@ Partial Class passwords_shared_editpasswordlist
                 AuthenticationType.SelectedValue = row("AuthenticationType").ToString
                 If AuthenticationType.SelectedValue = "1" Then
                     AuthPassword.Style("Display") = "block"
-                    ' The stored authentication password is written into the rendered value
-                    ' attribute of the field.
-                    Password.Attributes.Add("value", row("AuthenticationPassword").ToString)
+                    ' The stored authentication password stays in the session, not in the page. A
+                    ' save with the field left empty keeps it.
+                    Session("AuthenticationPassword" & Request.QueryString("PasswordListID")) = row("AuthenticationPassword").ToString
                 Else
                     AuthPassword.Style("Display") = "none"
                 End If

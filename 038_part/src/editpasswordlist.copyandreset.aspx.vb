@@ -114,7 +114,7 @@ Partial Public Class passwords_shared_editpasswordlist
         PasswordStrengthComboBox.SelectedValue = "1"
         AuthenticationType.SelectedValue = "0"
         AuthPassword.Style.Item("Display") = "none"
-        Password.Attributes.Remove("value")
+        Session("AuthenticationPassword" & Request.QueryString("PasswordListID")) = ""
         AuthenticationPerSession.Enabled = False
         AuthenticationPerSession.Checked = False
         AutoGenerateExpiredPassword.Checked = False
@@ -264,7 +264,7 @@ Partial Public Class passwords_shared_editpasswordlist
                 AuthenticationType.SelectedValue = datRow("AuthenticationType").ToString()
                 If AuthenticationType.SelectedValue = "1" Then
                     AuthPassword.Style.Item("Display") = "block"
-                    Password.Attributes.Add("value", datRow("AuthenticationPassword").ToString)
+                    Session("AuthenticationPassword" & Request.QueryString("PasswordListID")) = datRow("AuthenticationPassword").ToString
                 Else
                     AuthPassword.Style.Item("Display") = "none"
                 End If

@@ -33,6 +33,9 @@ Partial Class passwords_shared_editpasswordlist
 
         If PreventPasswordReuseCheckBox.Checked = True Then PreventPasswordReuseInt = PreventPasswordReuse.Text
 
+        ' A field left empty keeps the password the page loaded or copied (kept in the session)
+        If Password.Text = "" Then Password.Text = Session("AuthenticationPassword" & PasswordListID)
+
         ' If we are not using a separate password wipe it out
         If AuthenticationType.SelectedItem.Text <> "Use Separate Password" Then
             Password.Text = ""
