@@ -87,15 +87,10 @@ public partial class admin_systemsettings_default : SitePage
         // the key.
         IfDemoPreventAction();
 
-        var apiKey = cs_global.GetOption(SiteDatabaseConnection, "ApiKey");
-        // A new key is created only when none is stored or it is blank; a stored key is shown
-        // unchanged.
-        if (string.IsNullOrEmpty(apiKey) || apiKey.Trim() == string.Empty)
-        {
-            // The key is a GUID in its 36-character hyphenated text form.
-            apiKey = Guid.NewGuid().ToString();
-            cs_global.UpdateOption(SiteDatabaseConnection, "ApiKey", apiKey);
-        }
+        // A new key replaces the stored one, if any.
+        // The key is a GUID in its 36-character hyphenated text form.
+        var apiKey = Guid.NewGuid().ToString();
+        cs_global.UpdateOption(SiteDatabaseConnection, "ApiKey", apiKey);
 
         APIKey.Text = apiKey;
         cs_global.ShowMessage(Master.MessageQueue, MessageQueuePlaceHolder, "Generated a new key.", "");
