@@ -166,9 +166,17 @@ Namespace ASP
                 "            var UpgradeValid = document.getElementById('")
             __w.Write(UpgradeValid.ClientID)
             __w.Write("').value;" & vbCrLf &
-                "            if (UpgradeValid != 'OK') UpgradeProgress = UpgradeProgress + '\n- Upgrade error detected - ' + UpgradeValid;" & vbCrLf &
+                "            if (UpgradeValid == 'OK') { NextUpgradeStep(); return; }" & vbCrLf &
+                "            UpgradeProgress = UpgradeProgress + '\n- Upgrade error detected - ' + UpgradeValid;" & vbCrLf &
                 "            document.getElementById('UpgradeProgress').innerHTML = UpgradeProgress;" & vbCrLf &
                 "        }" & vbCrLf &
+                vbCrLf &
+                "        function NextUpgradeStep() { __doPostBack('")
+            __w.Write(UpgradeButton.UniqueID)
+            __w.Write("', ''); }" & vbCrLf &
+                "        function UpgradeComplete() { document.getElementById('")
+            __w.Write(UpgradeProgress.ClientID)
+            __w.Write("').value += '\n- Upgrade completed successfully.'; }" & vbCrLf &
                 "    </script>" & vbCrLf &
                 "    ")
         End Sub
